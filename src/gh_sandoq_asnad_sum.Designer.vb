@@ -1,0 +1,444 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class gh_sandoq_asnad_sum
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DateLabel As System.Windows.Forms.Label
+        Dim Label1 As System.Windows.Forms.Label
+        Dim Label2 As System.Windows.Forms.Label
+        Dim Label4 As System.Windows.Forms.Label
+        Dim Label3 As System.Windows.Forms.Label
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView
+        Me.butt_col = New System.Windows.Forms.DataGridViewButtonColumn
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.from_date = New System.Windows.Forms.MaskedTextBox
+        Me.to_date = New System.Windows.Forms.MaskedTextBox
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox
+        Me.SandoqBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Cyvoro = New zaltatra.cyvoro
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.Button5 = New System.Windows.Forms.Button
+        Me.tashkhis_tb = New System.Windows.Forms.Label
+        Me.mandeh_sum = New C1.Win.C1Input.C1TextBox
+        Me.bes_sum = New C1.Win.C1Input.C1TextBox
+        Me.bed_sum_tb = New C1.Win.C1Input.C1TextBox
+        Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SandoqTableAdapter = New zaltatra.cyvoroTableAdapters.sandoqTableAdapter
+        DateLabel = New System.Windows.Forms.Label
+        Label1 = New System.Windows.Forms.Label
+        Label2 = New System.Windows.Forms.Label
+        Label4 = New System.Windows.Forms.Label
+        Label3 = New System.Windows.Forms.Label
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1.SuspendLayout()
+        CType(Me.SandoqBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Cyvoro, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel2.SuspendLayout()
+        CType(Me.mandeh_sum, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bes_sum, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bed_sum_tb, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'DateLabel
+        '
+        DateLabel.AutoSize = True
+        DateLabel.Location = New System.Drawing.Point(699, 10)
+        DateLabel.Name = "DateLabel"
+        DateLabel.Size = New System.Drawing.Size(44, 14)
+        DateLabel.TabIndex = 698
+        DateLabel.Text = "از تاریخ:"
+        '
+        'Label1
+        '
+        Label1.AutoSize = True
+        Label1.Location = New System.Drawing.Point(515, 9)
+        Label1.Name = "Label1"
+        Label1.Size = New System.Drawing.Size(44, 14)
+        Label1.TabIndex = 701
+        Label1.Text = "تا تاریخ:"
+        '
+        'Label2
+        '
+        Label2.AutoSize = True
+        Label2.Location = New System.Drawing.Point(434, 8)
+        Label2.Name = "Label2"
+        Label2.Size = New System.Drawing.Size(66, 14)
+        Label2.TabIndex = 702
+        Label2.Text = "جمع ستون:"
+        '
+        'Label4
+        '
+        Label4.AutoSize = True
+        Label4.Location = New System.Drawing.Point(433, 33)
+        Label4.Name = "Label4"
+        Label4.Size = New System.Drawing.Size(91, 14)
+        Label4.TabIndex = 704
+        Label4.Text = "مانده (موجودی):"
+        '
+        'Label3
+        '
+        Label3.AutoSize = True
+        Label3.BackColor = System.Drawing.Color.Transparent
+        Label3.Location = New System.Drawing.Point(701, 37)
+        Label3.Name = "Label3"
+        Label3.Size = New System.Drawing.Size(64, 14)
+        Label3.TabIndex = 705
+        Label3.Text = "نام صندوق:"
+        '
+        'DataGridView2
+        '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.AllowUserToDeleteRows = False
+        Me.DataGridView2.AllowUserToOrderColumns = True
+        DataGridViewCellStyle4.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle4.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        Me.DataGridView2.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle4
+        Me.DataGridView2.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
+        Me.DataGridView2.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(158, Byte), Integer), CType(CType(199, Byte), Integer), CType(CType(228, Byte), Integer))
+        Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.butt_col})
+        Me.DataGridView2.Location = New System.Drawing.Point(5, 68)
+        Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.ReadOnly = True
+        DataGridViewCellStyle5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        DataGridViewCellStyle5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        DataGridViewCellStyle5.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataGridView2.RowsDefaultCellStyle = DataGridViewCellStyle5
+        Me.DataGridView2.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.DataGridView2.RowTemplate.DefaultCellStyle.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataGridView2.RowTemplate.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DataGridView2.Size = New System.Drawing.Size(772, 428)
+        Me.DataGridView2.TabIndex = 691
+        '
+        'butt_col
+        '
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.butt_col.DefaultCellStyle = DataGridViewCellStyle6
+        Me.butt_col.HeaderText = "نمایش جزئیات"
+        Me.butt_col.Name = "butt_col"
+        Me.butt_col.ReadOnly = True
+        Me.butt_col.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.butt_col.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.butt_col.Text = "نمایش جزئیات"
+        Me.butt_col.UseColumnTextForButtonValue = True
+        Me.butt_col.Width = 110
+        '
+        'Button1
+        '
+        Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button1.Image = My.Resources.Resources.printer11
+        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button1.Location = New System.Drawing.Point(13, 14)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(129, 30)
+        Me.Button1.TabIndex = 695
+        Me.Button1.Text = " شروع محاسبه F9"
+        Me.Button1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button3.Image = My.Resources.Resources.report
+        Me.Button3.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button3.Location = New System.Drawing.Point(639, 6)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(126, 30)
+        Me.Button3.TabIndex = 696
+        Me.Button3.Text = "چاپ گزارش F8"
+        Me.Button3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'from_date
+        '
+        Me.from_date.BackColor = System.Drawing.Color.White
+        Me.from_date.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.from_date.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.from_date.Location = New System.Drawing.Point(565, 6)
+        Me.from_date.Mask = "1300/99/99"
+        Me.from_date.Name = "from_date"
+        Me.from_date.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
+        Me.from_date.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.from_date.Size = New System.Drawing.Size(133, 22)
+        Me.from_date.TabIndex = 697
+        Me.from_date.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.from_date.TextMaskFormat = System.Windows.Forms.MaskFormat.IncludePromptAndLiterals
+        '
+        'to_date
+        '
+        Me.to_date.BackColor = System.Drawing.Color.White
+        Me.to_date.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.to_date.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.to_date.Location = New System.Drawing.Point(387, 5)
+        Me.to_date.Mask = "1300/99/99"
+        Me.to_date.Name = "to_date"
+        Me.to_date.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
+        Me.to_date.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.to_date.Size = New System.Drawing.Size(127, 22)
+        Me.to_date.TabIndex = 700
+        Me.to_date.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.to_date.TextMaskFormat = System.Windows.Forms.MaskFormat.IncludePromptAndLiterals
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CheckBox1.Location = New System.Drawing.Point(286, 7)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(95, 18)
+        Me.CheckBox1.TabIndex = 702
+        Me.CheckBox1.Text = "از ابتدا تا کنون"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'Panel1
+        '
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.CheckBox2)
+        Me.Panel1.Controls.Add(Me.ComboBox1)
+        Me.Panel1.Controls.Add(Label3)
+        Me.Panel1.Controls.Add(Me.CheckBox1)
+        Me.Panel1.Controls.Add(Me.to_date)
+        Me.Panel1.Controls.Add(Label1)
+        Me.Panel1.Controls.Add(Me.from_date)
+        Me.Panel1.Controls.Add(DateLabel)
+        Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Location = New System.Drawing.Point(5, 6)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(772, 67)
+        Me.Panel1.TabIndex = 703
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Checked = True
+        Me.CheckBox2.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CheckBox2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.CheckBox2.Location = New System.Drawing.Point(182, 35)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(98, 17)
+        Me.CheckBox2.TabIndex = 705
+        Me.CheckBox2.Text = "همه صندوق ها"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ComboBox1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ComboBox1.DataSource = Me.SandoqBindingSource
+        Me.ComboBox1.DisplayMember = "sandoq_name"
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.Enabled = False
+        Me.ComboBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Location = New System.Drawing.Point(286, 33)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(412, 21)
+        Me.ComboBox1.TabIndex = 704
+        Me.ComboBox1.ValueMember = "num"
+        '
+        'SandoqBindingSource
+        '
+        Me.SandoqBindingSource.DataMember = "sandoq"
+        Me.SandoqBindingSource.DataSource = Me.Cyvoro
+        '
+        'Cyvoro
+        '
+        Me.Cyvoro.DataSetName = "cyvoro"
+        Me.Cyvoro.Locale = New System.Globalization.CultureInfo("en-US")
+        Me.Cyvoro.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Panel2
+        '
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Button5)
+        Me.Panel2.Controls.Add(Me.Button3)
+        Me.Panel2.Controls.Add(Me.tashkhis_tb)
+        Me.Panel2.Controls.Add(Label4)
+        Me.Panel2.Controls.Add(Label2)
+        Me.Panel2.Controls.Add(Me.mandeh_sum)
+        Me.Panel2.Controls.Add(Me.bes_sum)
+        Me.Panel2.Controls.Add(Me.bed_sum_tb)
+        Me.Panel2.Location = New System.Drawing.Point(5, 495)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(772, 64)
+        Me.Panel2.TabIndex = 704
+        '
+        'Button5
+        '
+        Me.Button5.Image = My.Resources.Resources.help__2_
+        Me.Button5.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button5.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Button5.Location = New System.Drawing.Point(565, 7)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(68, 29)
+        Me.Button5.TabIndex = 838
+        Me.Button5.Text = "راهنما"
+        Me.Button5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'tashkhis_tb
+        '
+        Me.tashkhis_tb.BackColor = System.Drawing.Color.Lavender
+        Me.tashkhis_tb.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.tashkhis_tb.Location = New System.Drawing.Point(161, 30)
+        Me.tashkhis_tb.Name = "tashkhis_tb"
+        Me.tashkhis_tb.Size = New System.Drawing.Size(132, 21)
+        Me.tashkhis_tb.TabIndex = 705
+        Me.tashkhis_tb.Text = "تشخیص:"
+        '
+        'mandeh_sum
+        '
+        Me.mandeh_sum.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.mandeh_sum.DataType = GetType(Double)
+        Me.mandeh_sum.DisabledForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.mandeh_sum.DisableOnNoData = False
+        Me.mandeh_sum.DisplayFormat.CustomFormat = "c0"
+        Me.mandeh_sum.DisplayFormat.Inherit = CType(218, C1.Win.C1Input.FormatInfoInheritFlags)
+        Me.mandeh_sum.EditFormat.CustomFormat = "c0"
+        Me.mandeh_sum.EditFormat.Inherit = CType(218, C1.Win.C1Input.FormatInfoInheritFlags)
+        Me.mandeh_sum.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.mandeh_sum.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.mandeh_sum.FormatType = C1.Win.C1Input.FormatTypeEnum.CustomFormat
+        Me.mandeh_sum.Location = New System.Drawing.Point(298, 30)
+        Me.mandeh_sum.Margin = New System.Windows.Forms.Padding(4)
+        Me.mandeh_sum.Name = "mandeh_sum"
+        Me.mandeh_sum.NullText = "0"
+        Me.mandeh_sum.ReadOnly = True
+        Me.mandeh_sum.Size = New System.Drawing.Size(132, 21)
+        Me.mandeh_sum.TabIndex = 5
+        Me.mandeh_sum.Tag = Nothing
+        '
+        'bes_sum
+        '
+        Me.bes_sum.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.bes_sum.DataType = GetType(Double)
+        Me.bes_sum.DisabledForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.bes_sum.DisableOnNoData = False
+        Me.bes_sum.DisplayFormat.CustomFormat = "c0"
+        Me.bes_sum.DisplayFormat.Inherit = CType(218, C1.Win.C1Input.FormatInfoInheritFlags)
+        Me.bes_sum.EditFormat.CustomFormat = "c0"
+        Me.bes_sum.EditFormat.Inherit = CType(218, C1.Win.C1Input.FormatInfoInheritFlags)
+        Me.bes_sum.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.bes_sum.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.bes_sum.FormatType = C1.Win.C1Input.FormatTypeEnum.CustomFormat
+        Me.bes_sum.Location = New System.Drawing.Point(161, 5)
+        Me.bes_sum.Margin = New System.Windows.Forms.Padding(4)
+        Me.bes_sum.Name = "bes_sum"
+        Me.bes_sum.NullText = "0"
+        Me.bes_sum.ReadOnly = True
+        Me.bes_sum.Size = New System.Drawing.Size(132, 21)
+        Me.bes_sum.TabIndex = 4
+        Me.bes_sum.Tag = Nothing
+        '
+        'bed_sum_tb
+        '
+        Me.bed_sum_tb.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.bed_sum_tb.DataType = GetType(Double)
+        Me.bed_sum_tb.DisabledForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.bed_sum_tb.DisableOnNoData = False
+        Me.bed_sum_tb.DisplayFormat.CustomFormat = "c0"
+        Me.bed_sum_tb.DisplayFormat.Inherit = CType(218, C1.Win.C1Input.FormatInfoInheritFlags)
+        Me.bed_sum_tb.EditFormat.CustomFormat = "c0"
+        Me.bed_sum_tb.EditFormat.Inherit = CType(218, C1.Win.C1Input.FormatInfoInheritFlags)
+        Me.bed_sum_tb.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.bed_sum_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.bed_sum_tb.FormatType = C1.Win.C1Input.FormatTypeEnum.CustomFormat
+        Me.bed_sum_tb.Location = New System.Drawing.Point(298, 5)
+        Me.bed_sum_tb.Margin = New System.Windows.Forms.Padding(4)
+        Me.bed_sum_tb.Name = "bed_sum_tb"
+        Me.bed_sum_tb.NullText = "0"
+        Me.bed_sum_tb.ReadOnly = True
+        Me.bed_sum_tb.Size = New System.Drawing.Size(132, 21)
+        Me.bed_sum_tb.TabIndex = 3
+        Me.bed_sum_tb.Tag = Nothing
+        '
+        'BindingSource1
+        '
+        Me.BindingSource1.DataMember = "traznameh_dt"
+        Me.BindingSource1.DataSource = Me.Cyvoro
+        '
+        'SandoqTableAdapter
+        '
+        Me.SandoqTableAdapter.ClearBeforeFill = True
+        '
+        'gh_sandoq_asnad_sum
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ClientSize = New System.Drawing.Size(783, 564)
+        Me.Controls.Add(Me.DataGridView2)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel2)
+        Me.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "gh_sandoq_asnad_sum"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.ShowIcon = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه"
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        CType(Me.SandoqBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Cyvoro, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        CType(Me.mandeh_sum, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bes_sum, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bed_sum_tb, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents Cyvoro As zaltatra.cyvoro
+    Friend WithEvents from_date As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents to_date As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents mandeh_sum As C1.Win.C1Input.C1TextBox
+    Friend WithEvents bes_sum As C1.Win.C1Input.C1TextBox
+    Friend WithEvents bed_sum_tb As C1.Win.C1Input.C1TextBox
+    Friend WithEvents tashkhis_tb As System.Windows.Forms.Label
+    Friend WithEvents butt_col As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents SandoqBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SandoqTableAdapter As zaltatra.cyvoroTableAdapters.sandoqTableAdapter
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+End Class
