@@ -1,0 +1,36 @@
+' The program's main window: the MDI container with one menu item for each top-level screen.
+Public Class main
+
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        menu_build()
+    End Sub
+
+    ' One item a screen: its title, and the screen it opens as an MDI child.
+    Private Sub menu_add(ByVal parent As ToolStripMenuItem, ByVal caption As String, ByVal screen As Func(Of Form), Optional ByVal tag As Object = Nothing)
+        Dim item As New ToolStripMenuItem(caption)
+        AddHandler item.Click, Sub()
+                                   Dim f As Form = screen()
+                                   If tag IsNot Nothing Then f.Tag = tag
+                                   f.MdiParent = Me
+                                   f.Show()
+                                   f.BringToFront()
+                               End Sub
+        parent.DropDownItems.Add(item)
+    End Sub
+
+    Private Sub menu_build()
+    End Sub
+
+    ' The desk screens list themselves in the windows menu.
+    Public Sub side_menu_vb(ByVal f As Form, ByVal menu As ToolStripMenuItem)
+        Dim item As New ToolStripMenuItem(f.Text)
+        AddHandler item.Click, Sub() f.Activate()
+        AddHandler f.FormClosed, Sub() menu.DropDownItems.Remove(item)
+        menu.DropDownItems.Add(item)
+    End Sub
+
+    ' Repeats the licence check; the program ends when it fails.
+    Public Sub qeqwfdwd()
+        If Not New master().hle(0) Then Application.Exit()
+    End Sub
+End Class
