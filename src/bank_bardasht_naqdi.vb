@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Imports System.Drawing.Color
 Public Class bank_bardasht_naqdi
 

@@ -1,5 +1,5 @@
 Option Explicit On
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Imports public_objects
 Public Class customer_search_sub
     Dim dt As New DataTable

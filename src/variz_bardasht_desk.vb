@@ -1,6 +1,6 @@
 Imports System.IO
 Imports System.Data.SqlClient
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Imports System.Drawing.Imaging
 Public Class variz_bardasht_desk
     ''' <summary>
