@@ -1,0 +1,1 @@
+-- The cheque-printing module's database (data\base\info_PR.mdf).

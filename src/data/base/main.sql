@@ -1,0 +1,1 @@
+-- The fund's database (data\base\main.mdf): tables.
