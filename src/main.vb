@@ -19,6 +19,34 @@ Public Class main
     End Sub
 
     Private Sub menu_build()
+        customers_menu_build()
+        operations_menu_build()
+        loans_menu_build()
+        banks_menu_build()
+        reports_menu_build()
+        cheque_menu_build()
+        tools_menu_build()
+    End Sub
+
+    Private Sub customers_menu_build()
+    End Sub
+
+    Private Sub operations_menu_build()
+    End Sub
+
+    Private Sub loans_menu_build()
+    End Sub
+
+    Private Sub banks_menu_build()
+    End Sub
+
+    Private Sub reports_menu_build()
+    End Sub
+
+    Private Sub cheque_menu_build()
+    End Sub
+
+    Private Sub tools_menu_build()
     End Sub
 
     ' The desk screens list themselves in the windows menu.
