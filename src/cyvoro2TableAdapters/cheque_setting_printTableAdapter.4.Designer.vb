@@ -15,7 +15,7 @@ Namespace cyvoro2TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
         Public Overloads Overridable Function pic_loc_x(ByVal cheque_name As String) As Object
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(1)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(1)
             If (cheque_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("cheque_name")
             Else
@@ -46,7 +46,7 @@ Namespace cyvoro2TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
         Public Overloads Overridable Function pic_size_x(ByVal cheque_name As String) As Object
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(2)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(2)
             If (cheque_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("cheque_name")
             Else
@@ -77,7 +77,7 @@ Namespace cyvoro2TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
         Public Overloads Overridable Function pic_size_y(ByVal cheque_name As String) As Object
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(3)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(3)
             If (cheque_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("cheque_name")
             Else
@@ -109,7 +109,7 @@ Namespace cyvoro2TableAdapters
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
         Public Overloads Overridable Function Update_date_adad(ByVal date_adad_fname As String, ByVal date_adad_ftype As String, ByVal date_adad_fsize As Global.System.Nullable(Of Integer), ByVal date_adad_location_x As Global.System.Nullable(Of Integer), ByVal date_adad_location_y As Global.System.Nullable(Of Integer), ByVal date_adad_size_x As Global.System.Nullable(Of Integer), ByVal date_adad_size_y As Global.System.Nullable(Of Integer), ByVal Original_cheque_name As String) As Integer
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(4)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(4)
             If (date_adad_fname Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else
@@ -171,7 +171,7 @@ Namespace cyvoro2TableAdapters
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
         Public Overloads Overridable Function Update_date_horoof(ByVal date_horoof_fname As String, ByVal date_horoof_ftype As String, ByVal date_horoof_fsize As Global.System.Nullable(Of Integer), ByVal date_horoof_location_x As Global.System.Nullable(Of Integer), ByVal date_horoof_location_y As Global.System.Nullable(Of Integer), ByVal date_horoof_size_x As Global.System.Nullable(Of Integer), ByVal date_horoof_size_y As Global.System.Nullable(Of Integer), ByVal Original_cheque_name As String) As Integer
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(5)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(5)
             If (date_horoof_fname Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else
@@ -233,7 +233,7 @@ Namespace cyvoro2TableAdapters
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
         Public Overloads Overridable Function Update_perferaj(ByVal perferaj_fname As String, ByVal perferaj_ftype As String, ByVal perferaj_fsize As Global.System.Nullable(Of Integer), ByVal perferaj_location_x As Global.System.Nullable(Of Integer), ByVal perferaj_location_y As Global.System.Nullable(Of Integer), ByVal perferaj_size_x As Global.System.Nullable(Of Integer), ByVal perferaj_size_y As Global.System.Nullable(Of Integer), ByVal Original_cheque_name As String) As Integer
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(6)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(6)
             If (perferaj_fname Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else
@@ -295,7 +295,7 @@ Namespace cyvoro2TableAdapters
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
         Public Overloads Overridable Function Update_qalamkhordegi(ByVal qalamkhordegi_fname As String, ByVal qalamkhordegi_ftype As String, ByVal qalamkhordegi_fsize As Global.System.Nullable(Of Integer), ByVal qalamkhordegi_location_x As Global.System.Nullable(Of Integer), ByVal qalamkhordegi_location_y As Global.System.Nullable(Of Integer), ByVal qalamkhordegi_size_x As Global.System.Nullable(Of Integer), ByVal qalamkhordegi_size_y As Global.System.Nullable(Of Integer), ByVal Original_cheque_name As String) As Integer
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(7)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(7)
             If (qalamkhordegi_fname Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else

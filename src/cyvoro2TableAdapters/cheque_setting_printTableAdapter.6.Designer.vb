@@ -19,7 +19,7 @@ Namespace cyvoro2TableAdapters
                     ByVal mablaq_toman_size_x As Global.System.Nullable(Of Integer),  _
                     ByVal mablaq_toman_size_y As Global.System.Nullable(Of Integer),  _
                     ByVal Original_cheque_name As String) As Integer
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(13)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(13)
             If (mablaq_toman_fname Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else
@@ -89,7 +89,7 @@ Namespace cyvoro2TableAdapters
                     ByVal mablaq_horoof_size_x As Global.System.Nullable(Of Integer),  _
                     ByVal mablaq_horoof_size_y As Global.System.Nullable(Of Integer),  _
                     ByVal Original_cheque_name As String) As Integer
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(14)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(14)
             If (mablaq_horoof_fname Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
             Else
@@ -156,7 +156,7 @@ Namespace cyvoro2TableAdapters
                     ByVal pic_location_x As Global.System.Nullable(Of Integer),  _
                     ByVal pic_location_y As Global.System.Nullable(Of Integer),  _
                     ByVal Original_cheque_name As String) As Integer
-            Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(15)
+            Dim command As Global.System.Data.Odbc.OdbcCommand = Me.CommandCollection(15)
             If (pic_size_x.HasValue = true) Then
                 command.Parameters(0).Value = CType(pic_size_x.Value,Integer)
             Else
