@@ -139,6 +139,10 @@ Public Class pieces_tests
             p.Fillby_name(ps, "ملی")
             Assert.Equal(104, CInt(ps.Rows(0).Item(a1 + 3)))
             Assert.Equal(tb.Size.Height, ps.FindBycheque_name("ملی").darvagh_size_y)
+            ps(0).darvagh_fsize = 14
+            Assert.Equal(1, p.Update(ps))
+            p.Fillby_name(ps, "ملی")
+            Assert.Equal(14, ps(0).darvagh_fsize)
         Finally
             fresh("info_PR")
         End Try
