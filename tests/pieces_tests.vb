@@ -30,7 +30,7 @@ Public Class pieces_tests
             Assert.False(ta.max_num().HasValue)
             Dim r As cyvoro2.infoRow = ds.info.NewinfoRow()
             r.num = 1 : r.check_date = "1395/01/15" : r.price = 2500000 : r.girandeh = "علی رضایی" : r.desc = "قسط"
-            r("statuss") = "در جریان وصول"
+            r("statuss") = "در جریان وصول" : r.toman = True : r.nesf = False
             ds.info.AddinfoRow(r)
             Assert.Equal(1, ta.Update(ds.info))
             ds.info.FindBynum(1)("statuss") = "پاس شد"
@@ -42,6 +42,8 @@ Public Class pieces_tests
             Assert.Equal("پاس شد", back.info(0)("statuss"))
             Assert.Equal(3000000.0, back.info(0).price)
             Assert.Equal("علی رضایی", back.info(0).girandeh)
+            Assert.True(back.info(0).toman)
+            Assert.False(back.info(0).nesf)
             Assert.Equal(1, ta.max_num().GetValueOrDefault)
             ta.FillBy_date_date(back.info, "1395/02/01", "1395/02/31")
             Assert.Equal(0, back.info.Count)
