@@ -1453,13 +1453,13 @@ Partial Public Class cyvoro2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsendNull() As Boolean
+        Public Function Is_endNull() As Boolean
             Return Me.IsNull(Me.tableinfo.endColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetendNull()
+        Public Sub Set_endNull()
             Me(Me.tableinfo.endColumn) = Global.System.Convert.DBNull
         End Sub
         
@@ -3318,15 +3318,9 @@ Partial Public Class cyvoro2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsendNull() As Boolean
+        Public Function Is_endNull() As Boolean
             Return Me.IsNull(Me.tableletter.endColumn)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetendNull()
-            Me(Me.tableletter.endColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
