@@ -1,0 +1,18 @@
+' Helper of the olampus_ns and oranus_att replacements (the maker's libraries can't be had): the program folder
+' (stubs.dll lies beside zaltatra.exe) and the files under its data folder that the replacements share.
+Namespace olampus_ns
+    Friend Module program_files
+        Public Function program_folder() As String
+            Return IO.Path.GetDirectoryName(GetType(program_files).Assembly.Location)
+        End Function
+
+        ' A path under the program's data folder, e.g. data_path("print", "info.xml").
+        Public Function data_path(ByVal ParamArray parts As String()) As String
+            Dim p As String = IO.Path.Combine(program_folder(), "data")
+            For Each part As String In parts
+                p = IO.Path.Combine(p, part)
+            Next
+            Return p
+        End Function
+    End Module
+End Namespace

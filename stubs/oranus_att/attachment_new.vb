@@ -1,0 +1,156 @@
+' Replacement for oranus_att.attachment_new of the maker's attachment library (can't be had): the dialog that attaches
+' files to a record, lists, opens and removes them. Its Tag has 5 '@'-separated fields: 0 table ("customer_info"),
+' 1 record (the account number), 2 permission flag and feature code ("True6"/"False6"), 3 caption (" -عضو آقای / خانم :
+' <last name>"), 4 section ("customer_section"). The files are kept under <program folder>/data/attachments/<table>/
+' <record>/, each named by the title the user gives it. A flag "False..." means the edition doesn't allow it: the
+' files list and open, adding and removing are refused.
+Imports oranus_att.public_objects
+
+Namespace oranus_att
+    Public Class attachment_new
+        Inherits Form
+
+        Public table_name As String = ""
+        Public record As String = ""
+        Public change_allowed As Boolean = False
+
+        Public caption_label As New Label
+        Public files_list As New ListView
+        Public title_box As New TextBox
+        Public add_button As New Button
+        Public open_button As New Button
+        Public remove_button As New Button
+        Public close_button As New Button
+
+        Public Sub New()
+            Text = "ضمیمه ها"
+            RightToLeft = RightToLeft.Yes
+            RightToLeftLayout = True
+            StartPosition = FormStartPosition.CenterParent
+            Size = New Size(560, 420)
+            caption_label.Dock = DockStyle.Top
+            caption_label.Height = 28
+            caption_label.TextAlign = ContentAlignment.MiddleCenter
+            files_list.Dock = DockStyle.Fill
+            files_list.View = View.Details
+            files_list.FullRowSelect = True
+            files_list.MultiSelect = False
+            files_list.Columns.Add("عنوان", 260)
+            files_list.Columns.Add("اندازه (کیلوبایت)", 110)
+            files_list.Columns.Add("تاریخ", 130)
+            Dim bar As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 40}
+            Dim title_label As New Label With {.Text = "عنوان:", .AutoSize = True, .Margin = New Padding(3, 10, 3, 3)}
+            title_box.Width = 150
+            title_box.Margin = New Padding(3, 7, 3, 3)
+            add_button.Text = "افزودن"
+            open_button.Text = "باز کردن"
+            remove_button.Text = "حذف"
+            close_button.Text = "بستن"
+            close_button.DialogResult = DialogResult.Cancel
+            bar.Controls.AddRange(New Control() {title_label, title_box, add_button, open_button, remove_button, close_button})
+            Controls.Add(files_list)
+            Controls.Add(caption_label)
+            Controls.Add(bar)
+            CancelButton = close_button
+            AddHandler add_button.Click, AddressOf add_button_Click
+            AddHandler open_button.Click, AddressOf open_button_Click
+            AddHandler remove_button.Click, AddressOf remove_button_Click
+            AddHandler files_list.DoubleClick, AddressOf open_button_Click
+        End Sub
+
+        Private Sub attachment_new_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+            Dim f As String() = If(Tag Is Nothing, New String() {}, CStr(Tag).Split("@"c))
+            table_name = If(f.Length > 0, f(0), "")
+            record = If(f.Length > 1, f(1), "")
+            change_allowed = f.Length > 2 AndAlso f(2).StartsWith("True", StringComparison.OrdinalIgnoreCase)
+            caption_label.Text = If(f.Length > 3, f(3).Trim(), "")
+            Text = "ضمیمه ها " & caption_label.Text
+            list_files()
+        End Sub
+
+        Private Function folder() As String
+            Return record_folder(table_name, record)
+        End Function
+
+        ' Fills the list with the record's files (the item's Tag holds the file's path).
+        Public Sub list_files()
+            files_list.Items.Clear()
+            If table_name = "" OrElse record = "" OrElse Not IO.Directory.Exists(folder()) Then Return
+            Dim files As String() = IO.Directory.GetFiles(folder())
+            Array.Sort(files, StringComparer.Ordinal)
+            For Each f As String In files
+                Dim info As New IO.FileInfo(f)
+                Dim item As New ListViewItem(info.Name)
+                item.SubItems.Add(Math.Ceiling(info.Length / 1024).ToString())
+                item.SubItems.Add(info.LastWriteTime.ToString("yyyy/MM/dd HH:mm"))
+                item.Tag = f
+                files_list.Items.Add(item)
+            Next
+        End Sub
+
+        Private Function refused() As Boolean
+            If change_allowed AndAlso table_name <> "" AndAlso record <> "" Then Return False
+            MessageBox.Show("کاربر گرامی: این امکان در این نسخه از برنامه وجود ندارد", Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading)
+            Return True
+        End Function
+
+        ' Copies the file into the record's folder under the title (the file's own name if the title is empty; a
+        ' number is added to a title already used) and lists it. Returns the stored file's path.
+        Public Function add_file(ByVal source As String, ByVal title As String) As String
+            If refused() Then Return Nothing
+            Dim name As String = safe_name(title)
+            If name = "" Then name = IO.Path.GetFileNameWithoutExtension(source)
+            Dim ext As String = IO.Path.GetExtension(source)
+            IO.Directory.CreateDirectory(folder())
+            Dim target As String = IO.Path.Combine(folder(), name & ext)
+            Dim n As Integer = 2
+            While IO.File.Exists(target)
+                target = IO.Path.Combine(folder(), name & " (" & n & ")" & ext)
+                n += 1
+            End While
+            IO.File.Copy(source, target)
+            list_files()
+            Return target
+        End Function
+
+        ' Deletes the attached file and lists the rest.
+        Public Sub remove_file(ByVal path As String)
+            If refused() Then Return
+            IO.File.Delete(path)
+            list_files()
+        End Sub
+
+        Private Function selected_file() As String
+            If files_list.SelectedItems.Count = 0 Then
+                MessageBox.Show("کاربر گرامی: ضمیمه ای انتخاب نشده است", Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading)
+                Return Nothing
+            End If
+            Return CStr(files_list.SelectedItems(0).Tag)
+        End Function
+
+        Private Sub add_button_Click(ByVal sender As Object, ByVal e As EventArgs)
+            If refused() Then Return
+            Using d As New OpenFileDialog With {.Title = "انتخاب فایل ضمیمه"}
+                If d.ShowDialog(Me) <> DialogResult.OK Then Return
+                add_file(d.FileName, title_box.Text)
+                title_box.Clear()
+            End Using
+        End Sub
+
+        Private Sub open_button_Click(ByVal sender As Object, ByVal e As EventArgs)
+            Dim f As String = selected_file()
+            If f Is Nothing Then Return
+            Try
+                Process.Start(f)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading)
+            End Try
+        End Sub
+
+        Private Sub remove_button_Click(ByVal sender As Object, ByVal e As EventArgs)
+            Dim f As String = selected_file()
+            If f Is Nothing OrElse refused() Then Return
+            If MessageBox.Show("ضمیمه «" & IO.Path.GetFileName(f) & "» حذف شود؟", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading) = DialogResult.Yes Then remove_file(f)
+        End Sub
+    End Class
+End Namespace
