@@ -76,6 +76,21 @@ Public Class olampus_tests
     End Sub
 
     <Fact>
+    Public Sub attaching_is_refused_with_a_message_when_the_edition_does_not_allow_it()
+        Dim source As String = data("olampus_test_refused.txt")
+        IO.File.WriteAllText(source, "x")
+        Dim a As New oranus_att.attachment_new With {.Tag = "customer_info@99903@False6@ -عضو آقای / خانم :  آزمون@customer_section"}
+        a.Show()
+        Dim told As Boolean = False
+        Dim stored As String = "?"
+        ui.answering(Of Form)(Sub(m) told = True, Sub() stored = a.add_file(source, "قرارداد"))
+        a.Close()
+        Assert.True(told)
+        Assert.Null(stored)
+        Assert.False(IO.Directory.Exists(data("attachments", "customer_info", "99903")))
+    End Sub
+
+    <Fact>
     Public Sub a_group_sms_list_reaches_the_gateway_one_line_per_member_with_a_mobile()
         Dim t As New DataTable("sms_list")
         For Each c As String In {"num", "f_name", "l_name", "acc_num", "country_code", "mobile", "text", "sms_date", "caption", "group_name", "group_code"}

@@ -73,6 +73,7 @@ Namespace olampus_ns
             For Each c As DataColumn In rows.Table.Columns
                 If c.DataType Is GetType(Double) AndAlso grid.Columns.Contains(c.ColumnName) Then grid.Columns(c.ColumnName).DefaultCellStyle.Format = "#,0.##"
             Next
+            grid.AutoResizeColumns()
         End Sub
 
         ' Splits the Tag and reads the rows written for its table, sorted as field 10 says.

@@ -13,7 +13,6 @@ Namespace olampus_ns
         Public Sub New()
             Text = "مشخصات صندوق"
             RightToLeft = RightToLeft.Yes
-            RightToLeftLayout = True
             StartPosition = FormStartPosition.CenterParent
             FormBorderStyle = FormBorderStyle.FixedDialog
             MaximizeBox = False

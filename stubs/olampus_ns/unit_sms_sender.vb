@@ -13,7 +13,6 @@ Namespace olampus_ns
         Public Sub New()
             Text = "ارسال پیامک"
             RightToLeft = RightToLeft.Yes
-            RightToLeftLayout = True
             StartPosition = FormStartPosition.CenterScreen
             Size = New Size(420, 300)
             Dim mobile_label As New Label With {.Text = "شماره موبایل:", .Location = New Point(300, 15), .AutoSize = True}
