@@ -13,7 +13,7 @@ Namespace olampus_ns
             MinimizeBox = False
             Size = New Size(400, 200)
             Dim about As New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter, .Font = New Font(Font.FontFamily, 10)}
-            about.Text = public_objects.soft_title & vbNewLine & vbNewLine & "نرم افزار صندوق قرض الحسنه" & vbNewLine & "نسخه " & GetType(about_us).Assembly.GetName().Version.ToString()
+            about.Text = public_objects.soft_title & vbNewLine & vbNewLine & "نرم افزار صندوق قرض الحسنه"
             Dim ok As New Button With {.Text = "تایید", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.OK}
             Controls.Add(about)
             Controls.Add(ok)
