@@ -29,8 +29,14 @@ Namespace public_objects
             Return s
         End Function
 
-        ' What the screens read, set before main shows.
+        ' What the screens read, set before main shows: the working date (today, from the clock), the folders the
+        ' program writes under data\, and the default cash box when one is defined.
         Public Sub start_values()
+            working_date = today_persian()
+            For Each folder As String In New String() {"\data\print", "\data\grid_layout"}
+                IO.Directory.CreateDirectory(pathh(folder))
+            Next
+            If sandoq_name_read(soft_title) <> "" Then main.selected_sandoq.Text = sandoq_name_read(soft_title)
         End Sub
     End Module
 End Namespace

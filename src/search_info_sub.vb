@@ -28,7 +28,7 @@ Public Class search_info_sub
         If ComboBox1.SelectedIndex = -1 Then
             MsgBox("کاربر گرامی: نوع آیتم جستجو انتخاب نشده است", MsgBoxStyle.Information, "")
         Else
-            data_filler(dt, ComboBox2, TextBox1, CheckBox1, My.Settings.mainConnectionString)
+            data_filler(dt, ComboBox2, TextBox1, CheckBox1, My.Settings.info_PRConnectionString)
         End If
 
     End Sub
