@@ -172,11 +172,16 @@ Namespace public_objects
         ' Puts the rows of dt in the order of sort (keeping those that pass filter), in place.
         Public Sub dt_datatable_merger(ByVal dt As DataTable, ByVal sort As String, ByVal filter As String)
             Dim ordered As DataTable = New DataView(dt, If(filter, ""), If(sort, ""), DataViewRowState.CurrentRows).ToTable()
+            Dim was_saved As Boolean = dt.GetChanges() Is Nothing
             dt.Rows.Clear()
             For Each r As DataRow In ordered.Rows
-                dt.Rows.Add(r.ItemArray)
+                Dim values() As Object = r.ItemArray
+                For k As Integer = 0 To dt.Columns.Count - 1
+                    If dt.Columns(k).Expression <> "" Then values(k) = Nothing
+                Next
+                dt.Rows.Add(values)
             Next
-            dt.AcceptChanges()
+            If was_saved Then dt.AcceptChanges()
         End Sub
 
         ' Swaps the values of two columns (debit and credit) in every row; gives the same table back.

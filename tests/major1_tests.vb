@@ -90,6 +90,21 @@ Public Class major1_tests
     End Sub
 
     <Fact>
+    Public Sub the_start_shows_the_default_cash_box_and_makes_the_data_folders()
+        Dim ini As String = major.pathh("\data\setting.ini")
+        Dim before As String = If(IO.File.Exists(ini), IO.File.ReadAllText(ini), Nothing)
+        Try
+            major.sandoq_name_write("صندوق 2", soft_title)
+            major.start_values()
+            Assert.Equal("صندوق 2", zaltatra.My.MyProject.Forms.main.selected_sandoq.Text)
+            Assert.True(IO.Directory.Exists(major.pathh("\data\print")))
+        Finally
+            zaltatra.My.MyProject.Forms.main = Nothing
+            If before Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllText(ini, before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub temp_store_hands_values_between_screens()
         major.temp_integer_write("1005", soft_title)
         major.temp_integer2_write(CType(Nothing, Long?), soft_title)
