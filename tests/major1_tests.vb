@@ -135,6 +135,23 @@ Public Class major1_tests
     End Sub
 
     <Fact>
+    Public Sub a_report_opens_a_window_with_its_title_and_rows()
+        Dim ds As New DataSet()
+        Dim dt As DataTable = ds.Tables.Add("total_sandoq_rep")
+        dt.Columns.Add("sharh", GetType(String))
+        dt.Rows.Add("واریز")
+        dt.Rows.Add("برداشت")
+        ds.Tables.Add("empty").Columns.Add("x")
+        Dim title As String = "", rows As Integer = -1
+        ui.answering(Of Form)(Sub(f)
+                                  title = f.Text
+                                  rows = f.Controls.OfType(Of DataGridView)().Single().Rows.Count
+                              End Sub, Sub() major.repload_simple("sandoq_karkard_rep.rpt", ds, 7))
+        Assert.Equal("sandoq_karkard_rep", title)
+        Assert.Equal(2, rows)
+    End Sub
+
+    <Fact>
     Public Sub report_rows_are_reordered_filtered_and_their_amount_columns_swapped()
         Dim dt As New DataTable("gh")
         dt.Columns.Add("datee", GetType(String))
@@ -186,6 +203,21 @@ Public Class major1_tests
             Assert.Equal(3, major.sql_table_return_query("[change_log]", "[change_log].*", "[action] <> 'x'", conn).Rows.Count)
         Finally
             run_sql("DELETE FROM change_log")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub deleter_empties_the_fund_tables_before_an_import()
+        Dim db As String = major.pathh("\data\base\main.mdf")
+        IO.File.Copy(db, db & ".keep", True)
+        Try
+            run_sql("CREATE TABLE major1_scratch (num INTEGER)")
+            run_sql("INSERT INTO major1_scratch VALUES (1), (2)")
+            major.deleter()
+            Assert.Equal(0, CInt(major.sql_agre_query("major1_scratch", "COUNT(num)", "", main_db, -1)))
+        Finally
+            IO.File.Copy(db & ".keep", db, True)
+            IO.File.Delete(db & ".keep")
         End Try
     End Sub
 
