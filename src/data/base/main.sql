@@ -1,6 +1,7 @@
 -- The fund's database (data\base\main.mdf): tables.
 -- Names are the code's; types: INTEGER (Int32), DOUBLE (money, Double), VARCHAR (text; dates 'yyyy/mm/dd' and
--- times 'HH:mm:ss' too), INTEGER 0/1 for flags, BLOB for pictures. Keys are `num` (the code numbers them itself).
+-- times 'HH:mm:ss' too), INTEGER 0/1 for flags; no BLOB (Mono's ODBC reads it back as a String).
+-- Keys are `num` (the code numbers its rows itself).
 -- current_date, current_time, desc, end and add are quoted.
 
 -- Loan instalments received (cyvoro.aqsat). Column 0 is num.
@@ -171,7 +172,8 @@ CREATE TABLE income (
 );
 
 -- Members (cyvoro.info; the cheque module's info lives in info_PR.mdf). email and etc take the two empty texts
--- importer.vb's Insert passes (arguments 14 and 22); pic_path is the picture search_print_customer adds.
+-- importer.vb's Insert passes (arguments 14 and 22). No picture column: search_print_customer adds pic_path (Byte())
+-- in memory, and a BLOB would come back through Mono's ODBC as a String.
 CREATE TABLE info (
     num INTEGER PRIMARY KEY,
     f_name VARCHAR(255),
@@ -205,8 +207,7 @@ CREATE TABLE info (
     sum_aqsat DOUBLE,
     acc_balance DOUBLE,
     email VARCHAR(255),
-    etc VARCHAR(255),
-    pic_path BLOB
+    etc VARCHAR(255)
 );
 
 -- Cheques received from members.
