@@ -433,9 +433,11 @@ CREATE TABLE sanad_dasti (
     sys_user VARCHAR(255)
 );
 
--- The lines (articles) of the accounting documents: sanad_code is the document's number (sanad_table.num or
--- sanad_dasti.num), bed_perice the debit and bes_perice the credit amount of the line; sanad_acc writes two lines per
--- posting (code_hesab = the account text it is given, sharhe_hesab = its description).
+-- The lines (articles) of the accounting documents: sanad_code is the document's number (sanad_table.num),
+-- bed_perice the debit and bes_perice the credit amount of the line (master.sanad_dasti_sum sums them per document).
+-- sanad_acc writes two lines per posting: the debit account's line and the credit account's line, with
+-- code_hesab = the account text it is given ("101..." cash box, "100..." member, "112..." bank, ...), kol_code = its
+-- leading three digits, sharhe_hesab = that line's description.
 CREATE TABLE sanad_dasti_goods (
     num INTEGER PRIMARY KEY,
     sanad_code INTEGER,
@@ -481,8 +483,10 @@ CREATE TABLE log_table (
     system_time VARCHAR(8)
 );
 
--- Report lists: the rows of a trial balance / cash-box summary (filter_txt = its key), each the SUM of field_name
--- ('bedehkar' or 'bestankar', field_type 'bed' or 'bes') of the view table_name; field_index is the row number.
+-- Report lists: the rows of a trial balance / summary (filter_txt = its key: taraz, taraz_asnad_sandoq_sum,
+-- taraz_sandoq_sood_rep), each the SUM of field_name ('bedehkar' or 'bestankar') of the view table_name over the
+-- dates (and cash box), entered on the side field_type ('bed' or 'bes'); field_index is the row's number, table_desc
+-- its title. gh_sandoq_comm_rep lists the view's rows with field_name > 0.
 CREATE TABLE rep_table_list (
     num INTEGER PRIMARY KEY,
     filter_txt VARCHAR(255),
@@ -500,7 +504,7 @@ INSERT INTO rep_table_list VALUES (3, 'taraz_sandoq_sood_rep', 'gh_dirkard', 'SU
 INSERT INTO rep_table_list VALUES (4, 'taraz_sandoq_sood_rep', 'gh_daramad', 'SUM', 'bestankar', 'bes', 'جمع درآمد', 3);
 INSERT INTO rep_table_list VALUES (5, 'taraz_sandoq_sood_rep', 'gh_hazineh', 'SUM', 'bedehkar', 'bed', 'جمع هزینه', 4);
 
-INSERT INTO rep_table_list VALUES (11, 'taraz_asnad_sandoq_sum', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bes', 'موجودی اول دوره صندوق', 0);
+INSERT INTO rep_table_list VALUES (11, 'taraz_asnad_sandoq_sum', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره صندوق', 0);
 INSERT INTO rep_table_list VALUES (12, 'taraz_asnad_sandoq_sum', 'gh_cu_variz', 'SUM', 'bestankar', 'bes', 'واریز نقدی مشتریان', 1);
 INSERT INTO rep_table_list VALUES (13, 'taraz_asnad_sandoq_sum', 'gh_cu_bardasht', 'SUM', 'bedehkar', 'bed', 'برداشت نقدی مشتریان', 2);
 INSERT INTO rep_table_list VALUES (14, 'taraz_asnad_sandoq_sum', 'gh_cu_new_check', 'SUM', 'bestankar', 'bes', 'چک های دریافتی', 3);
@@ -514,8 +518,8 @@ INSERT INTO rep_table_list VALUES (21, 'taraz_asnad_sandoq_sum', 'gh_hazineh', '
 INSERT INTO rep_table_list VALUES (22, 'taraz_asnad_sandoq_sum', 'gh_sa_bank_bardasht_naqdi', 'SUM', 'bestankar', 'bes', 'برداشت نقدی از بانک', 11);
 INSERT INTO rep_table_list VALUES (23, 'taraz_asnad_sandoq_sum', 'gh_sa_bank_variz_naqdi', 'SUM', 'bedehkar', 'bed', 'واریز نقدی به بانک', 12);
 
-INSERT INTO rep_table_list VALUES (31, 'taraz', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bes', 'موجودی اول دوره صندوق', 0);
-INSERT INTO rep_table_list VALUES (32, 'taraz', 'gh_bank_first_mojoodi', 'SUM', 'bestankar', 'bed', 'موجودی اول دوره بانک', 1);
+INSERT INTO rep_table_list VALUES (31, 'taraz', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره صندوق', 0);
+INSERT INTO rep_table_list VALUES (32, 'taraz', 'gh_bank_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره بانک', 1);
 INSERT INTO rep_table_list VALUES (33, 'taraz', 'gh_cu_variz', 'SUM', 'bestankar', 'bes', 'واریز نقدی مشتریان', 2);
 INSERT INTO rep_table_list VALUES (34, 'taraz', 'gh_cu_bardasht', 'SUM', 'bedehkar', 'bed', 'برداشت نقدی مشتریان', 3);
 INSERT INTO rep_table_list VALUES (35, 'taraz', 'gh_cu_new_check', 'SUM', 'bestankar', 'bes', 'چک های دریافتی', 4);

@@ -6,9 +6,11 @@
 --   sandoq_num (the cash box; the bank's code in the bank views and gh_cu_out_cheque), sandoq_name,
 --   sanad_numm_variz (the accounting document), variz_type (the kind of entry), tedad_rooz_dirkard_count.
 -- Sides: a member's deposit, cheque received or loan credited is bestankar, a withdrawal or cheque paid bedehkar; for
--- the cash box, money in is bestankar and money out bedehkar; in the bank views a deposit into the bank is bedehkar
--- and a withdrawal bestankar. The opening balances (gh_sandoq_first_mojoodi, gh_bank_first_mojoodi) are always read
--- through dt_column_changer, which swaps the two sides, so they hold the balance on the other side.
+-- the cash box, money in is bestankar and money out bedehkar (the cash-box reports merge the member views as they
+-- are). In the bank views a deposit into the bank and the opening balance are bedehkar and a withdrawal bestankar (the
+-- bank reports merge gh_cu_out_cheque through dt_column_changer, which swaps the sides, so a cheque paid is bestankar
+-- there). The cash-box reports read gh_sandoq_first_mojoodi swapped, so it holds the balance in bedehkar to show as
+-- money in; the journal reads both opening balances swapped.
 -- Constant numbers come from typed_zero (z.i, z.m), and views with computed columns end with a row-less
 -- "UNION ALL SELECT ... FROM typed_zero WHERE 0", so that an empty result keeps Int32/Double columns (see main.sql).
 
@@ -108,8 +110,8 @@ SELECT s.num, s.first_mojoodi_date AS datee, s.sandoq_name AS name, 'موجود�
 FROM sandoq s, typed_zero z;
 
 CREATE VIEW gh_bank_first_mojoodi AS
-SELECT b.num, b.first_mojoodi_date AS datee, b.bank_name AS name, 'موجودی اول دوره' AS descc, z.m AS bedehkar,
-       b.first_mojoodi AS bestankar, b.num AS sandoq_num, b.bank_name AS sandoq_name, z.i AS sanad_numm_variz,
+SELECT b.num, b.first_mojoodi_date AS datee, b.bank_name AS name, 'موجودی اول دوره' AS descc,
+       b.first_mojoodi AS bedehkar, z.m AS bestankar, b.num AS sandoq_num, b.bank_name AS sandoq_name, z.i AS sanad_numm_variz,
        'موجودی اول دوره' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM bank_info b, typed_zero z;
 
