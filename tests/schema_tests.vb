@@ -80,6 +80,46 @@ Public Class schema_tests
     End Sub
 
     <Fact>
+    Public Sub a_loan_stays_owed_in_vamtotalrep_until_its_instalments_are_received()
+        Try
+            execute("INSERT INTO vam (num, customer_account_num, vam_mablaq, karmozd_amount, aqsat_tedad, aqsat_mablaq, per_qest_karmozd, karmozd_take_type_code) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", 99001, 99001, 1200.0, 120.0, 12, 1320.0, 10.0, 0)
+            execute("INSERT INTO aqsat (num, vam_number, serial, qest_amount) VALUES (?, ?, ?, ?)", 99001, 99001, 1, 110.0)
+            ' close_account refuses while SUM([aqsat_mandeh_sum]) of the member's loans is above 0
+            Dim r As DataRow = query("SELECT vamtotalrep.* FROM vamtotalrep WHERE [customer_account_num]=99001").Rows(0)
+            Assert.Equal(1, r("aqsat_dar_count"))
+            Assert.Equal(110.0, r("SumOfqest_amount"))
+            Assert.Equal(1210.0, r("aqsat_mandeh_sum"))
+            Assert.Equal(10.0, r("karmozd_dar_sum"))
+            Assert.Equal(110.0, r("karmozd_mandeh"))
+            Assert.Equal("بدهکار", r("vam_st"))
+            execute("UPDATE aqsat SET qest_amount = 1320.0 WHERE num = 99001")
+            Assert.Equal("تسویه", query("SELECT vam_st FROM vamtotalrep WHERE num = 99001").Rows(0)(0))
+        Finally
+            execute("DELETE FROM aqsat WHERE num = 99001")
+            execute("DELETE FROM vam WHERE num = 99001")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_cheque_book_page_is_issued_once_a_cheque_of_its_bank_has_its_number()
+        Using cn As OdbcConnection = public_objects.db_connection(settings.info_PRConnectionString)
+            cn.Open()
+            Try
+                Call New OdbcCommand("INSERT INTO dase_check_list (num, bank_code, bank_cheque_num, paper_num) VALUES (99001, 7, 99, 5001), (99002, 7, 99, 5002)", cn).ExecuteNonQuery()
+                Call New OdbcCommand("INSERT INTO info (num, bank_code, cheq_num, price) VALUES (99001, 7, '5001', 2500.0), (99002, 8, '5002', 10.0)", cn).ExecuteNonQuery()
+                Dim t As New DataTable
+                Call New OdbcDataAdapter("SELECT dase_check_list_num, statuss, price FROM check_st_list WHERE bank_cheque_num = 99 ORDER BY paper_num", cn).Fill(t)
+                Assert.Equal("صادر شده", t.Rows(0)("statuss"))
+                Assert.Equal(2500.0, t.Rows(0)("price"))
+                Assert.Equal("صادر نشده", t.Rows(1)("statuss"))
+            Finally
+                Call New OdbcCommand("DELETE FROM dase_check_list WHERE num IN (99001, 99002)", cn).ExecuteNonQuery()
+                Call New OdbcCommand("DELETE FROM info WHERE num IN (99001, 99002)", cn).ExecuteNonQuery()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub every_view_runs_and_keeps_its_column_types_when_empty()
         ' An empty result merged into a typed report table must not bring a String where the table has numbers.
         Dim known As New Dictionary(Of String, Type) From {

@@ -147,6 +147,14 @@ CREATE TABLE moshtari (
     hesab_status INTEGER
 );
 
+-- One row of typed zeros (see main.sql): keeps a view's column types when it returns no rows.
+CREATE TABLE typed_zero (
+    i INTEGER,
+    m DOUBLE,
+    s VARCHAR(255)
+);
+INSERT INTO typed_zero VALUES (0, 0.0, '');
+
 -- The state of each cheque-book page: 'صادر شده' (issued) when a cheque of that bank has the page's number,
 -- else 'صادر نشده'; price is that cheque's amount.
 CREATE VIEW check_st_list AS
@@ -161,14 +169,6 @@ SELECT DISTINCT bank_name FROM info;
 
 CREATE VIEW info_girandeh_rep AS
 SELECT DISTINCT girandeh FROM info;
-
--- One row of typed zeros (see main.sql): keeps a view's column types when it returns no rows.
-CREATE TABLE typed_zero (
-    i INTEGER,
-    m DOUBLE,
-    s VARCHAR(255)
-);
-INSERT INTO typed_zero VALUES (0, 0.0, '');
 
 -- The cheque layouts, one row per cheque kind (cheque_name, the names saver.vb knows): per field of the cheque a block
 -- <field>_fname (font), _ftype (style code, 3 = regular), _fsize, _location_x, _location_y, _size_x, _size_y; the
