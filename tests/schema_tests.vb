@@ -105,10 +105,10 @@ Public Class schema_tests
         Using cn As OdbcConnection = public_objects.db_connection(settings.info_PRConnectionString)
             cn.Open()
             Try
-                Call New OdbcCommand("INSERT INTO dase_check_list (num, bank_code, bank_cheque_num, paper_num) VALUES (99001, 7, 99, 5001), (99002, 7, 99, 5002)", cn).ExecuteNonQuery()
+                Call New OdbcCommand("INSERT INTO dase_check_list (num, bank_code, daste_check_code, paper_num) VALUES (99001, 7, 99, 5001), (99002, 7, 99, 5002)", cn).ExecuteNonQuery()
                 Call New OdbcCommand("INSERT INTO info (num, bank_code, cheq_num, price) VALUES (99001, 7, '5001', 2500.0), (99002, 8, '5002', 10.0)", cn).ExecuteNonQuery()
                 Dim t As New DataTable
-                Call New OdbcDataAdapter("SELECT dase_check_list_num, statuss, price FROM check_st_list WHERE bank_cheque_num = 99 ORDER BY paper_num", cn).Fill(t)
+                Call New OdbcDataAdapter("SELECT dase_check_list_num, statuss, price FROM check_st_list WHERE daste_check_code = 99 ORDER BY paper_num", cn).Fill(t)
                 Assert.Equal("صادر شده", t.Rows(0)("statuss"))
                 Assert.Equal(2500.0, t.Rows(0)("price"))
                 Assert.Equal("صادر نشده", t.Rows(1)("statuss"))

@@ -171,8 +171,8 @@ CREATE TABLE income (
     system_time VARCHAR(8)
 );
 
--- Members (cyvoro.info; the cheque module's info lives in info_PR.mdf). email and etc take the two empty texts
--- importer.vb's Insert passes (arguments 14 and 22). No picture column: search_print_customer adds pic_path (Byte())
+-- Members (cyvoro.info; the cheque module's info lives in info_PR.mdf). email and descc take two of the empty texts
+-- importer.vb's Insert passes (arguments 14 and 33). No picture column: search_print_customer adds pic_path (Byte())
 -- in memory, and a BLOB would come back through Mono's ODBC as a String.
 CREATE TABLE info (
     num INTEGER PRIMARY KEY,
@@ -207,7 +207,7 @@ CREATE TABLE info (
     sum_aqsat DOUBLE,
     acc_balance DOUBLE,
     email VARCHAR(255),
-    etc VARCHAR(255)
+    descc TEXT
 );
 
 -- Cheques received from members.
@@ -313,7 +313,11 @@ CREATE TABLE vam_request (
     avg_mablaq DOUBLE,
     mandeh DOUBLE,
     paid_status VARCHAR(255),
-    request_date VARCHAR(10)
+    request_date VARCHAR(10),
+    descc TEXT,
+    user_name VARCHAR(255),
+    system_date VARCHAR(10),
+    system_time VARCHAR(8)
 );
 
 -- Loan kinds.
@@ -433,11 +437,9 @@ CREATE TABLE sanad_dasti (
     sys_user VARCHAR(255)
 );
 
--- The lines (articles) of the accounting documents: sanad_code is the document's number (sanad_table.num),
--- bed_perice the debit and bes_perice the credit amount of the line (master.sanad_dasti_sum sums them per document).
--- sanad_acc writes two lines per posting: the debit account's line and the credit account's line, with
--- code_hesab = the account text it is given ("101..." cash box, "100..." member, "112..." bank, ...), kol_code = its
--- leading three digits, sharhe_hesab = that line's description.
+-- The lines (articles) of the accounting documents: sanad_code is the document's number, code_hesab the account
+-- ("101..." cash box, "100..." member, "112..." bank, ...), bed_perice the debit and bes_perice the credit amount of
+-- the line (master.sanad_dasti_sum sums them per document).
 CREATE TABLE sanad_dasti_goods (
     num INTEGER PRIMARY KEY,
     sanad_code INTEGER,
@@ -457,30 +459,29 @@ CREATE TABLE sanad_dasti_goods (
 );
 
 -- The accounting documents the forms create (sanad_creator): "new" takes MAX(num)+1, "save" writes the row with the
--- document's title (the form's kind of document).
+-- document's kind (sanad_type, the title the form passes) and date.
 CREATE TABLE sanad_table (
     num INTEGER PRIMARY KEY,
-    title VARCHAR(255),
-    sanad_date VARCHAR(10),
-    descc TEXT,
+    sanad_type VARCHAR(255),
+    [desc] TEXT,
+    datee VARCHAR(10),
     user_name VARCHAR(255),
     system_date VARCHAR(10),
     system_time VARCHAR(8)
 );
 
--- The changes the forms save (log_writer): one row per added, changed or deleted record.
-CREATE TABLE log_table (
+-- The changes the forms save (log_writer): one row per added, edited or deleted record.
+CREATE TABLE change_log (
     num INTEGER PRIMARY KEY AUTOINCREMENT,
-    table_name VARCHAR(255),
-    key_name VARCHAR(255),
-    key_value VARCHAR(255),
-    key_caption VARCHAR(255),
-    action VARCHAR(255),
-    form_name VARCHAR(255),
-    descc TEXT,
+    log_date VARCHAR(10),
+    log_time VARCHAR(8),
     user_name VARCHAR(255),
-    system_date VARCHAR(10),
-    system_time VARCHAR(8)
+    form_title VARCHAR(255),
+    table_name VARCHAR(255),
+    action VARCHAR(255),
+    key_caption VARCHAR(255),
+    key_value VARCHAR(255),
+    [desc] TEXT
 );
 
 -- Report lists: the rows of a trial balance / summary (filter_txt = its key: taraz, taraz_asnad_sandoq_sum,

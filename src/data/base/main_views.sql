@@ -2,9 +2,10 @@
 --
 -- The report views gh_* all have the same columns, merged by the report forms into gh_rooznameh, gh_customer,
 -- gh_sandoq, gh_bank ...:
---   num (the member's account in gh_cu_*, else the record's number), datee, name, descc, bedehkar, bestankar,
+--   num (the member's account in gh_cu_*, else the record's number), datee, name, sharh, bedehkar, bestankar,
 --   sandoq_num (the cash box; the bank's code in the bank views and gh_cu_out_cheque), sandoq_name,
---   sanad_numm_variz (the accounting document), variz_type (the kind of entry), tedad_rooz_dirkard_count.
+--   sanad_numm and sanad_numm_variz (the accounting document), variz_type (the kind of entry),
+--   tedad_rooz_dirkard_count.
 -- Sides: a member's deposit, cheque received or loan credited is bestankar, a withdrawal or cheque paid bedehkar; for
 -- the cash box, money in is bestankar and money out bedehkar (the cash-box reports merge the member views as they
 -- are). In the bank views a deposit into the bank and the opening balance are bedehkar and a withdrawal bestankar (the
@@ -15,130 +16,134 @@
 -- "UNION ALL SELECT ... FROM typed_zero WHERE 0", so that an empty result keeps Int32/Double columns (see main.sql).
 
 CREATE VIEW gh_cu_variz AS
-SELECT g.account_num AS num, g.date AS datee, g.info AS name, g.[desc] AS descc, z.m AS bedehkar,
-       g.daryaft_sum AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm AS sanad_numm_variz,
+SELECT g.account_num AS num, g.date AS datee, g.info AS name, g.[desc] AS sharh, z.m AS bedehkar,
+       g.daryaft_sum AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm, g.sanad_numm AS sanad_numm_variz,
        'واریز نقدی' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM givtake g, typed_zero z
 WHERE g.daryaft_sum > 0;
 
 CREATE VIEW gh_cu_bardasht AS
-SELECT g.account_num AS num, g.date AS datee, g.info AS name, g.[desc] AS descc, g.pardakht_sum AS bedehkar,
-       z.m AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm AS sanad_numm_variz,
+SELECT g.account_num AS num, g.date AS datee, g.info AS name, g.[desc] AS sharh, g.pardakht_sum AS bedehkar,
+       z.m AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm, g.sanad_numm AS sanad_numm_variz,
        'برداشت نقدی' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM givtake g, typed_zero z
 WHERE g.pardakht_sum > 0;
 
 CREATE VIEW gh_cu_new_check AS
-SELECT c.pardakht_code AS num, c.pardakht_date AS datee, c.vagozarabdeh_name AS name, c.babat AS descc,
-       z.m AS bedehkar, c.mablaq AS bestankar, c.sandoq_num, c.sandoq_name, c.sanad_numm AS sanad_numm_variz,
-       'دریافت چک' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM new_check c, typed_zero z;
+SELECT c.pardakht_code AS num, c.pardakht_date AS datee, c.vagozarabdeh_name AS name, c.babat AS sharh,
+       z.m AS bedehkar, c.mablaq AS bestankar, c.sandoq_num, c.sandoq_name, c.sanad_numm,
+       c.sanad_numm AS sanad_numm_variz, 'دریافت چک' AS variz_type, z.i AS tedad_rooz_dirkard_count
+FROM new_check c, typed_zero z
+WHERE c.factor_type = 'variz';
 
 CREATE VIEW gh_cu_out_cheque AS
-SELECT c.factor_code AS num, c.sodoor_date AS datee, c.moshtari_name AS name, c.[desc] AS descc,
+SELECT c.factor_code AS num, c.sodoor_date AS datee, c.moshtari_name AS name, c.[desc] AS sharh,
        c.cheq_mablaq AS bedehkar, z.m AS bestankar, c.bank_code AS sandoq_num, c.bank_name AS sandoq_name,
-       c.sanad_numm AS sanad_numm_variz, 'پرداخت چک' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM out_cheque_khodeman c, typed_zero z;
+       c.sanad_numm, c.sanad_numm AS sanad_numm_variz, 'پرداخت چک' AS variz_type, z.i AS tedad_rooz_dirkard_count
+FROM out_cheque_khodeman c, typed_zero z
+WHERE c.status_code = 1;
 
 CREATE VIEW gh_cu_vam_variz AS
-SELECT v.customer_account_num AS num, v.datee, v.customer_name AS name, v.descc, z.m AS bedehkar,
-       v.varizi_vam_mablaq AS bestankar, v.sandoq_num, v.sandoq_name, v.sanad_numm_variz,
-       'واریز وام' AS variz_type, z.i AS tedad_rooz_dirkard_count
+SELECT v.customer_account_num AS num, v.datee, v.customer_name AS name, v.descc AS sharh, z.m AS bedehkar,
+       v.varizi_vam_mablaq AS bestankar, v.sandoq_num, v.sandoq_name, v.sanad_numm_variz AS sanad_numm,
+       v.sanad_numm_variz, 'واریز وام' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM vam v, typed_zero z
 WHERE v.varizi_vam_mablaq > 0;
 
 CREATE VIEW gh_hazineh AS
-SELECT h.num, h.datee, h.hazineh_moeen_name AS name, h.descc, h.mablaq AS bedehkar, z.m AS bestankar,
-       h.sandoq_num, h.sandoq_name, h.sanad_numm AS sanad_numm_variz, h.hazineh_type AS variz_type,
+SELECT h.num, h.datee, h.hazineh_moeen_name AS name, h.descc AS sharh, h.mablaq AS bedehkar, z.m AS bestankar,
+       h.sandoq_num, h.sandoq_name, h.sanad_numm, h.sanad_numm AS sanad_numm_variz, h.hazineh_type AS variz_type,
        z.i AS tedad_rooz_dirkard_count
 FROM hazineh h, typed_zero z;
 
 CREATE VIEW gh_daramad AS
-SELECT d.num, d.datee, d.hazineh_moeen_name AS name, d.descc, z.m AS bedehkar, d.mablaq AS bestankar,
-       d.sandoq_num, d.sandoq_name, d.sanad_numm AS sanad_numm_variz, 'درآمد' AS variz_type,
+SELECT d.num, d.datee, d.hazineh_moeen_name AS name, d.descc AS sharh, z.m AS bedehkar, d.mablaq AS bestankar,
+       d.sandoq_num, d.sandoq_name, d.sanad_numm, d.sanad_numm AS sanad_numm_variz, 'درآمد' AS variz_type,
        z.i AS tedad_rooz_dirkard_count
 FROM income d, typed_zero z;
 
 CREATE VIEW gh_vam AS
-SELECT v.num, v.datee, v.customer_name AS name, v.descc, v.vam_mablaq AS bedehkar, z.m AS bestankar,
-       v.sandoq_num, v.sandoq_name, v.sanad_numm AS sanad_numm_variz, 'پرداخت وام' AS variz_type,
+SELECT v.num, v.datee, v.customer_name AS name, v.descc AS sharh, v.vam_mablaq AS bedehkar, z.m AS bestankar,
+       v.sandoq_num, v.sandoq_name, v.sanad_numm, v.sanad_numm AS sanad_numm_variz, 'پرداخت وام' AS variz_type,
        z.i AS tedad_rooz_dirkard_count
 FROM vam v, typed_zero z;
 
 CREATE VIEW gh_aqsat_with_karmozd AS
-SELECT a.num, a.daryaft_date AS datee, a.name, a.descc, z.m AS bedehkar, a.qest_amount AS bestankar,
-       a.sandoq_num, a.sandoq_name, a.sanad_numm AS sanad_numm_variz, 'دریافت قسط' AS variz_type,
+SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, z.m AS bedehkar, a.qest_amount AS bestankar,
+       a.sandoq_num, a.sandoq_name, a.sanad_numm, a.sanad_numm AS sanad_numm_variz, 'دریافت قسط' AS variz_type,
        a.tedad_rooz_dirkard AS tedad_rooz_dirkard_count
 FROM aqsat a, typed_zero z;
 
 -- The instalments without their commission part (the commission is gh_karmozd).
 CREATE VIEW gh_aqsat AS
-SELECT a.num, a.daryaft_date AS datee, a.name, a.descc, 0.0 AS bedehkar,
+SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, 0.0 AS bedehkar,
        a.qest_amount - IFNULL(v.per_qest_karmozd, 0.0) AS bestankar, a.sandoq_num, a.sandoq_name,
-       a.sanad_numm AS sanad_numm_variz, 'دریافت قسط' AS variz_type, a.tedad_rooz_dirkard AS tedad_rooz_dirkard_count
+       a.sanad_numm, a.sanad_numm AS sanad_numm_variz, 'دریافت قسط' AS variz_type,
+       a.tedad_rooz_dirkard AS tedad_rooz_dirkard_count
 FROM aqsat a LEFT JOIN vam v ON v.num = a.vam_number AND v.karmozd_take_type_code = 0
-UNION ALL SELECT i, s, s, s, m, m, i, s, i, s, i FROM typed_zero WHERE 0;
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 -- The commission part of each instalment received, for loans whose commission is spread over the instalments
 -- (karmozd_take_type_code 0).
 CREATE VIEW gh_karmozd AS
-SELECT a.num, a.daryaft_date AS datee, a.name, a.descc, z.m AS bedehkar, v.per_qest_karmozd AS bestankar,
-       a.sandoq_num, a.sandoq_name, a.sanad_numm AS sanad_numm_variz, 'کارمزد قسط' AS variz_type,
+SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, z.m AS bedehkar, v.per_qest_karmozd AS bestankar,
+       a.sandoq_num, a.sandoq_name, a.sanad_numm, a.sanad_numm AS sanad_numm_variz, 'کارمزد قسط' AS variz_type,
        z.i AS tedad_rooz_dirkard_count
 FROM aqsat a, vam v, typed_zero z
 WHERE v.num = a.vam_number AND v.karmozd_take_type_code = 0;
 
 -- The commission taken at once when the loan is paid.
 CREATE VIEW gh_karmozd_yekja AS
-SELECT v.num, v.datee, v.customer_name AS name, v.descc, z.m AS bedehkar, v.karmozd_amount AS bestankar,
-       v.sandoq_num, v.sandoq_name, v.sanad_numm AS sanad_numm_variz, 'کارمزد یکجا' AS variz_type,
+SELECT v.num, v.datee, v.customer_name AS name, v.descc AS sharh, z.m AS bedehkar, v.karmozd_amount AS bestankar,
+       v.sandoq_num, v.sandoq_name, v.sanad_numm, v.sanad_numm AS sanad_numm_variz, 'کارمزد یکجا' AS variz_type,
        z.i AS tedad_rooz_dirkard_count
 FROM vam v, typed_zero z
 WHERE v.karmozd_take_type_code <> 0;
 
 CREATE VIEW gh_dirkard AS
-SELECT a.num, a.daryaft_date AS datee, a.name, a.descc, z.m AS bedehkar, a.mablaq_dirkard AS bestankar,
-       a.sandoq_num, a.sandoq_name, a.sanad_numm AS sanad_numm_variz, 'دیرکرد' AS variz_type,
+SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, z.m AS bedehkar, a.mablaq_dirkard AS bestankar,
+       a.sandoq_num, a.sandoq_name, a.sanad_numm, a.sanad_numm AS sanad_numm_variz, 'دیرکرد' AS variz_type,
        a.tedad_rooz_dirkard AS tedad_rooz_dirkard_count
 FROM aqsat a, typed_zero z
 WHERE a.mablaq_dirkard > 0;
 
 CREATE VIEW gh_sandoq_first_mojoodi AS
-SELECT s.num, s.first_mojoodi_date AS datee, s.sandoq_name AS name, 'موجودی اول دوره' AS descc,
+SELECT s.num, s.first_mojoodi_date AS datee, s.sandoq_name AS name, 'موجودی اول دوره' AS sharh,
        s.first_cash AS bedehkar, z.m AS bestankar, s.num AS sandoq_num, s.sandoq_name,
-       z.i AS sanad_numm_variz, 'موجودی اول دوره' AS variz_type, z.i AS tedad_rooz_dirkard_count
+       z.i AS sanad_numm, z.i AS sanad_numm_variz, 'موجودی اول دوره' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM sandoq s, typed_zero z;
 
 CREATE VIEW gh_bank_first_mojoodi AS
-SELECT b.num, b.first_mojoodi_date AS datee, b.bank_name AS name, 'موجودی اول دوره' AS descc,
-       b.first_mojoodi AS bedehkar, z.m AS bestankar, b.num AS sandoq_num, b.bank_name AS sandoq_name, z.i AS sanad_numm_variz,
-       'موجودی اول دوره' AS variz_type, z.i AS tedad_rooz_dirkard_count
+SELECT b.num, b.first_mojoodi_date AS datee, b.bank_name AS name, 'موجودی اول دوره' AS sharh,
+       b.first_mojoodi AS bedehkar, z.m AS bestankar, b.num AS sandoq_num, b.bank_name AS sandoq_name,
+       z.i AS sanad_numm, z.i AS sanad_numm_variz, 'موجودی اول دوره' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM bank_info b, typed_zero z;
 
 -- Bank side of the cash moved between cash boxes and banks.
 CREATE VIEW gh_bank_variz_naqdi AS
-SELECT b.num, b.variz_date AS datee, b.bank_name AS name, b.[desc] AS descc, b.variz_mblaq AS bedehkar,
-       z.m AS bestankar, b.bank_code AS sandoq_num, b.bank_name AS sandoq_name, b.sanad_numm AS sanad_numm_variz,
-       'واریز نقدی به بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
+SELECT b.num, b.variz_date AS datee, b.bank_name AS name, b.[desc] AS sharh, b.variz_mblaq AS bedehkar,
+       z.m AS bestankar, b.bank_code AS sandoq_num, b.bank_name AS sandoq_name, b.sanad_numm,
+       b.sanad_numm AS sanad_numm_variz, 'واریز نقدی به بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM bank_variz_naqdi b, typed_zero z;
 
 CREATE VIEW gh_bank_bardasht_naqdi AS
-SELECT b.num, b.bardasht_date AS datee, b.bank_name AS name, b.[desc] AS descc, z.m AS bedehkar,
+SELECT b.num, b.bardasht_date AS datee, b.bank_name AS name, b.[desc] AS sharh, z.m AS bedehkar,
        b.bardasht_mblaq AS bestankar, b.bank_code AS sandoq_num, b.bank_name AS sandoq_name,
-       b.sanad_numm AS sanad_numm_variz, 'برداشت نقدی از بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
+       b.sanad_numm, b.sanad_numm AS sanad_numm_variz, 'برداشت نقدی از بانک' AS variz_type,
+       z.i AS tedad_rooz_dirkard_count
 FROM bank_bardasht_naqdi b, typed_zero z;
 
 -- Cash-box side of the same.
 CREATE VIEW gh_sa_bank_variz_naqdi AS
-SELECT b.num, b.variz_date AS datee, b.bank_name AS name, b.[desc] AS descc, b.variz_mblaq AS bedehkar,
-       z.m AS bestankar, b.sandoq_code AS sandoq_num, b.sandoq_name, b.sanad_numm AS sanad_numm_variz,
+SELECT b.num, b.variz_date AS datee, b.bank_name AS name, b.[desc] AS sharh, b.variz_mblaq AS bedehkar,
+       z.m AS bestankar, b.sandoq_code AS sandoq_num, b.sandoq_name, b.sanad_numm, b.sanad_numm AS sanad_numm_variz,
        'واریز نقدی به بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM bank_variz_naqdi b, typed_zero z;
 
 CREATE VIEW gh_sa_bank_bardasht_naqdi AS
-SELECT b.num, b.bardasht_date AS datee, b.bank_name AS name, b.[desc] AS descc, z.m AS bedehkar,
-       b.bardasht_mblaq AS bestankar, b.sandoq_code AS sandoq_num, b.sandoq_name, b.sanad_numm AS sanad_numm_variz,
-       'برداشت نقدی از بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
+SELECT b.num, b.bardasht_date AS datee, b.bank_name AS name, b.[desc] AS sharh, z.m AS bedehkar,
+       b.bardasht_mblaq AS bestankar, b.sandoq_code AS sandoq_num, b.sandoq_name, b.sanad_numm,
+       b.sanad_numm AS sanad_numm_variz, 'برداشت نقدی از بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
 FROM bank_bardasht_naqdi b, typed_zero z;
 
 -- Instalments received with their parts (gh_aqsat_total_rep).
@@ -149,19 +154,23 @@ SELECT a.num, a.daryaft_date AS datee, a.sandoq_num, a.vam_number, a.serial, a.n
 FROM aqsat a LEFT JOIN vam v ON v.num = a.vam_number AND v.karmozd_take_type_code = 0
 UNION ALL SELECT i, s, i, i, i, s, m, m, m, m FROM typed_zero WHERE 0;
 
--- Members with their group and the sums of their account; balance = what the member has in the fund.
+-- Members with their group and the sums of their account; balance = what the member has in the fund (deposits,
+-- cheques received and loans credited, less withdrawals and the fund's cheques paid).
 CREATE VIEW customer_list AS
 SELECT c.num, c.f_name, c.l_name, c.fa_name, c.group_code, c.group_name, c.st_account,
        c.daryaft_summ + c.sum_dar_chk + c.vam_varizi_summ - c.pardakht_summ - c.sum_out_chk AS balance,
        c.daryaft_summ, c.pardakht_summ, c.sum_out_chk, c.sum_dar_chk, c.vam_varizi_summ,
        c.p_code, c.mobile, c.[add], c.tel, c.melli_code
 FROM (SELECT i.num, i.f_name, i.l_name, i.fa_name, i.group_code, i.group_name, i.st_account,
+             i.p_code, i.mobile, i.[add], i.tel, i.melli_code,
              IFNULL((SELECT SUM(g.daryaft_sum) FROM givtake g WHERE g.account_num = i.num), 0.0) AS daryaft_summ,
              IFNULL((SELECT SUM(g.pardakht_sum) FROM givtake g WHERE g.account_num = i.num), 0.0) AS pardakht_summ,
-             IFNULL((SELECT SUM(o.cheq_mablaq) FROM out_cheque_khodeman o WHERE o.factor_code = i.num), 0.0) AS sum_out_chk,
-             IFNULL((SELECT SUM(n.mablaq) FROM new_check n WHERE n.pardakht_code = i.num), 0.0) AS sum_dar_chk,
-             IFNULL((SELECT SUM(v.varizi_vam_mablaq) FROM vam v WHERE v.customer_account_num = i.num), 0.0) AS vam_varizi_summ,
-             i.p_code, i.mobile, i.[add], i.tel, i.melli_code
+             IFNULL((SELECT SUM(o.cheq_mablaq) FROM out_cheque_khodeman o
+                     WHERE o.factor_code = i.num AND o.status_code = 1), 0.0) AS sum_out_chk,
+             IFNULL((SELECT SUM(n.mablaq) FROM new_check n
+                     WHERE n.pardakht_code = i.num AND n.factor_type = 'variz'), 0.0) AS sum_dar_chk,
+             IFNULL((SELECT SUM(v.varizi_vam_mablaq) FROM vam v
+                     WHERE v.customer_account_num = i.num), 0.0) AS vam_varizi_summ
       FROM info i) c
 UNION ALL SELECT i, s, s, s, i, s, s, m, m, m, m, m, m, s, s, s, s, s FROM typed_zero WHERE 0;
 
@@ -214,45 +223,15 @@ FROM vam_type t LEFT JOIN vam v ON v.vam_type_code = t.num
 GROUP BY t.num, t.vam_name
 UNION ALL SELECT i, s, m, m, i FROM typed_zero WHERE 0;
 
--- The cash-box activity report (rep DataSet, sandoq_rep): per source the same six columns; 2 and 3 are the amounts.
-CREATE VIEW aqsat_rep AS
-SELECT a.num, a.daryaft_date AS datee, a.qest_amount AS bestankar, z.m AS bedehkar, a.name AS descc, a.sandoq_num
-FROM aqsat a, typed_zero z;
-
-CREATE VIEW give_rep AS
-SELECT g.num, g.date AS datee, g.daryaft_sum AS bestankar, z.m AS bedehkar, g.info AS descc, g.sandoq_num
-FROM givtake g, typed_zero z
-WHERE g.daryaft_sum > 0;
-
-CREATE VIEW take_rep AS
-SELECT g.num, g.date AS datee, z.m AS bestankar, g.pardakht_sum AS bedehkar, g.info AS descc, g.sandoq_num
-FROM givtake g, typed_zero z
-WHERE g.pardakht_sum > 0;
-
-CREATE VIEW hazineh_rep AS
-SELECT h.num, h.datee, z.m AS bestankar, h.mablaq AS bedehkar, h.hazineh_moeen_name AS descc, h.sandoq_num
-FROM hazineh h, typed_zero z;
-
-CREATE VIEW income_rep AS
-SELECT d.num, d.datee, d.mablaq AS bestankar, z.m AS bedehkar, d.hazineh_moeen_name AS descc, d.sandoq_num
-FROM income d, typed_zero z;
-
-CREATE VIEW vam_rep AS
-SELECT v.num, v.datee, z.m AS bestankar, v.vam_mablaq AS bedehkar, v.customer_name AS descc, v.sandoq_num
-FROM vam v, typed_zero z;
-
-CREATE VIEW dirkard_rep AS
-SELECT a.num, a.daryaft_date AS datee, a.mablaq_dirkard AS bestankar, z.m AS bedehkar, a.name AS descc, a.sandoq_num
-FROM aqsat a, typed_zero z
-WHERE a.mablaq_dirkard > 0;
-
--- The manual accounting documents with their totals (cyvoro1.sanad_dasti_list).
+-- The manual accounting documents with their totals (cyvoro1.sanad_dasti_list); resultt tells whether they balance.
 CREATE VIEW sanad_dasti_list AS
-SELECT d.num, d.sanad_date, d.[desc], d.sys_user,
-       IFNULL((SELECT SUM(g.bed_perice) FROM sanad_dasti_goods g WHERE g.sanad_code = d.num), 0.0) AS sum_bed_perice,
-       IFNULL((SELECT SUM(g.bes_perice) FROM sanad_dasti_goods g WHERE g.sanad_code = d.num), 0.0) AS sum_bes_perice,
-       IFNULL((SELECT SUM(g.bed_perice) - SUM(g.bes_perice) FROM sanad_dasti_goods g WHERE g.sanad_code = d.num), 0.0) AS diff,
-       CASE WHEN IFNULL((SELECT SUM(g.bed_perice) - SUM(g.bes_perice) FROM sanad_dasti_goods g WHERE g.sanad_code = d.num), 0.0) = 0
-            THEN 'تراز' ELSE 'عدم تراز' END AS resultt
-FROM sanad_dasti d
+SELECT s.num, s.sanad_date, s.[desc], s.sys_user, s.sum_bed_perice, s.sum_bes_perice,
+       s.sum_bed_perice - s.sum_bes_perice AS diff,
+       CASE WHEN s.sum_bed_perice = s.sum_bes_perice THEN 'تراز' ELSE 'عدم تراز' END AS resultt
+FROM (SELECT d.num, d.sanad_date, d.[desc], d.sys_user,
+             IFNULL((SELECT SUM(g.bed_perice) FROM sanad_dasti_goods g
+                     WHERE g.sanad_code = d.num), 0.0) AS sum_bed_perice,
+             IFNULL((SELECT SUM(g.bes_perice) FROM sanad_dasti_goods g
+                     WHERE g.sanad_code = d.num), 0.0) AS sum_bes_perice
+      FROM sanad_dasti d) s
 UNION ALL SELECT i, s, s, s, m, m, m, s FROM typed_zero WHERE 0;
