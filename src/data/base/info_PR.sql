@@ -147,13 +147,12 @@ CREATE TABLE moshtari (
     hesab_status INTEGER
 );
 
--- One row of typed zeros (see main.sql): keeps a view's column types when it returns no rows.
+-- Column types for the views, no rows (see main.sql).
 CREATE TABLE typed_zero (
     i INTEGER,
     m DOUBLE,
     s VARCHAR(255)
 );
-INSERT INTO typed_zero VALUES (0, 0.0, '');
 
 -- The state of each cheque-book page: 'صادر شده' (issued) when a cheque of that bank has the page's number,
 -- else 'صادر نشده'; price is that cheque's amount.

@@ -536,12 +536,12 @@ INSERT INTO rep_table_list VALUES (44, 'taraz', 'gh_hazineh', 'SUM', 'bedehkar',
 INSERT INTO rep_table_list VALUES (45, 'taraz', 'gh_bank_variz_naqdi', 'SUM', 'bedehkar', 'bed', 'واریز نقدی به بانک', 14);
 INSERT INTO rep_table_list VALUES (46, 'taraz', 'gh_bank_bardasht_naqdi', 'SUM', 'bestankar', 'bes', 'برداشت نقدی از بانک', 15);
 
--- One row of typed zeros. The views take their constant numbers from it (and end with a row-less SELECT of it), so
--- that through ODBC a view's columns keep their types even when it returns no rows (an expression column of an empty
--- result comes back as String, and DataTable.Merge into a typed table then fails).
+-- Column types for the views; it has no rows. Through ODBC a view column that is an expression or a constant takes its
+-- type from the first row, and is a String when there is none, which DataTable.Merge into a typed table rejects. Each
+-- view therefore ends with "UNION ALL SELECT <i, m or s per column> FROM typed_zero WHERE 0": SQLite gives a compound
+-- SELECT's columns the declared types of its last part.
 CREATE TABLE typed_zero (
     i INTEGER,
     m DOUBLE,
     s VARCHAR(255)
 );
-INSERT INTO typed_zero VALUES (0, 0.0, '');

@@ -12,67 +12,77 @@
 -- bank reports merge gh_cu_out_cheque through dt_column_changer, which swaps the sides, so a cheque paid is bestankar
 -- there). The cash-box reports read gh_sandoq_first_mojoodi swapped, so it holds the balance in bedehkar to show as
 -- money in; the journal reads both opening balances swapped.
--- Constant numbers come from typed_zero (z.i, z.m), and views with computed columns end with a row-less
--- "UNION ALL SELECT ... FROM typed_zero WHERE 0", so that an empty result keeps Int32/Double columns (see main.sql).
+-- Every view ends with "UNION ALL SELECT ... FROM typed_zero WHERE 0": that row-less last part gives each column its
+-- declared type (typed_zero's i INTEGER, m DOUBLE, s VARCHAR), so that through ODBC an empty result keeps its
+-- Int32/Double columns (see main.sql).
 
 CREATE VIEW gh_cu_variz AS
-SELECT g.account_num AS num, g.date AS datee, g.info AS name, g.[desc] AS sharh, z.m AS bedehkar,
+SELECT g.account_num AS num, g.date AS datee, g.info AS name, g.[desc] AS sharh, 0.0 AS bedehkar,
        g.daryaft_sum AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm, g.sanad_numm AS sanad_numm_variz,
-       'واریز نقدی' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM givtake g, typed_zero z
-WHERE g.daryaft_sum > 0;
+       'واریز نقدی' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM givtake g
+WHERE g.daryaft_sum > 0
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_cu_bardasht AS
 SELECT g.account_num AS num, g.date AS datee, g.info AS name, g.[desc] AS sharh, g.pardakht_sum AS bedehkar,
-       z.m AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm, g.sanad_numm AS sanad_numm_variz,
-       'برداشت نقدی' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM givtake g, typed_zero z
-WHERE g.pardakht_sum > 0;
+       0.0 AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm, g.sanad_numm AS sanad_numm_variz,
+       'برداشت نقدی' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM givtake g
+WHERE g.pardakht_sum > 0
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_cu_new_check AS
 SELECT c.pardakht_code AS num, c.pardakht_date AS datee, c.vagozarabdeh_name AS name, c.babat AS sharh,
-       z.m AS bedehkar, c.mablaq AS bestankar, c.sandoq_num, c.sandoq_name, c.sanad_numm,
-       c.sanad_numm AS sanad_numm_variz, 'دریافت چک' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM new_check c, typed_zero z
-WHERE c.factor_type = 'variz';
+       0.0 AS bedehkar, c.mablaq AS bestankar, c.sandoq_num, c.sandoq_name, c.sanad_numm,
+       c.sanad_numm AS sanad_numm_variz, 'دریافت چک' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM new_check c
+WHERE c.factor_type = 'variz'
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_cu_out_cheque AS
 SELECT c.factor_code AS num, c.sodoor_date AS datee, c.moshtari_name AS name, c.[desc] AS sharh,
-       c.cheq_mablaq AS bedehkar, z.m AS bestankar, c.bank_code AS sandoq_num, c.bank_name AS sandoq_name,
-       c.sanad_numm, c.sanad_numm AS sanad_numm_variz, 'پرداخت چک' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM out_cheque_khodeman c, typed_zero z
-WHERE c.status_code = 1;
+       c.cheq_mablaq AS bedehkar, 0.0 AS bestankar, c.bank_code AS sandoq_num, c.bank_name AS sandoq_name,
+       c.sanad_numm, c.sanad_numm AS sanad_numm_variz, 'پرداخت چک' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM out_cheque_khodeman c
+WHERE c.status_code = 1
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_cu_vam_variz AS
-SELECT v.customer_account_num AS num, v.datee, v.customer_name AS name, v.descc AS sharh, z.m AS bedehkar,
+SELECT v.customer_account_num AS num, v.datee, v.customer_name AS name, v.descc AS sharh, 0.0 AS bedehkar,
        v.varizi_vam_mablaq AS bestankar, v.sandoq_num, v.sandoq_name, v.sanad_numm_variz AS sanad_numm,
-       v.sanad_numm_variz, 'واریز وام' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM vam v, typed_zero z
-WHERE v.varizi_vam_mablaq > 0;
+       v.sanad_numm_variz, 'واریز وام' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM vam v
+WHERE v.varizi_vam_mablaq > 0
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_hazineh AS
-SELECT h.num, h.datee, h.hazineh_moeen_name AS name, h.descc AS sharh, h.mablaq AS bedehkar, z.m AS bestankar,
+SELECT h.num, h.datee, h.hazineh_moeen_name AS name, h.descc AS sharh, h.mablaq AS bedehkar, 0.0 AS bestankar,
        h.sandoq_num, h.sandoq_name, h.sanad_numm, h.sanad_numm AS sanad_numm_variz, h.hazineh_type AS variz_type,
-       z.i AS tedad_rooz_dirkard_count
-FROM hazineh h, typed_zero z;
+       0 AS tedad_rooz_dirkard_count
+FROM hazineh h
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_daramad AS
-SELECT d.num, d.datee, d.hazineh_moeen_name AS name, d.descc AS sharh, z.m AS bedehkar, d.mablaq AS bestankar,
+SELECT d.num, d.datee, d.hazineh_moeen_name AS name, d.descc AS sharh, 0.0 AS bedehkar, d.mablaq AS bestankar,
        d.sandoq_num, d.sandoq_name, d.sanad_numm, d.sanad_numm AS sanad_numm_variz, 'درآمد' AS variz_type,
-       z.i AS tedad_rooz_dirkard_count
-FROM income d, typed_zero z;
+       0 AS tedad_rooz_dirkard_count
+FROM income d
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_vam AS
-SELECT v.num, v.datee, v.customer_name AS name, v.descc AS sharh, v.vam_mablaq AS bedehkar, z.m AS bestankar,
+SELECT v.num, v.datee, v.customer_name AS name, v.descc AS sharh, v.vam_mablaq AS bedehkar, 0.0 AS bestankar,
        v.sandoq_num, v.sandoq_name, v.sanad_numm, v.sanad_numm AS sanad_numm_variz, 'پرداخت وام' AS variz_type,
-       z.i AS tedad_rooz_dirkard_count
-FROM vam v, typed_zero z;
+       0 AS tedad_rooz_dirkard_count
+FROM vam v
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_aqsat_with_karmozd AS
-SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, z.m AS bedehkar, a.qest_amount AS bestankar,
+SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, 0.0 AS bedehkar, a.qest_amount AS bestankar,
        a.sandoq_num, a.sandoq_name, a.sanad_numm, a.sanad_numm AS sanad_numm_variz, 'دریافت قسط' AS variz_type,
        a.tedad_rooz_dirkard AS tedad_rooz_dirkard_count
-FROM aqsat a, typed_zero z;
+FROM aqsat a
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 -- The instalments without their commission part (the commission is gh_karmozd).
 CREATE VIEW gh_aqsat AS
@@ -86,65 +96,74 @@ UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 -- The commission part of each instalment received, for loans whose commission is spread over the instalments
 -- (karmozd_take_type_code 0).
 CREATE VIEW gh_karmozd AS
-SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, z.m AS bedehkar, v.per_qest_karmozd AS bestankar,
+SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, 0.0 AS bedehkar, v.per_qest_karmozd AS bestankar,
        a.sandoq_num, a.sandoq_name, a.sanad_numm, a.sanad_numm AS sanad_numm_variz, 'کارمزد قسط' AS variz_type,
-       z.i AS tedad_rooz_dirkard_count
-FROM aqsat a, vam v, typed_zero z
-WHERE v.num = a.vam_number AND v.karmozd_take_type_code = 0;
+       0 AS tedad_rooz_dirkard_count
+FROM aqsat a, vam v
+WHERE v.num = a.vam_number AND v.karmozd_take_type_code = 0
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 -- The commission taken at once when the loan is paid.
 CREATE VIEW gh_karmozd_yekja AS
-SELECT v.num, v.datee, v.customer_name AS name, v.descc AS sharh, z.m AS bedehkar, v.karmozd_amount AS bestankar,
+SELECT v.num, v.datee, v.customer_name AS name, v.descc AS sharh, 0.0 AS bedehkar, v.karmozd_amount AS bestankar,
        v.sandoq_num, v.sandoq_name, v.sanad_numm, v.sanad_numm AS sanad_numm_variz, 'کارمزد یکجا' AS variz_type,
-       z.i AS tedad_rooz_dirkard_count
-FROM vam v, typed_zero z
-WHERE v.karmozd_take_type_code <> 0;
+       0 AS tedad_rooz_dirkard_count
+FROM vam v
+WHERE v.karmozd_take_type_code <> 0
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_dirkard AS
-SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, z.m AS bedehkar, a.mablaq_dirkard AS bestankar,
+SELECT a.num, a.daryaft_date AS datee, a.name, a.descc AS sharh, 0.0 AS bedehkar, a.mablaq_dirkard AS bestankar,
        a.sandoq_num, a.sandoq_name, a.sanad_numm, a.sanad_numm AS sanad_numm_variz, 'دیرکرد' AS variz_type,
        a.tedad_rooz_dirkard AS tedad_rooz_dirkard_count
-FROM aqsat a, typed_zero z
-WHERE a.mablaq_dirkard > 0;
+FROM aqsat a
+WHERE a.mablaq_dirkard > 0
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_sandoq_first_mojoodi AS
 SELECT s.num, s.first_mojoodi_date AS datee, s.sandoq_name AS name, 'موجودی اول دوره' AS sharh,
-       s.first_cash AS bedehkar, z.m AS bestankar, s.num AS sandoq_num, s.sandoq_name,
-       z.i AS sanad_numm, z.i AS sanad_numm_variz, 'موجودی اول دوره' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM sandoq s, typed_zero z;
+       s.first_cash AS bedehkar, 0.0 AS bestankar, s.num AS sandoq_num, s.sandoq_name,
+       0 AS sanad_numm, 0 AS sanad_numm_variz, 'موجودی اول دوره' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM sandoq s
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_bank_first_mojoodi AS
 SELECT b.num, b.first_mojoodi_date AS datee, b.bank_name AS name, 'موجودی اول دوره' AS sharh,
-       b.first_mojoodi AS bedehkar, z.m AS bestankar, b.num AS sandoq_num, b.bank_name AS sandoq_name,
-       z.i AS sanad_numm, z.i AS sanad_numm_variz, 'موجودی اول دوره' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM bank_info b, typed_zero z;
+       b.first_mojoodi AS bedehkar, 0.0 AS bestankar, b.num AS sandoq_num, b.bank_name AS sandoq_name,
+       0 AS sanad_numm, 0 AS sanad_numm_variz, 'موجودی اول دوره' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM bank_info b
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 -- Bank side of the cash moved between cash boxes and banks.
 CREATE VIEW gh_bank_variz_naqdi AS
 SELECT b.num, b.variz_date AS datee, b.bank_name AS name, b.[desc] AS sharh, b.variz_mblaq AS bedehkar,
-       z.m AS bestankar, b.bank_code AS sandoq_num, b.bank_name AS sandoq_name, b.sanad_numm,
-       b.sanad_numm AS sanad_numm_variz, 'واریز نقدی به بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM bank_variz_naqdi b, typed_zero z;
+       0.0 AS bestankar, b.bank_code AS sandoq_num, b.bank_name AS sandoq_name, b.sanad_numm,
+       b.sanad_numm AS sanad_numm_variz, 'واریز نقدی به بانک' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM bank_variz_naqdi b
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_bank_bardasht_naqdi AS
-SELECT b.num, b.bardasht_date AS datee, b.bank_name AS name, b.[desc] AS sharh, z.m AS bedehkar,
+SELECT b.num, b.bardasht_date AS datee, b.bank_name AS name, b.[desc] AS sharh, 0.0 AS bedehkar,
        b.bardasht_mblaq AS bestankar, b.bank_code AS sandoq_num, b.bank_name AS sandoq_name,
        b.sanad_numm, b.sanad_numm AS sanad_numm_variz, 'برداشت نقدی از بانک' AS variz_type,
-       z.i AS tedad_rooz_dirkard_count
-FROM bank_bardasht_naqdi b, typed_zero z;
+       0 AS tedad_rooz_dirkard_count
+FROM bank_bardasht_naqdi b
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 -- Cash-box side of the same.
 CREATE VIEW gh_sa_bank_variz_naqdi AS
 SELECT b.num, b.variz_date AS datee, b.bank_name AS name, b.[desc] AS sharh, b.variz_mblaq AS bedehkar,
-       z.m AS bestankar, b.sandoq_code AS sandoq_num, b.sandoq_name, b.sanad_numm, b.sanad_numm AS sanad_numm_variz,
-       'واریز نقدی به بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM bank_variz_naqdi b, typed_zero z;
+       0.0 AS bestankar, b.sandoq_code AS sandoq_num, b.sandoq_name, b.sanad_numm, b.sanad_numm AS sanad_numm_variz,
+       'واریز نقدی به بانک' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM bank_variz_naqdi b
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 CREATE VIEW gh_sa_bank_bardasht_naqdi AS
-SELECT b.num, b.bardasht_date AS datee, b.bank_name AS name, b.[desc] AS sharh, z.m AS bedehkar,
+SELECT b.num, b.bardasht_date AS datee, b.bank_name AS name, b.[desc] AS sharh, 0.0 AS bedehkar,
        b.bardasht_mblaq AS bestankar, b.sandoq_code AS sandoq_num, b.sandoq_name, b.sanad_numm,
-       b.sanad_numm AS sanad_numm_variz, 'برداشت نقدی از بانک' AS variz_type, z.i AS tedad_rooz_dirkard_count
-FROM bank_bardasht_naqdi b, typed_zero z;
+       b.sanad_numm AS sanad_numm_variz, 'برداشت نقدی از بانک' AS variz_type, 0 AS tedad_rooz_dirkard_count
+FROM bank_bardasht_naqdi b
+UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
 
 -- Instalments received with their parts (gh_aqsat_total_rep).
 CREATE VIEW gh_cu_aqsat_dayafti_pre AS
@@ -212,8 +231,10 @@ FROM typed_zero WHERE 0;
 
 -- Overdue-instalment report: the loans of vamtotalrep; the code fills auto_count_dirkard and last_given_qest.
 CREATE VIEW gh_aqsat_takhir AS
-SELECT r.*, z.i AS auto_count_dirkard, z.s AS last_given_qest
-FROM vamtotalrep r, typed_zero z;
+SELECT r.*, 0 AS auto_count_dirkard, '' AS last_given_qest
+FROM vamtotalrep r
+UNION ALL SELECT i, i, s, m, m, m, i, s, m, m, m, m, s, i, s, i, s, s, i, s, i, s, i, s, s, i, m, m, m, m, m, s, i, s
+FROM typed_zero WHERE 0;
 
 -- Loan kinds with their loans (vam_type_rep_form overwrites the sums per date range).
 CREATE VIEW vam_type_rep AS
