@@ -3,17 +3,6 @@ Imports System.Data.Odbc
 ' The typed DataSets made from the pieces and their TableAdapters, on database files made from the schema.
 Public Class pieces_tests
 
-    ' Makes data\base\<name>.mdf afresh from src/data/base/<name>.sql (the tests that write call it before and after).
-    Private Shared Sub fresh(ByVal name As String)
-        Dim folder As String = public_objects.program_folder()
-        Dim db As String = IO.Path.Combine(folder, "data", "base", name & ".mdf")
-        Dim sql As String = IO.Path.GetFullPath(IO.Path.Combine(folder, "..", "..", "..", "src", "data", "base", name & ".sql"))
-        IO.File.Delete(db)
-        Dim p As Process = Process.Start(New ProcessStartInfo("sqlite3", """" & db & """ "".read '" & sql & "'""") With {.UseShellExecute = False})
-        p.WaitForExit()
-        Assert.Equal(0, p.ExitCode)
-    End Sub
-
     Private Shared Sub exec(ByVal connection_string As String, ByVal sql As String)
         Using cn As OdbcConnection = public_objects.db_connection(connection_string)
             cn.Open()
@@ -23,7 +12,7 @@ Public Class pieces_tests
 
     <Fact>
     Public Sub cyvoro2_info_saves_a_new_row_and_an_edit_by_key_and_reads_them_back()
-        fresh("info_PR")
+        ui.fresh_db("info_PR")
         Try
             Dim ta As New cyvoro2TableAdapters.infoTableAdapter
             Dim ds As New cyvoro2
@@ -54,13 +43,13 @@ Public Class pieces_tests
             banks.Fill(ds3.info_bank_name)
             Assert.Equal("ملی", ds3.info_bank_name(0).bank_name)
         Finally
-            fresh("info_PR")
+            ui.fresh_db("info_PR")
         End Try
     End Sub
 
     <Fact>
     Public Sub cyvoro2_bank_info_keeps_owner_name_and_gives_the_bank_name_by_code()
-        fresh("info_PR")
+        ui.fresh_db("info_PR")
         Try
             Dim ta As New cyvoro2TableAdapters.bank_infoTableAdapter
             Dim ds As New cyvoro2
@@ -72,13 +61,13 @@ Public Class pieces_tests
             ta.Fill(back.bank_info)
             Assert.Equal("صندوق", back.bank_info(0)("owner_name"))
         Finally
-            fresh("info_PR")
+            ui.fresh_db("info_PR")
         End Try
     End Sub
 
     <Fact>
     Public Sub cheque_books_make_leaves_and_a_leaf_of_a_written_cheque_counts_as_issued()
-        fresh("info_PR")
+        ui.fresh_db("info_PR")
         Try
             Dim books As New cyvoro2TableAdapters.dase_check_listTableAdapter
             Dim st As New cyvoro2TableAdapters.check_st_listTableAdapter
@@ -96,7 +85,7 @@ Public Class pieces_tests
             Assert.Equal(1, books.DeleteQuery1_num(1))
             Assert.Equal(2, books.DeleteQuery(1001))
         Finally
-            fresh("info_PR")
+            ui.fresh_db("info_PR")
         End Try
     End Sub
 
@@ -104,7 +93,7 @@ Public Class pieces_tests
     ' read back by ordinal as saver.object_info and saver_old read it.
     <Fact>
     Public Sub a_moved_field_is_saved_and_read_back_by_cheque_name()
-        fresh("info_PR")
+        ui.fresh_db("info_PR")
         Try
             exec(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO cheque_setting (cheque_name) VALUES ('ملی')")
             exec(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO cheque_setting_orginal (cheque_name) VALUES ('ملی')")
@@ -146,13 +135,13 @@ Public Class pieces_tests
             p.Fillby_name(ps, "ملی")
             Assert.Equal(14, ps(0).darvagh_fsize)
         Finally
-            fresh("info_PR")
+            ui.fresh_db("info_PR")
         End Try
     End Sub
 
     <Fact>
     Public Sub main_mdf_adapters_sum_a_voucher_and_save_a_member_group()
-        fresh("main")
+        ui.fresh_db("main")
         Try
             Dim goods As New cyvoro1TableAdapters.sanad_dasti_goodsTableAdapter
             Assert.False(goods.sum_bed(9).HasValue)
@@ -171,7 +160,7 @@ Public Class pieces_tests
             Assert.Equal("بازنشستگان", back.group_register(0).name_group)
             Assert.Equal(2.5, back.group_register(0).darsad_karmozd)
         Finally
-            fresh("main")
+            ui.fresh_db("main")
         End Try
     End Sub
 End Class

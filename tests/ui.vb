@@ -21,4 +21,16 @@ Public Module ui
             timer.Dispose()
         End Try
     End Sub
+
+    ' Makes data\base\<name>.mdf afresh from src/data/base/<name>*.sql in name order, as the build does.
+    Public Sub fresh_db(ByVal name As String)
+        Dim folder As String = public_objects.program_folder()
+        Dim db As String = IO.Path.Combine(folder, "data", "base", name & ".mdf")
+        Dim sql_folder As String = IO.Path.GetFullPath(IO.Path.Combine(folder, "..", "..", "..", "src", "data", "base"))
+        IO.File.Delete(db)
+        Dim script As String = "cat '" & sql_folder & "'/" & name & "*.sql | sqlite3 -bail '" & db & "'"
+        Dim p As Process = Process.Start(New ProcessStartInfo("sh", "-c """ & script & """") With {.UseShellExecute = False})
+        p.WaitForExit()
+        Assert.Equal(0, p.ExitCode)
+    End Sub
 End Module
