@@ -1,0 +1,481 @@
+Imports System.Data.Odbc
+
+Namespace public_objects
+
+    ' Part G: accounting documents (sanad), receipts, balances and the fund's sums over a date range, reached as
+    ' public_objects.X. Dates are Persian 'yyyy/mm/dd' strings, compared as text.
+    Public Module accounts
+
+#Region "database and dates"
+        Private Function acc_query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+            Dim dt As New DataTable()
+            Using cn As OdbcConnection = db_connection(My.Settings.mainConnectionString)
+                Using cmd As New OdbcCommand(sql, cn)
+                    For Each v As Object In values
+                        cmd.Parameters.Add(New OdbcParameter("", If(v, DBNull.Value)))
+                    Next
+                    Using da As New OdbcDataAdapter(cmd)
+                        da.Fill(dt)
+                    End Using
+                End Using
+            End Using
+            Return dt
+        End Function
+
+        ' The first value of the first row as a number (0 when none or Null).
+        Private Function acc_number(ByVal sql As String, ByVal ParamArray values() As Object) As Double
+            Dim dt As DataTable = acc_query(sql, values)
+            If dt.Rows.Count = 0 OrElse IsDBNull(dt.Rows(0)(0)) Then Return 0
+            Return Val(dt.Rows(0)(0).ToString)
+        End Function
+
+        Private Sub acc_execute(ByVal sql As String, ByVal ParamArray values() As Object)
+            Using cn As OdbcConnection = db_connection(My.Settings.mainConnectionString)
+                cn.Open()
+                Using cmd As New OdbcCommand(sql, cn)
+                    For Each v As Object In values
+                        cmd.Parameters.Add(New OdbcParameter("", If(v, DBNull.Value)))
+                    Next
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+        End Sub
+
+        ' A date range, and one cash box unless all: the WHERE text with its values.
+        Private Function acc_range(ByVal date_col As String, ByVal sandoq_col As String, ByVal from_d As String, ByVal to_d As String, _
+                                   ByVal sandoq_num As Integer, ByVal all As Boolean, ByVal values As List(Of Object)) As String
+            values.Add(from_d)
+            values.Add(to_d)
+            Dim w As String = "(" & date_col & " BETWEEN ? AND ?)"
+            If Not all Then
+                w &= " AND (" & sandoq_col & "=?)"
+                values.Add(sandoq_num)
+            End If
+            Return w
+        End Function
+
+        Private Function acc_sum(ByVal expr As String, ByVal from_sql As String, ByVal date_col As String, ByVal sandoq_col As String, _
+                                 ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, _
+                                 Optional ByVal more As String = "") As Double
+            Dim values As New List(Of Object)
+            Dim w As String = acc_range(date_col, sandoq_col, from_d, to_d, sandoq_num, all, values)
+            If more <> "" Then w &= " AND (" & more & ")"
+            Return acc_number("SELECT " & expr & " FROM " & from_sql & " WHERE " & w, values.ToArray())
+        End Function
+
+        Private ReadOnly acc_pc As New Globalization.PersianCalendar()
+
+        Private Function acc_to_date(ByVal persian As String) As Date
+            Dim p() As String = persian.Trim().Split("/"c)
+            Return acc_pc.ToDateTime(CInt(p(0)), CInt(p(1)), CInt(p(2)), 0, 0, 0, 0)
+        End Function
+
+        Private Function acc_from_date(ByVal d As Date) As String
+            Return acc_pc.GetYear(d).ToString("0000") & "/" & acc_pc.GetMonth(d).ToString("00") & "/" & acc_pc.GetDayOfMonth(d).ToString("00")
+        End Function
+
+        ' Today's Persian date. TODO(lead): the working date of the program is major.current_date_read (part D).
+        Private Function acc_today() As String
+            Return acc_from_date(Date.Today)
+        End Function
+#End Region
+
+#Region "documents and receipts"
+        ' "new": the next document number (sanad_table) into num_lbl; "save": the document with that number is
+        ' recorded (its title, date and user; a number already recorded keeps its row and takes the new title).
+        Public Sub sanad_creator(ByVal num_lbl As Object, ByVal mode As String, ByVal title As String, ByVal extra As String)
+            If mode = "new" Then
+                num_lbl.Text = (acc_number("SELECT MAX(num) FROM sanad_table") + 1).ToString
+            ElseIf mode = "save" Then
+                Dim num As Integer = CInt(Val(num_lbl.Text))
+                If num <= 0 Then Exit Sub
+                If acc_number("SELECT COUNT(*) FROM sanad_table WHERE num=?", num) > 0 Then
+                    acc_execute("UPDATE sanad_table SET sanad_type=? WHERE num=?", title, num)
+                Else
+                    acc_execute("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", _
+                                num, title, extra, acc_today(), Environment.UserName, acc_today(), Date.Now.ToString("HH:mm:ss"))
+                End If
+            End If
+        End Sub
+
+        ' The lines of the document being printed; sanad_acc adds to them until show is True.
+        Private sanad_lines As DataTable
+
+        ' One article of document sanad_num: debit account/detail/amount and credit account/detail/amount (swap
+        ' exchanges the two sides). With show the document is shown and printed with every line added so far.
+        Public Sub sanad_acc(ByVal sanad_num As Double, ByVal date_s As String, ByVal desc As String, ByVal acc_bed As String, ByVal acc_bes As String, _
+                             ByVal taf_bed As String, ByVal taf_bes As String, ByVal mablaq_bed As Double, ByVal mablaq_bes As Double, _
+                             ByVal show As Boolean, ByVal swap As Boolean)
+            If sanad_lines Is Nothing Then
+                sanad_lines = New DataTable("sanad_acc")
+                sanad_lines.Columns.Add("radif", GetType(Integer)).Caption = "ردیف"
+                sanad_lines.Columns.Add("hesab", GetType(String)).Caption = "حساب"
+                sanad_lines.Columns.Add("sharh", GetType(String)).Caption = "شرح"
+                sanad_lines.Columns.Add("bed", GetType(Double)).Caption = "بدهکار"
+                sanad_lines.Columns.Add("bes", GetType(Double)).Caption = "بستانکار"
+            End If
+            If swap Then
+                Dim a As String = acc_bed : acc_bed = acc_bes : acc_bes = a
+                a = taf_bed : taf_bed = taf_bes : taf_bes = a
+                Dim m As Double = mablaq_bed : mablaq_bed = mablaq_bes : mablaq_bes = m
+            End If
+            sanad_lines.Rows.Add(sanad_lines.Rows.Count + 1, acc_bed, taf_bed, mablaq_bed, 0)
+            sanad_lines.Rows.Add(sanad_lines.Rows.Count + 1, acc_bes, taf_bes, 0, mablaq_bes)
+            If Not show Then Exit Sub
+            Dim lines As DataTable = sanad_lines
+            sanad_lines = Nothing
+            Dim bed As Double = 0, bes As Double = 0
+            For Each r As DataRow In lines.Rows
+                bed += CDbl(r("bed")) : bes += CDbl(r("bes"))
+            Next
+            Using p As New document_paper("سند حسابداری", New String() {"شماره سند: " & sanad_num.ToString, "تاریخ: " & date_s, "شرح: " & desc}, lines, _
+                                          "جمع بدهکار: " & bed.ToString("#,0") & "    جمع بستانکار: " & bes.ToString("#,0"))
+                p.ShowDialog()
+            End Using
+        End Sub
+
+        ' The receipt of document num.
+        Public Sub resid_rep(ByVal num As Double, ByVal date_s As String, ByVal title As String, ByVal desc As String, ByVal amount As Double)
+            Using p As New document_paper("رسید - " & title, New String() {"شماره سند: " & num.ToString, "تاریخ: " & date_s, desc, _
+                                          "مبلغ: " & amount.ToString("#,0") & " ریال"}, Nothing, "امضاء دریافت کننده / پرداخت کننده")
+                p.ShowDialog()
+            End Using
+        End Sub
+#End Region
+
+#Region "balances"
+        ' The least balance account acc must keep (min_balance saves it; none saved = 0).
+        Public Function min_acc_balance(ByVal acc As Double) As Double
+            Return Val(major.form_stt_reader("account_min_balance", "cu_num_" & acc.ToString, "0", "main_balance_min.mdf"))
+        End Function
+
+        ' An account's balance: cash deposits, cheques received and loans paid into it, less cash withdrawals and the
+        ' fund's cheques paid to the customer.
+        Public Function acc_customer_balance(ByVal acc As Double) As Double
+            Dim inn As Double = acc_number("SELECT SUM(daryaft_sum) FROM givtake WHERE account_num=?", acc) _
+                              + acc_number("SELECT SUM(mablaq) FROM new_check WHERE pardakht_code=? AND factor_type='variz'", acc) _
+                              + acc_number("SELECT SUM(varizi_vam_mablaq) FROM vam WHERE customer_account_num=?", acc)
+            Dim out As Double = acc_number("SELECT SUM(pardakht_sum) FROM givtake WHERE account_num=?", acc) _
+                              + acc_number("SELECT SUM(cheq_mablaq) FROM out_cheque_khodeman WHERE factor_code=? AND status_code=1", acc)
+            Return inn - out
+        End Function
+
+        ' True when account num has nothing left in it (it may be deleted or closed); else False with the reason in result.
+        Public Function calc_customer_balance(ByVal num As Double, ByRef result As String) As Boolean
+            Dim b As Double = acc_customer_balance(num)
+            If b = 0 Then
+                result = ""
+                Return True
+            End If
+            result = "کاربر گرامی: مانده حساب شماره " & num.ToString & " برابر " & Math.Abs(b).ToString("#,0") & " ریال " & _
+                     IIf(b > 0, "بستانکار", "بدهکار") & " است؛ ابتدا حساب را تسویه نمایید"
+            Return False
+        End Function
+
+        ' The amount stored for record num before the edit (0 for a record not saved yet).
+        Public Function orginal_mablaq(ByVal table As String, ByVal column As String, ByVal num As Double) As Double
+            Return acc_number("SELECT [" & column & "] FROM [" & table & "] WHERE num=?", num)
+        End Function
+
+        ' Whether the cash-box check on saving is on for the form (forms_stt.mdf, [form] alm_barresi_mojoodi; on
+        ' unless turned off).
+        Public Function alm_barresi_mojoodi_enable(ByVal form_name As String) As Boolean
+            Return major.form_stt_reader(form_name, "alm_barresi_mojoodi", "True", "forms_stt.mdf").Trim().ToLower() = "true"
+        End Function
+
+        ' The cash-box ledger: the views the cash-box report (gh_sandoq_rep) reads, cash in as bedehkar.
+        Private ReadOnly sandoq_views() As String = {"gh_cu_variz", "gh_cu_bardasht", "gh_cu_new_check", "gh_cu_vam_variz", "gh_hazineh", _
+            "gh_daramad", "gh_vam", "gh_dirkard", "gh_aqsat", "gh_karmozd", "gh_karmozd_yekja", "gh_sa_bank_bardasht_naqdi", "gh_sa_bank_variz_naqdi"}
+
+        ' What is in cash box sandoq_num now: its opening balance and everything in less everything out.
+        Public Function mojodi_felli_save_button(ByVal sandoq_num As Double, ByVal form_name As String) As Double
+            Dim m As Double = acc_number("SELECT SUM(bestankar) - SUM(bedehkar) FROM gh_sandoq_first_mojoodi WHERE sandoq_num=?", sandoq_num)
+            For Each v As String In sandoq_views
+                m += acc_number("SELECT SUM(bedehkar) - SUM(bestankar) FROM " & v & " WHERE sandoq_num=?", sandoq_num)
+            Next
+            Return m
+        End Function
+#End Region
+
+#Region "loans and instalments"
+        ' The due date of instalment serial+1: first_due moved serial intervals on. An interval of whole months (30,
+        ' 60, ... days) moves by calendar months and keeps the day; any other moves by days.
+        Public Function next_qest_cal(ByVal first_due As String, ByVal interval_days As Integer, ByVal serial As Integer) As String
+            Dim d As Date = acc_to_date(first_due)
+            If interval_days > 0 AndAlso interval_days Mod 30 = 0 Then
+                Return acc_from_date(acc_pc.AddMonths(d, CInt(interval_days \ 30) * serial))
+            End If
+            Return acc_from_date(d.AddDays(CDbl(interval_days) * serial))
+        End Function
+
+        ' The daily late fee of loan vam_num (dirkard_mablaq of its loan type).
+        Public Function sandoq_dirkard_read(ByVal vam_num As Double) As Double
+            Return acc_number("SELECT vam_type.dirkard_mablaq FROM vam INNER JOIN vam_type ON vam.vam_type_code = vam_type.num WHERE vam.num=?", vam_num)
+        End Function
+
+        ' Days that loan vam_num's first unpaid instalment is overdue today (0 when not due yet or the loan is paid);
+        ' last_qest says which instalment was paid last and when the next falls due ("موعد"), or how late it is ("وقت").
+        Public Function aqsat_takhir_days_calc(ByVal mode As Integer, ByVal vam_num As Double, ByRef last_qest As String) As Integer
+            Return aqsat_takhir_days_at(vam_num, acc_today(), last_qest)
+        End Function
+
+        Friend Function aqsat_takhir_days_at(ByVal vam_num As Double, ByVal today As String, ByRef last_qest As String) As Integer
+            Dim v As DataTable = acc_query("SELECT first_saresid, sarresid_inteval_days, aqsat_tedad FROM vam WHERE num=?", vam_num)
+            If v.Rows.Count = 0 Then
+                last_qest = ""
+                Return 0
+            End If
+            Dim paid As Integer = CInt(acc_number("SELECT COUNT(*) FROM aqsat WHERE vam_number=?", vam_num))
+            Dim tedad As Integer = CInt(Val(v.Rows(0)("aqsat_tedad").ToString))
+            Dim paid_text As String = IIf(paid = 0, "هیچ قسطی پرداخت نشده", "آخرین قسط پرداختی: قسط " & paid.ToString)
+            If tedad > 0 AndAlso paid >= tedad Then
+                last_qest = paid_text & " - همه اقساط پرداخت شده است"
+                Return 0
+            End If
+            Dim due As String = next_qest_cal(v.Rows(0)("first_saresid").ToString, CInt(Val(v.Rows(0)("sarresid_inteval_days").ToString)), paid)
+            Dim days As Integer = CInt((acc_to_date(today) - acc_to_date(due)).TotalDays)
+            If days > 0 Then
+                last_qest = paid_text & " - " & days.ToString & " روز از وقت قسط " & (paid + 1).ToString & " (" & due & ") گذشته است"
+                Return days
+            End If
+            last_qest = paid_text & " - موعد قسط " & (paid + 1).ToString & ": " & due
+            Return 0
+        End Function
+#End Region
+
+#Region "sums over a date range (one cash box, or all)"
+        ' Commission taken at once when the loan is paid (karmozd_take_type_code 1).
+        Public Function calc_karmozd_yekja(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(karmozd_amount)", "vam", "datee", "sandoq_num", from_d, to_d, sandoq_num, all, "karmozd_take_type_code=1")
+        End Function
+
+        ' Commission spread over the instalments: each instalment received carries its share of the loan's commission,
+        ' in proportion to the whole debt (loan + commission).
+        Public Function calc_karmozd_taqsim_aqsat(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(aqsat.qest_amount * vam.karmozd_amount / (vam.vam_mablaq + vam.karmozd_amount))", _
+                           "aqsat INNER JOIN vam ON aqsat.vam_number = vam.num", "aqsat.daryaft_date", "aqsat.sandoq_num", from_d, to_d, sandoq_num, all, _
+                           "vam.karmozd_take_type_code<>1 AND vam.vam_mablaq + vam.karmozd_amount > 0")
+        End Function
+
+        Public Function calc_dirkard(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(mablaq_dirkard)", "aqsat", "daryaft_date", "sandoq_num", from_d, to_d, sandoq_num, all)
+        End Function
+
+        ' Income and expenses as the fund's reports list them (views gh_daramad, gh_hazineh).
+        Public Function calc_daramad(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(bedehkar) + SUM(bestankar)", "gh_daramad", "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+        End Function
+
+        Public Function calc_hazineh(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(bedehkar) + SUM(bestankar)", "gh_hazineh", "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+        End Function
+
+        Public Function calc_vam(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(vam_mablaq)", "vam", "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+        End Function
+
+        Public Function calc_vam_count(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("COUNT(*)", "vam", "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+        End Function
+
+        ' Instalments received (calc_qest), counted over every cash box by the *_count members.
+        Public Function calc_qest(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(qest_amount)", "aqsat", "daryaft_date", "sandoq_num", from_d, to_d, sandoq_num, all)
+        End Function
+
+        Public Function calc_qest_count(ByVal from_d As String, ByVal to_d As String) As Double
+            Return acc_sum("COUNT(*)", "aqsat", "daryaft_date", "sandoq_num", from_d, to_d, 0, True)
+        End Function
+
+        Public Function calc_dirkard_count(ByVal from_d As String, ByVal to_d As String) As Double
+            Return acc_sum("COUNT(*)", "aqsat", "daryaft_date", "sandoq_num", from_d, to_d, 0, True, "mablaq_dirkard>0")
+        End Function
+
+        Public Function calc_variz_naqd(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(daryaft_sum)", "givtake", "[date]", "sandoq_num", from_d, to_d, sandoq_num, all, "daryaft_sum>0")
+        End Function
+
+        Public Function calc_variz_naqd_count(ByVal from_d As String, ByVal to_d As String) As Double
+            Return acc_sum("COUNT(*)", "givtake", "[date]", "sandoq_num", from_d, to_d, 0, True, "daryaft_sum>0")
+        End Function
+
+        Public Function calc_bardasht(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
+            Return acc_sum("SUM(pardakht_sum)", "givtake", "[date]", "sandoq_num", from_d, to_d, sandoq_num, all, "pardakht_sum>0")
+        End Function
+
+        Public Function calc_bardasht_count(ByVal from_d As String, ByVal to_d As String) As Double
+            Return acc_sum("COUNT(*)", "givtake", "[date]", "sandoq_num", from_d, to_d, 0, True, "pardakht_sum>0")
+        End Function
+
+        ' Loans by state (vam_status, e.g. "تسویه شد" / "تسویه نشده").
+        Public Function calc_vam_tasvieh_sum(ByVal from_d As String, ByVal to_d As String, ByVal status As String) As Double
+            Return acc_number("SELECT SUM(vam_mablaq) FROM vam WHERE (datee BETWEEN ? AND ?) AND vam_status=?", from_d, to_d, status)
+        End Function
+
+        Public Function calc_vam_tasvieh_count(ByVal from_d As String, ByVal to_d As String, ByVal status As String) As Double
+            Return acc_number("SELECT COUNT(*) FROM vam WHERE (datee BETWEEN ? AND ?) AND vam_status=?", from_d, to_d, status)
+        End Function
+
+        ' Loan requests, all or of one state (paid_status, e.g. "در انتظار" / "پرداخت شد").
+        Public Function calc_vam_request_sum(ByVal from_d As String, ByVal to_d As String, ByVal all As Boolean, ByVal status As String) As Double
+            If all Then Return acc_number("SELECT SUM(cash) FROM vam_request WHERE request_date BETWEEN ? AND ?", from_d, to_d)
+            Return acc_number("SELECT SUM(cash) FROM vam_request WHERE (request_date BETWEEN ? AND ?) AND paid_status=?", from_d, to_d, status)
+        End Function
+
+        Public Function calc_vam_request_count(ByVal from_d As String, ByVal to_d As String, ByVal all As Boolean, ByVal status As String) As Double
+            If all Then Return acc_number("SELECT COUNT(*) FROM vam_request WHERE request_date BETWEEN ? AND ?", from_d, to_d)
+            Return acc_number("SELECT COUNT(*) FROM vam_request WHERE (request_date BETWEEN ? AND ?) AND paid_status=?", from_d, to_d, status)
+        End Function
+
+        ' Documents of a bank (bank_code) in the range: while there are any, the bank may not be deleted.
+        Public Function calc_bank_bardasht_asnad_count(ByVal from_d As String, ByVal to_d As String, ByVal all As Boolean, ByVal bank_code As Integer, ByVal flag As Boolean) As Double
+            Return acc_sum("COUNT(*)", "bank_bardasht_naqdi", "bardasht_date", "bank_code", from_d, to_d, bank_code, all)
+        End Function
+
+        Public Function calc_bank_variz_asnad_count(ByVal from_d As String, ByVal to_d As String, ByVal all As Boolean, ByVal bank_code As Integer, ByVal flag As Boolean) As Double
+            Return acc_sum("COUNT(*)", "bank_variz_naqdi", "variz_date", "bank_code", from_d, to_d, bank_code, all)
+        End Function
+
+        Public Function calc_bank_out_cheque_asnad_count(ByVal from_d As String, ByVal to_d As String, ByVal all As Boolean, ByVal bank_code As Integer, ByVal flag As Boolean) As Double
+            Return acc_sum("COUNT(*)", "out_cheque_khodeman", "sodoor_date", "bank_code", from_d, to_d, bank_code, all)
+        End Function
+#End Region
+
+#Region "trial balance"
+        ' The accounts of trial balance key (rep_table_list rows with filter_txt = key, in field_index order): each
+        ' names the view (table_name) whose amounts make the account, and its title (table_desc).
+        Private Function traz_accounts(ByVal key As String) As DataTable
+            Return acc_query("SELECT table_name, field_name, table_desc FROM rep_table_list WHERE filter_txt=? ORDER BY field_index, num", key)
+        End Function
+
+        ' dt gets one row per account of key, amounts 0.
+        Public Sub traz_init(ByVal dt As DataTable, ByVal key As String)
+            dt.Clear()
+            Dim i As Integer = 0
+            For Each a As DataRow In traz_accounts(key).Rows
+                i += 1
+                Dim r As DataRow = dt.NewRow()
+                r("num") = i
+                If dt.Columns.Contains("radif") Then r("radif") = i
+                r("share_hesab") = a("table_desc").ToString
+                r("bed") = 0
+                r("bes") = 0
+                r("tashkhis") = "-"
+                dt.Rows.Add(r)
+            Next
+            dt.AcceptChanges()
+        End Sub
+
+        ' The debit and credit of each account of key over the range (one cash box, or all), and which side is left.
+        Public Sub traz_calc(ByVal dt As DataTable, ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, ByVal key As String)
+            traz_fill(dt, from_d, to_d, sandoq_num, all, key, False)
+        End Sub
+
+        ' The same accounts with the number of documents on each side instead of the amounts.
+        Public Sub sandoq_asnad_count(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, ByVal dt As DataTable, ByVal flag As Boolean)
+            traz_fill(dt, from_d, to_d, sandoq_num, all, "taraz_asnad_sandoq_sum", True)
+        End Sub
+
+        Private Sub traz_fill(ByVal dt As DataTable, ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, ByVal key As String, ByVal count As Boolean)
+            Dim accounts As DataTable = traz_accounts(key)
+            If dt.Rows.Count <> accounts.Rows.Count Then traz_init(dt, key)
+            For i As Integer = 0 To accounts.Rows.Count - 1
+                Dim view As String = accounts.Rows(i)("table_name").ToString
+                Dim field As String = accounts.Rows(i)("field_name").ToString.Trim()
+                Dim more As String = IIf(field = "", "", field & ">0")
+                Dim bed, bes As Double
+                If count Then
+                    bed = acc_sum("COUNT(*)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, IIf(more = "", "bedehkar>0", more & " AND bedehkar>0"))
+                    bes = acc_sum("COUNT(*)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, IIf(more = "", "bestankar>0", more & " AND bestankar>0"))
+                Else
+                    bed = acc_sum("SUM(bedehkar)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, more)
+                    bes = acc_sum("SUM(bestankar)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, more)
+                End If
+                dt.Rows(i)("bed") = bed
+                dt.Rows(i)("bes") = bes
+                dt.Rows(i)("tashkhis") = IIf(bed > bes, "بد", IIf(bes > bed, "بس", "-"))
+            Next
+            dt.AcceptChanges()
+        End Sub
+#End Region
+    End Module
+End Namespace
+
+' The paper of an accounting document or a receipt: title, header lines, the lines (if any) and a footer, shown
+' on screen with a print button.
+Public Class document_paper
+    Inherits Form
+
+    Private ReadOnly paper_title As String
+    Private ReadOnly header() As String
+    Private ReadOnly lines As DataTable
+    Private ReadOnly footer As String
+    Public ReadOnly grid As DataGridView
+    Public ReadOnly print_button As Button
+
+    Public Sub New(ByVal title As String, ByVal header_lines() As String, ByVal line_table As DataTable, ByVal footer_text As String)
+        paper_title = title : header = header_lines : lines = line_table : footer = footer_text
+        Text = title
+        RightToLeft = RightToLeft.Yes
+        RightToLeftLayout = True
+        StartPosition = FormStartPosition.CenterScreen
+        Size = New Size(720, 480)
+        Dim head As New Label With {.Dock = DockStyle.Top, .AutoSize = False, .Height = 24 + 20 * header.Length, .Font = New Font(Font.FontFamily, 10), _
+                                    .Text = title & vbNewLine & String.Join(vbNewLine, header)}
+        Dim foot As New Label With {.Dock = DockStyle.Bottom, .Height = 28, .Text = footer}
+        print_button = New Button With {.Text = "چاپ", .Dock = DockStyle.Bottom}
+        AddHandler print_button.Click, AddressOf print_click
+        If lines IsNot Nothing Then
+            grid = New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .DataSource = lines, _
+                                          .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
+            Controls.Add(grid)
+            AddHandler grid.DataBindingComplete, Sub()
+                                                     For Each c As DataGridViewColumn In grid.Columns
+                                                         c.HeaderText = lines.Columns(c.DataPropertyName).Caption
+                                                         If lines.Columns(c.DataPropertyName).DataType Is GetType(Double) Then c.DefaultCellStyle.Format = "#,0"
+                                                     Next
+                                                 End Sub
+        End If
+        Controls.Add(foot)
+        Controls.Add(print_button)
+        Controls.Add(head)
+    End Sub
+
+    ' The text of the paper, line by line, as it prints.
+    Public Function paper_lines() As List(Of String)
+        Dim all As New List(Of String)
+        all.Add(paper_title)
+        all.AddRange(header)
+        If lines IsNot Nothing Then
+            For Each r As DataRow In lines.Rows
+                Dim cells As New List(Of String)
+                For Each c As DataColumn In lines.Columns
+                    cells.Add(If(c.DataType Is GetType(Double), CDbl(r(c)).ToString("#,0"), r(c).ToString))
+                Next
+                all.Add(String.Join("  |  ", cells.ToArray()))
+            Next
+        End If
+        all.Add(footer)
+        Return all
+    End Function
+
+    Private Sub print_click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim text_lines As List(Of String) = paper_lines()
+        Using doc As New Drawing.Printing.PrintDocument()
+            doc.DocumentName = paper_title
+            AddHandler doc.PrintPage, Sub(s, pe)
+                                          Dim f As New Font("Tahoma", 10)
+                                          Dim fmt As New StringFormat(StringFormatFlags.DirectionRightToLeft)
+                                          Dim y As Single = pe.MarginBounds.Top
+                                          For Each l As String In text_lines
+                                              pe.Graphics.DrawString(l, f, Brushes.Black, New RectangleF(pe.MarginBounds.Left, y, pe.MarginBounds.Width, f.Height * 2), fmt)
+                                              y += f.Height * 1.6F
+                                          Next
+                                          pe.HasMorePages = False
+                                      End Sub
+            Using dlg As New PrintDialog With {.Document = doc, .UseEXDialog = True}
+                If dlg.ShowDialog(Me) = DialogResult.OK Then doc.Print()
+            End Using
+        End Using
+    End Sub
+End Class
