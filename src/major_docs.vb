@@ -74,6 +74,11 @@ Namespace public_objects
             Return acc_pc.GetYear(d).ToString("0000") & "/" & acc_pc.GetMonth(d).ToString("00") & "/" & acc_pc.GetDayOfMonth(d).ToString("00")
         End Function
 
+        ' The user, where the settings part keeps it. TODO(lead): major.current_user_read (part E).
+        Private Function acc_user() As String
+            Return New olampus_ns.ini_reader.IniReader(major.pathh("\data\setting.ini")).Read("olampus", "user_name", Environment.UserName)
+        End Function
+
         ' Today's Persian date. TODO(lead): the working date of the program is major.current_date_read (part D).
         Private Function acc_today() As String
             Return acc_from_date(Date.Today)
@@ -93,7 +98,7 @@ Namespace public_objects
                     acc_execute("UPDATE sanad_table SET sanad_type=? WHERE num=?", title, num)
                 Else
                     acc_execute("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", _
-                                num, title, extra, acc_today(), Environment.UserName, acc_today(), Date.Now.ToString("HH:mm:ss"))
+                                num, title, extra, acc_today(), acc_user(), acc_today(), Date.Now.ToString("HH:mm:ss"))
                 End If
             End If
         End Sub

@@ -90,7 +90,7 @@ Namespace public_objects
             bs.AllowNew = True
             bs.AddNew()
             Dim rv As DataRowView = TryCast(bs.Current, DataRowView)
-            If rv IsNot Nothing AndAlso rv.Row.Table.Columns.Contains("num") Then rv("num") = nxt
+            If rv IsNot Nothing AndAlso rv.Row.Table.Columns.Contains("num") AndAlso Not rv.Row.Table.Columns("num").ReadOnly Then rv("num") = nxt
             If num_ctl IsNot Nothing Then num_ctl.Text = nxt.ToString
         End Sub
 
@@ -120,7 +120,7 @@ Namespace public_objects
             bs.ResetBindings(False)
         End Sub
 
-        ' Today's Persian date, yyyy/mm/dd.
+        ' Today's Persian date, yyyy/mm/dd. TODO(lead): the working date is major.current_date_read (part D).
         Private Function ui_today() As String
             Dim pc As New Globalization.PersianCalendar()
             Dim d As Date = Date.Now
@@ -129,7 +129,7 @@ Namespace public_objects
 
         ' The user, the date and the time of the record being written.
         Public Sub user_info(ByVal user_lbl As Object, ByVal date_lbl As Object, ByVal time_lbl As Object, ByVal key As String)
-            user_lbl.Text = Environment.UserName
+            user_lbl.Text = ui_setting("user_name", Environment.UserName)
             date_lbl.Text = ui_today()
             time_lbl.Text = Date.Now.ToString("HH:mm:ss")
         End Sub
@@ -207,14 +207,18 @@ Namespace public_objects
             code_ctl.Text = ui_sandoq_num()
         End Sub
 
-        ' The current cash box as current_sandoq stores it (sandoq_num_write / sandoq_name_write).
-        ' TODO(lead): point these two at major.sandoq_num_read / sandoq_name_read of the settings part.
+        ' The current cash box, the user: where the settings part keeps them (data\setting.ini, [olampus]).
+        ' TODO(lead): point these at major.sandoq_num_read / sandoq_name_read / current_user_read of that part.
+        Private Function ui_setting(ByVal key As String, ByVal default_value As String) As String
+            Return New olampus_ns.ini_reader.IniReader(pathh("\data\setting.ini")).Read("olampus", key, default_value)
+        End Function
+
         Private Function ui_sandoq_num() As String
-            Return form_stt_reader("current_sandoq", "sandoq_num", "", "forms_stt.mdf")
+            Return ui_setting("sandoq_num", "")
         End Function
 
         Private Function ui_sandoq_name() As String
-            Return form_stt_reader("current_sandoq", "sandoq_name", "", "forms_stt.mdf")
+            Return ui_setting("sandoq_name", "")
         End Function
 
         ' The controls of container (all depths) bound to a column, by column name.
