@@ -183,4 +183,46 @@ Public Class major2_tests
         t.ReadXml(path)
         Assert.Equal(0, t.Rows.Count)
     End Sub
+    <Fact>
+    Public Sub required_fields_from_the_rules_get_a_star_and_an_empty_one_stops_the_save()
+        Dim ini As String = public_objects.major.pathh("\data\validator.ini")
+        If IO.File.Exists(ini) Then IO.File.Delete(ini)
+        Dim rules As New olampus_ns.ini_reader.IniReader(ini)
+        rules.Write("major2_form", "f_name", "True")
+        Dim dt As New DataTable("info")
+        dt.Columns.Add("f_name", GetType(String))
+        dt.Columns.Add("l_name", GetType(String))
+        dt.Rows.Add("", "")
+        Dim box As New GroupBox(), f_name As New TextBox With {.Name = "f_name_tb", .Left = 50}, l_name As New TextBox With {.Name = "l_name_tb"}
+        box.Controls.AddRange(New Control() {f_name, l_name})
+        f_name.DataBindings.Add("Text", dt, "f_name")
+        l_name.DataBindings.Add("Text", dt, "l_name")
+        Try
+            public_objects.major.alarm_star_adder(box, dt, "major2_form")
+            Assert.True(box.Controls.ContainsKey("alarm_star_f_name_tb"))
+            Assert.False(box.Controls.ContainsKey("alarm_star_l_name_tb"))
+            Dim ok As Boolean = True
+            ui.answering(Of Form)(Sub(f) Return, Sub() ok = public_objects.major.validator(box, dt, "major2_form"))
+            Assert.False(ok)
+            f_name.Text = "علی"
+            Assert.True(public_objects.major.validator(box, dt, "major2_form"))
+        Finally
+            IO.File.Delete(ini)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub the_progress_panel_of_main_shows_with_its_text_and_hides()
+        Dim m As New main()
+        m.Show()
+        Try
+            public_objects.major.show_hide_progress(1, "در حال پردازش اطلاعات")
+            Assert.True(m.msg_panelPanel3.Visible)
+            Assert.Equal("در حال پردازش اطلاعات", m.msg_Label1.Text)
+            public_objects.major.show_hide_progress(2)
+            Assert.False(m.msg_panelPanel3.Visible)
+        Finally
+            m.Close()
+        End Try
+    End Sub
 End Class
