@@ -90,7 +90,7 @@ Namespace public_objects
         ' recorded (its title, date and user; a number already recorded keeps its row and takes the new title).
         Public Sub sanad_creator(ByVal num_lbl As Object, ByVal mode As String, ByVal title As String, ByVal extra As String)
             If mode = "new" Then
-                num_lbl.Text = (acc_number("SELECT MAX(num) FROM sanad_table") + 1).ToString
+                major.bound_text_set(num_lbl, (acc_number("SELECT MAX(num) FROM sanad_table") + 1).ToString)
             ElseIf mode = "save" Then
                 Dim num As Integer = CInt(Val(num_lbl.Text))
                 If num <= 0 Then Exit Sub

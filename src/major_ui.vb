@@ -45,6 +45,23 @@ Namespace public_objects
             End If
         End Sub
 
+        ' Sets the text of a field; when the field is bound to the record being written (new or in edit), the value
+        ' goes into the record at once (Mono's EndEdit does not take it from a label or an untouched box).
+        Friend Sub bound_text_set(ByVal field As Object, ByVal text As String)
+            field.Text = text
+            Dim c As Control = TryCast(field, Control)
+            If c Is Nothing Then Exit Sub
+            For Each b As Binding In c.DataBindings
+                If b.PropertyName <> "Text" OrElse b.BindingManagerBase Is Nothing Then Continue For
+                Dim rv As DataRowView = Nothing
+                Try
+                    rv = TryCast(b.BindingManagerBase.Current, DataRowView)
+                Catch ex As IndexOutOfRangeException
+                End Try
+                If rv IsNot Nothing AndAlso (rv.IsNew OrElse rv.IsEdit) Then b.WriteValue()
+            Next
+        End Sub
+
         ' A Button, a ToolStripItem or any control: all have Enabled.
         Private Sub ui_enable(ByVal o As Object, ByVal take_part As Boolean, ByVal value As Boolean)
             If o Is Nothing OrElse Not take_part Then Exit Sub
@@ -88,10 +105,12 @@ Namespace public_objects
             Dim nxt As Double = ui_number(max_num) + 1
             If nxt < first_num Then nxt = first_num
             bs.AllowNew = True
-            bs.AddNew()
-            Dim rv As DataRowView = TryCast(bs.Current, DataRowView)
+            Dim added As Object = bs.AddNew()
+            ' Mono's BindingSource may leave the position on the old record: the new one (last) becomes current.
+            If bs.Current IsNot added Then bs.Position = bs.Count - 1
+            Dim rv As DataRowView = TryCast(added, DataRowView)
             If rv IsNot Nothing AndAlso rv.Row.Table.Columns.Contains("num") AndAlso Not rv.Row.Table.Columns("num").ReadOnly Then rv("num") = nxt
-            If num_ctl IsNot Nothing Then num_ctl.Text = nxt.ToString
+            If num_ctl IsNot Nothing Then bound_text_set(num_ctl, nxt.ToString)
         End Sub
 
         ' Edit the current record: the binding source opens for writing; cancelbutt brings the old values back.
@@ -129,9 +148,9 @@ Namespace public_objects
 
         ' The user, the date and the time of the record being written.
         Public Sub user_info(ByVal user_lbl As Object, ByVal date_lbl As Object, ByVal time_lbl As Object, ByVal key As String)
-            user_lbl.Text = ui_setting("user_name", Environment.UserName)
-            date_lbl.Text = ui_today()
-            time_lbl.Text = Date.Now.ToString("HH:mm:ss")
+            bound_text_set(user_lbl, ui_setting("user_name", Environment.UserName))
+            bound_text_set(date_lbl, ui_today())
+            bound_text_set(time_lbl, Date.Now.ToString("HH:mm:ss"))
         End Sub
 
         Private Function ui_colours(ByVal c As Control) As Boolean
@@ -203,8 +222,8 @@ Namespace public_objects
         ' The current cash box into its name and code boxes; when none is chosen, picker (current_sandoq) is opened.
         Public Sub sandoq_info(ByVal name_ctl As Object, ByVal code_ctl As Object, ByVal picker As Object)
             If Val(ui_sandoq_num()) = 0 AndAlso picker IsNot Nothing Then picker.ShowDialog()
-            name_ctl.Text = ui_sandoq_name()
-            code_ctl.Text = ui_sandoq_num()
+            bound_text_set(name_ctl, ui_sandoq_name())
+            bound_text_set(code_ctl, ui_sandoq_num())
         End Sub
 
         ' The current cash box, the user: where the settings part keeps them (data\setting.ini, [olampus]).

@@ -108,39 +108,54 @@ Public Class major2_tests
     End Sub
 
     <Fact>
-    Public Sub the_buttons_follow_new_edit_delete_and_cancel()
+    Public Sub the_buttons_follow_new_edit_delete_and_cancel_and_the_new_record_gets_number_and_user()
         Dim dt As New DataTable("t")
         dt.Columns.Add("num", GetType(Integer))
         dt.Columns.Add("name", GetType(String))
-        dt.Rows.Add(1001, "a")
+        dt.Columns.Add("user_name", GetType(String))
+        dt.Rows.Add(1001, "a", "u")
         dt.AcceptChanges()
         Dim bs As New BindingSource(dt, "")
         Dim nw As New ToolStripButton(), ed As New ToolStripButton(), del As New Button(), sv As New Button(), cn As New Button()
-        Dim panel As New Panel(), grid As New DataGridView(), num As New Label()
-        panel.Enabled = False
-        Dim state = Function() String.Join(",", New Boolean() {nw.Enabled, ed.Enabled, del.Enabled, sv.Enabled, cn.Enabled, panel.Enabled, grid.Enabled})
+        Dim panel As New Panel(), grid As New DataGridView(), num As New Label(), user As New Label(), d As New Label(), t As New Label()
+        Dim f As New Form()
+        f.Controls.AddRange(New Control() {panel, grid, num, user})
+        num.DataBindings.Add(New Binding("Text", bs, "num", True))
+        user.DataBindings.Add(New Binding("Text", bs, "user_name", True))
+        f.Show()
+        Try
+            panel.Enabled = False
+            Dim state = Function() String.Join(",", New Boolean() {nw.Enabled, ed.Enabled, del.Enabled, sv.Enabled, cn.Enabled, panel.Enabled, grid.Enabled})
 
-        public_objects.major.newbutt(bs, dt, num, dt.Compute("MAX(num)", ""), 1001)
-        public_objects.major.butt_show_hide(nw, True, ed, True, del, True, sv, True, cn, True, panel, True, "new_edit", grid, grid)
-        Assert.Equal("False,False,False,True,True,True,False", state())
-        Assert.Equal("1002", num.Text)
-        Assert.True(bs.AllowNew)
+            public_objects.major.newbutt(bs, dt, num, dt.Compute("MAX(num)", ""), 1001)
+            public_objects.major.butt_show_hide(nw, True, ed, True, del, True, sv, True, cn, True, panel, True, "new_edit", grid, grid)
+            public_objects.major.user_info(user, d, t, public_objects.soft_title)
+            Assert.Equal("False,False,False,True,True,True,False", state())
+            Assert.True(bs.AllowNew)
+            bs.EndEdit()
+            Assert.Equal(1002, dt.Rows(1)("num"))
+            Assert.Equal(user.Text, dt.Rows(1)("user_name"))
 
-        public_objects.major.butt_show_hide(nw, True, ed, True, del, True, sv, True, cn, True, panel, True, "save_cancel", grid, grid)
-        public_objects.major.cancelbutt(bs, dt)
-        Assert.Equal("True,True,True,False,False,False,True", state())
-        Assert.Equal(1, dt.Rows.Count)
-        Assert.False(bs.AllowNew)
+            public_objects.major.butt_show_hide(nw, True, ed, True, del, True, sv, True, cn, True, panel, True, "save_cancel", grid, grid)
+            public_objects.major.cancelbutt(bs, dt)
+            public_objects.major.user_info(user, d, t, public_objects.soft_title)
+            Assert.Equal("True,True,True,False,False,False,True", state())
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal(DataRowState.Unchanged, dt.Rows(0).RowState)
+            Assert.False(bs.AllowNew)
 
-        public_objects.major.editbutt(bs, dt)
-        CType(bs.Current, DataRowView)("name") = "b"
-        public_objects.major.cancelbutt(bs, dt)
-        Assert.Equal("a", dt.Rows(0)("name"))
+            public_objects.major.editbutt(bs, dt)
+            CType(bs.Current, DataRowView)("name") = "b"
+            public_objects.major.cancelbutt(bs, dt)
+            Assert.Equal("a", dt.Rows(0)("name"))
 
-        public_objects.major.deletebutt(bs, dt, del)
-        Assert.Equal("del", del.Tag)
-        Assert.Equal(DataRowState.Deleted, dt.Rows(0).RowState)
-        Assert.True(bs.AllowNew)
+            public_objects.major.deletebutt(bs, dt, del)
+            Assert.Equal("del", del.Tag)
+            Assert.Equal(DataRowState.Deleted, dt.Rows(0).RowState)
+            Assert.True(bs.AllowNew)
+        Finally
+            f.Close()
+        End Try
     End Sub
 
     <Fact>
