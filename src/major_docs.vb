@@ -376,7 +376,7 @@ Namespace public_objects
             traz_fill(dt, from_d, to_d, sandoq_num, all, key, False)
         End Sub
 
-        ' The same accounts with the number of documents on each side instead of the amounts.
+        ' The accounts of the cash-box documents list with the number of documents of each (in bes) instead of amounts.
         Public Sub sandoq_asnad_count(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, ByVal dt As DataTable, ByVal flag As Boolean)
             traz_fill(dt, from_d, to_d, sandoq_num, all, "taraz_asnad_sandoq_sum", True)
         End Sub
@@ -390,8 +390,9 @@ Namespace public_objects
                 Dim more As String = IIf(field = "", "", field & ">0")
                 Dim bed, bes As Double
                 If count Then
-                    bed = acc_sum("COUNT(*)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, IIf(more = "", "bedehkar>0", more & " AND bedehkar>0"))
-                    bes = acc_sum("COUNT(*)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, IIf(more = "", "bestankar>0", more & " AND bestankar>0"))
+                    ' The list shows the count in bes ("تعداد").
+                    bed = 0
+                    bes = acc_sum("COUNT(*)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, IIf(more = "", "", more & " AND ") & "(bedehkar>0 OR bestankar>0)")
                 Else
                     bed = acc_sum("SUM(bedehkar)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, more)
                     bes = acc_sum("SUM(bestankar)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, more)
