@@ -156,7 +156,7 @@ Namespace public_objects
 
         ' An account's balance: cash deposits, cheques received and loans paid into it, less cash withdrawals and the
         ' fund's cheques paid to the customer.
-        Public Function acc_customer_balance(ByVal acc As Double) As Double
+        Friend Function acc_customer_balance(ByVal acc As Double) As Double
             Dim inn As Double = acc_number("SELECT SUM(daryaft_sum) FROM givtake WHERE account_num=?", acc) _
                               + acc_number("SELECT SUM(mablaq) FROM new_check WHERE pardakht_code=? AND factor_type='variz'", acc) _
                               + acc_number("SELECT SUM(varizi_vam_mablaq) FROM vam WHERE customer_account_num=?", acc)
