@@ -10531,9 +10531,11 @@ Partial Public Class cyvoro
         
         Private columnradif As Global.System.Data.DataColumn
         
+        Private columnnum As Global.System.Data.DataColumn
+        
         Private columndatee As Global.System.Data.DataColumn
         
-        Private columnnum As Global.System.Data.DataColumn
+        Private columnname As Global.System.Data.DataColumn
         
         Private columnsharh As Global.System.Data.DataColumn
         
@@ -10600,6 +10602,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dateeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndatee
@@ -10608,9 +10618,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnnum
+                Return Me.columnname
             End Get
         End Property
         
@@ -10731,9 +10741,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addgh_customerRow(ByVal radif As Integer, ByVal datee As String, ByVal num As Integer, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer, ByVal mandeh As Double) As gh_customerRow
+        Public Overloads Function Addgh_customerRow(ByVal radif As Integer, ByVal num As Integer, ByVal datee As String, ByVal name As String, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer, ByVal mandeh As Double) As gh_customerRow
             Dim rowgh_customerRow As gh_customerRow = CType(Me.NewRow,gh_customerRow)
-            Dim columnValuesArray() As Object = New Object() {radif, datee, num, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count, mandeh}
+            Dim columnValuesArray() As Object = New Object() {radif, num, datee, name, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count, mandeh}
             rowgh_customerRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowgh_customerRow)
             Return rowgh_customerRow
@@ -10763,8 +10773,9 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
-            Me.columndatee = MyBase.Columns("datee")
             Me.columnnum = MyBase.Columns("num")
+            Me.columndatee = MyBase.Columns("datee")
+            Me.columnname = MyBase.Columns("name")
             Me.columnsharh = MyBase.Columns("sharh")
             Me.columnbedehkar = MyBase.Columns("bedehkar")
             Me.columnbestankar = MyBase.Columns("bestankar")
@@ -10782,10 +10793,12 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
-            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndatee)
             Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnum)
+            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatee)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
             Me.columnsharh = New Global.System.Data.DataColumn("sharh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsharh)
             Me.columnbedehkar = New Global.System.Data.DataColumn("bedehkar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -10807,6 +10820,7 @@ Partial Public Class cyvoro
             Me.columnmandeh = New Global.System.Data.DataColumn("mandeh", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmandeh)
             Me.columndatee.MaxLength = 255
+            Me.columnname.MaxLength = 255
             Me.columnsharh.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
@@ -10914,9 +10928,11 @@ Partial Public Class cyvoro
         
         Private columnradif As Global.System.Data.DataColumn
         
+        Private columnnum As Global.System.Data.DataColumn
+        
         Private columndatee As Global.System.Data.DataColumn
         
-        Private columnnum As Global.System.Data.DataColumn
+        Private columnname As Global.System.Data.DataColumn
         
         Private columnsharh As Global.System.Data.DataColumn
         
@@ -10981,6 +10997,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dateeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndatee
@@ -10989,9 +11013,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnnum
+                Return Me.columnname
             End Get
         End Property
         
@@ -11104,9 +11128,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addgh_sandoqRow(ByVal radif As Integer, ByVal datee As String, ByVal num As Integer, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_sandoqRow
+        Public Overloads Function Addgh_sandoqRow(ByVal radif As Integer, ByVal num As Integer, ByVal datee As String, ByVal name As String, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_sandoqRow
             Dim rowgh_sandoqRow As gh_sandoqRow = CType(Me.NewRow,gh_sandoqRow)
-            Dim columnValuesArray() As Object = New Object() {radif, datee, num, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
+            Dim columnValuesArray() As Object = New Object() {radif, num, datee, name, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
             rowgh_sandoqRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowgh_sandoqRow)
             Return rowgh_sandoqRow
@@ -11136,8 +11160,9 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
-            Me.columndatee = MyBase.Columns("datee")
             Me.columnnum = MyBase.Columns("num")
+            Me.columndatee = MyBase.Columns("datee")
+            Me.columnname = MyBase.Columns("name")
             Me.columnsharh = MyBase.Columns("sharh")
             Me.columnbedehkar = MyBase.Columns("bedehkar")
             Me.columnbestankar = MyBase.Columns("bestankar")
@@ -11154,10 +11179,12 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
-            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndatee)
             Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnum)
+            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatee)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
             Me.columnsharh = New Global.System.Data.DataColumn("sharh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsharh)
             Me.columnbedehkar = New Global.System.Data.DataColumn("bedehkar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -11177,6 +11204,7 @@ Partial Public Class cyvoro
             Me.columntedad_rooz_dirkard_count = New Global.System.Data.DataColumn("tedad_rooz_dirkard_count", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
+            Me.columnname.MaxLength = 255
             Me.columnsharh.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
@@ -11284,9 +11312,11 @@ Partial Public Class cyvoro
         
         Private columnradif As Global.System.Data.DataColumn
         
+        Private columnnum As Global.System.Data.DataColumn
+        
         Private columndatee As Global.System.Data.DataColumn
         
-        Private columnnum As Global.System.Data.DataColumn
+        Private columnname As Global.System.Data.DataColumn
         
         Private columnsharh As Global.System.Data.DataColumn
         
@@ -11351,6 +11381,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dateeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndatee
@@ -11359,9 +11397,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnnum
+                Return Me.columnname
             End Get
         End Property
         
@@ -11474,9 +11512,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addgh_bankRow(ByVal radif As Integer, ByVal datee As String, ByVal num As Integer, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_bankRow
+        Public Overloads Function Addgh_bankRow(ByVal radif As Integer, ByVal num As Integer, ByVal datee As String, ByVal name As String, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_bankRow
             Dim rowgh_bankRow As gh_bankRow = CType(Me.NewRow,gh_bankRow)
-            Dim columnValuesArray() As Object = New Object() {radif, datee, num, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
+            Dim columnValuesArray() As Object = New Object() {radif, num, datee, name, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
             rowgh_bankRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowgh_bankRow)
             Return rowgh_bankRow
@@ -11506,8 +11544,9 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
-            Me.columndatee = MyBase.Columns("datee")
             Me.columnnum = MyBase.Columns("num")
+            Me.columndatee = MyBase.Columns("datee")
+            Me.columnname = MyBase.Columns("name")
             Me.columnsharh = MyBase.Columns("sharh")
             Me.columnbedehkar = MyBase.Columns("bedehkar")
             Me.columnbestankar = MyBase.Columns("bestankar")
@@ -11524,10 +11563,12 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
-            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndatee)
             Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnum)
+            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatee)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
             Me.columnsharh = New Global.System.Data.DataColumn("sharh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsharh)
             Me.columnbedehkar = New Global.System.Data.DataColumn("bedehkar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -11547,6 +11588,7 @@ Partial Public Class cyvoro
             Me.columntedad_rooz_dirkard_count = New Global.System.Data.DataColumn("tedad_rooz_dirkard_count", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
+            Me.columnname.MaxLength = 255
             Me.columnsharh.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
@@ -11654,9 +11696,11 @@ Partial Public Class cyvoro
         
         Private columnradif As Global.System.Data.DataColumn
         
+        Private columnnum As Global.System.Data.DataColumn
+        
         Private columndatee As Global.System.Data.DataColumn
         
-        Private columnnum As Global.System.Data.DataColumn
+        Private columnname As Global.System.Data.DataColumn
         
         Private columnsharh As Global.System.Data.DataColumn
         
@@ -11721,6 +11765,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dateeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndatee
@@ -11729,9 +11781,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnnum
+                Return Me.columnname
             End Get
         End Property
         
@@ -11844,9 +11896,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addgh_rooznamehRow(ByVal radif As Integer, ByVal datee As String, ByVal num As Integer, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_rooznamehRow
+        Public Overloads Function Addgh_rooznamehRow(ByVal radif As Integer, ByVal num As Integer, ByVal datee As String, ByVal name As String, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_rooznamehRow
             Dim rowgh_rooznamehRow As gh_rooznamehRow = CType(Me.NewRow,gh_rooznamehRow)
-            Dim columnValuesArray() As Object = New Object() {radif, datee, num, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
+            Dim columnValuesArray() As Object = New Object() {radif, num, datee, name, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
             rowgh_rooznamehRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowgh_rooznamehRow)
             Return rowgh_rooznamehRow
@@ -11876,8 +11928,9 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
-            Me.columndatee = MyBase.Columns("datee")
             Me.columnnum = MyBase.Columns("num")
+            Me.columndatee = MyBase.Columns("datee")
+            Me.columnname = MyBase.Columns("name")
             Me.columnsharh = MyBase.Columns("sharh")
             Me.columnbedehkar = MyBase.Columns("bedehkar")
             Me.columnbestankar = MyBase.Columns("bestankar")
@@ -11894,10 +11947,12 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
-            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndatee)
             Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnum)
+            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatee)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
             Me.columnsharh = New Global.System.Data.DataColumn("sharh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsharh)
             Me.columnbedehkar = New Global.System.Data.DataColumn("bedehkar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -11917,6 +11972,7 @@ Partial Public Class cyvoro
             Me.columntedad_rooz_dirkard_count = New Global.System.Data.DataColumn("tedad_rooz_dirkard_count", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
+            Me.columnname.MaxLength = 255
             Me.columnsharh.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
@@ -12024,9 +12080,11 @@ Partial Public Class cyvoro
         
         Private columnradif As Global.System.Data.DataColumn
         
+        Private columnnum As Global.System.Data.DataColumn
+        
         Private columndatee As Global.System.Data.DataColumn
         
-        Private columnnum As Global.System.Data.DataColumn
+        Private columnname As Global.System.Data.DataColumn
         
         Private columnsharh As Global.System.Data.DataColumn
         
@@ -12091,6 +12149,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dateeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndatee
@@ -12099,9 +12165,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnnum
+                Return Me.columnname
             End Get
         End Property
         
@@ -12214,9 +12280,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addgh_rooznameh_asliRow(ByVal radif As Integer, ByVal datee As String, ByVal num As Integer, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_rooznameh_asliRow
+        Public Overloads Function Addgh_rooznameh_asliRow(ByVal radif As Integer, ByVal num As Integer, ByVal datee As String, ByVal name As String, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_rooznameh_asliRow
             Dim rowgh_rooznameh_asliRow As gh_rooznameh_asliRow = CType(Me.NewRow,gh_rooznameh_asliRow)
-            Dim columnValuesArray() As Object = New Object() {radif, datee, num, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
+            Dim columnValuesArray() As Object = New Object() {radif, num, datee, name, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
             rowgh_rooznameh_asliRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowgh_rooznameh_asliRow)
             Return rowgh_rooznameh_asliRow
@@ -12246,8 +12312,9 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
-            Me.columndatee = MyBase.Columns("datee")
             Me.columnnum = MyBase.Columns("num")
+            Me.columndatee = MyBase.Columns("datee")
+            Me.columnname = MyBase.Columns("name")
             Me.columnsharh = MyBase.Columns("sharh")
             Me.columnbedehkar = MyBase.Columns("bedehkar")
             Me.columnbestankar = MyBase.Columns("bestankar")
@@ -12264,10 +12331,12 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
-            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndatee)
             Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnum)
+            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatee)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
             Me.columnsharh = New Global.System.Data.DataColumn("sharh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsharh)
             Me.columnbedehkar = New Global.System.Data.DataColumn("bedehkar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -12287,6 +12356,7 @@ Partial Public Class cyvoro
             Me.columntedad_rooz_dirkard_count = New Global.System.Data.DataColumn("tedad_rooz_dirkard_count", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
+            Me.columnname.MaxLength = 255
             Me.columnsharh.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
@@ -12394,9 +12464,11 @@ Partial Public Class cyvoro
         
         Private columnradif As Global.System.Data.DataColumn
         
+        Private columnnum As Global.System.Data.DataColumn
+        
         Private columndatee As Global.System.Data.DataColumn
         
-        Private columnnum As Global.System.Data.DataColumn
+        Private columnname As Global.System.Data.DataColumn
         
         Private columnsharh As Global.System.Data.DataColumn
         
@@ -12461,6 +12533,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dateeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndatee
@@ -12469,9 +12549,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnnum
+                Return Me.columnname
             End Get
         End Property
         
@@ -12584,9 +12664,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addgh_vamRow(ByVal radif As Integer, ByVal datee As String, ByVal num As Integer, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_vamRow
+        Public Overloads Function Addgh_vamRow(ByVal radif As Integer, ByVal num As Integer, ByVal datee As String, ByVal name As String, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_vamRow
             Dim rowgh_vamRow As gh_vamRow = CType(Me.NewRow,gh_vamRow)
-            Dim columnValuesArray() As Object = New Object() {radif, datee, num, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
+            Dim columnValuesArray() As Object = New Object() {radif, num, datee, name, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
             rowgh_vamRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowgh_vamRow)
             Return rowgh_vamRow
@@ -12616,8 +12696,9 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
-            Me.columndatee = MyBase.Columns("datee")
             Me.columnnum = MyBase.Columns("num")
+            Me.columndatee = MyBase.Columns("datee")
+            Me.columnname = MyBase.Columns("name")
             Me.columnsharh = MyBase.Columns("sharh")
             Me.columnbedehkar = MyBase.Columns("bedehkar")
             Me.columnbestankar = MyBase.Columns("bestankar")
@@ -12634,10 +12715,12 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
-            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndatee)
             Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnum)
+            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatee)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
             Me.columnsharh = New Global.System.Data.DataColumn("sharh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsharh)
             Me.columnbedehkar = New Global.System.Data.DataColumn("bedehkar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -12657,6 +12740,7 @@ Partial Public Class cyvoro
             Me.columntedad_rooz_dirkard_count = New Global.System.Data.DataColumn("tedad_rooz_dirkard_count", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
+            Me.columnname.MaxLength = 255
             Me.columnsharh.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
@@ -12764,9 +12848,11 @@ Partial Public Class cyvoro
         
         Private columnradif As Global.System.Data.DataColumn
         
+        Private columnnum As Global.System.Data.DataColumn
+        
         Private columndatee As Global.System.Data.DataColumn
         
-        Private columnnum As Global.System.Data.DataColumn
+        Private columnname As Global.System.Data.DataColumn
         
         Private columnsharh As Global.System.Data.DataColumn
         
@@ -12831,6 +12917,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dateeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndatee
@@ -12839,9 +12933,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnnum
+                Return Me.columnname
             End Get
         End Property
         
@@ -12954,9 +13048,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addgh_incomeRow(ByVal radif As Integer, ByVal datee As String, ByVal num As Integer, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_incomeRow
+        Public Overloads Function Addgh_incomeRow(ByVal radif As Integer, ByVal num As Integer, ByVal datee As String, ByVal name As String, ByVal sharh As String, ByVal bedehkar As Double, ByVal bestankar As Double, ByVal sandoq_num As Integer, ByVal sandoq_name As String, ByVal sanad_numm As Integer, ByVal sanad_numm_variz As Integer, ByVal variz_type As String, ByVal tedad_rooz_dirkard_count As Integer) As gh_incomeRow
             Dim rowgh_incomeRow As gh_incomeRow = CType(Me.NewRow,gh_incomeRow)
-            Dim columnValuesArray() As Object = New Object() {radif, datee, num, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
+            Dim columnValuesArray() As Object = New Object() {radif, num, datee, name, sharh, bedehkar, bestankar, sandoq_num, sandoq_name, sanad_numm, sanad_numm_variz, variz_type, tedad_rooz_dirkard_count}
             rowgh_incomeRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowgh_incomeRow)
             Return rowgh_incomeRow
@@ -12986,8 +13080,9 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
-            Me.columndatee = MyBase.Columns("datee")
             Me.columnnum = MyBase.Columns("num")
+            Me.columndatee = MyBase.Columns("datee")
+            Me.columnname = MyBase.Columns("name")
             Me.columnsharh = MyBase.Columns("sharh")
             Me.columnbedehkar = MyBase.Columns("bedehkar")
             Me.columnbestankar = MyBase.Columns("bestankar")
@@ -13004,10 +13099,12 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
-            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndatee)
             Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnum)
+            Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatee)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
             Me.columnsharh = New Global.System.Data.DataColumn("sharh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsharh)
             Me.columnbedehkar = New Global.System.Data.DataColumn("bedehkar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -13027,6 +13124,7 @@ Partial Public Class cyvoro
             Me.columntedad_rooz_dirkard_count = New Global.System.Data.DataColumn("tedad_rooz_dirkard_count", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
+            Me.columnname.MaxLength = 255
             Me.columnsharh.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
@@ -13688,11 +13786,17 @@ Partial Public Class cyvoro
         
         Private columnradif As Global.System.Data.DataColumn
         
+        Private columnnum As Global.System.Data.DataColumn
+        
         Private columndatee As Global.System.Data.DataColumn
         
         Private columnsandoq_num As Global.System.Data.DataColumn
         
-        Private columnnum As Global.System.Data.DataColumn
+        Private columnvam_number As Global.System.Data.DataColumn
+        
+        Private columnserial As Global.System.Data.DataColumn
+        
+        Private columnname As Global.System.Data.DataColumn
         
         Private columnqest_daryafti_mablaq As Global.System.Data.DataColumn
         
@@ -13747,6 +13851,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dateeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndatee
@@ -13763,9 +13875,25 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property numColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property vam_numberColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnnum
+                Return Me.columnvam_number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property serialColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnserial
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnname
             End Get
         End Property
         
@@ -13838,9 +13966,9 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addgh_cu_aqsat_dayafti_preRow(ByVal radif As Integer, ByVal datee As String, ByVal sandoq_num As Integer, ByVal num As Integer, ByVal qest_daryafti_mablaq As Double, ByVal per_daryafti_karmozd As Double, ByVal pure_qest_daryafti As Double, ByVal dirkard_sum As Double) As gh_cu_aqsat_dayafti_preRow
+        Public Overloads Function Addgh_cu_aqsat_dayafti_preRow(ByVal radif As Integer, ByVal num As Integer, ByVal datee As String, ByVal sandoq_num As Integer, ByVal vam_number As Integer, ByVal serial As Integer, ByVal name As String, ByVal qest_daryafti_mablaq As Double, ByVal per_daryafti_karmozd As Double, ByVal pure_qest_daryafti As Double, ByVal dirkard_sum As Double) As gh_cu_aqsat_dayafti_preRow
             Dim rowgh_cu_aqsat_dayafti_preRow As gh_cu_aqsat_dayafti_preRow = CType(Me.NewRow,gh_cu_aqsat_dayafti_preRow)
-            Dim columnValuesArray() As Object = New Object() {radif, datee, sandoq_num, num, qest_daryafti_mablaq, per_daryafti_karmozd, pure_qest_daryafti, dirkard_sum}
+            Dim columnValuesArray() As Object = New Object() {radif, num, datee, sandoq_num, vam_number, serial, name, qest_daryafti_mablaq, per_daryafti_karmozd, pure_qest_daryafti, dirkard_sum}
             rowgh_cu_aqsat_dayafti_preRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowgh_cu_aqsat_dayafti_preRow)
             Return rowgh_cu_aqsat_dayafti_preRow
@@ -13870,9 +13998,12 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
+            Me.columnnum = MyBase.Columns("num")
             Me.columndatee = MyBase.Columns("datee")
             Me.columnsandoq_num = MyBase.Columns("sandoq_num")
-            Me.columnnum = MyBase.Columns("num")
+            Me.columnvam_number = MyBase.Columns("vam_number")
+            Me.columnserial = MyBase.Columns("serial")
+            Me.columnname = MyBase.Columns("name")
             Me.columnqest_daryafti_mablaq = MyBase.Columns("qest_daryafti_mablaq")
             Me.columnper_daryafti_karmozd = MyBase.Columns("per_daryafti_karmozd")
             Me.columnpure_qest_daryafti = MyBase.Columns("pure_qest_daryafti")
@@ -13884,12 +14015,18 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
+            Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnum)
             Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndatee)
             Me.columnsandoq_num = New Global.System.Data.DataColumn("sandoq_num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsandoq_num)
-            Me.columnnum = New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnnum)
+            Me.columnvam_number = New Global.System.Data.DataColumn("vam_number", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvam_number)
+            Me.columnserial = New Global.System.Data.DataColumn("serial", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnserial)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
             Me.columnqest_daryafti_mablaq = New Global.System.Data.DataColumn("qest_daryafti_mablaq", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqest_daryafti_mablaq)
             Me.columnper_daryafti_karmozd = New Global.System.Data.DataColumn("per_daryafti_karmozd", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -13899,6 +14036,7 @@ Partial Public Class cyvoro
             Me.columndirkard_sum = New Global.System.Data.DataColumn("dirkard_sum", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndirkard_sum)
             Me.columndatee.MaxLength = 255
+            Me.columnname.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -23398,6 +23536,21 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property num() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_customer.numColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_customer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_customer.numColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property datee() As String
             Get
                 Try 
@@ -23413,16 +23566,16 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property num() As Integer
+        Public Property name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablegh_customer.numColumn),Integer)
+                    Return CType(Me(Me.tablegh_customer.nameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_customer' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'name' in table 'gh_customer' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablegh_customer.numColumn) = value
+                Me(Me.tablegh_customer.nameColumn) = value
             End Set
         End Property
         
@@ -23590,6 +23743,18 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnumNull() As Boolean
+            Return Me.IsNull(Me.tablegh_customer.numColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnumNull()
+            Me(Me.tablegh_customer.numColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsdateeNull() As Boolean
             Return Me.IsNull(Me.tablegh_customer.dateeColumn)
         End Function
@@ -23602,14 +23767,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnumNull() As Boolean
-            Return Me.IsNull(Me.tablegh_customer.numColumn)
+        Public Function IsnameNull() As Boolean
+            Return Me.IsNull(Me.tablegh_customer.nameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnumNull()
-            Me(Me.tablegh_customer.numColumn) = Global.System.Convert.DBNull
+        Public Sub SetnameNull()
+            Me(Me.tablegh_customer.nameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -23766,6 +23931,21 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property num() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_sandoq.numColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_sandoq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_sandoq.numColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property datee() As String
             Get
                 Try 
@@ -23781,16 +23961,16 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property num() As Integer
+        Public Property name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablegh_sandoq.numColumn),Integer)
+                    Return CType(Me(Me.tablegh_sandoq.nameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_sandoq' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'name' in table 'gh_sandoq' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablegh_sandoq.numColumn) = value
+                Me(Me.tablegh_sandoq.nameColumn) = value
             End Set
         End Property
         
@@ -23943,6 +24123,18 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnumNull() As Boolean
+            Return Me.IsNull(Me.tablegh_sandoq.numColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnumNull()
+            Me(Me.tablegh_sandoq.numColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsdateeNull() As Boolean
             Return Me.IsNull(Me.tablegh_sandoq.dateeColumn)
         End Function
@@ -23955,14 +24147,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnumNull() As Boolean
-            Return Me.IsNull(Me.tablegh_sandoq.numColumn)
+        Public Function IsnameNull() As Boolean
+            Return Me.IsNull(Me.tablegh_sandoq.nameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnumNull()
-            Me(Me.tablegh_sandoq.numColumn) = Global.System.Convert.DBNull
+        Public Sub SetnameNull()
+            Me(Me.tablegh_sandoq.nameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -24107,6 +24299,21 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property num() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_bank.numColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_bank' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_bank.numColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property datee() As String
             Get
                 Try 
@@ -24122,16 +24329,16 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property num() As Integer
+        Public Property name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablegh_bank.numColumn),Integer)
+                    Return CType(Me(Me.tablegh_bank.nameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_bank' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'name' in table 'gh_bank' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablegh_bank.numColumn) = value
+                Me(Me.tablegh_bank.nameColumn) = value
             End Set
         End Property
         
@@ -24284,6 +24491,18 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnumNull() As Boolean
+            Return Me.IsNull(Me.tablegh_bank.numColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnumNull()
+            Me(Me.tablegh_bank.numColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsdateeNull() As Boolean
             Return Me.IsNull(Me.tablegh_bank.dateeColumn)
         End Function
@@ -24296,14 +24515,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnumNull() As Boolean
-            Return Me.IsNull(Me.tablegh_bank.numColumn)
+        Public Function IsnameNull() As Boolean
+            Return Me.IsNull(Me.tablegh_bank.nameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnumNull()
-            Me(Me.tablegh_bank.numColumn) = Global.System.Convert.DBNull
+        Public Sub SetnameNull()
+            Me(Me.tablegh_bank.nameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -24448,6 +24667,21 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property num() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_rooznameh.numColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_rooznameh' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_rooznameh.numColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property datee() As String
             Get
                 Try 
@@ -24463,16 +24697,16 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property num() As Integer
+        Public Property name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablegh_rooznameh.numColumn),Integer)
+                    Return CType(Me(Me.tablegh_rooznameh.nameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_rooznameh' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'name' in table 'gh_rooznameh' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablegh_rooznameh.numColumn) = value
+                Me(Me.tablegh_rooznameh.nameColumn) = value
             End Set
         End Property
         
@@ -24625,6 +24859,18 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnumNull() As Boolean
+            Return Me.IsNull(Me.tablegh_rooznameh.numColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnumNull()
+            Me(Me.tablegh_rooznameh.numColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsdateeNull() As Boolean
             Return Me.IsNull(Me.tablegh_rooznameh.dateeColumn)
         End Function
@@ -24637,14 +24883,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnumNull() As Boolean
-            Return Me.IsNull(Me.tablegh_rooznameh.numColumn)
+        Public Function IsnameNull() As Boolean
+            Return Me.IsNull(Me.tablegh_rooznameh.nameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnumNull()
-            Me(Me.tablegh_rooznameh.numColumn) = Global.System.Convert.DBNull
+        Public Sub SetnameNull()
+            Me(Me.tablegh_rooznameh.nameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -24789,6 +25035,21 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property num() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_rooznameh_asli.numColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_rooznameh_asli' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_rooznameh_asli.numColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property datee() As String
             Get
                 Try 
@@ -24804,16 +25065,16 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property num() As Integer
+        Public Property name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablegh_rooznameh_asli.numColumn),Integer)
+                    Return CType(Me(Me.tablegh_rooznameh_asli.nameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_rooznameh_asli' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'name' in table 'gh_rooznameh_asli' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablegh_rooznameh_asli.numColumn) = value
+                Me(Me.tablegh_rooznameh_asli.nameColumn) = value
             End Set
         End Property
         
@@ -24966,6 +25227,18 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnumNull() As Boolean
+            Return Me.IsNull(Me.tablegh_rooznameh_asli.numColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnumNull()
+            Me(Me.tablegh_rooznameh_asli.numColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsdateeNull() As Boolean
             Return Me.IsNull(Me.tablegh_rooznameh_asli.dateeColumn)
         End Function
@@ -24978,14 +25251,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnumNull() As Boolean
-            Return Me.IsNull(Me.tablegh_rooznameh_asli.numColumn)
+        Public Function IsnameNull() As Boolean
+            Return Me.IsNull(Me.tablegh_rooznameh_asli.nameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnumNull()
-            Me(Me.tablegh_rooznameh_asli.numColumn) = Global.System.Convert.DBNull
+        Public Sub SetnameNull()
+            Me(Me.tablegh_rooznameh_asli.nameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -25130,6 +25403,21 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property num() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_vam.numColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_vam' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_vam.numColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property datee() As String
             Get
                 Try 
@@ -25145,16 +25433,16 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property num() As Integer
+        Public Property name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablegh_vam.numColumn),Integer)
+                    Return CType(Me(Me.tablegh_vam.nameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_vam' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'name' in table 'gh_vam' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablegh_vam.numColumn) = value
+                Me(Me.tablegh_vam.nameColumn) = value
             End Set
         End Property
         
@@ -25307,6 +25595,18 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnumNull() As Boolean
+            Return Me.IsNull(Me.tablegh_vam.numColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnumNull()
+            Me(Me.tablegh_vam.numColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsdateeNull() As Boolean
             Return Me.IsNull(Me.tablegh_vam.dateeColumn)
         End Function
@@ -25319,14 +25619,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnumNull() As Boolean
-            Return Me.IsNull(Me.tablegh_vam.numColumn)
+        Public Function IsnameNull() As Boolean
+            Return Me.IsNull(Me.tablegh_vam.nameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnumNull()
-            Me(Me.tablegh_vam.numColumn) = Global.System.Convert.DBNull
+        Public Sub SetnameNull()
+            Me(Me.tablegh_vam.nameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -25471,6 +25771,21 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property num() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_income.numColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_income' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_income.numColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property datee() As String
             Get
                 Try 
@@ -25486,16 +25801,16 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property num() As Integer
+        Public Property name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablegh_income.numColumn),Integer)
+                    Return CType(Me(Me.tablegh_income.nameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_income' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'name' in table 'gh_income' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablegh_income.numColumn) = value
+                Me(Me.tablegh_income.nameColumn) = value
             End Set
         End Property
         
@@ -25648,6 +25963,18 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnumNull() As Boolean
+            Return Me.IsNull(Me.tablegh_income.numColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnumNull()
+            Me(Me.tablegh_income.numColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsdateeNull() As Boolean
             Return Me.IsNull(Me.tablegh_income.dateeColumn)
         End Function
@@ -25660,14 +25987,14 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnumNull() As Boolean
-            Return Me.IsNull(Me.tablegh_income.numColumn)
+        Public Function IsnameNull() As Boolean
+            Return Me.IsNull(Me.tablegh_income.nameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnumNull()
-            Me(Me.tablegh_income.numColumn) = Global.System.Convert.DBNull
+        Public Sub SetnameNull()
+            Me(Me.tablegh_income.nameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -26531,6 +26858,21 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property num() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_cu_aqsat_dayafti_pre.numColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_cu_aqsat_dayafti_pre' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_cu_aqsat_dayafti_pre.numColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property datee() As String
             Get
                 Try 
@@ -26561,16 +26903,46 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property num() As Integer
+        Public Property vam_number() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tablegh_cu_aqsat_dayafti_pre.numColumn),Integer)
+                    Return CType(Me(Me.tablegh_cu_aqsat_dayafti_pre.vam_numberColumn),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'num' in table 'gh_cu_aqsat_dayafti_pre' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'vam_number' in table 'gh_cu_aqsat_dayafti_pre' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablegh_cu_aqsat_dayafti_pre.numColumn) = value
+                Me(Me.tablegh_cu_aqsat_dayafti_pre.vam_numberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property serial() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_cu_aqsat_dayafti_pre.serialColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'serial' in table 'gh_cu_aqsat_dayafti_pre' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_cu_aqsat_dayafti_pre.serialColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property name() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablegh_cu_aqsat_dayafti_pre.nameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'name' in table 'gh_cu_aqsat_dayafti_pre' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablegh_cu_aqsat_dayafti_pre.nameColumn) = value
             End Set
         End Property
         
@@ -26648,6 +27020,18 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnumNull() As Boolean
+            Return Me.IsNull(Me.tablegh_cu_aqsat_dayafti_pre.numColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnumNull()
+            Me(Me.tablegh_cu_aqsat_dayafti_pre.numColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsdateeNull() As Boolean
             Return Me.IsNull(Me.tablegh_cu_aqsat_dayafti_pre.dateeColumn)
         End Function
@@ -26672,14 +27056,38 @@ Partial Public Class cyvoro
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnumNull() As Boolean
-            Return Me.IsNull(Me.tablegh_cu_aqsat_dayafti_pre.numColumn)
+        Public Function Isvam_numberNull() As Boolean
+            Return Me.IsNull(Me.tablegh_cu_aqsat_dayafti_pre.vam_numberColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnumNull()
-            Me(Me.tablegh_cu_aqsat_dayafti_pre.numColumn) = Global.System.Convert.DBNull
+        Public Sub Setvam_numberNull()
+            Me(Me.tablegh_cu_aqsat_dayafti_pre.vam_numberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsserialNull() As Boolean
+            Return Me.IsNull(Me.tablegh_cu_aqsat_dayafti_pre.serialColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetserialNull()
+            Me(Me.tablegh_cu_aqsat_dayafti_pre.serialColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnameNull() As Boolean
+            Return Me.IsNull(Me.tablegh_cu_aqsat_dayafti_pre.nameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetnameNull()
+            Me(Me.tablegh_cu_aqsat_dayafti_pre.nameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -2006,9 +2006,9 @@ Namespace cyvoroTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT num, customer_account_num, customer_name, vam_mablaq, karmozd_amount, first_qest_mablaq, aqsat_tedad, aqsat_mablaq, karmozd_take_type_code, sarresid_inteval_days, first_saresid, aqsat_dar_count, SumOfqest_amount, sandoq_num, sandoq_name, vam_st, vam_status, varizi_vam_mablaq, per_qest_mablaq, aqsat_mandeh_sum, karmozd_dar_sum, karmozd_mandeh, aqsat_daryafti_pure, per_qest_karmozd FROM gh_aqsat_takhir WHERE (vam_status LIKE ?)"
+            Me._commandCollection(1).CommandText = "SELECT num, customer_account_num, customer_name, vam_mablaq, karmozd_amount, first_qest_mablaq, aqsat_tedad, aqsat_mablaq, karmozd_take_type_code, sarresid_inteval_days, first_saresid, aqsat_dar_count, SumOfqest_amount, sandoq_num, sandoq_name, vam_st, vam_status, varizi_vam_mablaq, per_qest_mablaq, aqsat_mandeh_sum, karmozd_dar_sum, karmozd_mandeh, aqsat_daryafti_pure, per_qest_karmozd FROM gh_aqsat_takhir WHERE (vam_st LIKE ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("vam_status", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "vam_status", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("vam_st", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "vam_st", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2039,12 +2039,12 @@ Namespace cyvoroTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
-        Public Overloads Overridable Function FillBy_vam_st(ByVal dataTable As cyvoro.gh_aqsat_takhirDataTable, ByVal vam_status As String) As Integer
+        Public Overloads Overridable Function FillBy_vam_st(ByVal dataTable As cyvoro.gh_aqsat_takhirDataTable, ByVal vam_st As String) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            If (vam_status Is Nothing) Then
+            If (vam_st Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(vam_status,String)
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(vam_st,String)
             End If
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
@@ -2183,8 +2183,9 @@ Namespace cyvoroTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "gh_bank"
             tableMapping.ColumnMappings.Add("radif", "radif")
-            tableMapping.ColumnMappings.Add("datee", "datee")
             tableMapping.ColumnMappings.Add("num", "num")
+            tableMapping.ColumnMappings.Add("datee", "datee")
+            tableMapping.ColumnMappings.Add("name", "name")
             tableMapping.ColumnMappings.Add("sharh", "sharh")
             tableMapping.ColumnMappings.Add("bedehkar", "bedehkar")
             tableMapping.ColumnMappings.Add("bestankar", "bestankar")
@@ -2339,8 +2340,9 @@ Namespace cyvoroTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "gh_customer"
             tableMapping.ColumnMappings.Add("radif", "radif")
-            tableMapping.ColumnMappings.Add("datee", "datee")
             tableMapping.ColumnMappings.Add("num", "num")
+            tableMapping.ColumnMappings.Add("datee", "datee")
+            tableMapping.ColumnMappings.Add("name", "name")
             tableMapping.ColumnMappings.Add("sharh", "sharh")
             tableMapping.ColumnMappings.Add("bedehkar", "bedehkar")
             tableMapping.ColumnMappings.Add("bestankar", "bestankar")
@@ -2496,8 +2498,9 @@ Namespace cyvoroTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "gh_rooznameh"
             tableMapping.ColumnMappings.Add("radif", "radif")
-            tableMapping.ColumnMappings.Add("datee", "datee")
             tableMapping.ColumnMappings.Add("num", "num")
+            tableMapping.ColumnMappings.Add("datee", "datee")
+            tableMapping.ColumnMappings.Add("name", "name")
             tableMapping.ColumnMappings.Add("sharh", "sharh")
             tableMapping.ColumnMappings.Add("bedehkar", "bedehkar")
             tableMapping.ColumnMappings.Add("bestankar", "bestankar")
@@ -2652,8 +2655,9 @@ Namespace cyvoroTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "gh_sandoq"
             tableMapping.ColumnMappings.Add("radif", "radif")
-            tableMapping.ColumnMappings.Add("datee", "datee")
             tableMapping.ColumnMappings.Add("num", "num")
+            tableMapping.ColumnMappings.Add("datee", "datee")
+            tableMapping.ColumnMappings.Add("name", "name")
             tableMapping.ColumnMappings.Add("sharh", "sharh")
             tableMapping.ColumnMappings.Add("bedehkar", "bedehkar")
             tableMapping.ColumnMappings.Add("bestankar", "bestankar")
@@ -2808,9 +2812,12 @@ Namespace cyvoroTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "gh_cu_aqsat_dayafti_pre"
             tableMapping.ColumnMappings.Add("radif", "radif")
+            tableMapping.ColumnMappings.Add("num", "num")
             tableMapping.ColumnMappings.Add("datee", "datee")
             tableMapping.ColumnMappings.Add("sandoq_num", "sandoq_num")
-            tableMapping.ColumnMappings.Add("num", "num")
+            tableMapping.ColumnMappings.Add("vam_number", "vam_number")
+            tableMapping.ColumnMappings.Add("serial", "serial")
+            tableMapping.ColumnMappings.Add("name", "name")
             tableMapping.ColumnMappings.Add("qest_daryafti_mablaq", "qest_daryafti_mablaq")
             tableMapping.ColumnMappings.Add("per_daryafti_karmozd", "per_daryafti_karmozd")
             tableMapping.ColumnMappings.Add("pure_qest_daryafti", "pure_qest_daryafti")
