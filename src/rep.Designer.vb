@@ -4948,13 +4948,13 @@ Namespace repTableAdapters
             Me._commandCollection = New Global.System.Data.Odbc.OdbcCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT daryaft_date AS datee, name AS sharh, qest_amount AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM aqsat WHERE (daryaft_date BETWEEN ? AND ?)"
+            Me._commandCollection(0).CommandText = "SELECT daryaft_date AS datee, name AS sharh, 0 AS bedehkar, qest_amount AS bestankar, sandoq_num, sandoq_name FROM aqsat WHERE (daryaft_date BETWEEN ? AND ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT daryaft_date AS datee, name AS sharh, qest_amount AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM aqsat WHERE (daryaft_date BETWEEN ? AND ?) AND (sandoq_num = ?)"
+            Me._commandCollection(1).CommandText = "SELECT daryaft_date AS datee, name AS sharh, 0 AS bedehkar, qest_amount AS bestankar, sandoq_num, sandoq_name FROM aqsat WHERE (daryaft_date BETWEEN ? AND ?) AND (sandoq_num = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -5158,13 +5158,13 @@ Namespace repTableAdapters
             Me._commandCollection = New Global.System.Data.Odbc.OdbcCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [date] AS datee, info AS sharh, daryaft_sum AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM givtake WHERE ([date] BETWEEN ? AND ?)"
+            Me._commandCollection(0).CommandText = "SELECT [date] AS datee, info AS sharh, 0 AS bedehkar, daryaft_sum AS bestankar, sandoq_num, sandoq_name FROM givtake WHERE ([date] BETWEEN ? AND ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT [date] AS datee, info AS sharh, daryaft_sum AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM givtake WHERE ([date] BETWEEN ? AND ?) AND (sandoq_num = ?)"
+            Me._commandCollection(1).CommandText = "SELECT [date] AS datee, info AS sharh, 0 AS bedehkar, daryaft_sum AS bestankar, sandoq_num, sandoq_name FROM givtake WHERE ([date] BETWEEN ? AND ?) AND (sandoq_num = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -5368,13 +5368,13 @@ Namespace repTableAdapters
             Me._commandCollection = New Global.System.Data.Odbc.OdbcCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT datee, hazineh_moeen_name AS sharh, 0 AS bedehkar, mablaq AS bestankar, sandoq_num, sandoq_name FROM hazineh WHERE (datee BETWEEN ? AND ?)"
+            Me._commandCollection(0).CommandText = "SELECT datee, hazineh_moeen_name AS sharh, mablaq AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM hazineh WHERE (datee BETWEEN ? AND ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT datee, hazineh_moeen_name AS sharh, 0 AS bedehkar, mablaq AS bestankar, sandoq_num, sandoq_name FROM hazineh WHERE (datee BETWEEN ? AND ?) AND (sandoq_num = ?)"
+            Me._commandCollection(1).CommandText = "SELECT datee, hazineh_moeen_name AS sharh, mablaq AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM hazineh WHERE (datee BETWEEN ? AND ?) AND (sandoq_num = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -5578,13 +5578,13 @@ Namespace repTableAdapters
             Me._commandCollection = New Global.System.Data.Odbc.OdbcCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT datee, hazineh_moeen_name AS sharh, mablaq AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM income WHERE (datee BETWEEN ? AND ?)"
+            Me._commandCollection(0).CommandText = "SELECT datee, hazineh_moeen_name AS sharh, 0 AS bedehkar, mablaq AS bestankar, sandoq_num, sandoq_name FROM income WHERE (datee BETWEEN ? AND ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT datee, hazineh_moeen_name AS sharh, mablaq AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM income WHERE (datee BETWEEN ? AND ?) AND (sandoq_num = ?)"
+            Me._commandCollection(1).CommandText = "SELECT datee, hazineh_moeen_name AS sharh, 0 AS bedehkar, mablaq AS bestankar, sandoq_num, sandoq_name FROM income WHERE (datee BETWEEN ? AND ?) AND (sandoq_num = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -5788,13 +5788,13 @@ Namespace repTableAdapters
             Me._commandCollection = New Global.System.Data.Odbc.OdbcCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [date] AS datee, info AS sharh, 0 AS bedehkar, pardakht_sum AS bestankar, sandoq_num, sandoq_name FROM givtake WHERE ([date] BETWEEN ? AND ?)"
+            Me._commandCollection(0).CommandText = "SELECT [date] AS datee, info AS sharh, pardakht_sum AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM givtake WHERE ([date] BETWEEN ? AND ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT [date] AS datee, info AS sharh, 0 AS bedehkar, pardakht_sum AS bestankar, sandoq_num, sandoq_name FROM givtake WHERE ([date] BETWEEN ? AND ?) AND (sandoq_num = ?)"
+            Me._commandCollection(1).CommandText = "SELECT [date] AS datee, info AS sharh, pardakht_sum AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM givtake WHERE ([date] BETWEEN ? AND ?) AND (sandoq_num = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -5998,13 +5998,13 @@ Namespace repTableAdapters
             Me._commandCollection = New Global.System.Data.Odbc.OdbcCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT datee, customer_name AS sharh, 0 AS bedehkar, varizi_vam_mablaq AS bestankar, sandoq_num, sandoq_name FROM vam WHERE (datee BETWEEN ? AND ?)"
+            Me._commandCollection(0).CommandText = "SELECT datee, customer_name AS sharh, varizi_vam_mablaq AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM vam WHERE (datee BETWEEN ? AND ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT datee, customer_name AS sharh, 0 AS bedehkar, varizi_vam_mablaq AS bestankar, sandoq_num, sandoq_name FROM vam WHERE (datee BETWEEN ? AND ?) AND (sandoq_num = ?)"
+            Me._commandCollection(1).CommandText = "SELECT datee, customer_name AS sharh, varizi_vam_mablaq AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM vam WHERE (datee BETWEEN ? AND ?) AND (sandoq_num = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -6208,13 +6208,13 @@ Namespace repTableAdapters
             Me._commandCollection = New Global.System.Data.Odbc.OdbcCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT daryaft_date AS datee, name AS sharh, mablaq_dirkard AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM aqsat WHERE (daryaft_date BETWEEN ? AND ?)"
+            Me._commandCollection(0).CommandText = "SELECT daryaft_date AS datee, name AS sharh, 0 AS bedehkar, mablaq_dirkard AS bestankar, sandoq_num, sandoq_name FROM aqsat WHERE (daryaft_date BETWEEN ? AND ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("finish_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1) = New Global.System.Data.Odbc.OdbcCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT daryaft_date AS datee, name AS sharh, mablaq_dirkard AS bedehkar, 0 AS bestankar, sandoq_num, sandoq_name FROM aqsat WHERE (sandoq_num = ?) AND (daryaft_date BETWEEN ? AND ?)"
+            Me._commandCollection(1).CommandText = "SELECT daryaft_date AS datee, name AS sharh, 0 AS bedehkar, mablaq_dirkard AS bestankar, sandoq_num, sandoq_name FROM aqsat WHERE (sandoq_num = ?) AND (daryaft_date BETWEEN ? AND ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("sandoq_num", Global.System.Data.Odbc.OdbcType.Int, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "sandoq_num", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.Odbc.OdbcParameter("start_date", Global.System.Data.Odbc.OdbcType.NVarChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "datee", Global.System.Data.DataRowVersion.Current, false, Nothing))

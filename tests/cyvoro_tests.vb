@@ -108,17 +108,20 @@ Public Class cyvoro_tests
     End Sub
 
     <Fact>
-    Public Sub report_tables_keep_rows_merged_from_two_sources()
+    Public Sub report_tables_keep_the_rows_of_two_views_of_one_account()
         Dim ds As New cyvoro
-        For Each bedehkar As Double In {100.0, 0.0}
-            Dim src As New DataTable
-            src.Columns.Add("num", GetType(Integer)) : src.Columns.Add("datee", GetType(String))
-            src.Columns.Add("bedehkar", GetType(Double)) : src.Columns.Add("bestankar", GetType(Double))
-            src.Rows.Add(7, "1392/01/01", bedehkar, 100.0 - bedehkar)
-            ds.gh_rooznameh.Merge(src)
+        ds.givtake.AddgivtakeRow(1, 7, "علی", "1392/02/01", "واریز", "", 1, 5000, 0, 5000, "", 0, 1, "", "", "", "", "", "", "")
+        ds.givtake.AddgivtakeRow(2, 7, "علی", "1392/02/01", "برداشت", "", 2, 0, 1500, 3500, "", 0, 1, "", "", "", "", "", "", "")
+        Call New cyvoroTableAdapters.givtakeTableAdapter().Update(ds.givtake)
+        Dim c As Odbc.OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
+        For Each view As String In {"gh_cu_variz", "gh_cu_bardasht"}
+            Dim dt As New DataTable
+            Call New Odbc.OdbcDataAdapter("SELECT " & view & ".* FROM " & view & " WHERE (num=7)", c).Fill(dt)
+            ds.gh_customer.Merge(dt)
         Next
-        Assert.Equal(2, ds.gh_rooznameh.Rows.Count)
-        Assert.Equal(100.0, ds.gh_rooznameh.Compute("Sum(bestankar)", ""))
+        Assert.Equal(2, ds.gh_customer.Rows.Count)
+        Assert.Equal(1500.0, ds.gh_customer.Compute("Sum(bedehkar)", ""))
+        Assert.Equal(5000.0, ds.gh_customer.Compute("Sum(bestankar)", ""))
     End Sub
 
     <Fact>
@@ -135,11 +138,11 @@ Public Class cyvoro_tests
         ta.FillBy(t, "1392/01/01", "1392/12/29")
         Assert.Equal(2, t.Rows.Count)
         ta.Fill_by_date(t, "1392/01/01", "1392/12/29", 2)
-        Assert.Equal(2000.0, t.Rows(0)(2))
+        Assert.Equal(2000.0, t.Rows(0)(3))
         Dim d As New rep.dirkard_repDataTable
         Dim dta As New repTableAdapters.dirkard_repTableAdapter
         dta.Fill_by_date(d, 1, "1392/01/01", "1392/12/29")
-        Assert.Equal(50.0, d.Rows(0)(2))
+        Assert.Equal(50.0, d.Rows(0)(3))
     End Sub
 
     <Fact>

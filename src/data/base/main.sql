@@ -21,3 +21,6 @@ CREATE TABLE group_register (num INTEGER PRIMARY KEY, name_group VARCHAR(255));
 CREATE TABLE finc_year_list (num INTEGER PRIMARY KEY, year_num INTEGER, start_date VARCHAR(255), end_date VARCHAR(255), create_date VARCHAR(255), [desc] VARCHAR(255), first_mojoodi DOUBLE, user_name VARCHAR(255), sys_date VARCHAR(255), sys_time VARCHAR(255));
 CREATE TABLE herbal (num INTEGER PRIMARY KEY, name_farsi VARCHAR(255), name_english VARCHAR(255), elmi_name VARCHAR(255), kolliat VARCHAR(255), tarz_use VARCHAR(255), chimi_tarkib VARCHAR(255), khavas_daru VARCHAR(255), mozerrat VARCHAR(255));
 CREATE TABLE sanad_table (num INTEGER PRIMARY KEY, sanad_type VARCHAR(255), datee VARCHAR(255));
+-- Column types for the views (no rows): a view ending with "UNION ALL SELECT ... FROM typed_zero WHERE 0" keeps Int32/Double
+-- columns through ODBC (as the schema helper's main.sql has it).
+CREATE TABLE typed_zero (i INTEGER, m DOUBLE, s VARCHAR(255));

@@ -16,3 +16,11 @@ CREATE VIEW group_count AS SELECT group_register.num AS num, name_group, COUNT(i
   FROM group_register LEFT JOIN info ON info.group_code = group_register.num GROUP BY group_register.num, name_group;
 CREATE VIEW vam_type_rep AS SELECT vam_type.num AS num, vam_name, SUM(vam.vam_mablaq) AS sum_vam_mablaq, SUM(vam.karmozd_amount) AS sum_karmozd_mablaq,
   COUNT(vam.num) AS CountOfnum FROM vam_type LEFT JOIN vam ON vam.vam_type_code = vam_type.num GROUP BY vam_type.num, vam_name;
+CREATE VIEW gh_cu_variz AS SELECT g.account_num AS num, g.[date] AS datee, g.info AS name, g.[desc] AS sharh, 0.0 AS bedehkar,
+  g.daryaft_sum AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm, g.sanad_numm AS sanad_numm_variz,
+  'واریز نقدی' AS variz_type, 0 AS tedad_rooz_dirkard_count FROM givtake g WHERE g.daryaft_sum > 0
+  UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
+CREATE VIEW gh_cu_bardasht AS SELECT g.account_num AS num, g.[date] AS datee, g.info AS name, g.[desc] AS sharh, g.pardakht_sum AS bedehkar,
+  0.0 AS bestankar, g.sandoq_num, g.sandoq_name, g.sanad_numm, g.sanad_numm AS sanad_numm_variz,
+  'برداشت نقدی' AS variz_type, 0 AS tedad_rooz_dirkard_count FROM givtake g WHERE g.pardakht_sum > 0
+  UNION ALL SELECT i, s, s, s, m, m, i, s, i, i, s, i FROM typed_zero WHERE 0;
