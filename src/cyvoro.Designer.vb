@@ -1909,7 +1909,7 @@ Partial Public Class cyvoro
             Me.columnid.MaxLength = 255
             Me.columnb_date.MaxLength = 255
             Me.columntel.MaxLength = 255
-            Me.columnadd.MaxLength = 255
+            Me.columnadd.MaxLength = 536870910
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_date.MaxLength = 255
             Me.columnsystem_time.MaxLength = 255
@@ -1921,14 +1921,14 @@ Partial Public Class cyvoro
             Me.columnmobile.MaxLength = 255
             Me.columnstatus.MaxLength = 255
             Me.columnst_account.MaxLength = 255
-            Me.columndesc.MaxLength = 255
+            Me.columndesc.MaxLength = 536870910
             Me.columnsaham_sarresid.MaxLength = 255
             Me.columngroup_name.MaxLength = 255
             Me.columndate_close.MaxLength = 255
             Me.columntime_close.MaxLength = 255
             Me.columnname_user.MaxLength = 255
-            Me.columnellat_close_acc.MaxLength = 255
-            Me.columndescc.MaxLength = 255
+            Me.columnellat_close_acc.MaxLength = 536870910
+            Me.columndescc.MaxLength = 536870910
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2393,7 +2393,7 @@ Partial Public Class cyvoro
             Me.columnst_account.MaxLength = 255
             Me.columnp_code.MaxLength = 255
             Me.columnmobile.MaxLength = 255
-            Me.columnadd.MaxLength = 255
+            Me.columnadd.MaxLength = 536870910
             Me.columntel.MaxLength = 255
             Me.columnmelli_code.MaxLength = 255
         End Sub
@@ -2879,7 +2879,7 @@ Partial Public Class cyvoro
             Me.columndate.MaxLength = 255
             Me.columnamalkard.MaxLength = 255
             Me.columngive_type.MaxLength = 255
-            Me.columndesc.MaxLength = 255
+            Me.columndesc.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_date.MaxLength = 255
@@ -3388,7 +3388,7 @@ Partial Public Class cyvoro
             Me.columnbank_name.MaxLength = 255
             Me.columnsaresid.MaxLength = 255
             Me.columnpardakht_date.MaxLength = 255
-            Me.columnbabat.MaxLength = 255
+            Me.columnbabat.MaxLength = 536870910
             Me.columnstatus.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
@@ -3853,7 +3853,7 @@ Partial Public Class cyvoro
             Me.columncheq_paper_serial.MaxLength = 255
             Me.columnsodoor_date.MaxLength = 255
             Me.columnsarresi_date.MaxLength = 255
-            Me.columndesc.MaxLength = 255
+            Me.columndesc.MaxLength = 536870910
             Me.columnstatus.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
             Me.columnedit_date.MaxLength = 255
@@ -4225,7 +4225,7 @@ Partial Public Class cyvoro
             Me.columnhesab_num.MaxLength = 255
             Me.columntel.MaxLength = 255
             Me.columnfirst_mojoodi_date.MaxLength = 255
-            Me.columndescc.MaxLength = 255
+            Me.columndescc.MaxLength = 536870910
             Me.columnsystem_date.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_time.MaxLength = 255
@@ -4647,7 +4647,7 @@ Partial Public Class cyvoro
             Me.columnaccount_number.MaxLength = 255
             Me.columnvariz_date.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
-            Me.columndesc.MaxLength = 255
+            Me.columndesc.MaxLength = 536870910
             Me.columntavasoot.MaxLength = 255
             Me.columnfish_number.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
@@ -5071,7 +5071,7 @@ Partial Public Class cyvoro
             Me.columnaccount_number.MaxLength = 255
             Me.columnbardasht_date.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
-            Me.columndesc.MaxLength = 255
+            Me.columndesc.MaxLength = 536870910
             Me.columntavasoot.MaxLength = 255
             Me.columnfish_number.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
@@ -6019,14 +6019,14 @@ Partial Public Class cyvoro
             Me.columnkarmozd_take_type.MaxLength = 255
             Me.columnvam_status.MaxLength = 255
             Me.columnvam_tasvieh_date.MaxLength = 255
-            Me.columnvam_tasvieh_desc.MaxLength = 255
+            Me.columnvam_tasvieh_desc.MaxLength = 536870910
             Me.columnvam_type.MaxLength = 255
             Me.columndatee.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_date.MaxLength = 255
             Me.columnsystem_time.MaxLength = 255
-            Me.columndescc.MaxLength = 255
+            Me.columndescc.MaxLength = 536870910
             Me.columns_name.MaxLength = 255
         End Sub
         
@@ -6406,7 +6406,7 @@ Partial Public Class cyvoro
             Me.columnname.MaxLength = 255
             Me.columnpaid_status.MaxLength = 255
             Me.columnrequest_date.MaxLength = 255
-            Me.columndescc.MaxLength = 255
+            Me.columndescc.MaxLength = 536870910
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_date.MaxLength = 255
             Me.columnsystem_time.MaxLength = 255
@@ -6963,7 +6963,7 @@ Partial Public Class cyvoro
             Me.columnc_melli.MaxLength = 255
             Me.columntel_h.MaxLength = 255
             Me.columntel_m.MaxLength = 255
-            Me.columnaddress.MaxLength = 255
+            Me.columnaddress.MaxLength = 536870910
             Me.columnbank_name.MaxLength = 255
             Me.columncode_shobeh_bank.MaxLength = 255
             Me.columnhesab_num.MaxLength = 255
@@ -7259,7 +7259,7 @@ Partial Public Class cyvoro
             Me.columnnum.AllowDBNull = false
             Me.columnnum.Unique = true
             Me.columnvam_name.MaxLength = 255
-            Me.columndescc.MaxLength = 255
+            Me.columndescc.MaxLength = 536870910
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -8519,7 +8519,7 @@ Partial Public Class cyvoro
             Me.columnsaresid_date.MaxLength = 255
             Me.columndaryaft_date.MaxLength = 255
             Me.columnname.MaxLength = 255
-            Me.columndescc.MaxLength = 255
+            Me.columndescc.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_date.MaxLength = 255
@@ -8928,7 +8928,7 @@ Partial Public Class cyvoro
             Me.columndatee.MaxLength = 255
             Me.columnhazineh_moeen_name.MaxLength = 255
             Me.columnhazineh_type.MaxLength = 255
-            Me.columndescc.MaxLength = 255
+            Me.columndescc.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_date.MaxLength = 255
@@ -9570,7 +9570,7 @@ Partial Public Class cyvoro
             Me.columnnum.Unique = true
             Me.columndatee.MaxLength = 255
             Me.columnhazineh_moeen_name.MaxLength = 255
-            Me.columndescc.MaxLength = 255
+            Me.columndescc.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_date.MaxLength = 255
@@ -10423,7 +10423,7 @@ Partial Public Class cyvoro
             Me.columnstart_date.MaxLength = 255
             Me.columnend_date.MaxLength = 255
             Me.columncreate_date.MaxLength = 255
-            Me.columndesc.MaxLength = 255
+            Me.columndesc.MaxLength = 536870910
             Me.columnuser_name.MaxLength = 255
             Me.columnsys_date.MaxLength = 255
             Me.columnsys_time.MaxLength = 255
@@ -10821,7 +10821,7 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columnmandeh)
             Me.columndatee.MaxLength = 255
             Me.columnname.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
         End Sub
@@ -11205,7 +11205,7 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
             Me.columnname.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
         End Sub
@@ -11589,7 +11589,7 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
             Me.columnname.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
         End Sub
@@ -11973,7 +11973,7 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
             Me.columnname.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
         End Sub
@@ -12357,7 +12357,7 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
             Me.columnname.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
         End Sub
@@ -12741,7 +12741,7 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
             Me.columnname.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
         End Sub
@@ -13125,7 +13125,7 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columntedad_rooz_dirkard_count)
             Me.columndatee.MaxLength = 255
             Me.columnname.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnvariz_type.MaxLength = 255
         End Sub

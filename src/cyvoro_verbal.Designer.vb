@@ -473,11 +473,11 @@ Partial Public Class cyvoro_verbal
             Me.columnname_farsi.MaxLength = 255
             Me.columnname_english.MaxLength = 255
             Me.columnelmi_name.MaxLength = 255
-            Me.columnkolliat.MaxLength = 255
-            Me.columntarz_use.MaxLength = 255
-            Me.columnchimi_tarkib.MaxLength = 255
-            Me.columnkhavas_daru.MaxLength = 255
-            Me.columnmozerrat.MaxLength = 255
+            Me.columnkolliat.MaxLength = 536870910
+            Me.columntarz_use.MaxLength = 536870910
+            Me.columnchimi_tarkib.MaxLength = 536870910
+            Me.columnkhavas_daru.MaxLength = 536870910
+            Me.columnmozerrat.MaxLength = 536870910
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -707,7 +707,7 @@ Partial Public Class rep
             Me.columncompany_name = New Global.System.Data.DataColumn("company_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncompany_name)
             Me.columndatee.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
             Me.columnstart.MaxLength = 255
             Me.columnfinish.MaxLength = 255
@@ -1001,7 +1001,7 @@ Partial Public Class rep
             Me.columnsandoq_name = New Global.System.Data.DataColumn("sandoq_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsandoq_name)
             Me.columndatee.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
         End Sub
         
@@ -1292,7 +1292,7 @@ Partial Public Class rep
             Me.columnsandoq_name = New Global.System.Data.DataColumn("sandoq_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsandoq_name)
             Me.columndatee.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
         End Sub
         
@@ -1583,7 +1583,7 @@ Partial Public Class rep
             Me.columnsandoq_name = New Global.System.Data.DataColumn("sandoq_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsandoq_name)
             Me.columndatee.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
         End Sub
         
@@ -1874,7 +1874,7 @@ Partial Public Class rep
             Me.columnsandoq_name = New Global.System.Data.DataColumn("sandoq_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsandoq_name)
             Me.columndatee.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
         End Sub
         
@@ -2165,7 +2165,7 @@ Partial Public Class rep
             Me.columnsandoq_name = New Global.System.Data.DataColumn("sandoq_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsandoq_name)
             Me.columndatee.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
         End Sub
         
@@ -2456,7 +2456,7 @@ Partial Public Class rep
             Me.columnsandoq_name = New Global.System.Data.DataColumn("sandoq_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsandoq_name)
             Me.columndatee.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
         End Sub
         
@@ -2747,7 +2747,7 @@ Partial Public Class rep
             Me.columnsandoq_name = New Global.System.Data.DataColumn("sandoq_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsandoq_name)
             Me.columndatee.MaxLength = 255
-            Me.columnsharh.MaxLength = 255
+            Me.columnsharh.MaxLength = 536870910
             Me.columnsandoq_name.MaxLength = 255
         End Sub
         
