@@ -38,6 +38,12 @@ Public Class main
     End Sub
 
     Private Sub banks_menu_build()
+        menu_add(banks_menu, "تعریف  گروه هزینه ها ", Function() My.Forms.hazineh_moeen)
+        menu_add(banks_menu, "چاپ لیست هزینه ها", Function() My.Forms.hazineh_print)
+        menu_add(banks_menu, "تعریف  گروه درآمد ها ", Function() My.Forms.income_moeen)
+        menu_add(banks_menu, "چاپ لیست درآمد ها", Function() My.Forms.income_print)
+        menu_add(banks_menu, "تعریف سال مالی", Function() My.Forms.finc_year_reg)
+        menu_add(banks_menu, "محدودیت تعداد مشتری قابل تعریف طبق سطح برنامه", Function() My.Forms.price_limit)
     End Sub
 
     Private Sub reports_menu_build()
