@@ -39,4 +39,16 @@ Public Class dialogs_tests
             If before Is Nothing Then IO.File.Delete(path) Else IO.File.WriteAllText(path, before)
         End Try
     End Sub
+
+    <Theory>
+    <InlineData("customer_register", "GroupBox1")>
+    <InlineData("vam_desk", "Panel4")>
+    <InlineData("variz_bardasht_desk", "Panel4")>
+    <InlineData("customer_karkard_rep", "Panel4")>
+    Public Sub a_layout_form_finds_its_places_and_texts_in_its_embedded_resources(ByVal form As String, ByVal container As String)
+        Dim resources As New Resources.ResourceManager("zaltatra." & form, GetType(save_dialoge).Assembly)
+        Assert.NotEqual(Point.Empty, CType(resources.GetObject(container & ".Location"), Point))
+        Assert.False(CType(resources.GetObject("$this.ClientSize"), Size).IsEmpty)
+        Assert.NotEmpty(resources.GetString("$this.Text"))
+    End Sub
 End Class
