@@ -70,6 +70,7 @@ Partial Class chart_print_setting
         Me.l_NumericUpDown2.Location = New System.Drawing.Point(60, 48)
         Me.l_NumericUpDown2.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.l_NumericUpDown2.Name = "l_NumericUpDown2"
+        Me.l_NumericUpDown2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.l_NumericUpDown2.Size = New System.Drawing.Size(80, 21)
         Me.l_NumericUpDown2.TabIndex = 1
         Me.l_NumericUpDown2.Value = New Decimal(New Integer() {100, 0, 0, 0})
@@ -88,6 +89,7 @@ Partial Class chart_print_setting
         Me.r_NumericUpDown1.Location = New System.Drawing.Point(60, 76)
         Me.r_NumericUpDown1.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.r_NumericUpDown1.Name = "r_NumericUpDown1"
+        Me.r_NumericUpDown1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.r_NumericUpDown1.Size = New System.Drawing.Size(80, 21)
         Me.r_NumericUpDown1.TabIndex = 2
         Me.r_NumericUpDown1.Value = New Decimal(New Integer() {100, 0, 0, 0})
@@ -106,6 +108,7 @@ Partial Class chart_print_setting
         Me.t_NumericUpDown3.Location = New System.Drawing.Point(60, 104)
         Me.t_NumericUpDown3.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.t_NumericUpDown3.Name = "t_NumericUpDown3"
+        Me.t_NumericUpDown3.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.t_NumericUpDown3.Size = New System.Drawing.Size(80, 21)
         Me.t_NumericUpDown3.TabIndex = 3
         Me.t_NumericUpDown3.Value = New Decimal(New Integer() {100, 0, 0, 0})
@@ -124,6 +127,7 @@ Partial Class chart_print_setting
         Me.b_NumericUpDown4.Location = New System.Drawing.Point(60, 132)
         Me.b_NumericUpDown4.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.b_NumericUpDown4.Name = "b_NumericUpDown4"
+        Me.b_NumericUpDown4.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.b_NumericUpDown4.Size = New System.Drawing.Size(80, 21)
         Me.b_NumericUpDown4.TabIndex = 4
         Me.b_NumericUpDown4.Value = New Decimal(New Integer() {100, 0, 0, 0})

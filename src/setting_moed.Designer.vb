@@ -40,6 +40,7 @@ Partial Class setting_moed
         Me.NumericUpDown1.Location = New System.Drawing.Point(20, 16)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {365, 0, 0, 0})
         Me.NumericUpDown1.Name = "NumericUpDown1"
+        Me.NumericUpDown1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDown1.Size = New System.Drawing.Size(80, 21)
         Me.NumericUpDown1.TabIndex = 0
         Me.NumericUpDown1.Value = New Decimal(New Integer() {3, 0, 0, 0})
