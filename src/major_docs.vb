@@ -6,7 +6,9 @@ Namespace public_objects
     ' public_objects.X. Dates are Persian 'yyyy/mm/dd' strings, compared as text.
     Public Module accounts
 
-#Region "database and dates"
+#Region "database"
+        ' The rows of a query on the fund's database, with the values the code adds as ? parameters (the helpers of
+        ' major take whole SQL text); a statement that gives no rows (INSERT, UPDATE) is run the same way.
         Private Function acc_query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
             Dim dt As New DataTable()
             Using cn As OdbcConnection = db_connection(My.Settings.mainConnectionString)
@@ -25,21 +27,9 @@ Namespace public_objects
         ' The first value of the first row as a number (0 when none or Null).
         Private Function acc_number(ByVal sql As String, ByVal ParamArray values() As Object) As Double
             Dim dt As DataTable = acc_query(sql, values)
-            If dt.Rows.Count = 0 OrElse IsDBNull(dt.Rows(0)(0)) Then Return 0
-            Return Val(dt.Rows(0)(0).ToString)
+            If dt.Rows.Count = 0 Then Return 0
+            Return major.dt_compute_to_double(dt.Rows(0)(0))
         End Function
-
-        Private Sub acc_execute(ByVal sql As String, ByVal ParamArray values() As Object)
-            Using cn As OdbcConnection = db_connection(My.Settings.mainConnectionString)
-                cn.Open()
-                Using cmd As New OdbcCommand(sql, cn)
-                    For Each v As Object In values
-                        cmd.Parameters.Add(New OdbcParameter("", If(v, DBNull.Value)))
-                    Next
-                    cmd.ExecuteNonQuery()
-                End Using
-            End Using
-        End Sub
 
         ' A date range, and one cash box unless all: the WHERE text with its values.
         Private Function acc_range(ByVal date_col As String, ByVal sandoq_col As String, ByVal from_d As String, ByVal to_d As String, _
@@ -62,27 +52,6 @@ Namespace public_objects
             If more <> "" Then w &= " AND (" & more & ")"
             Return acc_number("SELECT " & expr & " FROM " & from_sql & " WHERE " & w, values.ToArray())
         End Function
-
-        Private ReadOnly acc_pc As New Globalization.PersianCalendar()
-
-        Private Function acc_to_date(ByVal persian As String) As Date
-            Dim p() As String = persian.Trim().Split("/"c)
-            Return acc_pc.ToDateTime(CInt(p(0)), CInt(p(1)), CInt(p(2)), 0, 0, 0, 0)
-        End Function
-
-        Private Function acc_from_date(ByVal d As Date) As String
-            Return acc_pc.GetYear(d).ToString("0000") & "/" & acc_pc.GetMonth(d).ToString("00") & "/" & acc_pc.GetDayOfMonth(d).ToString("00")
-        End Function
-
-        ' The user, where the settings part keeps it. TODO(lead): major.current_user_read (part E).
-        Private Function acc_user() As String
-            Return New olampus_ns.ini_reader.IniReader(major.pathh("\data\setting.ini")).Read("olampus", "user_name", Environment.UserName)
-        End Function
-
-        ' Today's Persian date. TODO(lead): the working date of the program is major.current_date_read (part D).
-        Private Function acc_today() As String
-            Return acc_from_date(Date.Today)
-        End Function
 #End Region
 
 #Region "documents and receipts"
@@ -90,15 +59,15 @@ Namespace public_objects
         ' recorded (its title, date and user; a number already recorded keeps its row and takes the new title).
         Public Sub sanad_creator(ByVal num_lbl As Object, ByVal mode As String, ByVal title As String, ByVal extra As String)
             If mode = "new" Then
-                major.bound_text_set(num_lbl, (acc_number("SELECT MAX(num) FROM sanad_table") + 1).ToString)
+                major.bound_text_set(num_lbl, (major.dt_compute_to_double(major.max_num_calc("sanad_table", "", My.Settings.mainConnectionString, 0)) + 1).ToString)
             ElseIf mode = "save" Then
                 Dim num As Integer = CInt(Val(num_lbl.Text))
                 If num <= 0 Then Exit Sub
                 If acc_number("SELECT COUNT(*) FROM sanad_table WHERE num=?", num) > 0 Then
-                    acc_execute("UPDATE sanad_table SET sanad_type=? WHERE num=?", title, num)
+                    acc_query("UPDATE sanad_table SET sanad_type=? WHERE num=?", title, num)
                 Else
-                    acc_execute("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", _
-                                num, title, extra, acc_today(), acc_user(), acc_today(), Date.Now.ToString("HH:mm:ss"))
+                    acc_query("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", _
+                                num, title, extra, major.current_date_read(soft_title), major.current_user_read(soft_title), major.current_date_read(soft_title), Date.Now.ToString("HH:mm:ss"))
                 End If
             End If
         End Sub
@@ -154,15 +123,10 @@ Namespace public_objects
             Return Val(major.form_stt_reader("account_min_balance", "cu_num_" & acc.ToString, "0", "main_balance_min.mdf"))
         End Function
 
-        ' An account's balance: cash deposits, cheques received and loans paid into it, less cash withdrawals and the
-        ' fund's cheques paid to the customer.
+        ' An account's balance, as the member list (view customer_list) gives it: cash deposits, cheques received and
+        ' loans paid into it, less cash withdrawals and the fund's cheques paid to the member.
         Friend Function acc_customer_balance(ByVal acc As Double) As Double
-            Dim inn As Double = acc_number("SELECT SUM(daryaft_sum) FROM givtake WHERE account_num=?", acc) _
-                              + acc_number("SELECT SUM(mablaq) FROM new_check WHERE pardakht_code=? AND factor_type='variz'", acc) _
-                              + acc_number("SELECT SUM(varizi_vam_mablaq) FROM vam WHERE customer_account_num=?", acc)
-            Dim out As Double = acc_number("SELECT SUM(pardakht_sum) FROM givtake WHERE account_num=?", acc) _
-                              + acc_number("SELECT SUM(cheq_mablaq) FROM out_cheque_khodeman WHERE factor_code=? AND status_code=1", acc)
-            Return inn - out
+            Return acc_number("SELECT balance FROM customer_list WHERE num=?", acc)
         End Function
 
         ' True when account num has nothing left in it (it may be deleted or closed); else False with the reason in result.
@@ -188,15 +152,17 @@ Namespace public_objects
             Return major.form_stt_reader(form_name, "alm_barresi_mojoodi", "True", "forms_stt.mdf").Trim().ToLower() = "true"
         End Function
 
-        ' The cash-box ledger: the views the cash-box report (gh_sandoq_rep) reads, cash in as bedehkar.
+        ' The cash-box ledger: the views the cash-box report (gh_sandoq_rep) reads as they are, cash in as bestankar and
+        ' cash out as bedehkar (main_views.sql).
         Private ReadOnly sandoq_views() As String = {"gh_cu_variz", "gh_cu_bardasht", "gh_cu_new_check", "gh_cu_vam_variz", "gh_hazineh", _
             "gh_daramad", "gh_vam", "gh_dirkard", "gh_aqsat", "gh_karmozd", "gh_karmozd_yekja", "gh_sa_bank_bardasht_naqdi", "gh_sa_bank_variz_naqdi"}
 
-        ' What is in cash box sandoq_num now: its opening balance and everything in less everything out.
+        ' What is in cash box sandoq_num now: its opening balance (held in bedehkar, which the report swaps to the in
+        ' side) and everything in less everything out.
         Public Function mojodi_felli_save_button(ByVal sandoq_num As Double, ByVal form_name As String) As Double
-            Dim m As Double = acc_number("SELECT SUM(bestankar) - SUM(bedehkar) FROM gh_sandoq_first_mojoodi WHERE sandoq_num=?", sandoq_num)
+            Dim m As Double = acc_number("SELECT SUM(bedehkar) - SUM(bestankar) FROM gh_sandoq_first_mojoodi WHERE sandoq_num=?", sandoq_num)
             For Each v As String In sandoq_views
-                m += acc_number("SELECT SUM(bedehkar) - SUM(bestankar) FROM " & v & " WHERE sandoq_num=?", sandoq_num)
+                m += acc_number("SELECT SUM(bestankar) - SUM(bedehkar) FROM " & v & " WHERE sandoq_num=?", sandoq_num)
             Next
             Return m
         End Function
@@ -206,11 +172,10 @@ Namespace public_objects
         ' The due date of instalment serial+1: first_due moved serial intervals on. An interval of whole months (30,
         ' 60, ... days) moves by calendar months and keeps the day; any other moves by days.
         Public Function next_qest_cal(ByVal first_due As String, ByVal interval_days As Integer, ByVal serial As Integer) As String
-            Dim d As Date = acc_to_date(first_due)
             If interval_days > 0 AndAlso interval_days Mod 30 = 0 Then
-                Return acc_from_date(acc_pc.AddMonths(d, CInt(interval_days \ 30) * serial))
+                Return major.date_adder_persian(first_due, 0, CInt(interval_days \ 30) * serial, 0)
             End If
-            Return acc_from_date(d.AddDays(CDbl(interval_days) * serial))
+            Return major.date_add(first_due, interval_days * serial)
         End Function
 
         ' The daily late fee of loan vam_num (dirkard_mablaq of its loan type).
@@ -221,7 +186,7 @@ Namespace public_objects
         ' Days that loan vam_num's first unpaid instalment is overdue today (0 when not due yet or the loan is paid);
         ' last_qest says which instalment was paid last and when the next falls due ("موعد"), or how late it is ("وقت").
         Public Function aqsat_takhir_days_calc(ByVal mode As Integer, ByVal vam_num As Double, ByRef last_qest As String) As Integer
-            Return aqsat_takhir_days_at(vam_num, acc_today(), last_qest)
+            Return aqsat_takhir_days_at(vam_num, major.current_date_read(soft_title), last_qest)
         End Function
 
         Friend Function aqsat_takhir_days_at(ByVal vam_num As Double, ByVal today As String, ByRef last_qest As String) As Integer
@@ -238,7 +203,7 @@ Namespace public_objects
                 Return 0
             End If
             Dim due As String = next_qest_cal(v.Rows(0)("first_saresid").ToString, CInt(Val(v.Rows(0)("sarresid_inteval_days").ToString)), paid)
-            Dim days As Integer = CInt((acc_to_date(today) - acc_to_date(due)).TotalDays)
+            Dim days As Integer = CInt(major.date_diff(due, today))
             If days > 0 Then
                 last_qest = paid_text & " - " & days.ToString & " روز از وقت قسط " & (paid + 1).ToString & " (" & due & ") گذشته است"
                 Return days
@@ -266,13 +231,14 @@ Namespace public_objects
             Return acc_sum("SUM(mablaq_dirkard)", "aqsat", "daryaft_date", "sandoq_num", from_d, to_d, sandoq_num, all)
         End Function
 
-        ' Income and expenses as the fund's reports list them (views gh_daramad, gh_hazineh).
+        ' Income and expenses as the fund's reports list them (views gh_daramad, income in bestankar, and gh_hazineh,
+        ' expenses in bedehkar).
         Public Function calc_daramad(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
-            Return acc_sum("SUM(bedehkar) + SUM(bestankar)", "gh_daramad", "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+            Return acc_sum("SUM(bestankar)", "gh_daramad", "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
         End Function
 
         Public Function calc_hazineh(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
-            Return acc_sum("SUM(bedehkar) + SUM(bestankar)", "gh_hazineh", "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+            Return acc_sum("SUM(bedehkar)", "gh_hazineh", "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
         End Function
 
         Public Function calc_vam(ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean) As Double
@@ -347,10 +313,11 @@ Namespace public_objects
 #End Region
 
 #Region "trial balance"
-        ' The accounts of trial balance key (rep_table_list rows with filter_txt = key, in field_index order): each
-        ' names the view (table_name) whose amounts make the account, and its title (table_desc).
+        ' The accounts of trial balance key (rep_table_list rows with filter_txt = key, in field_index order): each is
+        ' query_action (SUM) of the column field_name of the view table_name, entered on the side field_type (bed or
+        ' bes), titled table_desc.
         Private Function traz_accounts(ByVal key As String) As DataTable
-            Return acc_query("SELECT table_name, field_name, table_desc FROM rep_table_list WHERE filter_txt=? ORDER BY field_index, num", key)
+            Return acc_query("SELECT table_name, query_action, field_name, field_type, table_desc FROM rep_table_list WHERE filter_txt=? ORDER BY field_index, num", key)
         End Function
 
         ' dt gets one row per account of key, amounts 0.
@@ -371,7 +338,7 @@ Namespace public_objects
             dt.AcceptChanges()
         End Sub
 
-        ' The debit and credit of each account of key over the range (one cash box, or all), and which side is left.
+        ' The amount of each account of key over the range (one cash box, or all) on its side, and which side it is.
         Public Sub traz_calc(ByVal dt As DataTable, ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, ByVal key As String)
             traz_fill(dt, from_d, to_d, sandoq_num, all, key, False)
         End Sub
@@ -385,17 +352,16 @@ Namespace public_objects
             Dim accounts As DataTable = traz_accounts(key)
             If dt.Rows.Count <> accounts.Rows.Count Then traz_init(dt, key)
             For i As Integer = 0 To accounts.Rows.Count - 1
-                Dim view As String = accounts.Rows(i)("table_name").ToString
-                Dim field As String = accounts.Rows(i)("field_name").ToString.Trim()
-                Dim more As String = IIf(field = "", "", field & ">0")
-                Dim bed, bes As Double
+                Dim a As DataRow = accounts.Rows(i)
+                Dim field As String = a("field_name").ToString
+                Dim bed As Double = 0, bes As Double = 0
                 If count Then
                     ' The list shows the count in bes ("تعداد").
-                    bed = 0
-                    bes = acc_sum("COUNT(*)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, IIf(more = "", "", more & " AND ") & "(bedehkar>0 OR bestankar>0)")
+                    bes = acc_sum("COUNT(*)", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, field & ">0")
+                ElseIf a("field_type").ToString = "bed" Then
+                    bed = acc_sum(a("query_action").ToString & "(" & field & ")", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
                 Else
-                    bed = acc_sum("SUM(bedehkar)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, more)
-                    bes = acc_sum("SUM(bestankar)", view, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, more)
+                    bes = acc_sum(a("query_action").ToString & "(" & field & ")", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
                 End If
                 dt.Rows(i)("bed") = bed
                 dt.Rows(i)("bes") = bes

@@ -94,15 +94,10 @@ Namespace public_objects
             butt_show_hide(new_b, v1, edit_b, v2, delete_b, v3, save_b, v4, cancel_b, v5, panel, v6, mode, nav, grid)
         End Sub
 
-        Private Function ui_number(ByVal v As Object) As Double
-            If v Is Nothing OrElse IsDBNull(v) Then Return 0
-            Return Val(v.ToString)
-        End Function
-
         ' A new record: the binding source opens for writing (AllowNew, which the save code reads), a row is added
         ' and gets the next number - the largest so far plus one, or first_num when that is larger.
         Public Sub newbutt(ByVal bs As BindingSource, ByVal dt As DataTable, ByVal num_ctl As Object, ByVal max_num As Object, ByVal first_num As Integer)
-            Dim nxt As Double = ui_number(max_num) + 1
+            Dim nxt As Double = dt_compute_to_double(max_num) + 1
             If nxt < first_num Then nxt = first_num
             bs.AllowNew = True
             Dim added As Object = bs.AddNew()
@@ -139,17 +134,10 @@ Namespace public_objects
             bs.ResetBindings(False)
         End Sub
 
-        ' Today's Persian date, yyyy/mm/dd. TODO(lead): the working date is major.current_date_read (part D).
-        Private Function ui_today() As String
-            Dim pc As New Globalization.PersianCalendar()
-            Dim d As Date = Date.Now
-            Return pc.GetYear(d).ToString("0000") & "/" & pc.GetMonth(d).ToString("00") & "/" & pc.GetDayOfMonth(d).ToString("00")
-        End Function
-
         ' The user, the date and the time of the record being written.
         Public Sub user_info(ByVal user_lbl As Object, ByVal date_lbl As Object, ByVal time_lbl As Object, ByVal key As String)
-            bound_text_set(user_lbl, ui_setting("user_name", Environment.UserName))
-            bound_text_set(date_lbl, ui_today())
+            bound_text_set(user_lbl, current_user_read(key))
+            bound_text_set(date_lbl, current_date_read(key))
             bound_text_set(time_lbl, Date.Now.ToString("HH:mm:ss"))
         End Sub
 
@@ -221,24 +209,10 @@ Namespace public_objects
 
         ' The current cash box into its name and code boxes; when none is chosen, picker (current_sandoq) is opened.
         Public Sub sandoq_info(ByVal name_ctl As Object, ByVal code_ctl As Object, ByVal picker As Object)
-            If Val(ui_sandoq_num()) = 0 AndAlso picker IsNot Nothing Then picker.ShowDialog()
-            bound_text_set(name_ctl, ui_sandoq_name())
-            bound_text_set(code_ctl, ui_sandoq_num())
+            If Val(sandoq_num_read(soft_title)) = 0 AndAlso picker IsNot Nothing Then picker.ShowDialog()
+            bound_text_set(name_ctl, sandoq_name_read(soft_title))
+            bound_text_set(code_ctl, sandoq_num_read(soft_title))
         End Sub
-
-        ' The current cash box, the user: where the settings part keeps them (data\setting.ini, [olampus]).
-        ' TODO(lead): point these at major.sandoq_num_read / sandoq_name_read / current_user_read of that part.
-        Private Function ui_setting(ByVal key As String, ByVal default_value As String) As String
-            Return New olampus_ns.ini_reader.IniReader(pathh("\data\setting.ini")).Read("olampus", key, default_value)
-        End Function
-
-        Private Function ui_sandoq_num() As String
-            Return ui_setting("sandoq_num", "")
-        End Function
-
-        Private Function ui_sandoq_name() As String
-            Return ui_setting("sandoq_name", "")
-        End Function
 
         ' The controls of container (all depths) bound to a column, by column name.
         Private Function ui_bound(ByVal container As Control) As Dictionary(Of String, Control)

@@ -3,19 +3,10 @@ Imports System.Data.Odbc
 ' public_objects part 2: accounting documents and fund sums, the button states, the SMS list and the edition.
 Public Class major2_tests
 
-    ' The rows a test writes, on the tables the code reads (made here only where the schema has not made them).
+    ' The rows a test writes, on the schema's tables.
     Private Shared Sub db(ByVal ParamArray sql() As String)
         Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
             cn.Open()
-            For Each s As String In New String() {
-                "CREATE TABLE IF NOT EXISTS givtake (num INTEGER, account_num INTEGER, [date] VARCHAR(10), daryaft_sum DOUBLE, pardakht_sum DOUBLE, sandoq_num INTEGER)",
-                "CREATE TABLE IF NOT EXISTS new_check (num INTEGER, factor_type VARCHAR(10), pardakht_code INTEGER, mablaq DOUBLE)",
-                "CREATE TABLE IF NOT EXISTS out_cheque_khodeman (num INTEGER, factor_code INTEGER, status_code INTEGER, cheq_mablaq DOUBLE, bank_code INTEGER, sodoor_date VARCHAR(10))",
-                "CREATE TABLE IF NOT EXISTS vam (num INTEGER, customer_account_num INTEGER, datee VARCHAR(10), vam_mablaq DOUBLE, varizi_vam_mablaq DOUBLE, karmozd_amount DOUBLE, karmozd_take_type_code INTEGER, aqsat_tedad INTEGER, first_saresid VARCHAR(10), sarresid_inteval_days INTEGER, vam_type_code INTEGER, sandoq_num INTEGER)",
-                "CREATE TABLE IF NOT EXISTS vam_type (num INTEGER, vam_name VARCHAR(50), dirkard_mablaq DOUBLE)",
-                "CREATE TABLE IF NOT EXISTS aqsat (num INTEGER, vam_number INTEGER, serial INTEGER, daryaft_date VARCHAR(10), qest_amount DOUBLE, mablaq_dirkard DOUBLE, sandoq_num INTEGER)"}
-                Using cmd As New OdbcCommand(s, cn) : cmd.ExecuteNonQuery() : End Using
-            Next
             For Each s As String In sql
                 Using cmd As New OdbcCommand(s, cn) : cmd.ExecuteNonQuery() : End Using
             Next
@@ -25,7 +16,8 @@ Public Class major2_tests
     <Fact>
     Public Sub an_account_balance_counts_deposits_withdrawals_loans_and_cheques_and_only_zero_lets_it_close()
         Try
-            db("INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990001, 990001, '1403/01/05', 500000, 0)",
+            db("INSERT INTO info (num, f_name) VALUES (990001, 'test')",
+               "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990001, 990001, '1403/01/05', 500000, 0)",
                "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990002, 990001, '1403/01/06', 0, 120000)",
                "INSERT INTO new_check (num, factor_type, pardakht_code, mablaq) VALUES (990001, 'variz', 990001, 200000)",
                "INSERT INTO out_cheque_khodeman (num, factor_code, status_code, cheq_mablaq) VALUES (990001, 990001, 1, 80000)",
@@ -37,8 +29,30 @@ Public Class major2_tests
             db("INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990003, 990001, '1403/01/07', 0, 1500000)")
             Assert.True(public_objects.calc_customer_balance(990001, why))
         Finally
-            db("DELETE FROM givtake WHERE account_num=990001", "DELETE FROM new_check WHERE pardakht_code=990001",
+            db("DELETE FROM info WHERE num=990001", "DELETE FROM givtake WHERE account_num=990001", "DELETE FROM new_check WHERE pardakht_code=990001",
                "DELETE FROM out_cheque_khodeman WHERE factor_code=990001", "DELETE FROM vam WHERE num=990001")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_deposit_and_a_withdrawal_stand_on_their_sides_in_the_trial_balance_and_the_cash_box()
+        Try
+            db("INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (990001, 'test', 1000000, '1399/07/01')",
+               "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum, sandoq_num) VALUES (990011, 990011, '1399/07/05', 500000, 0, 990001)",
+               "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum, sandoq_num) VALUES (990012, 990011, '1399/07/06', 0, 120000, 990001)")
+            Dim dt As New DataTable("traznameh_dt")
+            For Each c As String In {"num", "radif", "share_hesab", "bed", "bes", "tashkhis"}
+                dt.Columns.Add(c, If(c = "bed" OrElse c = "bes", GetType(Double), GetType(Object)))
+            Next
+            public_objects.traz_init(dt, "taraz")
+            public_objects.traz_calc(dt, "1399/07/01", "1399/07/31", 990001, False, "taraz")
+            Dim row = Function(title As String) dt.Select("share_hesab='" & title & "'")(0)
+            Assert.Equal({1000000.0, 0.0, "بد"}, {row("موجودی اول دوره صندوق")("bed"), row("موجودی اول دوره صندوق")("bes"), row("موجودی اول دوره صندوق")("tashkhis")})
+            Assert.Equal({0.0, 500000.0, "بس"}, {row("واریز نقدی مشتریان")("bed"), row("واریز نقدی مشتریان")("bes"), row("واریز نقدی مشتریان")("tashkhis")})
+            Assert.Equal({120000.0, 0.0, "بد"}, {row("برداشت نقدی مشتریان")("bed"), row("برداشت نقدی مشتریان")("bes"), row("برداشت نقدی مشتریان")("tashkhis")})
+            Assert.Equal(1380000.0, public_objects.mojodi_felli_save_button(990001, "variz_bardasht"))
+        Finally
+            db("DELETE FROM sandoq WHERE num=990001", "DELETE FROM givtake WHERE account_num=990011")
         End Try
     End Sub
 
