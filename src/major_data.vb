@@ -13,10 +13,14 @@ Namespace public_objects
             Return sql
         End Function
 
-        Private Function fill_table(ByVal sql As String, ByVal conn As String) As DataTable
+        ' The rows of sql, with values for its ? parameters in order (a statement that gives no rows is run the same way).
+        Friend Function fill_table(ByVal sql As String, ByVal conn As String, ByVal ParamArray values() As Object) As DataTable
             Dim dt As New DataTable
             Using cn As OdbcConnection = db_connection(conn)
                 Using da As New OdbcDataAdapter(sql, cn)
+                    For Each v As Object In values
+                        da.SelectCommand.Parameters.Add(New OdbcParameter("", If(v, DBNull.Value)))
+                    Next
                     da.Fill(dt)
                 End Using
             End Using

@@ -7,26 +7,10 @@ Namespace public_objects
     Public Module accounts
 
 #Region "database"
-        ' The rows of a query on the fund's database, with the values the code adds as ? parameters (the helpers of
-        ' major take whole SQL text); a statement that gives no rows (INSERT, UPDATE) is run the same way.
-        Private Function acc_query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-            Dim dt As New DataTable()
-            Using cn As OdbcConnection = db_connection(My.Settings.mainConnectionString)
-                Using cmd As New OdbcCommand(sql, cn)
-                    For Each v As Object In values
-                        cmd.Parameters.Add(New OdbcParameter("", If(v, DBNull.Value)))
-                    Next
-                    Using da As New OdbcDataAdapter(cmd)
-                        da.Fill(dt)
-                    End Using
-                End Using
-            End Using
-            Return dt
-        End Function
-
-        ' The first value of the first row as a number (0 when none or Null).
+        ' The first value of the first row of a query on the fund's database, with the values the code adds as ?
+        ' parameters, as a number (0 when none or Null).
         Private Function acc_number(ByVal sql As String, ByVal ParamArray values() As Object) As Double
-            Dim dt As DataTable = acc_query(sql, values)
+            Dim dt As DataTable = major.fill_table(sql, My.Settings.mainConnectionString, values)
             If dt.Rows.Count = 0 Then Return 0
             Return major.dt_compute_to_double(dt.Rows(0)(0))
         End Function
@@ -64,9 +48,9 @@ Namespace public_objects
                 Dim num As Integer = CInt(Val(num_lbl.Text))
                 If num <= 0 Then Exit Sub
                 If acc_number("SELECT COUNT(*) FROM sanad_table WHERE num=?", num) > 0 Then
-                    acc_query("UPDATE sanad_table SET sanad_type=? WHERE num=?", title, num)
+                    major.fill_table("UPDATE sanad_table SET sanad_type=? WHERE num=?", My.Settings.mainConnectionString, title, num)
                 Else
-                    acc_query("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", _
+                    major.fill_table("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", My.Settings.mainConnectionString, _
                                 num, title, extra, major.current_date_read(soft_title), major.current_user_read(soft_title), major.current_date_read(soft_title), Date.Now.ToString("HH:mm:ss"))
                 End If
             End If
@@ -190,7 +174,7 @@ Namespace public_objects
         End Function
 
         Friend Function aqsat_takhir_days_at(ByVal vam_num As Double, ByVal today As String, ByRef last_qest As String) As Integer
-            Dim v As DataTable = acc_query("SELECT first_saresid, sarresid_inteval_days, aqsat_tedad FROM vam WHERE num=?", vam_num)
+            Dim v As DataTable = major.fill_table("SELECT first_saresid, sarresid_inteval_days, aqsat_tedad FROM vam WHERE num=?", My.Settings.mainConnectionString, vam_num)
             If v.Rows.Count = 0 Then
                 last_qest = ""
                 Return 0
@@ -317,7 +301,7 @@ Namespace public_objects
         ' query_action (SUM) of the column field_name of the view table_name, entered on the side field_type (bed or
         ' bes), titled table_desc.
         Private Function traz_accounts(ByVal key As String) As DataTable
-            Return acc_query("SELECT table_name, query_action, field_name, field_type, table_desc FROM rep_table_list WHERE filter_txt=? ORDER BY field_index, num", key)
+            Return major.fill_table("SELECT table_name, query_action, field_name, field_type, table_desc FROM rep_table_list WHERE filter_txt=? ORDER BY field_index, num", My.Settings.mainConnectionString, key)
         End Function
 
         ' dt gets one row per account of key, amounts 0.
@@ -433,21 +417,7 @@ Public Class document_paper
 
     Private Sub print_click(ByVal sender As Object, ByVal e As EventArgs)
         Dim text_lines As List(Of String) = paper_lines()
-        Using doc As New Drawing.Printing.PrintDocument()
-            doc.DocumentName = paper_title
-            AddHandler doc.PrintPage, Sub(s, pe)
-                                          Dim f As New Font("Tahoma", 10)
-                                          Dim fmt As New StringFormat(StringFormatFlags.DirectionRightToLeft)
-                                          Dim y As Single = pe.MarginBounds.Top
-                                          For Each l As String In text_lines
-                                              pe.Graphics.DrawString(l, f, Brushes.Black, New RectangleF(pe.MarginBounds.Left, y, pe.MarginBounds.Width, f.Height * 2), fmt)
-                                              y += f.Height * 1.6F
-                                          Next
-                                          pe.HasMorePages = False
-                                      End Sub
-            Using dlg As New PrintDialog With {.Document = doc, .UseEXDialog = True}
-                If dlg.ShowDialog(Me) = DialogResult.OK Then doc.Print()
-            End Using
-        End Using
+        text_lines.RemoveAt(0)
+        public_objects.major.print_lines(paper_title, text_lines)
     End Sub
 End Class

@@ -213,34 +213,37 @@ Namespace public_objects
             print_window("نامه", lines, box)
         End Sub
 
+        ' Prints lines under a title, page by page.
+        Friend Sub print_lines(ByVal title As String, ByVal lines As List(Of String))
+            Dim doc As New PrintDocument With {.DocumentName = title}
+            Dim at As Integer = 0
+            AddHandler doc.PrintPage, Sub(s, e)
+                                          Dim fnt As New Font("Tahoma", 10)
+                                          Dim fmt As New StringFormat(StringFormatFlags.DirectionRightToLeft)
+                                          Dim y As Single = e.MarginBounds.Top
+                                          If at = 0 Then
+                                              e.Graphics.DrawString(title, New Font("Tahoma", 14, FontStyle.Bold), Brushes.Black, e.MarginBounds.Right, y, fmt)
+                                              y += 40
+                                          End If
+                                          While at < lines.Count AndAlso y + fnt.Height < e.MarginBounds.Bottom
+                                              e.Graphics.DrawString(lines(at), fnt, Brushes.Black, e.MarginBounds.Right, y, fmt)
+                                              y += fnt.Height + 4
+                                              at += 1
+                                          End While
+                                          e.HasMorePages = at < lines.Count
+                                      End Sub
+            Try
+                doc.Print()
+            Catch ex As Exception
+                MsgBox("چاپ انجام نشد: " & ex.Message, MsgBoxStyle.Information, "")
+            End Try
+        End Sub
+
         ' Shows view under a title with a print button that prints lines, page by page.
         Private Sub print_window(ByVal title As String, ByVal lines As List(Of String), ByVal view As Control)
             Dim f As New Form With {.Text = title, .RightToLeft = RightToLeft.Yes, .Width = 800, .Height = 600, .StartPosition = FormStartPosition.CenterScreen}
             Dim print_button As New Button With {.Text = "چاپ", .Dock = DockStyle.Bottom}
-            AddHandler print_button.Click, Sub()
-                                               Dim doc As New PrintDocument With {.DocumentName = title}
-                                               Dim at As Integer = 0
-                                               AddHandler doc.PrintPage, Sub(s, e)
-                                                                             Dim fnt As New Font("Tahoma", 10)
-                                                                             Dim fmt As New StringFormat(StringFormatFlags.DirectionRightToLeft)
-                                                                             Dim y As Single = e.MarginBounds.Top
-                                                                             If at = 0 Then
-                                                                                 e.Graphics.DrawString(title, New Font("Tahoma", 14, FontStyle.Bold), Brushes.Black, e.MarginBounds.Right, y, fmt)
-                                                                                 y += 40
-                                                                             End If
-                                                                             While at < lines.Count AndAlso y + fnt.Height < e.MarginBounds.Bottom
-                                                                                 e.Graphics.DrawString(lines(at), fnt, Brushes.Black, e.MarginBounds.Right, y, fmt)
-                                                                                 y += fnt.Height + 4
-                                                                                 at += 1
-                                                                             End While
-                                                                             e.HasMorePages = at < lines.Count
-                                                                         End Sub
-                                               Try
-                                                   doc.Print()
-                                               Catch ex As Exception
-                                                   MsgBox("چاپ انجام نشد: " & ex.Message, MsgBoxStyle.Information, "")
-                                               End Try
-                                           End Sub
+            AddHandler print_button.Click, Sub() print_lines(title, lines)
             f.Controls.Add(view)
             f.Controls.Add(print_button)
             f.ShowDialog()
