@@ -41,12 +41,7 @@ Namespace C1.Win.C1Input
     <TypeConverter(GetType(ExpandableObjectConverter))> _
     Public Class FormatInfo
         Public Property CustomFormat As String = ""
-        Public Property FormatType As FormatTypeEnum = FormatTypeEnum.DefaultFormat
         Public Property Inherit As FormatInfoInheritFlags = FormatInfoInheritFlags.All
-        Public Property NullText As String = ""
-        Public Property EmptyAsNull As Boolean
-        Public Property TrimStart As Boolean
-        Public Property TrimEnd As Boolean
 
         Private ReadOnly owner As C1TextBox
 
@@ -54,15 +49,12 @@ Namespace C1.Win.C1Input
             Me.owner = owner
         End Sub
 
-        ' The text for a value: NullText for Nothing/DBNull, else the value formatted by the custom format (or as is).
-        Public Function Format(ByVal value As Object) As String
-            Dim null_text As String = NullText
-            If (Inherit And FormatInfoInheritFlags.NullText) <> 0 AndAlso owner IsNot Nothing Then null_text = owner.NullText
-            If value Is Nothing OrElse IsDBNull(value) Then Return null_text
-            Dim fmt As String = CustomFormat
-            If (Inherit And FormatInfoInheritFlags.CustomFormat) <> 0 AndAlso owner IsNot Nothing AndAlso owner.CustomFormat <> "" Then fmt = owner.CustomFormat
-            If fmt <> "" AndAlso TypeOf value Is IFormattable Then
-                Return DirectCast(value, IFormattable).ToString(fmt, CultureInfo.CurrentCulture)
+        ' The text for a value: the control's NullText for a null value, else the value formatted by CustomFormat (or as
+        ' is).
+        Friend Function Format(ByVal value As Object) As String
+            If value Is Nothing OrElse IsDBNull(value) Then Return owner.NullText
+            If CustomFormat <> "" AndAlso TypeOf value Is IFormattable Then
+                Return DirectCast(value, IFormattable).ToString(CustomFormat, CultureInfo.CurrentCulture)
             End If
             Return value.ToString()
         End Function
@@ -103,7 +95,6 @@ Namespace C1.Win.C1Input
         End Property
 
         Public Property FormatType As FormatTypeEnum = FormatTypeEnum.DefaultFormat
-        Public Property CustomFormat As String = ""
         Public Property DisableOnNoData As Boolean = True
         Public Property DisabledForeColor As Color = SystemColors.GrayText
         Public Property ValueChangedBehavior As ValueChangedBehaviorEnum = ValueChangedBehaviorEnum.Default

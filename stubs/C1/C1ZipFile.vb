@@ -72,11 +72,9 @@ Namespace C1.C1Zip
 
     Public Class C1ZipEntry
         Public ReadOnly Property FileName As String
-        Public ReadOnly Property SizeUncompressed As Long
 
         Friend Sub New(ByVal e As Ionic.Zip.ZipEntry)
             FileName = e.FileName
-            SizeUncompressed = e.UncompressedSize
         End Sub
     End Class
 
@@ -114,7 +112,7 @@ Namespace C1.C1Zip
             Return IndexOf(name) >= 0
         End Function
 
-        Public Function IndexOf(ByVal name As String) As Integer
+        Private Function IndexOf(ByVal name As String) As Integer
             Dim l As List(Of C1ZipEntry) = List()
             Dim n As String = name.Replace("\"c, "/"c)
             For i As Integer = 0 To l.Count - 1

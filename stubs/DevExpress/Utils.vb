@@ -27,7 +27,6 @@ Namespace DevExpress.Utils
     Public Class AppearanceOptions
         Public Property UseFont As Boolean
         Public Property UseForeColor As Boolean
-        Public Property UseBackColor As Boolean
     End Class
 
     Public Class AppearanceObject

@@ -75,7 +75,6 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class SpinEventArgs
         Inherits EventArgs
         Public ReadOnly Property IsSpinUp As Boolean
-        Public Property Handled As Boolean
 
         Public Sub New(ByVal isSpinUp As Boolean)
             Me.IsSpinUp = isSpinUp

@@ -93,17 +93,11 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class StyleUsing
         Public Property UseFont As Boolean = True
-        Public Property UseBackColor As Boolean = True
-        Public Property UseForeColor As Boolean = True
         Public Property UseTextAlignment As Boolean = True
-        Public Property UseBorders As Boolean = True
-        Public Property UsePadding As Boolean = True
     End Class
 
     Public Class XRControlScripts
-        Public Property OnBeforePrint As String = ""
         Public Property OnPreviewMouseDown As String = ""
-        Public Property OnPreviewClick As String = ""
     End Class
 
     ' A control of a report band: a name, a text (possibly bound), a place and a look.
@@ -119,8 +113,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property Font As Font
         Public Property ForeColor As Color = Color.Black
         Public Property BackColor As Color = Color.Transparent
-        Public Property BorderColor As Color = Color.Black
-        Public Property Borders As BorderSide = BorderSide.None
         Public Property CanGrow As Boolean = True
         Public Property Padding As PaddingInfo
         Public Property TextAlignment As TextAlignment = TextAlignment.TopLeft
@@ -128,16 +120,6 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property ParentStyleUsing As New StyleUsing
         Public ReadOnly Property StylePriority As New StyleUsing
         Public ReadOnly Property Scripts As New XRControlScripts
-        Public Property Tag As Object
-
-        Public Property LocationF As PointF
-            Get
-                Return _location
-            End Get
-            Set(ByVal v As PointF)
-                _location = v
-            End Set
-        End Property
 
         Public Property LocationFloat As DevExpress.Utils.PointFloat
             Get
@@ -175,15 +157,6 @@ Namespace DevExpress.XtraReports.UI
             End Set
         End Property
 
-        Public Property Width As Integer
-            Get
-                Return Size.Width
-            End Get
-            Set(ByVal v As Integer)
-                _size.Width = v
-            End Set
-        End Property
-
         Public Property Height As Integer
             Get
                 Return Size.Height
@@ -197,15 +170,12 @@ Namespace DevExpress.XtraReports.UI
     Public Class XRLabel
         Inherits XRControl
         Public Property Angle As Single
-        Public Property Multiline As Boolean
-        Public Property WordWrap As Boolean = True
         Public Property Summary As New XRSummary
     End Class
 
     Public Class XRPictureBox
         Inherits XRControl
         Public Property Image As Image
-        Public Property ImageUrl As String = ""
         Public Property Sizing As ImageSizeMode = ImageSizeMode.Normal
     End Class
 
@@ -215,12 +185,6 @@ Namespace DevExpress.XtraReports.UI
         Public Overloads Sub AddRange(ByVal controls As XRControl())
             MyBase.AddRange(controls)
         End Sub
-
-        Default Public Overloads ReadOnly Property Item(ByVal name As String) As XRControl
-            Get
-                Return Find(Function(c) c.Name = name)
-            End Get
-        End Property
     End Class
 
     Public Class XRControlStyle
@@ -232,8 +196,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property BorderWidth As Single = 1
         Public Property Font As Font
         Public Property ForeColor As Color = Color.Black
-        Public Property Padding As PaddingInfo
-        Public Property TextAlignment As TextAlignment = TextAlignment.TopLeft
     End Class
 
     Public Class XRControlStyleSheet
@@ -315,7 +277,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property PageHeight As Integer = 1100
         Public Property PageWidth As Integer = 850
         Public Property PaperKind As Printing.PaperKind = Printing.PaperKind.Letter
-        Public Property Landscape As Boolean
         Public Property ScriptLanguage As ScriptLanguage = ScriptLanguage.CSharp
         Public Property ScriptsSource As String = ""
         Public Property Version As String = ""
@@ -435,10 +396,6 @@ Namespace DevExpress.XtraReports.UI
             Present("پیش نمایش")
         End Sub
 
-        Public Sub ShowPreview()
-            Present("پیش نمایش")
-        End Sub
-
         Public Sub Print()
             Present("چاپ")
         End Sub
@@ -448,10 +405,6 @@ Namespace DevExpress.XtraReports.UI
         End Function
 
         Public Sub ShowDesigner(ByVal lookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel, ByVal hiddenPanels As DevExpress.XtraReports.UserDesigner.DesignDockPanelType)
-            Present("طراحی")
-        End Sub
-
-        Public Sub ShowDesigner()
             Present("طراحی")
         End Sub
     End Class

@@ -1,6 +1,6 @@
 ' Not a stand-in of its own: the one plain window that the two report renderers' stand-ins (stubs/DevExpress XtraReport,
 ' stubs/Stimulsoft StiReport) show for Show/Preview/Print/Design: the report's title, the texts set on its components
-' (a grid of name and text) and the rows of its data (a grid), with a button that prints the same on a printer.
+' (a grid of name and text) and the rows of its data (a grid; a table chosen in a combo box when there are several), with a button that prints the same on a printer.
 Imports System.Drawing.Printing
 
 Namespace stubs_render
@@ -13,18 +13,28 @@ Namespace stubs_render
         Private ReadOnly title_label As New Label
         Private ReadOnly print_button As New Button
         Private ReadOnly close_button As New Button
+        Friend ReadOnly TableCombo As New ComboBox
         Private ReadOnly texts As DataTable
-        Private ReadOnly rows As DataTable
+        Private rows As DataTable
+        Private ReadOnly tables As New List(Of DataTable)
 
-        ' title: the report's name; texts: (component name, text) pairs; rows: the report's data (or Nothing).
-        Friend Sub New(ByVal title As String, ByVal texts As IEnumerable(Of KeyValuePair(Of String, String)), ByVal rows As DataTable)
+        ' title: the report's name; texts: (component name, text) pairs; data: the report's rows, a DataTable, a DataSet or a list of
+        ' DataTables (the tables that hold rows, chosen in a combo box), or Nothing.
+        Friend Sub New(ByVal title As String, ByVal texts As IEnumerable(Of KeyValuePair(Of String, String)), ByVal data As Object)
             Me.texts = New DataTable("texts")
             Me.texts.Columns.Add("name", GetType(String))
             Me.texts.Columns.Add("text", GetType(String))
             For Each t As KeyValuePair(Of String, String) In texts
                 Me.texts.Rows.Add(t.Key, t.Value)
             Next
-            Me.rows = rows
+            If TypeOf data Is DataTable Then tables.Add(DirectCast(data, DataTable))
+            If TypeOf data Is DataSet Then data = DirectCast(data, DataSet).Tables
+            If TypeOf data Is System.Collections.IEnumerable AndAlso Not TypeOf data Is DataTable Then
+                For Each t As DataTable In DirectCast(data, System.Collections.IEnumerable)
+                    If t.Rows.Count > 0 Then tables.Add(t)
+                Next
+            End If
+            If tables.Count > 0 Then rows = tables(0)
 
             Text = title
             RightToLeft = RightToLeft.Yes
@@ -49,12 +59,24 @@ Namespace stubs_render
             RowsGrid.Name = "RowsGrid"
             TextsGrid.DataSource = Me.texts
             If rows IsNot Nothing Then RowsGrid.DataSource = rows
+            TableCombo.DropDownStyle = ComboBoxStyle.DropDownList
+            TableCombo.Dock = DockStyle.Top
+            For Each t As DataTable In tables
+                TableCombo.Items.Add(t.TableName)
+            Next
+            If tables.Count > 0 Then TableCombo.SelectedIndex = 0
+            AddHandler TableCombo.SelectedIndexChanged, _
+                Sub(s As Object, e As EventArgs)
+                    rows = tables(TableCombo.SelectedIndex)
+                    RowsGrid.DataSource = rows
+                End Sub
 
             Dim split As New SplitContainer
             split.Dock = DockStyle.Fill
             split.Orientation = Orientation.Horizontal
             split.Panel1.Controls.Add(TextsGrid)
             split.Panel2.Controls.Add(RowsGrid)
+            If tables.Count > 1 Then split.Panel2.Controls.Add(TableCombo)
             split.Panel2Collapsed = rows Is Nothing
 
             Dim buttons As New FlowLayoutPanel
@@ -123,8 +145,8 @@ Namespace stubs_render
         End Sub
 
         ' Shows the window modally (callers' Show/Print/Preview/Design all come here).
-        Friend Shared Function Present(ByVal title As String, ByVal texts As IEnumerable(Of KeyValuePair(Of String, String)), ByVal rows As DataTable) As DialogResult
-            Using w As New report_window(title, texts, rows)
+        Friend Shared Function Present(ByVal title As String, ByVal texts As IEnumerable(Of KeyValuePair(Of String, String)), ByVal data As Object) As DialogResult
+            Using w As New report_window(title, texts, data)
                 Return w.ShowDialog()
             End Using
         End Function
