@@ -38,6 +38,11 @@ Public Class main
     End Sub
 
     Private Sub banks_menu_build()
+        menu_add(banks_menu, "تعریف بانک", Function() My.Forms.bank_infoo)
+        menu_add(banks_menu, "واریز نقدی به بانک", Function() My.Forms.bank_variz_naqdi)
+        menu_add(banks_menu, "برداشت نقدی از بانک", Function() My.Forms.bank_bardasht_naqdi)
+        menu_add(banks_menu, "تعریف صندوق", Function() My.Forms.sandoq_info)
+        menu_add(banks_menu, "تعیین صندوق پیش فرض", Function() My.Forms.current_sandoq)
         menu_add(banks_menu, "تعریف  گروه هزینه ها ", Function() My.Forms.hazineh_moeen)
         menu_add(banks_menu, "چاپ لیست هزینه ها", Function() My.Forms.hazineh_print)
         menu_add(banks_menu, "تعریف  گروه درآمد ها ", Function() My.Forms.income_moeen)

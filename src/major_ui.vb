@@ -84,6 +84,21 @@ Namespace public_objects
             ui_enable(panel, v6, writing)
             ui_enable(nav, True, Not writing)
             ui_enable(grid, True, Not writing)
+            Dim f As Form = If(TypeOf panel Is Control, DirectCast(panel, Control).FindForm(), Nothing)
+            ui_push_mode(If(f IsNot Nothing, f, panel), writing)
+        End Sub
+
+        ' Mono's EndEdit does not take into the record what a field shows (.NET's does): while a record is being
+        ' written, each change of a bound field of the form goes into it at once.
+        Private Sub ui_push_mode(ByVal c As Object, ByVal writing As Boolean)
+            Dim ctl As Control = TryCast(c, Control)
+            If ctl Is Nothing Then Exit Sub
+            For Each b As Binding In ctl.DataBindings
+                b.DataSourceUpdateMode = IIf(writing, DataSourceUpdateMode.OnPropertyChanged, DataSourceUpdateMode.OnValidation)
+            Next
+            For Each child As Control In ctl.Controls
+                ui_push_mode(child, writing)
+            Next
         End Sub
 
         ' The same for the cheque-module forms, where one button may stand for two (new/edit, save/cancel).

@@ -9,6 +9,152 @@ Public Class banks_tests
         Return m.ActiveMdiChild
     End Function
 
+    ' Answers every modal dialog the job opens: message boxes with yes (their texts collected), save notices closed.
+    Private Function answering_yes(ByVal job As Action) As List(Of String)
+        Dim said As New List(Of String)
+        ui.answering(Of Form)(Sub(f)
+                                  ' Mono's message box draws its text itself; it keeps it in msgbox_text.
+                                  Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                  said.Add(If(text IsNot Nothing, CStr(text.GetValue(f)), f.Text))
+                                  f.DialogResult = DialogResult.Yes
+                              End Sub, job)
+        Return said
+    End Function
+
+    Private Function db_count(ByVal sql As String) As Integer
+        Using cn As Odbc.OdbcConnection = db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
+            cn.Open()
+            Return CInt(New Odbc.OdbcCommand(sql, cn).ExecuteScalar())
+        End Using
+    End Function
+
+    ' Defines a bank on the bank screen (F2 new, F5 save) and gives back its code.
+    Private Function define_bank(ByVal m As main, ByVal name As String, ByVal opening As Double) As Integer
+        Dim banks As bank_infoo = open_screen(m, "تعریف بانک")
+        banks.m_1_7_3.PerformClick()
+        banks.bank_name_tb.Text = name
+        banks.acc_num_tb.Text = "4455"
+        banks.first_mojoodi_tb.Value = opening
+        answering_yes(Sub() banks.save_button.PerformClick())
+        Return CInt(banks.NumTextBox.Text)
+    End Function
+
+    ' Defines a cash box on the cash-box screen.
+    Private Sub define_cash_box(ByVal m As main, ByVal name As String, ByVal opening As Double)
+        Dim boxes As sandoq_info = open_screen(m, "تعریف صندوق")
+        boxes.new_button.PerformClick()
+        boxes.sandoq_name_tb.Text = name
+        boxes.first_cash_tb.Value = opening
+        boxes.first_date_tb.Text = "1399/01/01"
+        answering_yes(Sub() boxes.save_button.PerformClick())
+        boxes.Close()
+    End Sub
+
+    ' A new deposit (F2) of amount from the default cash box to the bank picked with F8; saved with F5 when save.
+    Private Function deposit(ByVal m As main, ByVal amount As Double, ByVal save As Boolean) As bank_variz_naqdi
+        Dim d As bank_variz_naqdi = open_screen(m, "واریز نقدی به بانک")
+        d.m_2_4_3.PerformClick()
+        ui.answering(Of bank_select)(Sub(b) b.DialogResult = DialogResult.OK, Sub() d.Button3.PerformClick())
+        d.take_date_tb.Text = "1399/02/01"
+        d.fish_numTextEdit3.Text = "778"
+        d.VarizTextBox.Value = amount
+        If save Then answering_yes(Sub() d.save_button.PerformClick())
+        Return d
+    End Function
+
+    <Fact>
+    Public Sub a_bank_is_defined_and_refused_deletion_while_it_has_documents()
+        ui.fresh_db("main")
+        Dim m As main = zaltatra.My.MyProject.Forms.main
+        m.Show()
+        Try
+            define_bank(m, "ملی", 500000)
+            Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_info WHERE bank_name='ملی' AND hesab_num='4455' AND first_mojoodi=500000"))
+            define_cash_box(m, "صندوق مرکزی", 0)
+            major.sandoq_num_write(1, soft_title)
+            major.sandoq_name_write("صندوق مرکزی", soft_title)
+
+            Dim w As bank_bardasht_naqdi = open_screen(m, "برداشت نقدی از بانک")
+            w.m_2_5_3.PerformClick()
+            ui.answering(Of bank_select)(Sub(b) b.DialogResult = DialogResult.OK, Sub() w.Button3.PerformClick())
+            w.take_date_tb.Text = "1399/02/01"
+            w.fishTextEdit3.Text = "990"
+            w.VarizTextBox.Value = 20000.0
+            answering_yes(Sub() w.save_button.PerformClick())
+            Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_bardasht_naqdi WHERE bank_name='ملی' AND bardasht_mblaq=20000 AND sandoq_code=1"))
+
+            Dim banks As bank_infoo = open_screen(m, "تعریف بانک")
+            Dim said As List(Of String) = answering_yes(Sub()
+                                                            banks.m_1_7_1.PerformClick()
+                                                            banks.save_button.PerformClick()
+                                                        End Sub)
+            Assert.Contains(said, Function(t) t.Contains("تعداد برداشت نقدی: 1"))
+            Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_info"))
+        Finally
+            major.sandoq_num_write("", soft_title)
+            major.sandoq_name_write("", soft_title)
+            m.Close()
+            ui.fresh_db("main")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_deposit_moves_the_amount_from_the_cash_box_to_the_bank()
+        ui.fresh_db("main")
+        Dim m As main = zaltatra.My.MyProject.Forms.main
+        m.Show()
+        Try
+            define_cash_box(m, "صندوق مرکزی", 1000000)
+            major.sandoq_num_write(1, soft_title)
+            major.sandoq_name_write("صندوق مرکزی", soft_title)
+            Dim code As Integer = define_bank(m, "ملت", 0)
+            deposit(m, 300000, True)
+            Assert.Equal(700000.0, mojodi_felli_save_button(1, "bank_variz_naqdi"))
+
+            Dim rep As New gh_bank_rep With {.MdiParent = m}
+            rep.Show()
+            rep.RadioButton2.Checked = True
+            rep.bank_code_tb.Text = code.ToString
+            rep.from_date.Text = "1399/01/01"
+            rep.to_date.Text = "1399/12/29"
+            rep.Button1.PerformClick()
+            Assert.Equal(300000.0, rep.bes_sum.Value)
+            rep.Close()
+        Finally
+            major.sandoq_num_write("", soft_title)
+            major.sandoq_name_write("", soft_title)
+            m.Close()
+            ui.fresh_db("main")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_cash_box_defined_is_selectable_as_default_and_the_next_deposit_uses_it()
+        ui.fresh_db("main")
+        Dim m As main = zaltatra.My.MyProject.Forms.main
+        m.Show()
+        Try
+            define_cash_box(m, "صندوق مرکزی", 0)
+            define_cash_box(m, "صندوق شعبه", 0)
+            Dim chooser As current_sandoq = open_screen(m, "تعیین صندوق پیش فرض")
+            Assert.Equal(2, chooser.ComboBox1.Items.Count)
+            chooser.ComboBox1.SelectedIndex = 1
+            chooser.Button1.PerformClick()
+            Assert.Equal("صندوق شعبه", m.selected_sandoq.Text)
+
+            define_bank(m, "ملت", 0)
+            Dim d As bank_variz_naqdi = deposit(m, 100, False)
+            Assert.Equal("صندوق شعبه", d.sandoq_name.Text)
+            Assert.Equal("2", d.sandoq_code.Text)
+            d.cancel_button.PerformClick()
+        Finally
+            major.sandoq_num_write("", soft_title)
+            major.sandoq_name_write("", soft_title)
+            m.Close()
+            ui.fresh_db("main")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub an_expense_group_added_lists_in_the_expense_list_filter()
         ui.fresh_db("main")
