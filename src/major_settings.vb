@@ -181,6 +181,9 @@ Namespace public_objects
         Public Sub grid_print_data_to_xml(ByVal ds As Object, ByVal table_name As String)
             Dim t As DataTable
             If TypeOf ds Is DataSet Then t = DirectCast(ds, DataSet).Tables(table_name) Else t = DirectCast(ds, DataTable)
+            ' A typed table writes its DataSet's namespace, which Mono's DataTable.ReadXml then refuses: the copy has none.
+            t = t.Copy()
+            t.Namespace = ""
             Dim folder As String = pathh("\data\print")
             IO.Directory.CreateDirectory(folder)
             t.WriteXml(IO.Path.Combine(folder, table_name & ".xml"), XmlWriteMode.WriteSchema)

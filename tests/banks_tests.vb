@@ -84,6 +84,9 @@ Public Class banks_tests
             Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_bardasht_naqdi WHERE bank_name='ملی' AND bardasht_mblaq=20000 AND sandoq_code=1"))
 
             Dim banks As bank_infoo = open_screen(m, "تعریف بانک")
+            Dim printed As Integer = -1
+            ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.print_rows().Count, Sub() banks.print_button.PerformClick())
+            Assert.Equal(1, printed)
             Dim said As List(Of String) = answering_yes(Sub()
                                                             banks.m_1_7_1.PerformClick()
                                                             banks.save_button.PerformClick()
