@@ -38,7 +38,7 @@ Public Class current_sandoq
                     sandoq_info.ShowDialog()
                 End If
                 ' The dialog closes after the offer, whether or not boxes were defined.
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Else
                 ' Binding selects the first row on its own; clearing it makes the user pick a box
                 ' explicitly.

@@ -137,6 +137,15 @@ Public Class banks_tests
         Dim m As main = zaltatra.My.MyProject.Forms.main
         m.Show()
         Try
+            ' With no cash box the chooser offers the cash-box definition and closes.
+            Dim offered As New List(Of Type)
+            ui.answering(Of Form)(Sub(f)
+                                      offered.Add(f.GetType())
+                                      f.DialogResult = DialogResult.OK
+                                  End Sub, Sub() open_screen(m, "تعیین صندوق پیش فرض"))
+            Assert.Contains(GetType(sandoq_info), offered)
+            Assert.Empty(m.MdiChildren)
+
             define_cash_box(m, "صندوق مرکزی", 0)
             define_cash_box(m, "صندوق شعبه", 0)
             Dim chooser As current_sandoq = open_screen(m, "تعیین صندوق پیش فرض")
