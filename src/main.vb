@@ -47,6 +47,8 @@ Public Class main
     End Sub
 
     Private Sub tools_menu_build()
+        menu_add(tools_menu, "مبدل اطلاعات به نرم افزار صندوق قرض الحسنه", Function() My.Forms.importer)
+        menu_add(tools_menu, "مبدل اطلاعات نسخه 4 یا 5 به نسخه 2012", Function() My.Forms.db_importer_4_5)
     End Sub
 
     ' The desk screens list themselves in the windows menu.

@@ -1,0 +1,147 @@
+Imports System.Linq
+Imports System.Data.Odbc
+
+' The data import tools, each opened from main's tools menu: old-version files made here with sqlite3 (an old
+' version's tables and column names), imported, and the rows read back under the current column names. Every test
+' begins and ends on data\base\main.mdf and info_PR.mdf made afresh from ../src/data/base/*.sql.
+Public Class import_tests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = public_objects.program_folder()
+    Private ReadOnly old_folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "zaltatra_import_" & Guid.NewGuid().ToString("N"))
+
+    ' An old fund file (versions 4 and 5): two members, a cash box, a loan request, an instalment, a deposit and a
+    ' loan with its guarantor, under the old names (givtake variz/bardasht, vam girandeh_account_num/name/date/...).
+    Private Const old_fund As String =
+        "CREATE TABLE info (num INTEGER PRIMARY KEY, f_name VARCHAR(255), l_name VARCHAR(255), open_date VARCHAR(10), mobile VARCHAR(255), group_code INTEGER, group_name VARCHAR(255));" &
+        "INSERT INTO info VALUES (101, 'علی', 'رضایی', '1388/01/10', '0912', 1, 'عمومی'), (102, 'مریم', 'احمدی', '1388/02/11', '0913', 1, 'عمومی');" &
+        "CREATE TABLE sandoq (num INTEGER PRIMARY KEY, sandoq_name VARCHAR(255), first_cash DOUBLE, first_mojoodi_date VARCHAR(10), user_name VARCHAR(255), system_date VARCHAR(10));" &
+        "INSERT INTO sandoq VALUES (1001, 'صندوق مرکزی', 500, '1388/01/01', 'admin', '1388/01/01');" &
+        "CREATE TABLE vam_request (num INTEGER PRIMARY KEY, account_num INTEGER, name VARCHAR(255), cash DOUBLE, request_date VARCHAR(10), paid_status VARCHAR(255));" &
+        "INSERT INTO vam_request VALUES (1, 101, 'علی رضایی', 1200000, '1388/03/01', 'در انتظار');" &
+        "CREATE TABLE hazineh (num INTEGER PRIMARY KEY, datee VARCHAR(10), mablaq DOUBLE, descc VARCHAR(255));" &
+        "CREATE TABLE income (num INTEGER PRIMARY KEY, datee VARCHAR(10), mablaq DOUBLE, descc VARCHAR(255));" &
+        "CREATE TABLE aqsat (num INTEGER PRIMARY KEY, vam_number INTEGER, serial INTEGER, saresid_date VARCHAR(10), daryaft_date VARCHAR(10), qest_amount DOUBLE, girandeh_account_num INTEGER, name VARCHAR(255), user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8));" &
+        "INSERT INTO aqsat VALUES (1, 1, 1, '1388-05-01', '1388-05-03', 110000, 101, 'علی رضایی', 'admin', '1388/05/03', '10:20:30');" &
+        "CREATE TABLE givtake (num INTEGER PRIMARY KEY, account_num INTEGER, info VARCHAR(255), [date] VARCHAR(10), amalkard VARCHAR(255), serial INTEGER, variz DOUBLE, bardasht DOUBLE, user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8));" &
+        "INSERT INTO givtake VALUES (1, 102, 'مریم احمدی', '1388-02-11', 'واریز ماهانه', 1, 200000, 0, 'admin', '1388/02/11', '09:00:00');" &
+        "CREATE TABLE vam (num INTEGER PRIMARY KEY, girandeh_account_num INTEGER, name VARCHAR(255), [date] VARCHAR(10), mablaq DOUBLE, [desc] VARCHAR(255), karmozd DOUBLE, aqsat_tedad INTEGER, aqsat_mablaq DOUBLE, first_saresid VARCHAR(10), chek_dadeh_ya_na INTEGER, zamen1 VARCHAR(255), zamen2 VARCHAR(255), tasfieh_date VARCHAR(10), hesab_saheb_name VARCHAR(255), user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8), sandoq_num INTEGER, sandoq_name VARCHAR(255));" &
+        "INSERT INTO vam VALUES (1, 101, 'علی رضایی', '1388-04-01', 1200000, 'وام ازدواج', 120000, 12, 110000, '1388-05-01', 1, 'حسن', 'کریمی', '1389-04-01', 'حسن کریمی', 'admin', '1388/04/01', '11:00:00', 1001, 'صندوق مرکزی');"
+
+    Private Const done_msg As String = "کاربر گرامی : تبدیل اطلاعات با موفقیت به اتمام رسید"
+
+    Public Sub New()
+        fresh()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        fresh()
+        If IO.Directory.Exists(old_folder) Then IO.Directory.Delete(old_folder, True)
+    End Sub
+
+    Private Sub fresh()
+        For Each name As String In {"main", "info_PR"}
+            Dim sql As New Text.StringBuilder
+            For Each f As String In IO.Directory.GetFiles(IO.Path.Combine(folder, "..", "..", "..", "src", "data", "base"), name & "*.sql").OrderBy(Function(x) x, StringComparer.Ordinal)
+                sql.AppendLine(IO.File.ReadAllText(f))
+            Next
+            sqlite(IO.Path.Combine(folder, "data", "base", name & ".mdf"), sql.ToString())
+        Next
+    End Sub
+
+    ' A new database file db made by sqlite3 from sql.
+    Private Shared Sub sqlite(ByVal db As String, ByVal sql As String)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
+        IO.File.Delete(db)
+        Dim p As Process = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & db & """") With {.UseShellExecute = False, .RedirectStandardInput = True})
+        p.StandardInput.Write(sql)
+        p.StandardInput.Close()
+        p.WaitForExit()
+        Assert.Equal(0, p.ExitCode)
+    End Sub
+
+    ' An old version's main.mdf under old_folder\data\base.
+    Private Function old_file(ByVal sql As String) As String
+        Dim f As String = IO.Path.Combine(old_folder, "data", "base", "main.mdf")
+        sqlite(f, sql)
+        Return f
+    End Function
+
+    Private Shared Function rows(ByVal sql As String, Optional ByVal conn As String = Nothing) As DataTable
+        Return major.search_engine(sql, If(conn, zaltatra.My.MySettings.Default.mainConnectionString))
+    End Function
+
+    ' Opens the screen through its item in main's tools menu, as a user does; job works on it while main is open.
+    Private Shared Sub from_menu(Of T As Form)(ByVal caption As String, ByVal job As Action(Of T))
+        Dim m As New main()
+        m.Show()
+        Try
+            Dim item As ToolStripItem = m.tools_menu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = caption)
+            item.PerformClick()
+            Dim f As T = m.MdiChildren.OfType(Of T)().Single()
+            Assert.Equal(caption, f.Text.Replace(" اورانوس", ""))
+            job(f)
+            f.Close()
+        Finally
+            m.Close()
+        End Try
+    End Sub
+
+    ' Runs job, answering each message box with OK; gives the boxes' texts (Mono's message box keeps its text in
+    ' msgbox_text).
+    Private Shared Function ok_to_all(ByVal job As Action) As List(Of String)
+        Dim said As New List(Of String)
+        ui.answering(Of Form)(Sub(b)
+                                  said.Add(CStr(b.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b)))
+                                  b.DialogResult = DialogResult.OK
+                              End Sub, job)
+        Return said
+    End Function
+
+    <Fact>
+    Public Sub version_4_or_5_file_gives_the_cheque_modules_banks_and_cheques_with_their_state()
+        Dim f_path As String = old_file(
+            "CREATE TABLE bank_info (num INTEGER PRIMARY KEY, bank_name VARCHAR(255), shobe VARCHAR(255), account_number VARCHAR(255), first_mojoodi DOUBLE, owner_name VARCHAR(255));" &
+            "INSERT INTO bank_info VALUES (1, 'ملی', 'مرکزی', '0101', 0, 'صندوق');" &
+            "CREATE TABLE info (num INTEGER PRIMARY KEY, check_date VARCHAR(10), price DOUBLE, girandeh VARCHAR(255), alarm_result VARCHAR(255), bank_name VARCHAR(255), bank_code INTEGER, cheq_num VARCHAR(255));" &
+            "INSERT INTO info VALUES (1, '1390/01/05', 500000, 'علی رضایی', NULL, 'ملی', 1, '1001'), (2, '1390/02/05', 700000, 'مریم احمدی', 'no', 'ملی', 1, '1002');")
+        from_menu(Of db_importer_4_5)("مبدل اطلاعات نسخه 4 یا 5 به نسخه 2012",
+            Sub(f)
+                f.oo.FileName = f_path
+                Assert.Equal(done_msg, String.Join("|", ok_to_all(Sub() f.Button2.PerformClick())))
+            End Sub)
+        Dim pr As String = zaltatra.My.MySettings.Default.info_PRConnectionString
+        Assert.Equal("مرکزی", rows("SELECT shobe FROM bank_info", pr).Rows(0)("shobe"))
+        Dim cheques As DataTable = rows("SELECT girandeh, price, statuss FROM info ORDER BY num", pr)
+        Assert.Equal({"علی رضایی", "500000", "پاس شد"}, cheques.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+        Assert.Equal("در جریان وصول", cheques.Rows(1)("statuss"))
+    End Sub
+
+    <Fact>
+    Public Sub pasted_rows_become_members_of_the_chosen_group_and_the_backup_taken_first_restores()
+        IO.File.Delete(IO.Path.Combine(folder, "data", "base", "main_bak.mdf"))
+        from_menu(Of importer)("مبدل اطلاعات به نرم افزار صندوق قرض الحسنه",
+            Sub(f)
+                ui.answering(Of vahed_archive)(Sub(v)
+                                                   v.vahed_box.Text = "کارمندان"
+                                                   v.Button1.PerformClick()
+                                               End Sub, Sub() f.Button7.PerformClick())
+                f.ComboBox1.SelectedIndex = 0
+                f.ComboBox2.SelectedIndex = 0
+                Clipboard.SetText("5001" & vbCrLf & "5002")
+                f.Button1.PerformClick()
+                f.ComboBox2.SelectedIndex = 2
+                Clipboard.SetText("علی" & vbCrLf & "مریم")
+                f.Button1.PerformClick()
+                Assert.Equal("کاربر گرامی: تعداد ردیف های ذخیره شده برابر است با: 2", ok_to_all(Sub() f.Button9.PerformClick()).Last())
+                Dim info As DataTable = rows("SELECT num, f_name, group_code, group_name FROM info ORDER BY num")
+                Assert.Equal(2, info.Rows.Count)
+                Assert.Equal({"5002", "مریم", "1", "کارمندان"}, info.Rows(1).ItemArray.Select(Function(v) v.ToString()).ToArray())
+                ' The restore brings back main.mdf as the save's backup found it: the group, no members.
+                ok_to_all(Sub() f.Button11.PerformClick())
+                Assert.Equal(0, rows("SELECT num FROM info").Rows.Count)
+                Assert.Equal(1, rows("SELECT num FROM group_register").Rows.Count)
+            End Sub)
+        IO.File.Delete(IO.Path.Combine(folder, "data", "base", "main_bak.mdf"))
+    End Sub
+End Class
