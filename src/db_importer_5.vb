@@ -767,7 +767,7 @@ Public Class db_importer_5
         ' This derives the signature folder from the chosen database path. For example,
         ' "C:\x\data\base\main.mdf" gives "C:\x\data\pics\signature\". A path that does not end in
         ' "\base\main.mdf" is left unchanged before the suffix is added.
-        signature_path = TextBox1.Text.Replace("\base\main.mdf", "") & "\pics\signature\"
+        signature_path = TextBox1.Text.Replace(IO.Path.DirectorySeparatorChar & "base" & IO.Path.DirectorySeparatorChar & "main.mdf", "") & "\pics\signature\"
         Dim old_sgn_path As String = major.pathh("\data\base\zip_data\")
         Dim file_name As String
         Dim dh As String() = Nothing

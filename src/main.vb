@@ -48,7 +48,10 @@ Public Class main
 
     Private Sub tools_menu_build()
         menu_add(tools_menu, "مبدل اطلاعات به نرم افزار صندوق قرض الحسنه", Function() My.Forms.importer)
+        menu_add(tools_menu, "مبدل اطلاعات نسخه 4 به نسخه 2012", Function() My.Forms.db_importer_4)
+        menu_add(tools_menu, "مبدل اطلاعات نسخه 5 به نسخه 2012", Function() My.Forms.db_importer_5)
         menu_add(tools_menu, "مبدل اطلاعات نسخه 4 یا 5 به نسخه 2012", Function() My.Forms.db_importer_4_5)
+        menu_add(tools_menu, "تبدیل اطلاعات نسخه 2012 - 2011 - نسخه 5 جدید و 4 جدید  به نسخه 2014", Function() My.Forms.db_converter_2012)
     End Sub
 
     ' The desk screens list themselves in the windows menu.

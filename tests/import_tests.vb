@@ -99,6 +99,59 @@ Public Class import_tests
     End Function
 
     <Fact>
+    Public Sub version_5_file_becomes_members_loans_instalments_guarantors_and_signature_archives()
+        Dim f_path As String = old_file(old_fund)
+        IO.Directory.CreateDirectory(IO.Path.Combine(old_folder, "data", "pics", "signature"))
+        IO.File.WriteAllBytes(IO.Path.Combine(old_folder, "data", "pics", "signature", "101.jpg"), New Byte() {255, 216, 255, 217})
+        Dim zip As String = IO.Path.Combine(folder, "data", "base", "zip_data", "customer_info101.zip")
+        IO.File.Delete(zip)
+        from_menu(Of db_importer_5)("مبدل اطلاعات نسخه 5 به نسخه 2012",
+            Sub(f)
+                f.oo.FileName = f_path
+                f.TextBox1.Text = f_path
+                Assert.Equal(done_msg, String.Join("|", ok_to_all(Sub() f.Button2.PerformClick()).Skip(1)))
+            End Sub)
+        Dim info As DataTable = rows("SELECT num, f_name, group_code, status FROM info ORDER BY num")
+        Assert.Equal({101, 102}, info.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("num"))).ToArray())
+        Assert.Equal(1001, info.Rows(0)("group_code"))
+        Assert.Equal("بی حساب", info.Rows(1)("status"))
+        Dim vam As DataRow = rows("SELECT customer_account_num, customer_name, vam_mablaq, karmozd_amount, per_qest_karmozd, datee, descc FROM vam").Rows(0)
+        Assert.Equal({"101", "علی رضایی", "1200000", "120000", "10000", "1388/04/01", "وام ازدواج"}, vam.ItemArray.Select(Function(v) v.ToString()).ToArray())
+        Dim qest As DataRow = rows("SELECT daryaft_date, descc, sanad_numm FROM aqsat").Rows(0)
+        Assert.Equal("1388/05/03", qest("daryaft_date"))
+        Assert.Equal("10:20:30", qest("descc"))
+        Assert.True(CInt(qest("sanad_numm")) > 0)
+        Dim giv As DataTable = rows("SELECT account_num, amalkard, daryaft_sum, pardakht_sum, [desc] FROM givtake ORDER BY num")
+        Assert.Equal({"102", "واریز", "200000", "0", "واریز ماهانه-09:00:00"}, giv.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+        Assert.Equal(1200000.0, giv.Rows(1)("pardakht_sum"))
+        Dim zamen As DataRow = rows("SELECT n_zamen, f_zamen, id_sanad, address FROM vam_zamen").Rows(0)
+        Assert.Equal({"حسن", "کریمی", "1", "تاریخ تسویه:1389-04-01 - صاحب حساب چک: حسن کریمی"}, zamen.ItemArray.Select(Function(v) v.ToString()).ToArray())
+        Assert.Equal(0.0, rows("SELECT first_cash FROM sandoq").Rows(0)("first_cash"))
+        Dim z As New C1.C1Zip.C1ZipFile With {.Password = "422422"}
+        z.Open(zip)
+        Assert.True(z.Entries.Contains("data/0.jpg"))
+        z.Close()
+        IO.File.Delete(zip)
+    End Sub
+
+    <Fact>
+    Public Sub version_4_file_becomes_members_a_loan_its_instalment_and_guarantor()
+        Dim f_path As String = old_file(old_fund)
+        from_menu(Of db_importer_4)("مبدل اطلاعات نسخه 4 به نسخه 2012",
+            Sub(f)
+                f.oo.FileName = f_path
+                Assert.Equal(done_msg, String.Join("|", ok_to_all(Sub() f.Button2.PerformClick()).Skip(1)))
+            End Sub)
+        Assert.Equal(2, rows("SELECT num FROM info WHERE group_code = 1001").Rows.Count)
+        Dim vam As DataRow = rows("SELECT customer_account_num, customer_name, vam_mablaq, sandoq_num FROM vam").Rows(0)
+        Assert.Equal({"101", "علی رضایی", "1200000", "1001"}, vam.ItemArray.Select(Function(v) v.ToString()).ToArray())
+        Dim qest As DataRow = rows("SELECT vam_number, daryaft_date, sandoq_num FROM aqsat").Rows(0)
+        Assert.Equal({"1", "1388/05/03", "1001"}, qest.ItemArray.Select(Function(v) v.ToString()).ToArray())
+        Assert.Equal(2, rows("SELECT num FROM givtake").Rows.Count)
+        Assert.Equal("حسن", rows("SELECT n_zamen FROM vam_zamen").Rows(0)("n_zamen"))
+    End Sub
+
+    <Fact>
     Public Sub version_4_or_5_file_gives_the_cheque_modules_banks_and_cheques_with_their_state()
         Dim f_path As String = old_file(
             "CREATE TABLE bank_info (num INTEGER PRIMARY KEY, bank_name VARCHAR(255), shobe VARCHAR(255), account_number VARCHAR(255), first_mojoodi DOUBLE, owner_name VARCHAR(255));" &
@@ -115,6 +168,58 @@ Public Class import_tests
         Dim cheques As DataTable = rows("SELECT girandeh, price, statuss FROM info ORDER BY num", pr)
         Assert.Equal({"علی رضایی", "500000", "پاس شد"}, cheques.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
         Assert.Equal("در جریان وصول", cheques.Rows(1)("statuss"))
+    End Sub
+
+    ' A 2011/2012 backup archive (password zip) holding the given files under their entry names.
+    Private Function backup_archive(ByVal ParamArray entries As String()) As String
+        Dim archive As String = IO.Path.Combine(old_folder, "backup.sa2")
+        Dim z As New C1.C1Zip.C1ZipFile
+        z.Create(archive)
+        z.Password = "422422"
+        z.Open(archive)
+        For i As Integer = 0 To entries.Length - 1 Step 2
+            z.Entries.Add(entries(i), entries(i + 1))
+        Next
+        z.Close()
+        Return archive
+    End Function
+
+    ' Converts the archive on db_converter_2012 (its worker runs until the start button is enabled again).
+    Private Shared Function convert(ByVal archive As String) As List(Of String)
+        Dim said As List(Of String) = Nothing
+        from_menu(Of db_converter_2012)("تبدیل اطلاعات نسخه 2012 - 2011 - نسخه 5 جدید و 4 جدید  به نسخه 2014",
+            Sub(f)
+                f.TextBox2.Text = archive
+                said = ok_to_all(Sub()
+                                     f.start_butt.PerformClick()
+                                     Dim until As Date = Now.AddSeconds(20)
+                                     While Not f.start_butt.Enabled AndAlso Now < until
+                                         Application.DoEvents()
+                                         Threading.Thread.Sleep(20)
+                                     End While
+                                 End Sub)
+            End Sub)
+        Return said
+    End Function
+
+    <Fact>
+    Public Sub backup_archive_of_2012_replaces_the_database_files()
+        Dim backup_db As String = IO.Path.Combine(old_folder, "main.mdf")
+        sqlite(backup_db, String.Join(vbLf, IO.Directory.GetFiles(IO.Path.Combine(folder, "..", "..", "..", "src", "data", "base"), "main*.sql").OrderBy(Function(x) x, StringComparer.Ordinal).Select(Function(x) IO.File.ReadAllText(x))) &
+               "INSERT INTO info (num, f_name, l_name, group_code) VALUES (101, 'علی', 'رضایی', 1001), (102, 'مریم', 'احمدی', 1001);")
+        Dim said As List(Of String) = convert(backup_archive(backup_db, "data\base\main.mdf", IO.Path.Combine(folder, "data", "base", "info_PR.mdf"), "data\base\info_PR.mdf"))
+        Assert.Equal("دریافت اطلاعات با موفقیت به پایان رسید", String.Join("|", said))
+        Dim info As DataTable = rows("SELECT num, l_name FROM info ORDER BY num")
+        Assert.Equal(2, info.Rows.Count)
+        Assert.Equal("احمدی", info.Rows(1)("l_name"))
+    End Sub
+
+    <Fact>
+    Public Sub archive_without_the_cheque_database_is_refused_and_nothing_is_extracted()
+        Dim backup_db As String = old_file("CREATE TABLE info (num INTEGER PRIMARY KEY);")
+        Dim said As List(Of String) = convert(backup_archive(backup_db, "data\base\main.mdf"))
+        Assert.Equal("کاربر گرامی: فایل انتخاب شده فایل پشتیبانی نسخه 2012 نیست", String.Join("|", said))
+        Assert.Equal(0, rows("SELECT num FROM info").Rows.Count)
     End Sub
 
     <Fact>
