@@ -249,4 +249,26 @@ Public Class import_tests
             End Sub)
         IO.File.Delete(IO.Path.Combine(folder, "data", "base", "main_bak.mdf"))
     End Sub
+
+    <Fact>
+    Public Sub pasted_account_numbers_already_taken_or_not_numbers_are_left_out()
+        Using cn As OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
+            cn.Open()
+            For Each sql As String In {"INSERT INTO group_register (num, name_group) VALUES (7, 'کارمندان')", "INSERT INTO info (num, f_name, group_code) VALUES (5001, 'رضا', 3)"}
+                Call New OdbcCommand(sql, cn).ExecuteNonQuery()
+            Next
+        End Using
+        from_menu(Of importer)("مبدل اطلاعات به نرم افزار صندوق قرض الحسنه",
+            Sub(f)
+                f.ComboBox1.SelectedIndex = 0
+                f.ComboBox2.SelectedIndex = 0
+                Clipboard.SetText("5001" & vbCrLf & "الف" & vbCrLf & "5003")
+                f.Button1.PerformClick()
+                Assert.Equal({Color.Yellow, Color.Red, Color.LightGreen}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Style.BackColor).ToArray())
+                Assert.Equal("کاربر گرامی: تعداد ردیف های ذخیره شده برابر است با: 1", ok_to_all(Sub() f.Button9.PerformClick()).Last())
+            End Sub)
+        Dim info As DataTable = rows("SELECT num, f_name, group_code FROM info ORDER BY num")
+        Assert.Equal({"5001|رضا|3", "5003||7"}, info.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
+        IO.File.Delete(IO.Path.Combine(folder, "data", "base", "main_bak.mdf"))
+    End Sub
 End Class
