@@ -40,13 +40,18 @@ Public Class import_tests
     End Sub
 
     Private Sub fresh()
-        For Each name As String In {"main", "info_PR"}
-            Dim sql As New Text.StringBuilder
-            For Each f As String In IO.Directory.GetFiles(IO.Path.Combine(folder, "..", "..", "..", "src", "data", "base"), name & "*.sql").OrderBy(Function(x) x, StringComparer.Ordinal)
-                sql.AppendLine(IO.File.ReadAllText(f))
+        ui.fresh_db("main")
+        ui.fresh_db("info_PR")
+    End Sub
+
+    ' Runs each statement on the program's main.mdf.
+    Private Shared Sub exec(ByVal ParamArray sqls As String())
+        Using cn As OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
+            cn.Open()
+            For Each sql As String In sqls
+                Call New OdbcCommand(sql, cn).ExecuteNonQuery()
             Next
-            sqlite(IO.Path.Combine(folder, "data", "base", name & ".mdf"), sql.ToString())
-        Next
+        End Using
     End Sub
 
     ' A new database file db made by sqlite3 from sql.
@@ -205,8 +210,10 @@ Public Class import_tests
     <Fact>
     Public Sub backup_archive_of_2012_replaces_the_database_files()
         Dim backup_db As String = IO.Path.Combine(old_folder, "main.mdf")
-        sqlite(backup_db, String.Join(vbLf, IO.Directory.GetFiles(IO.Path.Combine(folder, "..", "..", "..", "src", "data", "base"), "main*.sql").OrderBy(Function(x) x, StringComparer.Ordinal).Select(Function(x) IO.File.ReadAllText(x))) &
-               "INSERT INTO info (num, f_name, l_name, group_code) VALUES (101, 'علی', 'رضایی', 1001), (102, 'مریم', 'احمدی', 1001);")
+        exec("INSERT INTO info (num, f_name, l_name, group_code) VALUES (101, 'علی', 'رضایی', 1001), (102, 'مریم', 'احمدی', 1001)")
+        IO.Directory.CreateDirectory(old_folder)
+        IO.File.Copy(IO.Path.Combine(folder, "data", "base", "main.mdf"), backup_db)
+        fresh()
         Dim said As List(Of String) = convert(backup_archive(backup_db, "data\base\main.mdf", IO.Path.Combine(folder, "data", "base", "info_PR.mdf"), "data\base\info_PR.mdf"))
         Assert.Equal("دریافت اطلاعات با موفقیت به پایان رسید", String.Join("|", said))
         Dim info As DataTable = rows("SELECT num, l_name FROM info ORDER BY num")
@@ -252,12 +259,7 @@ Public Class import_tests
 
     <Fact>
     Public Sub pasted_account_numbers_already_taken_or_not_numbers_are_left_out()
-        Using cn As OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
-            cn.Open()
-            For Each sql As String In {"INSERT INTO group_register (num, name_group) VALUES (7, 'کارمندان')", "INSERT INTO info (num, f_name, group_code) VALUES (5001, 'رضا', 3)"}
-                Call New OdbcCommand(sql, cn).ExecuteNonQuery()
-            Next
-        End Using
+        exec("INSERT INTO group_register (num, name_group) VALUES (7, 'کارمندان')", "INSERT INTO info (num, f_name, group_code) VALUES (5001, 'رضا', 3)")
         from_menu(Of importer)("مبدل اطلاعات به نرم افزار صندوق قرض الحسنه",
             Sub(f)
                 f.ComboBox1.SelectedIndex = 0
