@@ -20,7 +20,9 @@ Public Class import_tests
         "CREATE TABLE vam_request (num INTEGER PRIMARY KEY, account_num INTEGER, name VARCHAR(255), cash DOUBLE, request_date VARCHAR(10), paid_status VARCHAR(255));" &
         "INSERT INTO vam_request VALUES (1, 101, 'علی رضایی', 1200000, '1388/03/01', 'در انتظار');" &
         "CREATE TABLE hazineh (num INTEGER PRIMARY KEY, datee VARCHAR(10), mablaq DOUBLE, descc VARCHAR(255));" &
+        "INSERT INTO hazineh VALUES (1, '1388/06/01', 30000, 'کرایه');" &
         "CREATE TABLE income (num INTEGER PRIMARY KEY, datee VARCHAR(10), mablaq DOUBLE, descc VARCHAR(255));" &
+        "INSERT INTO income VALUES (1, '1388/06/02', 40000, 'هدیه');" &
         "CREATE TABLE aqsat (num INTEGER PRIMARY KEY, vam_number INTEGER, serial INTEGER, saresid_date VARCHAR(10), daryaft_date VARCHAR(10), qest_amount DOUBLE, girandeh_account_num INTEGER, name VARCHAR(255), user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8));" &
         "INSERT INTO aqsat VALUES (1, 1, 1, '1388-05-01', '1388-05-03', 110000, 101, 'علی رضایی', 'admin', '1388/05/03', '10:20:30');" &
         "CREATE TABLE givtake (num INTEGER PRIMARY KEY, account_num INTEGER, info VARCHAR(255), [date] VARCHAR(10), amalkard VARCHAR(255), serial INTEGER, variz DOUBLE, bardasht DOUBLE, user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8));" &
@@ -132,6 +134,7 @@ Public Class import_tests
         Dim zamen As DataRow = rows("SELECT n_zamen, f_zamen, id_sanad, address FROM vam_zamen").Rows(0)
         Assert.Equal({"حسن", "کریمی", "1", "تاریخ تسویه:1389-04-01 - صاحب حساب چک: حسن کریمی"}, zamen.ItemArray.Select(Function(v) v.ToString()).ToArray())
         Assert.Equal(0.0, rows("SELECT first_cash FROM sandoq").Rows(0)("first_cash"))
+        Assert.Equal("کرایه|متفرقه|هدیه|عمومی", String.Join("|", rows("SELECT descc, hazineh_moeen_name FROM hazineh").Rows(0).ItemArray.Concat(rows("SELECT descc, hazineh_moeen_name FROM income").Rows(0).ItemArray)))
         Dim z As New C1.C1Zip.C1ZipFile With {.Password = "422422"}
         z.Open(zip)
         Assert.True(z.Entries.Contains("data/0.jpg"))
