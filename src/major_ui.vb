@@ -4,6 +4,16 @@ Namespace public_objects
     ' key handling, combos and pictures.
     Partial Public Module major
 
+        ' The chart's print page as the program keeps it (setting.ini, section chart: landscape, margins l r t b in
+        ' hundredths of an inch); the chart keeps its own page when none is kept.
+        Public Sub chart_sett_loader(ByVal chart As Dundas.Charting.WinControl.Chart)
+            Dim page As System.Drawing.Printing.PageSettings = chart.Printing.PrintDocument.DefaultPageSettings
+            Dim ini As olampus_ns.ini_reader.IniReader = setting_ini()
+            page.Landscape = (ini.Read("chart", "landscape", page.Landscape.ToString()).ToLower() = "true")
+            Dim m() As String = ini.Read("chart", "margins", "").Split(" "c)
+            If m.Length = 4 Then page.Margins = New System.Drawing.Printing.Margins(CInt(Val(m(0))), CInt(Val(m(1))), CInt(Val(m(2))), CInt(Val(m(3))))
+        End Sub
+
         ' The open main window (the MDI container), if any.
         Private Function ui_main() As main
             For Each f As Form In Application.OpenForms
