@@ -49,12 +49,23 @@ Namespace public_objects
                 Dim i As String = ini.Read(key, c.Name & "_index", "")
                 If i <> "" Then order.Add(New KeyValuePair(Of Integer, DataGridViewColumn)(CInt(Val(i)), c))
             Next
+            Dim own As New Dictionary(Of DataGridViewColumn, Integer)
+            For Each c As DataGridViewColumn In grid.Columns
+                If c.DataPropertyName = "" Then own(c) = c.Index
+            Next
             ' The saved order is put back by moving the columns themselves (Mono's grid shows columns in their
             ' collection order and keeps DisplayIndex equal to it).
             For Each p As KeyValuePair(Of Integer, DataGridViewColumn) In order.OrderBy(Function(x) x.Key)
                 If p.Key >= 0 AndAlso p.Key < grid.Columns.Count AndAlso p.Value.Index <> p.Key Then
                     grid.Columns.Remove(p.Value)
                     grid.Columns.Insert(p.Key, p.Value)
+                End If
+            Next
+            ' The designer's own columns (no data, the details buttons) go back to their place: the screens know them by index.
+            For Each p As KeyValuePair(Of DataGridViewColumn, Integer) In own.OrderBy(Function(x) x.Value)
+                If p.Key.Index <> p.Value AndAlso p.Value < grid.Columns.Count Then
+                    grid.Columns.Remove(p.Key)
+                    grid.Columns.Insert(p.Value, p.Key)
                 End If
             Next
             For Each c As DataGridViewColumn In grid.Columns

@@ -9,7 +9,8 @@ Namespace public_objects
         Public Sub chart_sett_loader(ByVal chart As Dundas.Charting.WinControl.Chart)
             Dim page As System.Drawing.Printing.PageSettings = chart.Printing.PrintDocument.DefaultPageSettings
             Dim ini As olampus_ns.ini_reader.IniReader = setting_ini()
-            page.Landscape = (ini.Read("chart", "landscape", page.Landscape.ToString()).ToLower() = "true")
+            Dim l As String = ini.Read("chart", "landscape", "")
+            If l <> "" Then page.Landscape = (l.ToLower() = "true")
             Dim m() As String = ini.Read("chart", "margins", "").Split(" "c)
             If m.Length = 4 Then page.Margins = New System.Drawing.Printing.Margins(CInt(Val(m(0))), CInt(Val(m(1))), CInt(Val(m(2))), CInt(Val(m(3))))
         End Sub

@@ -487,7 +487,9 @@ CREATE TABLE change_log (
 -- Report lists: the rows of a trial balance / summary (filter_txt = its key: taraz, taraz_asnad_sandoq_sum,
 -- taraz_sandoq_sood_rep), each the SUM of field_name ('bedehkar' or 'bestankar') of the view table_name over the
 -- dates (and cash box), entered on the side field_type ('bed' or 'bes'); field_index is the row's number, table_desc
--- its title. gh_sandoq_comm_rep lists the view's rows with field_name > 0.
+-- its title. gh_sandoq_comm_rep lists the view's rows with field_name > 0. The taraz rows stand in the order that
+-- gh_traznameh_rep's drill-down maps to gh_common_rep's document types; the cash-box opening balance is money in (bes)
+-- among the cash-box documents, as the cash-box report shows it.
 CREATE TABLE rep_table_list (
     num INTEGER PRIMARY KEY,
     filter_txt VARCHAR(255),
@@ -505,7 +507,7 @@ INSERT INTO rep_table_list VALUES (3, 'taraz_sandoq_sood_rep', 'gh_dirkard', 'SU
 INSERT INTO rep_table_list VALUES (4, 'taraz_sandoq_sood_rep', 'gh_daramad', 'SUM', 'bestankar', 'bes', 'جمع درآمد', 3);
 INSERT INTO rep_table_list VALUES (5, 'taraz_sandoq_sood_rep', 'gh_hazineh', 'SUM', 'bedehkar', 'bed', 'جمع هزینه', 4);
 
-INSERT INTO rep_table_list VALUES (11, 'taraz_asnad_sandoq_sum', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره صندوق', 0);
+INSERT INTO rep_table_list VALUES (11, 'taraz_asnad_sandoq_sum', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bes', 'موجودی اول دوره صندوق', 0);
 INSERT INTO rep_table_list VALUES (12, 'taraz_asnad_sandoq_sum', 'gh_cu_variz', 'SUM', 'bestankar', 'bes', 'واریز نقدی مشتریان', 1);
 INSERT INTO rep_table_list VALUES (13, 'taraz_asnad_sandoq_sum', 'gh_cu_bardasht', 'SUM', 'bedehkar', 'bed', 'برداشت نقدی مشتریان', 2);
 INSERT INTO rep_table_list VALUES (14, 'taraz_asnad_sandoq_sum', 'gh_cu_new_check', 'SUM', 'bestankar', 'bes', 'چک های دریافتی', 3);
@@ -519,22 +521,22 @@ INSERT INTO rep_table_list VALUES (21, 'taraz_asnad_sandoq_sum', 'gh_hazineh', '
 INSERT INTO rep_table_list VALUES (22, 'taraz_asnad_sandoq_sum', 'gh_sa_bank_bardasht_naqdi', 'SUM', 'bestankar', 'bes', 'برداشت نقدی از بانک', 11);
 INSERT INTO rep_table_list VALUES (23, 'taraz_asnad_sandoq_sum', 'gh_sa_bank_variz_naqdi', 'SUM', 'bedehkar', 'bed', 'واریز نقدی به بانک', 12);
 
-INSERT INTO rep_table_list VALUES (31, 'taraz', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره صندوق', 0);
-INSERT INTO rep_table_list VALUES (32, 'taraz', 'gh_bank_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره بانک', 1);
-INSERT INTO rep_table_list VALUES (33, 'taraz', 'gh_cu_variz', 'SUM', 'bestankar', 'bes', 'واریز نقدی مشتریان', 2);
-INSERT INTO rep_table_list VALUES (34, 'taraz', 'gh_cu_bardasht', 'SUM', 'bedehkar', 'bed', 'برداشت نقدی مشتریان', 3);
-INSERT INTO rep_table_list VALUES (35, 'taraz', 'gh_cu_new_check', 'SUM', 'bestankar', 'bes', 'چک های دریافتی', 4);
-INSERT INTO rep_table_list VALUES (36, 'taraz', 'gh_cu_out_cheque', 'SUM', 'bedehkar', 'bed', 'چک های پرداختی', 5);
-INSERT INTO rep_table_list VALUES (37, 'taraz', 'gh_cu_vam_variz', 'SUM', 'bestankar', 'bes', 'واریز وام به حساب مشتریان', 6);
-INSERT INTO rep_table_list VALUES (38, 'taraz', 'gh_vam', 'SUM', 'bedehkar', 'bed', 'وام های پرداختی', 7);
-INSERT INTO rep_table_list VALUES (39, 'taraz', 'gh_aqsat', 'SUM', 'bestankar', 'bes', 'اقساط دریافتی', 8);
-INSERT INTO rep_table_list VALUES (40, 'taraz', 'gh_karmozd', 'SUM', 'bestankar', 'bes', 'کارمزد اقساط', 9);
-INSERT INTO rep_table_list VALUES (41, 'taraz', 'gh_karmozd_yekja', 'SUM', 'bestankar', 'bes', 'کارمزد یکجا', 10);
-INSERT INTO rep_table_list VALUES (42, 'taraz', 'gh_dirkard', 'SUM', 'bestankar', 'bes', 'دیرکرد وام', 11);
-INSERT INTO rep_table_list VALUES (43, 'taraz', 'gh_daramad', 'SUM', 'bestankar', 'bes', 'درآمد', 12);
-INSERT INTO rep_table_list VALUES (44, 'taraz', 'gh_hazineh', 'SUM', 'bedehkar', 'bed', 'هزینه', 13);
-INSERT INTO rep_table_list VALUES (45, 'taraz', 'gh_bank_variz_naqdi', 'SUM', 'bedehkar', 'bed', 'واریز نقدی به بانک', 14);
-INSERT INTO rep_table_list VALUES (46, 'taraz', 'gh_bank_bardasht_naqdi', 'SUM', 'bestankar', 'bes', 'برداشت نقدی از بانک', 15);
+INSERT INTO rep_table_list VALUES (31, 'taraz', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره صندوق', 13);
+INSERT INTO rep_table_list VALUES (32, 'taraz', 'gh_bank_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره بانک', 12);
+INSERT INTO rep_table_list VALUES (33, 'taraz', 'gh_cu_variz', 'SUM', 'bestankar', 'bes', 'واریز نقدی مشتریان', 0);
+INSERT INTO rep_table_list VALUES (34, 'taraz', 'gh_cu_bardasht', 'SUM', 'bedehkar', 'bed', 'برداشت نقدی مشتریان', 2);
+INSERT INTO rep_table_list VALUES (35, 'taraz', 'gh_cu_new_check', 'SUM', 'bestankar', 'bes', 'چک های دریافتی', 10);
+INSERT INTO rep_table_list VALUES (36, 'taraz', 'gh_cu_out_cheque', 'SUM', 'bedehkar', 'bed', 'چک های پرداختی', 11);
+INSERT INTO rep_table_list VALUES (37, 'taraz', 'gh_cu_vam_variz', 'SUM', 'bestankar', 'bes', 'واریز وام به حساب مشتریان', 1);
+INSERT INTO rep_table_list VALUES (38, 'taraz', 'gh_vam', 'SUM', 'bedehkar', 'bed', 'وام های پرداختی', 3);
+INSERT INTO rep_table_list VALUES (39, 'taraz', 'gh_aqsat', 'SUM', 'bestankar', 'bes', 'اقساط دریافتی', 4);
+INSERT INTO rep_table_list VALUES (40, 'taraz', 'gh_karmozd', 'SUM', 'bestankar', 'bes', 'کارمزد اقساط', 6);
+INSERT INTO rep_table_list VALUES (41, 'taraz', 'gh_karmozd_yekja', 'SUM', 'bestankar', 'bes', 'کارمزد یکجا', 5);
+INSERT INTO rep_table_list VALUES (42, 'taraz', 'gh_dirkard', 'SUM', 'bestankar', 'bes', 'دیرکرد وام', 7);
+INSERT INTO rep_table_list VALUES (43, 'taraz', 'gh_daramad', 'SUM', 'bestankar', 'bes', 'درآمد', 8);
+INSERT INTO rep_table_list VALUES (44, 'taraz', 'gh_hazineh', 'SUM', 'bedehkar', 'bed', 'هزینه', 9);
+INSERT INTO rep_table_list VALUES (45, 'taraz', 'gh_bank_variz_naqdi', 'SUM', 'bedehkar', 'bed', 'واریز نقدی به بانک', 15);
+INSERT INTO rep_table_list VALUES (46, 'taraz', 'gh_bank_bardasht_naqdi', 'SUM', 'bestankar', 'bes', 'برداشت نقدی از بانک', 14);
 
 -- Column types for the views; it has no rows. Through ODBC a view column that is an expression or a constant takes its
 -- type from the first row, and is a String when there is none, which DataTable.Merge into a typed table rejects. Each

@@ -1,0 +1,147 @@
+Imports System.Data.Odbc
+Imports System.Reflection
+
+' The fund's reports, opened from main's reports menu, on documents written to the base tables: cash box 1 opens
+' 1399/02/01 with 2,000,000; member 101 deposits 500,000 and withdraws 120,000; a loan of 2,000,000 is paid with its
+' commission spread over the instalments (10,000 each); the first instalment of 210,000 comes in. Money in: 2,710,000
+' (opening 2,000,000, deposit 500,000, instalment 200,000, commission 10,000); money out: 2,120,000.
+Public Class reports_tests
+    Implements IDisposable
+
+    Private Const d1 As String = "1399/02/01", d2 As String = "1399/02/31"
+    Private ReadOnly m As main
+
+    Public Sub New()
+        ui.fresh_db("main")
+        insert("sandoq", "num, sandoq_name, first_cash, first_mojoodi_date", 1, "صندوق 1", 2000000.0, d1)
+        insert("info", "num, f_name, l_name", 101, "علی", "رضایی")
+        insert("givtake", "num, account_num, info, [date], daryaft_sum, pardakht_sum, sandoq_num, sandoq_name", 1, 101, "علی رضایی", "1399/02/05", 500000.0, 0.0, 1, "صندوق 1")
+        insert("givtake", "num, account_num, info, [date], daryaft_sum, pardakht_sum, sandoq_num, sandoq_name", 2, 101, "علی رضایی", "1399/02/06", 0.0, 120000.0, 1, "صندوق 1")
+        insert("vam", "num, customer_account_num, customer_name, vam_mablaq, varizi_vam_mablaq, karmozd_amount, per_qest_karmozd, karmozd_take_type_code, aqsat_tedad, datee, sandoq_num, sandoq_name",
+               1, 101, "علی رضایی", 2000000.0, 0.0, 100000.0, 10000.0, 0, 10, "1399/02/10", 1, "صندوق 1")
+        insert("aqsat", "num, vam_number, serial, daryaft_date, qest_amount, mablaq_dirkard, tedad_rooz_dirkard, name, sandoq_num, sandoq_name", 1, 1, 1, "1399/02/20", 210000.0, 0.0, 0, "علی رضایی", 1, "صندوق 1")
+        public_objects.khjhhjfz = "12" ' what a passed master.hle leaves: the reports' gated buttons are on
+        m = zaltatra.My.MyProject.Forms.main
+        m.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m.Close()
+        public_objects.khjhhjfz = ""
+        ui.fresh_db("main")
+    End Sub
+
+    Private Shared Sub insert(ByVal table As String, ByVal cols As String, ByVal ParamArray values() As Object)
+        Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
+            cn.Open()
+            Dim marks As String = String.Join(", ", Enumerable.Repeat("?", values.Length))
+            Using cmd As New OdbcCommand("INSERT INTO " & table & " (" & cols & ") VALUES (" & marks & ")", cn)
+                For Each v As Object In values
+                    cmd.Parameters.Add(New OdbcParameter("", v))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ' The screen the reports menu item opens.
+    Private Function open(Of T As Form)(ByVal caption As String) As T
+        m.reports_menu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = caption).PerformClick()
+        Return m.MdiChildren.OfType(Of T)().Last()
+    End Function
+
+    ' A click on the details button of a grid row.
+    Private Shared Sub click_details(ByVal grid As DataGridView, ByVal row As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    Private Shared Function sums(ByVal bed As Object, ByVal bes As Object, ByVal mandeh As Object) As Double()
+        Return {CDbl(bed), CDbl(bes), CDbl(mandeh)}
+    End Function
+
+    <Fact>
+    Public Sub cash_box_activity_document_sums_and_counts_match_the_documents_and_drill_down_to_the_instalment()
+        Dim activity As gh_sandoq_rep = open(Of gh_sandoq_rep)("گزارش کارکرد صندوق ها")
+        activity.from_date.Text = d1 : activity.to_date.Text = d2
+        activity.Button1.PerformClick()
+        Assert.Equal(6, activity.Cyvoro.gh_sandoq.Rows.Count)
+        Assert.Equal({2120000.0, 2710000.0, 590000.0}, sums(activity.bed_sum_tb.Value, activity.bes_sum.Value, activity.mandeh_sum.Value))
+
+        Dim sum As gh_sandoq_asnad_sum = open(Of gh_sandoq_asnad_sum)("گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه")
+        sum.from_date.Text = d1 : sum.to_date.Text = d2
+        sum.Button1.PerformClick()
+        Assert.Equal({2120000.0, 2710000.0, 590000.0}, sums(sum.bed_sum_tb.Value, sum.bes_sum.Value, sum.mandeh_sum.Value))
+        Dim behind As DataRow() = Nothing
+        ui.answering(Of gh_sandoq_comm_rep)(Sub(d) behind = d.Cyvoro.gh_sandoq.Select(), Sub() click_details(sum.DataGridView2, 5))
+        Assert.Equal("1399/02/20", Assert.Single(behind)("datee"))
+        Assert.Equal(200000.0, behind(0)("bestankar"))
+
+        Dim count As sandoq_asnad_list = open(Of sandoq_asnad_list)("تعداد اسناد صادره صندوق")
+        count.from_date.Text = d1 : count.to_date.Text = d2
+        count.Button2.PerformClick()
+        Assert.Equal(6.0, CDbl(count.Cyvoro.traznameh_dt.Compute("Sum(bes)", "")))
+    End Sub
+
+    <Fact>
+    Public Sub profit_and_balance_sheet_match_the_documents_drill_down_and_reconcile_a_deposit_without_a_cash_box()
+        Dim pl As gh_sandog_sood_rep = open(Of gh_sandog_sood_rep)("گزارش سود و زیان موسسه")
+        pl.from_date.Text = d1 : pl.to_date.Text = d2
+        pl.Button1.PerformClick()
+        Assert.Equal({0.0, 10000.0, 10000.0}, sums(pl.bed_sum_tb.Value, pl.bes_sum.Value, pl.mandeh_sum.Value))
+        Dim behind As DataRow() = Nothing
+        ui.answering(Of gh_sandoq_comm_rep)(Sub(d) behind = d.Cyvoro.gh_sandoq.Select(), Sub() click_details(pl.DataGridView2, 1))
+        Assert.Equal(10000.0, Assert.Single(behind)("bestankar"))
+
+        Dim sheet As gh_traznameh_rep = open(Of gh_traznameh_rep)("گزارش کلی کارکرد موسسه ( ترازنامه)")
+        sheet.from_date.Text = d1 : sheet.to_date.Text = d2
+        sheet.Button1.PerformClick()
+        Assert.Equal({4120000.0, 710000.0, -3410000.0}, sums(sheet.bed_sum_tb.Value, sheet.bes_sum.Value, sheet.mandeh_sum.Value))
+        ' Row 4 is the instalments; its details are gh_common_rep's instalment list.
+        Assert.Equal("اقساط دریافتی", sheet.Cyvoro.traznameh_dt.Rows(4)("share_hesab"))
+        ui.answering(Of gh_common_rep)(Sub(d) behind = d.Cyvoro.gh_rooznameh.Select(), Sub() click_details(sheet.DataGridView2, 4))
+        Assert.Equal(200000.0, Assert.Single(behind)("bestankar"))
+
+        ' A deposit into a cash box that is not defined shows as a difference on the deposits' account.
+        insert("givtake", "num, account_num, [date], daryaft_sum, pardakht_sum, sandoq_num", 3, 101, "1399/02/07", 70000.0, 0.0, 9)
+        sheet.Button2.PerformClick()
+        Dim diff As diff_form = m.MdiChildren.OfType(Of diff_form)().Single()
+        diff.from_date.Text = d1 : diff.to_date.Text = d2
+        diff.Button1.PerformClick()
+        Dim deposits As DataRow = diff.diff_dt.Select("share_hesab='واریز نقدی مشتریان'")(0)
+        Assert.Equal({570000.0, 500000.0, 70000.0}, {deposits("kol_mablaq"), deposits("tarif_mablaq"), deposits("diff")})
+        Assert.Equal(70000.0, CDbl(diff.diff_sum.Value))
+    End Sub
+
+    <Fact>
+    Public Sub daily_operations_and_the_users_journal_match_the_documents_and_print_their_rows()
+        Dim ops As gh_common_rep = open(Of gh_common_rep)("گزارش عملکرد و فعالیت های روزانه")
+        ops.from_date.Text = d1 : ops.to_date.Text = d2
+        ops.ComboBox1.SelectedIndex = 16
+        Assert.Equal(2, ops.Cyvoro.gh_rooznameh.Rows.Count)
+        Assert.Equal({120000.0, 500000.0, 380000.0}, sums(ops.bed_sum_tb.Value, ops.bes_sum.Value, ops.mandeh_sum.Value))
+
+        Dim journal As gh_rooznameh_rep = open(Of gh_rooznameh_rep)("لیست فعالیت های روزانه انجام شده کاربران")
+        journal.from_date.Text = d1 : journal.to_date.Text = d2
+        journal.Button1.PerformClick()
+        Assert.Equal({2120000.0, 2710000.0, 590000.0}, sums(journal.bed_sum_tb.Value, journal.bes_sum.Value, journal.mandeh_sum.Value))
+        Dim printed As Integer = 0
+        ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.rows.Count, Sub() journal.Button2.PerformClick())
+        Assert.Equal(6, printed)
+    End Sub
+
+    <Fact>
+    Public Sub the_charts_show_the_months_loans_and_cash_box_balance()
+        Dim loans As chart_rep = open(Of chart_rep)("نمودار مقایسه ای ماهیانه وام های داده شده")
+        loans.year_Numeric.Value = 1399 : loans.from_month1.Value = 2 : loans.to_month1.Value = 2
+        loans.vam_chart_type_cb.SelectedIndex = 0
+        loans.Button26.PerformClick()
+        Assert.Equal(2000000.0, DirectCast(loans.Chart1.DataSource, DataTable).Rows(0)("ay"))
+        loans.Close()
+
+        Dim balance As chart_rep = open(Of chart_rep)("نمودار مقایسه ای ماهیانه موجودی صندوق")
+        Assert.Equal(1, balance.TabControl1.SelectedIndex)
+        balance.year_Num2.Value = 1399 : balance.from_month.Value = 2 : balance.to_month.Value = 2
+        balance.Button7.PerformClick()
+        Assert.Equal(590000.0, DirectCast(balance.Chart1.DataSource, DataTable).Rows(0)("ay"))
+    End Sub
+End Class
