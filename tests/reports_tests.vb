@@ -91,6 +91,15 @@ Public Class reports_tests
         Dim behind As DataRow() = Nothing
         ui.answering(Of gh_sandoq_comm_rep)(Sub(d) behind = d.Cyvoro.gh_sandoq.Select(), Sub() click_details(pl.DataGridView2, 1))
         Assert.Equal(10000.0, Assert.Single(behind)("bestankar"))
+        ' The custom print (F8) hands the commissions and the income total to the report.
+        Dim texts As New Dictionary(Of String, String)
+        ui.answering(Of Form)(Sub(w)
+                                  For Each r As DataGridViewRow In DirectCast(w.Controls.Find("TextsGrid", True)(0), DataGridView).Rows
+                                      texts(r.Cells(0).Value.ToString) = r.Cells(1).Value.ToString
+                                  Next
+                              End Sub, Sub() pl.Button2.PerformClick())
+        Assert.Equal("10,000", texts("karmozd_tb"))
+        Assert.Equal("10,000", texts("daramad_sum"))
 
         Dim sheet As gh_traznameh_rep = open(Of gh_traznameh_rep)("گزارش کلی کارکرد موسسه ( ترازنامه)")
         sheet.from_date.Text = d1 : sheet.to_date.Text = d2
