@@ -35,6 +35,11 @@ Public Class main
     End Sub
 
     Private Sub loans_menu_build()
+        menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
+        menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
+        menu_add(loans_menu, "لیست اقساط دریافتی به تفکیک مشتریان", Function() My.Forms.aqsat_list_betafkik)
+        menu_add(loans_menu, "گزارش اقساط  معوقه (عقب افتاده) مشتریان", Function() My.Forms.gh_aqsat_takhir_rep)
+        menu_add(loans_menu, "گزارش جامع اقساط دریافتی از مشتریان", Function() My.Forms.gh_aqsat_total_rep)
     End Sub
 
     Private Sub banks_menu_build()
