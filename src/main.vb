@@ -35,6 +35,7 @@ Public Class main
     End Sub
 
     Private Sub loans_menu_build()
+        menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
         menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
         menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
         menu_add(loans_menu, "لیست اقساط دریافتی به تفکیک مشتریان", Function() My.Forms.aqsat_list_betafkik)
