@@ -37,10 +37,13 @@ Public Class main
     Private Sub loans_menu_build()
         menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
         menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
+        menu_add(loans_menu, "تعریف نوع وام و کارمزد و دیرکرد", Function() My.Forms.vam_type_form)
         menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
         menu_add(loans_menu, "لیست اقساط دریافتی به تفکیک مشتریان", Function() My.Forms.aqsat_list_betafkik)
         menu_add(loans_menu, "گزارش اقساط  معوقه (عقب افتاده) مشتریان", Function() My.Forms.gh_aqsat_takhir_rep)
         menu_add(loans_menu, "گزارش جامع اقساط دریافتی از مشتریان", Function() My.Forms.gh_aqsat_total_rep)
+        menu_add(loans_menu, "گزارش  تقاضا های وام", Function() My.Forms.gh_vam_request)
+        menu_add(loans_menu, "گزارش تعداد وام های پرداختی بر اساس نوع وام", Function() My.Forms.vam_type_rep_form)
     End Sub
 
     Private Sub banks_menu_build()
