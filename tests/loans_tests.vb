@@ -1,7 +1,7 @@
 Imports System.Data.Odbc
 
 ' The loan jobs through their screens, as main opens them: requests, loans, instalments, settlement and reports.
-Public Class loans_tests
+Partial Public Class loans_tests
 
     Private Const main_db As String = "Data Source=|DataDirectory|\data\base\main.mdf"
 
@@ -46,5 +46,26 @@ Public Class loans_tests
         Finally
             ui.fresh_db("main")
         End Try
+    End Sub
+
+    ' The fund around a loan: the member, a loan type of 4% commission and 5,000 a day late fee, cash box 1 as
+    ' the current one, and the member's request for 10,000,000. Returns what setting.ini held, for restore().
+    Private Shared Function fund() As String
+        ui.fresh_db("main")
+        Dim ini As String = public_objects.major.pathh("\data\setting.ini")
+        Dim before As String = If(IO.File.Exists(ini), IO.File.ReadAllText(ini), Nothing)
+        member()
+        db("INSERT INTO vam_type (num, vam_name, karmozd_percent, dirkard_mablaq) VALUES (1001, 'قرض الحسنه', 4, 5000)",
+           "INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (1, 'صندوق مرکزی', 50000000)",
+           "INSERT INTO vam_request (num, account_num, name, cash, paid_status, request_date) VALUES (1001, 5001, 'علی رضایی', 10000000, 'در انتظار', '1403/01/05')")
+        public_objects.major.sandoq_num_write(1, "soft_title")
+        public_objects.major.sandoq_name_write("صندوق مرکزی", "soft_title")
+        Return before
+    End Function
+
+    Private Shared Sub restore(ByVal before As String)
+        Dim ini As String = public_objects.major.pathh("\data\setting.ini")
+        If before Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllText(ini, before)
+        ui.fresh_db("main")
     End Sub
 End Class

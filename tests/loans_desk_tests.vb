@@ -1,0 +1,53 @@
+' The loan desk's jobs (grant a loan, receive instalments): they need vam_desk and vam_aqsat_naqd in the build.
+Partial Public Class loans_tests
+
+    ' The loan desk with the member's request chosen, as a user picks it from the list.
+    Private Shared Function desk() As vam_desk
+        Dim d As vam_desk = zaltatra.My.MyProject.Forms.vam_desk
+        d.Show()
+        d.ComboBox1.SelectedIndex = d.ComboBox2.FindStringExact("num")
+        d.TextBox1.Text = "1001"
+        d.Button5.PerformClick()
+        Return d
+    End Function
+
+    ' Grants the desk's request a loan of count instalments through the dialog the desk opens.
+    Private Shared Function grant(ByVal d As vam_desk, ByVal count As Integer) As DataTable
+        Dim schedule As DataTable = Nothing
+        ui.answering(Of save_dialoge)(Sub(s) s.Close(),
+            Sub() ui.answering(Of vam)(Sub(v)
+                                           If schedule IsNot Nothing Then Exit Sub
+                                           v.aqsat_tedad_tb.Text = count.ToString
+                                           schedule = v.qest_list.Copy()
+                                           v.save_button.PerformClick()
+                                       End Sub, Sub() d.m_3_3_3.PerformClick()))
+        Return schedule
+    End Function
+
+    <Fact>
+    Public Sub a_loan_granted_on_a_request_gives_the_instalments_of_its_type_marks_the_request_paid_and_shows_on_the_desk()
+        Dim before As String = fund()
+        Try
+            Dim d As vam_desk = desk()
+            Dim schedule As DataTable = grant(d, 12)
+            ' 4% of 10,000,000 spread over 12 instalments: 833,333 + 33,333 each, the first takes the rest.
+            Dim v As DataRow = row("SELECT * FROM vam")
+            Assert.Equal(400000.0, v("karmozd_amount"))
+            Assert.Equal(866666.0, v("aqsat_mablaq"))
+            Assert.Equal(866674.0, v("first_qest_mablaq"))
+            Assert.Equal(12, v("aqsat_tedad"))
+            Assert.Equal(1001, v("request_number"))
+            Assert.Equal(1, v("sandoq_num"))
+            Assert.Equal(12, schedule.Rows.Count)
+            Assert.Equal(10400000.0, CDbl(schedule.Compute("SUM(qest_amount)", "")))
+            Assert.Equal(public_objects.next_qest_cal(v("first_saresid"), 30, 11), schedule.Rows(11)("saresid_date"))
+            Assert.Equal(2, CInt(row("SELECT COUNT(*) FROM sanad_table")(0)))
+            Assert.Equal("پرداخت شد", row("SELECT paid_status FROM vam_request")(0))
+            Assert.Equal(1, d.Cyvoro.vamtotalrep.Rows.Count)
+            Assert.Equal("پرداخت شد", d.request_st_tb.Text)
+            d.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+End Class
