@@ -102,10 +102,7 @@ Namespace olampus_ns
 
             Dim table As New DataTable()
             Dim file As String = data_path("print", table_name & ".xml")
-            ' Read through a DataSet: a table written from a typed DataSet carries its namespace, which a bare DataTable refuses.
-            Dim ds As New DataSet()
-            If table_name <> "" AndAlso IO.File.Exists(file) Then ds.ReadXml(file)
-            If ds.Tables.Count > 0 Then table = ds.Tables(0)
+            If table_name <> "" AndAlso IO.File.Exists(file) Then table.ReadXml(file)
             rows = New DataView(table)
             sort = ""
             Dim s As String() = field(f, 10).Split(","c)
