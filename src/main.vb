@@ -35,6 +35,15 @@ Public Class main
     End Sub
 
     Private Sub loans_menu_build()
+        menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
+        menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
+        menu_add(loans_menu, "تعریف نوع وام و کارمزد و دیرکرد", Function() My.Forms.vam_type_form)
+        menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
+        menu_add(loans_menu, "لیست اقساط دریافتی به تفکیک مشتریان", Function() My.Forms.aqsat_list_betafkik)
+        menu_add(loans_menu, "گزارش اقساط  معوقه (عقب افتاده) مشتریان", Function() My.Forms.gh_aqsat_takhir_rep)
+        menu_add(loans_menu, "گزارش جامع اقساط دریافتی از مشتریان", Function() My.Forms.gh_aqsat_total_rep)
+        menu_add(loans_menu, "گزارش  تقاضا های وام", Function() My.Forms.gh_vam_request)
+        menu_add(loans_menu, "گزارش تعداد وام های پرداختی بر اساس نوع وام", Function() My.Forms.vam_type_rep_form)
     End Sub
 
     Private Sub banks_menu_build()
@@ -52,12 +61,29 @@ Public Class main
     End Sub
 
     Private Sub reports_menu_build()
+        menu_add(reports_menu, "گزارش کارکرد صندوق ها", Function() My.Forms.gh_sandoq_rep)
+        '        menu_add(reports_menu, "گزارش صندوق", Function() My.Forms.sandoq_rep)
+        menu_add(reports_menu, "تعداد اسناد صادره صندوق", Function() My.Forms.sandoq_asnad_list)
+        menu_add(reports_menu, "گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه", Function() My.Forms.gh_sandoq_asnad_sum)
+        menu_add(reports_menu, "گزارش سود و زیان موسسه", Function() My.Forms.gh_sandog_sood_rep)
+        menu_add(reports_menu, "گزارش کلی کارکرد موسسه ( ترازنامه)", Function() My.Forms.gh_traznameh_rep)
+        ' A new one: the balance sheet shows the default instance modally for its drill-down.
+        menu_add(reports_menu, "گزارش عملکرد و فعالیت های روزانه", Function() New gh_common_rep With {.table_name = "gh_cu"})
+        menu_add(reports_menu, "لیست فعالیت های روزانه انجام شده کاربران", Function() My.Forms.gh_rooznameh_rep)
+        '        menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
+        menu_add(reports_menu, "نمودار مقایسه ای ماهیانه وام های داده شده", Function() My.Forms.chart_rep, 0)
+        menu_add(reports_menu, "نمودار مقایسه ای ماهیانه موجودی صندوق", Function() My.Forms.chart_rep, 1)
     End Sub
 
     Private Sub cheque_menu_build()
     End Sub
 
     Private Sub tools_menu_build()
+        menu_add(tools_menu, "مبدل اطلاعات به نرم افزار صندوق قرض الحسنه", Function() My.Forms.importer)
+        menu_add(tools_menu, "مبدل اطلاعات نسخه 4 به نسخه 2012", Function() My.Forms.db_importer_4)
+        menu_add(tools_menu, "مبدل اطلاعات نسخه 5 به نسخه 2012", Function() My.Forms.db_importer_5)
+        menu_add(tools_menu, "مبدل اطلاعات نسخه 4 یا 5 به نسخه 2012", Function() My.Forms.db_importer_4_5)
+        menu_add(tools_menu, "تبدیل اطلاعات نسخه 2012 - 2011 - نسخه 5 جدید و 4 جدید  به نسخه 2014", Function() My.Forms.db_converter_2012)
     End Sub
 
     ' The desk screens list themselves in the windows menu.
