@@ -100,12 +100,19 @@ Namespace public_objects
         End Sub
 
         ' Mono's EndEdit does not take into the record what a field shows (.NET's does): while a record is being
-        ' written, each change of a bound field of the form goes into it at once.
+        ' written, each change of a bound field of the form goes into it at once (the bindings set so go back after).
+        Private ReadOnly ui_pushing As New HashSet(Of Binding)
+
         Private Sub ui_push_mode(ByVal c As Object, ByVal writing As Boolean)
             Dim ctl As Control = TryCast(c, Control)
             If ctl Is Nothing Then Exit Sub
             For Each b As Binding In ctl.DataBindings
-                b.DataSourceUpdateMode = IIf(writing, DataSourceUpdateMode.OnPropertyChanged, DataSourceUpdateMode.OnValidation)
+                If writing AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then
+                    b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                    ui_pushing.Add(b)
+                ElseIf Not writing AndAlso ui_pushing.Remove(b) Then
+                    b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
+                End If
             Next
             For Each child As Control In ctl.Controls
                 ui_push_mode(child, writing)
