@@ -63,14 +63,19 @@ Namespace public_objects
             Dim c As Control = TryCast(field, Control)
             If c Is Nothing Then Exit Sub
             For Each b As Binding In c.DataBindings
-                If b.PropertyName <> "Text" OrElse b.BindingManagerBase Is Nothing Then Continue For
-                Dim rv As DataRowView = Nothing
-                Try
-                    rv = TryCast(b.BindingManagerBase.Current, DataRowView)
-                Catch ex As IndexOutOfRangeException
-                End Try
-                If rv IsNot Nothing AndAlso (rv.IsNew OrElse rv.IsEdit) Then b.WriteValue()
+                If b.PropertyName = "Text" Then ui_push(b)
             Next
+        End Sub
+
+        ' The field's value goes into the record under it when that record is being written (new or in edit).
+        Private Sub ui_push(ByVal b As Binding)
+            If b.BindingManagerBase Is Nothing Then Exit Sub
+            Dim rv As DataRowView = Nothing
+            Try
+                rv = TryCast(b.BindingManagerBase.Current, DataRowView)
+            Catch ex As IndexOutOfRangeException
+            End Try
+            If rv IsNot Nothing AndAlso (rv.IsNew OrElse rv.IsEdit) Then b.WriteValue()
         End Sub
 
         ' A Button, a ToolStripItem or any control: all have Enabled.
@@ -100,18 +105,22 @@ Namespace public_objects
         End Sub
 
         ' Mono's EndEdit does not take into the record what a field shows (.NET's does): while a record is being
-        ' written, each change of a bound field of the form goes into it at once (the bindings set so go back after).
-        Private ReadOnly ui_pushing As New HashSet(Of Binding)
+        ' written, each change of a bound field of the form goes into it at once, as bound_text_set does.
+        Private ReadOnly ui_pushing As New Dictionary(Of Binding, EventHandler)
 
         Private Sub ui_push_mode(ByVal c As Object, ByVal writing As Boolean)
             Dim ctl As Control = TryCast(c, Control)
             If ctl Is Nothing Then Exit Sub
             For Each b As Binding In ctl.DataBindings
-                If writing AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then
-                    b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
-                    ui_pushing.Add(b)
-                ElseIf Not writing AndAlso ui_pushing.Remove(b) Then
-                    b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
+                Dim p As ComponentModel.PropertyDescriptor = ComponentModel.TypeDescriptor.GetProperties(ctl)(b.PropertyName)
+                If p Is Nothing Then Continue For
+                If writing AndAlso Not ui_pushing.ContainsKey(b) AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then
+                    Dim bb As Binding = b
+                    ui_pushing(b) = Sub(s, e) ui_push(bb)
+                    p.AddValueChanged(ctl, ui_pushing(b))
+                ElseIf Not writing AndAlso ui_pushing.ContainsKey(b) Then
+                    p.RemoveValueChanged(ctl, ui_pushing(b))
+                    ui_pushing.Remove(b)
                 End If
             Next
             For Each child As Control In ctl.Controls

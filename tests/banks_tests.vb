@@ -102,6 +102,28 @@ Public Class banks_tests
     End Sub
 
     <Fact>
+    Public Sub deleting_a_bank_leaves_the_other_banks_unwritten()
+        ui.fresh_db("main")
+        Dim m As main = zaltatra.My.MyProject.Forms.main
+        m.Show()
+        Try
+            define_bank(m, "ملی", 0)
+            define_bank(m, "ملت", 0)
+            Dim banks As bank_infoo = open_screen(m, "تعریف بانک")
+            banks.Bank_infoBindingSource.Position = 0
+            answering_yes(Sub()
+                              banks.m_1_7_1.PerformClick()
+                              banks.save_button.PerformClick()
+                          End Sub)
+            Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_info WHERE bank_name='ملت'"))
+            Assert.Equal(0, db_count("SELECT COUNT(*) FROM change_log WHERE action <> 'ثبت' AND key_value <> '1001'"))
+        Finally
+            m.Close()
+            ui.fresh_db("main")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub a_deposit_moves_the_amount_from_the_cash_box_to_the_bank()
         ui.fresh_db("main")
         Dim m As main = zaltatra.My.MyProject.Forms.main
