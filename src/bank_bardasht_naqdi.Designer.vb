@@ -567,7 +567,7 @@ Partial Class bank_bardasht_naqdi
         Me.take_date_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.take_date_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.take_date_tb.Location = New System.Drawing.Point(302, 96)
-        Me.take_date_tb.Mask = "1399/99/99"
+        Me.take_date_tb.Mask = "0000/99/99"
         Me.take_date_tb.Name = "take_date_tb"
         Me.take_date_tb.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.take_date_tb.Size = New System.Drawing.Size(159, 22)

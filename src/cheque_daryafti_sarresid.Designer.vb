@@ -159,7 +159,7 @@ Partial Class cheque_daryafti_sarresid
         Me.d1_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.d1_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.d1_tb.Location = New System.Drawing.Point(299, 6)
-        Me.d1_tb.Mask = "1300/99/99"
+        Me.d1_tb.Mask = "0000/99/99"
         Me.d1_tb.Name = "d1_tb"
         Me.d1_tb.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.d1_tb.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -174,7 +174,7 @@ Partial Class cheque_daryafti_sarresid
         Me.d2_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.d2_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.d2_tb.Location = New System.Drawing.Point(62, 5)
-        Me.d2_tb.Mask = "1300/99/99"
+        Me.d2_tb.Mask = "0000/99/99"
         Me.d2_tb.Name = "d2_tb"
         Me.d2_tb.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.d2_tb.RightToLeft = System.Windows.Forms.RightToLeft.Yes

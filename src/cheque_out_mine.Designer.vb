@@ -532,7 +532,7 @@ Partial Class cheque_out_mine
         Me.sarresid_date.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.sarresid_date.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.sarresid_date.Location = New System.Drawing.Point(201, 123)
-        Me.sarresid_date.Mask = "1300/99/99"
+        Me.sarresid_date.Mask = "0000/99/99"
         Me.sarresid_date.Name = "sarresid_date"
         Me.sarresid_date.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.sarresid_date.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -567,7 +567,7 @@ Partial Class cheque_out_mine
         Me.register_date_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.register_date_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.register_date_tb.Location = New System.Drawing.Point(201, 96)
-        Me.register_date_tb.Mask = "1300/99/99"
+        Me.register_date_tb.Mask = "0000/99/99"
         Me.register_date_tb.Name = "register_date_tb"
         Me.register_date_tb.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.register_date_tb.RightToLeft = System.Windows.Forms.RightToLeft.Yes

@@ -760,7 +760,7 @@ Partial Class daryafti_cheque
         Me.saresid_textBox.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.saresid_textBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.saresid_textBox.Location = New System.Drawing.Point(264, 169)
-        Me.saresid_textBox.Mask = "1300/99/99"
+        Me.saresid_textBox.Mask = "0000/99/99"
         Me.saresid_textBox.Name = "saresid_textBox"
         Me.saresid_textBox.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.saresid_textBox.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -827,7 +827,7 @@ Partial Class daryafti_cheque
         Me.date_textbox.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.date_textbox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.date_textbox.Location = New System.Drawing.Point(220, 34)
-        Me.date_textbox.Mask = "1300/99/99"
+        Me.date_textbox.Mask = "0000/99/99"
         Me.date_textbox.Name = "date_textbox"
         Me.date_textbox.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.date_textbox.RightToLeft = System.Windows.Forms.RightToLeft.Yes

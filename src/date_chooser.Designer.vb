@@ -57,7 +57,7 @@ Partial Class date_chooser
         Me.MaskedTextBox2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox2.Location = New System.Drawing.Point(9, 63)
         Me.MaskedTextBox2.Margin = New System.Windows.Forms.Padding(4)
-        Me.MaskedTextBox2.Mask = "1399/99/99"
+        Me.MaskedTextBox2.Mask = "0000/99/99"
         Me.MaskedTextBox2.Name = "MaskedTextBox2"
         Me.MaskedTextBox2.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox2.Size = New System.Drawing.Size(122, 27)
@@ -70,7 +70,7 @@ Partial Class date_chooser
         Me.MaskedTextBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox1.Location = New System.Drawing.Point(9, 22)
         Me.MaskedTextBox1.Margin = New System.Windows.Forms.Padding(4)
-        Me.MaskedTextBox1.Mask = "1399/99/99"
+        Me.MaskedTextBox1.Mask = "0000/99/99"
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         Me.MaskedTextBox1.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox1.Size = New System.Drawing.Size(122, 27)

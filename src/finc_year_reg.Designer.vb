@@ -292,7 +292,7 @@ Partial Class finc_year_reg
         Me.MaskedTextBox2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.MaskedTextBox2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox2.Location = New System.Drawing.Point(239, 42)
-        Me.MaskedTextBox2.Mask = "1300/99/99"
+        Me.MaskedTextBox2.Mask = "0000/99/99"
         Me.MaskedTextBox2.Name = "MaskedTextBox2"
         Me.MaskedTextBox2.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -339,7 +339,7 @@ Partial Class finc_year_reg
         Me.MaskedTextBox1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.MaskedTextBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox1.Location = New System.Drawing.Point(239, 99)
-        Me.MaskedTextBox1.Mask = "1300/99/99"
+        Me.MaskedTextBox1.Mask = "0000/99/99"
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         Me.MaskedTextBox1.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -420,7 +420,7 @@ Partial Class finc_year_reg
         Me.register_date_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.register_date_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.register_date_tb.Location = New System.Drawing.Point(239, 127)
-        Me.register_date_tb.Mask = "1300/99/99"
+        Me.register_date_tb.Mask = "0000/99/99"
         Me.register_date_tb.Name = "register_date_tb"
         Me.register_date_tb.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.register_date_tb.RightToLeft = System.Windows.Forms.RightToLeft.Yes

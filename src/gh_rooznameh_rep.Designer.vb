@@ -217,7 +217,7 @@ Partial Class gh_rooznameh_rep
         Me.to_date.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.to_date.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.to_date.Location = New System.Drawing.Point(533, 9)
-        Me.to_date.Mask = "1300/99/99"
+        Me.to_date.Mask = "0000/99/99"
         Me.to_date.Name = "to_date"
         Me.to_date.PromptChar = "0"c
         Me.to_date.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -232,7 +232,7 @@ Partial Class gh_rooznameh_rep
         Me.from_date.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.from_date.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.from_date.Location = New System.Drawing.Point(669, 9)
-        Me.from_date.Mask = "1300/99/99"
+        Me.from_date.Mask = "0000/99/99"
         Me.from_date.Name = "from_date"
         Me.from_date.PromptChar = "0"c
         Me.from_date.RightToLeft = System.Windows.Forms.RightToLeft.Yes

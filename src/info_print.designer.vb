@@ -728,7 +728,7 @@ Partial Class info_print
         Me.date_box.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.date_box.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.date_box.Location = New System.Drawing.Point(310, 40)
-        Me.date_box.Mask = "1399/99/99"
+        Me.date_box.Mask = "0000/99/99"
         Me.date_box.Name = "date_box"
         Me.date_box.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.date_box.Size = New System.Drawing.Size(146, 23)

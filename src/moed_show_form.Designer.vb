@@ -80,7 +80,7 @@ Partial Class moed_show_form
         Me.MaskedTextBox1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.MaskedTextBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox1.Location = New System.Drawing.Point(276, 2)
-        Me.MaskedTextBox1.Mask = "1399/99/99"
+        Me.MaskedTextBox1.Mask = "0000/99/99"
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         Me.MaskedTextBox1.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox1.Size = New System.Drawing.Size(91, 22)
@@ -161,7 +161,7 @@ Partial Class moed_show_form
         Me.MaskedTextBox2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.MaskedTextBox2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox2.Location = New System.Drawing.Point(140, 3)
-        Me.MaskedTextBox2.Mask = "1399/99/99"
+        Me.MaskedTextBox2.Mask = "0000/99/99"
         Me.MaskedTextBox2.Name = "MaskedTextBox2"
         Me.MaskedTextBox2.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox2.Size = New System.Drawing.Size(91, 22)

@@ -98,7 +98,7 @@ Partial Class rep_bank_rep
         Me.MaskedTextBox2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox2.Location = New System.Drawing.Point(21, 47)
         Me.MaskedTextBox2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.MaskedTextBox2.Mask = "1399/99/99"
+        Me.MaskedTextBox2.Mask = "0000/99/99"
         Me.MaskedTextBox2.Name = "MaskedTextBox2"
         Me.MaskedTextBox2.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox2.Size = New System.Drawing.Size(99, 22)
@@ -111,7 +111,7 @@ Partial Class rep_bank_rep
         Me.MaskedTextBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox1.Location = New System.Drawing.Point(21, 20)
         Me.MaskedTextBox1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.MaskedTextBox1.Mask = "1399/99/99"
+        Me.MaskedTextBox1.Mask = "0000/99/99"
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         Me.MaskedTextBox1.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox1.Size = New System.Drawing.Size(99, 22)

@@ -147,7 +147,7 @@ Partial Class sandoq_rep
         Me.MaskedTextBox2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.MaskedTextBox2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox2.Location = New System.Drawing.Point(20, 31)
-        Me.MaskedTextBox2.Mask = "1399/99/99"
+        Me.MaskedTextBox2.Mask = "0000/99/99"
         Me.MaskedTextBox2.Name = "MaskedTextBox2"
         Me.MaskedTextBox2.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox2.Size = New System.Drawing.Size(149, 23)
@@ -159,7 +159,7 @@ Partial Class sandoq_rep
         Me.MaskedTextBox1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.MaskedTextBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox1.Location = New System.Drawing.Point(20, 3)
-        Me.MaskedTextBox1.Mask = "1399/99/99"
+        Me.MaskedTextBox1.Mask = "0000/99/99"
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         Me.MaskedTextBox1.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox1.Size = New System.Drawing.Size(149, 23)

@@ -429,7 +429,7 @@ Partial Class vam_aqsat_naqd
         Me.sarresid_tb.Font = New System.Drawing.Font("Tahoma", 9.0!)
         Me.sarresid_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.sarresid_tb.Location = New System.Drawing.Point(335, 143)
-        Me.sarresid_tb.Mask = "1399/99/99"
+        Me.sarresid_tb.Mask = "0000/99/99"
         Me.sarresid_tb.Name = "sarresid_tb"
         Me.sarresid_tb.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.sarresid_tb.Size = New System.Drawing.Size(133, 22)
@@ -839,7 +839,7 @@ Partial Class vam_aqsat_naqd
         Me.take_date_tb.Font = New System.Drawing.Font("Tahoma", 9.0!)
         Me.take_date_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.take_date_tb.Location = New System.Drawing.Point(335, 171)
-        Me.take_date_tb.Mask = "1399/99/99"
+        Me.take_date_tb.Mask = "0000/99/99"
         Me.take_date_tb.Name = "take_date_tb"
         Me.take_date_tb.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.take_date_tb.Size = New System.Drawing.Size(133, 22)

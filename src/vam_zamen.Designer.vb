@@ -734,7 +734,7 @@ Partial Class vam_zamen
         Me.date_sefteh.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.date_sefteh.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.date_sefteh.Location = New System.Drawing.Point(170, 184)
-        Me.date_sefteh.Mask = "1300/99/99"
+        Me.date_sefteh.Mask = "0000/99/99"
         Me.date_sefteh.Name = "date_sefteh"
         Me.date_sefteh.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.date_sefteh.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -827,7 +827,7 @@ Partial Class vam_zamen
         Me.txt_date_check.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txt_date_check.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.txt_date_check.Location = New System.Drawing.Point(168, 8)
-        Me.txt_date_check.Mask = "1300/99/99"
+        Me.txt_date_check.Mask = "0000/99/99"
         Me.txt_date_check.Name = "txt_date_check"
         Me.txt_date_check.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.txt_date_check.RightToLeft = System.Windows.Forms.RightToLeft.Yes

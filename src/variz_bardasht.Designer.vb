@@ -442,7 +442,7 @@ Partial Class variz_bardasht
         Me.register_date_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.register_date_tb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.register_date_tb.Location = New System.Drawing.Point(341, 85)
-        Me.register_date_tb.Mask = "1300/99/99"
+        Me.register_date_tb.Mask = "0000/99/99"
         Me.register_date_tb.Name = "register_date_tb"
         Me.register_date_tb.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.register_date_tb.RightToLeft = System.Windows.Forms.RightToLeft.Yes
