@@ -62,7 +62,7 @@ Public Class main
 
     Private Sub reports_menu_build()
         menu_add(reports_menu, "گزارش کارکرد صندوق ها", Function() My.Forms.gh_sandoq_rep)
-        '        menu_add(reports_menu, "گزارش صندوق", Function() My.Forms.sandoq_rep)
+        menu_add(reports_menu, "گزارش صندوق", Function() My.Forms.sandoq_rep)
         menu_add(reports_menu, "تعداد اسناد صادره صندوق", Function() My.Forms.sandoq_asnad_list)
         menu_add(reports_menu, "گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه", Function() My.Forms.gh_sandoq_asnad_sum)
         menu_add(reports_menu, "گزارش سود و زیان موسسه", Function() My.Forms.gh_sandog_sood_rep)
@@ -70,7 +70,7 @@ Public Class main
         ' A new one: the balance sheet shows the default instance modally for its drill-down.
         menu_add(reports_menu, "گزارش عملکرد و فعالیت های روزانه", Function() New gh_common_rep With {.table_name = "gh_cu"})
         menu_add(reports_menu, "لیست فعالیت های روزانه انجام شده کاربران", Function() My.Forms.gh_rooznameh_rep)
-        '        menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
+        menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
         menu_add(reports_menu, "نمودار مقایسه ای ماهیانه وام های داده شده", Function() My.Forms.chart_rep, 0)
         menu_add(reports_menu, "نمودار مقایسه ای ماهیانه موجودی صندوق", Function() My.Forms.chart_rep, 1)
     End Sub

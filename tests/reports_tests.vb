@@ -80,6 +80,14 @@ Public Class reports_tests
         count.from_date.Text = d1 : count.to_date.Text = d2
         count.Button2.PerformClick()
         Assert.Equal(6.0, CDbl(count.Cyvoro.traznameh_dt.Compute("Sum(bes)", "")))
+
+        ' The older cash-box report: the documents' rows (instalments whole, without the opening balance) in its report.
+        Dim older As sandoq_rep = open(Of sandoq_rep)("گزارش صندوق")
+        older.MaskedTextBox1.Text = d1 : older.MaskedTextBox2.Text = d2
+        Dim shown As String = Nothing
+        ui.answering(Of Form)(Sub(w) shown = w.Text, Sub() older.Button1.PerformClick())
+        Assert.Equal({120000.0, 710000.0}, {CDbl(older.Rep.total_sandoq_rep.Compute("Sum(bedehkar)", "")), CDbl(older.Rep.total_sandoq_rep.Compute("Sum(bestankar)", ""))})
+        Assert.Contains("sandoq_karkard_kol_rep", shown)
     End Sub
 
     <Fact>
@@ -136,6 +144,25 @@ Public Class reports_tests
         Dim printed As Integer = 0
         ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.rows.Count, Sub() journal.Button2.PerformClick())
         Assert.Equal(6, printed)
+    End Sub
+
+    <Fact>
+    Public Sub bank_activity_of_the_bank_picked_matches_its_documents_and_prints_them()
+        insert("bank_info", "num, bank_name, hesab_num, first_mojoodi, first_mojoodi_date", 5, "ملت", "1234", 1000000.0, d1)
+        insert("bank_variz_naqdi", "num, bank_code, bank_name, variz_mblaq, variz_date, sandoq_code, sandoq_name", 1, 5, "ملت", 300000.0, "1399/02/08", 1, "صندوق 1")
+        insert("bank_bardasht_naqdi", "num, bank_code, bank_name, bardasht_mblaq, bardasht_date, sandoq_code, sandoq_name", 1, 5, "ملت", 100000.0, "1399/02/09", 1, "صندوق 1")
+        insert("out_cheque_khodeman", "num, factor_code, status_code, bank_code, bank_name, cheq_mablaq, sodoor_date", 1, 101, 1, 5, "ملت", 50000.0, "1399/02/12")
+        Dim bank As gh_bank_rep = open(Of gh_bank_rep)("گزارش کارکرد بانک ها")
+        bank.RadioButton2.Checked = True
+        ui.answering(Of bank_select)(Sub(d) d.DialogResult = DialogResult.OK, Sub() bank.Button3.PerformClick())
+        Assert.Equal("5", bank.bank_code_tb.Text)
+        bank.from_date.Text = d1 : bank.to_date.Text = d2
+        bank.Button1.PerformClick()
+        ' In: the opening balance and the deposit; out: the withdrawal and the cheque paid.
+        Assert.Equal({150000.0, 1300000.0, 1150000.0}, sums(bank.bed_sum_tb.Value, bank.bes_sum.Value, bank.mandeh_sum.Value))
+        Dim printed As Integer = 0
+        ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.rows.Count, Sub() bank.Button2.PerformClick())
+        Assert.Equal(4, printed)
     End Sub
 
     <Fact>
