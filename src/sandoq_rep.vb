@@ -27,7 +27,7 @@ Public Class sandoq_rep
                 If MsgBox("کاربر گرامی:در حال حاضر هیچ صندوقی تعریف نشده است.آیا مایلید صندوق های خود را تعریف نمایید؟", MsgBoxStyle.OkCancel, "") = MsgBoxResult.Ok Then
                     sandoq_info.ShowDialog()
                 End If
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Else
                 ' Clears the selection the binding made on fill. The change event then empties
                 ' sandoq_code, so no desk is chosen until the user picks one.

@@ -91,6 +91,24 @@ Public Class reports_tests
     End Sub
 
     <Fact>
+    Public Sub the_older_cash_box_report_without_a_cash_box_offers_the_definition_and_closes()
+        Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
+            cn.Open()
+            Using cmd As New OdbcCommand("DELETE FROM sandoq", cn) : cmd.ExecuteNonQuery() : End Using
+        End Using
+        Dim offered As New List(Of Type)
+        ui.answering(Of Form)(Sub(f)
+                                  offered.Add(f.GetType())
+                                  f.DialogResult = DialogResult.OK
+                              End Sub, Sub() m.reports_menu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "گزارش صندوق").PerformClick())
+        Application.DoEvents()
+        Assert.Contains(GetType(sandoq_info), offered)
+        Assert.Empty(m.MdiChildren.OfType(Of sandoq_rep)())
+        ' The main window still opens the next report.
+        Assert.NotNull(open(Of gh_sandoq_rep)("گزارش کارکرد صندوق ها"))
+    End Sub
+
+    <Fact>
     Public Sub profit_and_balance_sheet_match_the_documents_drill_down_and_reconcile_a_deposit_without_a_cash_box()
         Dim pl As gh_sandog_sood_rep = open(Of gh_sandog_sood_rep)("گزارش سود و زیان موسسه")
         pl.from_date.Text = d1 : pl.to_date.Text = d2
