@@ -501,7 +501,7 @@ Partial Class close_account
         Me.MaskedTextBox1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.MaskedTextBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.MaskedTextBox1.Location = New System.Drawing.Point(263, 196)
-        Me.MaskedTextBox1.Mask = "1300/99/99"
+        Me.MaskedTextBox1.Mask = "0000/00/00"
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         Me.MaskedTextBox1.PromptChar = Global.Microsoft.VisualBasic.ChrW(48)
         Me.MaskedTextBox1.RightToLeft = System.Windows.Forms.RightToLeft.Yes

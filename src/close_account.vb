@@ -43,8 +43,7 @@ Public Class close_account
             Me.aqsat_remain_sum_tb.Text = major.sql_agre_query("vamtotalrep", "SUM([aqsat_mandeh_sum])", "[customer_account_num]=" & Val(close_acc_customer_list.customer_num_acc.Text), My.Settings.mainConnectionString, 0)
 
 
-            Me.vam_sum_tb.Text = major.format_number(Me.vam_sum_tb.Text)
-            Me.aqsat_remain_sum_tb.Text = major.format_number(Me.aqsat_remain_sum_tb.Text)
+            ' No grouping here: Mono's Binding (OnPropertyChanged into the Double columns) cannot parse "3,000,000" back.
 
 
             MaskedTextBox1.Focus()
@@ -75,7 +74,7 @@ Public Class close_account
 
             validation_result.ListBox1.Items.Clear()
 
-            If MaskedTextBox1.Text = "" Then
+            If Val(MaskedTextBox1.Text) = 0 Then
 
                 validation_result.ListBox1.Items.Add("تاریخ بستن حساب  وارد نشده است")
                 validator = False

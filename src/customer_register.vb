@@ -33,17 +33,17 @@ Public Class customer_register
 
         major.butt_show_hide(m_1_1_3, True, m_1_1_2, True, m_1_1_1, True, save_butt, True, cancel_butt, True, GroupBox1, True, "new_edit", BindingNavigator2, DataGridView1)
         major.user_info(Operator_numLabel1, System_dateLabel1, System_timeLabel1, soft_title)
-        MaskedTextBox1.Text = major.current_date_read(soft_title).ToString
+        major.bound_text_set(MaskedTextBox1, major.current_date_read(soft_title).ToString)
         m_1_1_1.Tag = ""
-        ComboBox1.Text = "مرد"
+        major.bound_text_set(ComboBox1, "مرد")
         group_moeen_name.Text = "قرض الحسنه"
         moeen_code.Text = 1
 
         ' The group name and code come from the group selected in customer_group_list. moeen_code
         ' also forms the validation and alarm keys.
-        group_moeen_name.Text = customer_group_list.Name_groupTextBox.Text
-        moeen_code.Text = customer_group_list.NumTextBox.Text
-        st_acc.Text = "حساب باز"
+        major.bound_text_set(group_moeen_name, customer_group_list.Name_groupTextBox.Text)
+        major.bound_text_set(moeen_code, customer_group_list.NumTextBox.Text)
+        major.bound_text_set(st_acc, "حساب باز")
         Button4.Enabled = True
 
         MaskedTextBox1.Focus()

@@ -4,11 +4,18 @@ Public Module ui
     ' Runs job; each time a form of type T is shown modally while it runs, answer(form) is called and the form closed.
     Public Sub answering(Of T As Form)(ByVal answer As Action(Of T), ByVal job As Action)
         Dim timer As New Timer With {.Interval = 50}
+        ' A form being answered is skipped: its answer may open a dialog of its own, which ticks on.
+        Dim answering_now As New List(Of Form)
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible AndAlso f.Modal Then
-                                           answer(DirectCast(f, T))
-                                           If f.Visible Then f.Close()
+                                       If TypeOf f Is T AndAlso f.Visible AndAlso f.Modal AndAlso Not answering_now.Contains(f) Then
+                                           answering_now.Add(f)
+                                           Try
+                                               answer(DirectCast(f, T))
+                                               If f.Visible Then f.Close()
+                                           Finally
+                                               answering_now.Remove(f)
+                                           End Try
                                            Exit For
                                        End If
                                    Next

@@ -1,0 +1,110 @@
+' The customers' jobs (issue 12) through their screens as main's menu opens them.
+Public Class customers_tests
+    Implements IDisposable
+
+    Public Sub New()
+        ui.fresh_db("main")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        zaltatra.My.MyProject.Forms.main.Close()
+        zaltatra.My.MyProject.Forms.main = Nothing
+        ui.fresh_db("main")
+    End Sub
+
+    ' Clicks the item of main's members menu and gives the screen it opened.
+    Private Shared Function opened(Of T As Form)(ByVal caption As String) As T
+        Dim m As main = zaltatra.My.MyProject.Forms.main
+        m.Show()
+        m.customers_menu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = caption).PerformClick()
+        Return m.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    Private Shared Sub sql(ByVal text As String)
+        Using c As Odbc.OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
+            c.Open()
+            Call New Odbc.OdbcCommand(text, c).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function sql_ints(ByVal text As String) As List(Of Integer)
+        Dim all As New List(Of Integer)
+        Using c As Odbc.OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
+            c.Open()
+            Using r As Odbc.OdbcDataReader = New Odbc.OdbcCommand(text, c).ExecuteReader()
+                While r.Read()
+                    all.Add(r.GetInt32(0))
+                End While
+            End Using
+        End Using
+        Return all
+    End Function
+
+    ' Types into a field and leaves it: leaving a field validates it, which writes its value into the record.
+    Private Shared Sub typed(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    Private Shared Sub saved(ByVal save As ToolStripButton)
+        ui.answering(Of save_dialoge)(Sub(d) Return, Sub() save.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub a_group_is_saved_with_its_account_type()
+        Dim f As customer_group_register = opened(Of customer_group_register)("تعریف گروه ")
+        f.new_butt.PerformClick()
+        typed(f.TextBox2, "کارمندان")
+        f.Acc_typeComboBox.SelectedIndex = 1
+        typed(f.Acc_typeComboBox, f.Acc_typeComboBox.Text)
+        saved(f.save_butt)
+        Dim dt As New fenbetor_givetake.group_registerDataTable
+        Call New fenbetor_givetakeTableAdapters.group_registerTableAdapter().Fill(dt)
+        Assert.Equal({"کارمندان", "سهام", "1002"}, {dt(0).name_group, dt(0).acc_type, dt(0).acc_type_code.ToString})
+    End Sub
+
+    <Fact>
+    Public Sub an_account_close_is_refused_while_its_date_reason_or_status_is_empty_and_saved_with_them()
+        sql("INSERT INTO info (num, f_name, l_name, group_code, st_account) VALUES (7, 'علی', 'احمدی', 1001, 'حساب باز')")
+        sql("INSERT INTO vam (num, customer_account_num, vam_mablaq, aqsat_mablaq, varizi_vam_mablaq, karmozd_take_type_code) VALUES (1, 7, 3000000, 3000000, 0, 1)")
+        sql("INSERT INTO aqsat (num, vam_number, qest_amount) VALUES (1, 1, 1000000)")
+        Dim list As close_acc_customer_list = opened(Of close_acc_customer_list)("بستن حساب مشتریان")
+        list.Button2.PerformClick()
+        Dim shown As String() = Nothing, refused As New List(Of String)
+        ui.answering(Of close_account)(
+            Sub(c)
+                shown = {c.account_balance_tb.Text, c.vam_sum_tb.Text, c.aqsat_remain_sum_tb.Text}
+                c.MaskedTextBox1.Text = ""
+                typed(c.txt_ellat1, "")
+                c.Com_stt_acc.SelectedIndex = -1
+                ui.answering(Of validation_result)(Sub(v) refused.AddRange(v.ListBox1.Items.Cast(Of String)()), Sub() c.save_butt.PerformClick())
+                typed(c.MaskedTextBox1, "1405/02/03")
+                typed(c.txt_ellat1, "انصراف از عضویت")
+                c.Com_stt_acc.SelectedIndex = 1
+                typed(c.Com_stt_acc, c.Com_stt_acc.Text)
+                saved(c.save_butt)
+            End Sub, Sub() list.Button1.PerformClick())
+        Assert.Equal({"0", "3000000", "2000000"}, shown)
+        Assert.Equal(3, refused.Count)
+        Dim row As cyvoro.infoRow = New cyvoroTableAdapters.infoTableAdapter().GetData()(0)
+        Assert.Equal({"حساب بسته ", "انصراف از عضویت", "1405/02/03"}, {row.st_account, row.ellat_close_acc, row.date_close})
+        Assert.Equal("حساب بسته ", list.b_stt_acc.Text)
+    End Sub
+
+    <Fact>
+    Public Sub the_birthday_list_holds_the_member_born_today_and_the_gateway_gets_the_message()
+        Dim pc As New Globalization.PersianCalendar
+        Dim today As String = String.Format("1370/{0:00}/{1:00}", pc.GetMonth(Now), pc.GetDayOfMonth(Now))
+        sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, b_date) VALUES (3, 'مریم', 'کریمی', '09120000003', 1001, '" & today & "')")
+        sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, b_date) VALUES (4, 'رضا', 'رضایی', '09120000004', 1001, '1370/01/01')")
+        Dim gateway As String = public_objects.major.pathh("\data\sms\gateway.txt")
+        If IO.File.Exists(gateway) Then IO.File.Delete(gateway)
+        Dim f As customer_bdate_sendsms = opened(Of customer_bdate_sendsms)("ارسال پیامک به متولدین امروز")
+        f.Button5.PerformClick()
+        Assert.Equal({3}, f.Cyvoro.info.Rows.Cast(Of cyvoro.infoRow)().Select(Function(r) r.num))
+        ui.answering(Of olampus_ns.group_sending_program)(Sub(g) g.send_button.PerformClick(), Sub() f.ارسالپیامکبهجدولبالاToolStripMenuItem.PerformClick())
+        Assert.StartsWith("09120000003" & vbTab & "تولدتان مبارک\n", IO.File.ReadAllText(gateway))
+    End Sub
+End Class
