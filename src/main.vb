@@ -30,6 +30,7 @@ Public Class main
 
     Private Sub customers_menu_build()
         menu_add(customers_menu, "تعریف گروه ", Function() My.Forms.customer_group_register)
+        menu_add(customers_menu, "افتتاح حساب مشتری ها - انتخاب گروه", Function() My.Forms.customer_group_list)
         menu_add(customers_menu, "بستن حساب مشتریان", Function() My.Forms.close_acc_customer_list)
         menu_add(customers_menu, "جستجو و چاپ لیست مشخصات اعضا", Function() My.Forms.search_print_customer)
         menu_add(customers_menu, "ارسال پیامک به متولدین امروز", Function() My.Forms.customer_bdate_sendsms)

@@ -66,6 +66,50 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub a_member_opened_in_a_group_is_found_again_by_search()
+        sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        public_objects.khjhhjfz = "12" ' what a passed master.hle leaves: the search is in the edition
+        Try
+            Dim list As customer_group_list = opened(Of customer_group_list)("افتتاح حساب مشتری ها - انتخاب گروه")
+            list.Button1.PerformClick()
+            Dim f As customer_register = list.MdiParent.MdiChildren.OfType(Of customer_register)().Single()
+            f.m_1_1_3.PerformClick()
+            typed(f.F_nameTextBox, "علی")
+            typed(f.L_nameTextBox, "احمدی")
+            saved(f.save_butt)
+            f.m_1_1_3.PerformClick()
+            typed(f.F_nameTextBox, "رضا")
+            typed(f.L_nameTextBox, "رضایی")
+            saved(f.save_butt)
+            Assert.Equal("2", list.sum_lbl.Text)
+            Assert.True(f.search_butt.Enabled)
+            ui.answering(Of customer_search_sub)(Sub(s)
+                                                     s.ComboBox1.SelectedIndex = s.ComboBox2.Items.IndexOf("l_name")
+                                                     s.TextBox1.Text = "احمدی"
+                                                     s.Button1.PerformClick()
+                                                 End Sub, Sub() f.search_butt.PerformClick())
+            Assert.Equal({"احمدی"}, f.Cyvoro.info.Select().Select(Function(r) CStr(r("l_name"))))
+            Assert.Equal({1001, 1001}, sql_ints("SELECT group_code FROM info"))
+        Finally
+            public_objects.khjhhjfz = ""
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub without_a_passed_licence_check_a_new_member_beyond_the_lowest_editions_100_is_refused()
+        sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        sql("WITH RECURSIVE n(k) AS (SELECT 1 UNION ALL SELECT k + 1 FROM n WHERE k < 100) INSERT INTO info (num, l_name, group_code) SELECT k, 'عضو', 1001 FROM n")
+        Dim list As customer_group_list = opened(Of customer_group_list)("افتتاح حساب مشتری ها - انتخاب گروه")
+        list.Button1.PerformClick()
+        Dim f As customer_register = list.MdiParent.MdiChildren.OfType(Of customer_register)().Single()
+        Dim told As Boolean = False
+        ui.answering(Of Form)(Sub(m) told = (m.Text = ""), Sub() f.m_1_1_3.PerformClick())
+        Assert.True(told)
+        Assert.False(f.save_butt.Enabled)
+        Assert.Equal(100, f.Cyvoro.info.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub an_account_close_is_refused_while_its_date_reason_or_status_is_empty_and_saved_with_them()
         sql("INSERT INTO info (num, f_name, l_name, group_code, st_account) VALUES (7, 'علی', 'احمدی', 1001, 'حساب باز')")
         sql("INSERT INTO vam (num, customer_account_num, vam_mablaq, aqsat_mablaq, varizi_vam_mablaq, karmozd_take_type_code) VALUES (1, 7, 3000000, 3000000, 0, 1)")
