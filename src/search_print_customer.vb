@@ -64,7 +64,7 @@ Public Class search_print_customer
             ' The image column is added only once, as Byte(). The report reads it through the
             ' DataColumn set after the loop.
             Cyvoro.info.Columns.Add("pic_path", GetType(Byte()), "")
-            DataGridView1.Columns("pic_path").Visible = False
+            If DataGridView1.Columns.Contains("pic_path") Then DataGridView1.Columns("pic_path").Visible = False ' Mono's grid adds no column for it
         End If
         Dim aa As String
 

@@ -66,6 +66,18 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub a_group_with_members_is_not_deleted()
+        sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        sql("INSERT INTO info (num, l_name, group_code) VALUES (1, 'احمدی', 1001)")
+        Dim f As customer_group_register = opened(Of customer_group_register)("تعریف گروه ")
+        ui.answering(Of Form)(Sub(m) m.DialogResult = DialogResult.Yes, Sub() f.delete_butt.PerformClick())
+        Dim told As String = ""
+        ui.answering(Of Form)(Sub(m) told = m.GetType().Name, Sub() f.save_butt.PerformClick())
+        Assert.Equal("MessageBoxForm", told)
+        Assert.Equal({1001}, sql_ints("SELECT num FROM group_register"))
+    End Sub
+
+    <Fact>
     Public Sub a_member_opened_in_a_group_is_found_again_by_search()
         sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
         public_objects.khjhhjfz = "12" ' what a passed master.hle leaves: the search is in the edition
@@ -107,6 +119,19 @@ Public Class customers_tests
         Assert.True(told)
         Assert.False(f.save_butt.Enabled)
         Assert.Equal(100, f.Cyvoro.info.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub members_searched_by_last_name_go_to_the_list_print()
+        sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
+        sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (2, 'رضا', 'رضایی', 1001)")
+        Dim f As search_print_customer = opened(Of search_print_customer)("جستجو و چاپ لیست مشخصات اعضا")
+        f.ComboBox1.SelectedIndex = f.ComboBox2.Items.IndexOf("l_name")
+        f.TextBox1.Text = "رضا"
+        f.Button1.PerformClick()
+        Dim printed As List(Of String()) = Nothing
+        ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.print_rows(), Sub() f.Button4.PerformClick())
+        Assert.Equal({"2"}, printed.Select(Function(r) r(0)))
     End Sub
 
     <Fact>
