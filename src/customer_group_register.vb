@@ -103,6 +103,7 @@ Public Class customer_group_register
             If Group_registerBindingSource.AllowNew = True Then
                 ' Commits pending edits from the bound controls into the row, so GetChanges sees
                 ' them.
+                Me.ValidateChildren() ' Mono's EndEdit does not take the field still being typed in
                 Group_registerBindingSource.EndEdit()
 
 

@@ -184,6 +184,7 @@ Public Class customer_register
             ' Nothing is written unless AllowNew is true. It is reset to False after every save
             ' attempt, so the next new or edit must enable it again.
             If InfoBindingSource.AllowNew Then
+                Me.ValidateChildren() ' Mono's EndEdit does not take the field still being typed in
                 InfoBindingSource.EndEdit()
                 If Cyvoro.info.GetChanges IsNot Nothing Then
                     ' The log is written before Update and AcceptChanges, while the table still

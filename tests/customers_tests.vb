@@ -40,7 +40,7 @@ Public Class customers_tests
         Return all
     End Function
 
-    ' Types into a field and leaves it: leaving a field validates it, which writes its value into the record.
+    ' Types into a field and moves on: leaving a field validates it, which writes its value into the record.
     Private Shared Sub typed(ByVal box As Control, ByVal text As String)
         box.Text = text
         For Each b As Binding In box.DataBindings
@@ -56,9 +56,9 @@ Public Class customers_tests
     Public Sub a_group_is_saved_with_its_account_type()
         Dim f As customer_group_register = opened(Of customer_group_register)("تعریف گروه ")
         f.new_butt.PerformClick()
-        typed(f.TextBox2, "کارمندان")
         f.Acc_typeComboBox.SelectedIndex = 1
         typed(f.Acc_typeComboBox, f.Acc_typeComboBox.Text)
+        f.TextBox2.Text = "کارمندان" ' the last field, left for the save to take
         saved(f.save_butt)
         Dim dt As New fenbetor_givetake.group_registerDataTable
         Call New fenbetor_givetakeTableAdapters.group_registerTableAdapter().Fill(dt)
@@ -87,11 +87,11 @@ Public Class customers_tests
             Dim f As customer_register = list.MdiParent.MdiChildren.OfType(Of customer_register)().Single()
             f.m_1_1_3.PerformClick()
             typed(f.F_nameTextBox, "علی")
-            typed(f.L_nameTextBox, "احمدی")
+            f.L_nameTextBox.Text = "احمدی"
             saved(f.save_butt)
             f.m_1_1_3.PerformClick()
             typed(f.F_nameTextBox, "رضا")
-            typed(f.L_nameTextBox, "رضایی")
+            f.L_nameTextBox.Text = "رضایی"
             saved(f.save_butt)
             Assert.Equal("2", list.sum_lbl.Text)
             Assert.True(f.search_butt.Enabled)
@@ -146,13 +146,13 @@ Public Class customers_tests
             Sub(c)
                 shown = {c.account_balance_tb.Text, c.vam_sum_tb.Text, c.aqsat_remain_sum_tb.Text}
                 c.MaskedTextBox1.Text = ""
-                typed(c.txt_ellat1, "")
+                c.txt_ellat1.Text = ""
                 c.Com_stt_acc.SelectedIndex = -1
                 ui.answering(Of validation_result)(Sub(v) refused.AddRange(v.ListBox1.Items.Cast(Of String)()), Sub() c.save_butt.PerformClick())
                 typed(c.MaskedTextBox1, "1405/02/03")
-                typed(c.txt_ellat1, "انصراف از عضویت")
                 c.Com_stt_acc.SelectedIndex = 1
                 typed(c.Com_stt_acc, c.Com_stt_acc.Text)
+                c.txt_ellat1.Text = "انصراف از عضویت"
                 saved(c.save_butt)
             End Sub, Sub() list.Button1.PerformClick())
         Assert.Equal({"0", "3000000", "2000000"}, shown)
