@@ -127,7 +127,6 @@ Public Class close_account
             ' nothing until edit mode is entered again.
             If Me.InfoBindingSource.AllowNew = True Then
 
-                Me.ValidateChildren() ' Mono's EndEdit does not take the field still being typed in
                 Me.InfoBindingSource.EndEdit()
 
                 If Me.Cyvoro.info.GetChanges() IsNot Nothing Then

@@ -103,7 +103,6 @@ Public Class customer_group_register
             If Group_registerBindingSource.AllowNew = True Then
                 ' Commits pending edits from the bound controls into the row, so GetChanges sees
                 ' them.
-                Me.ValidateChildren() ' Mono's EndEdit does not take the field still being typed in
                 Group_registerBindingSource.EndEdit()
 
 
@@ -193,7 +192,7 @@ Public Class customer_group_register
                     ' The account type code is the list position plus 1001, so the first item
                     ' gives "1001" and the third gives "1003". Reordering the combo items changes
                     ' the stored codes.
-                    public_objects.major.bound_text_set(Label2, CStr(Acc_typeComboBox.SelectedIndex + 1001))
+                    Label2.Text = CStr(Acc_typeComboBox.SelectedIndex + 1001)
                 Case -1
                     Label2.Text = ""
             End Select

@@ -33,17 +33,17 @@ Public Class customer_register
 
         major.butt_show_hide(m_1_1_3, True, m_1_1_2, True, m_1_1_1, True, save_butt, True, cancel_butt, True, GroupBox1, True, "new_edit", BindingNavigator2, DataGridView1)
         major.user_info(Operator_numLabel1, System_dateLabel1, System_timeLabel1, soft_title)
-        major.bound_text_set(MaskedTextBox1, major.current_date_read(soft_title).ToString)
+        MaskedTextBox1.Text = major.current_date_read(soft_title).ToString
         m_1_1_1.Tag = ""
-        major.bound_text_set(ComboBox1, "مرد")
+        ComboBox1.Text = "مرد"
         group_moeen_name.Text = "قرض الحسنه"
         moeen_code.Text = 1
 
         ' The group name and code come from the group selected in customer_group_list. moeen_code
         ' also forms the validation and alarm keys.
-        major.bound_text_set(group_moeen_name, customer_group_list.Name_groupTextBox.Text)
-        major.bound_text_set(moeen_code, customer_group_list.NumTextBox.Text)
-        major.bound_text_set(st_acc, "حساب باز")
+        group_moeen_name.Text = customer_group_list.Name_groupTextBox.Text
+        moeen_code.Text = customer_group_list.NumTextBox.Text
+        st_acc.Text = "حساب باز"
         Button4.Enabled = True
 
         MaskedTextBox1.Focus()
@@ -184,7 +184,6 @@ Public Class customer_register
             ' Nothing is written unless AllowNew is true. It is reset to False after every save
             ' attempt, so the next new or edit must enable it again.
             If InfoBindingSource.AllowNew Then
-                Me.ValidateChildren() ' Mono's EndEdit does not take the field still being typed in
                 InfoBindingSource.EndEdit()
                 If Cyvoro.info.GetChanges IsNot Nothing Then
                     ' The log is written before Update and AcceptChanges, while the table still

@@ -118,8 +118,11 @@ Namespace public_objects
                     Dim bb As Binding = b
                     ui_pushing(b) = Sub(s, e) ui_push(bb)
                     p.AddValueChanged(ctl, ui_pushing(b))
+                    ' Mono's drop-down list raises no TextChanged when an item is chosen.
+                    If TypeOf ctl Is ComboBox Then AddHandler DirectCast(ctl, ComboBox).SelectedIndexChanged, ui_pushing(b)
                 ElseIf Not writing AndAlso ui_pushing.ContainsKey(b) Then
                     p.RemoveValueChanged(ctl, ui_pushing(b))
+                    If TypeOf ctl Is ComboBox Then RemoveHandler DirectCast(ctl, ComboBox).SelectedIndexChanged, ui_pushing(b)
                     ui_pushing.Remove(b)
                 End If
             Next

@@ -40,14 +40,6 @@ Public Class customers_tests
         Return all
     End Function
 
-    ' Types into a field and moves on: leaving a field validates it, which writes its value into the record.
-    Private Shared Sub typed(ByVal box As Control, ByVal text As String)
-        box.Text = text
-        For Each b As Binding In box.DataBindings
-            b.WriteValue()
-        Next
-    End Sub
-
     Private Shared Sub saved(ByVal save As ToolStripButton)
         ui.answering(Of save_dialoge)(Sub(d) Return, Sub() save.PerformClick())
     End Sub
@@ -57,8 +49,7 @@ Public Class customers_tests
         Dim f As customer_group_register = opened(Of customer_group_register)("تعریف گروه ")
         f.new_butt.PerformClick()
         f.Acc_typeComboBox.SelectedIndex = 1
-        typed(f.Acc_typeComboBox, f.Acc_typeComboBox.Text)
-        f.TextBox2.Text = "کارمندان" ' the last field, left for the save to take
+        f.TextBox2.Text = "کارمندان"
         saved(f.save_butt)
         Dim dt As New fenbetor_givetake.group_registerDataTable
         Call New fenbetor_givetakeTableAdapters.group_registerTableAdapter().Fill(dt)
@@ -86,11 +77,11 @@ Public Class customers_tests
             list.Button1.PerformClick()
             Dim f As customer_register = list.MdiParent.MdiChildren.OfType(Of customer_register)().Single()
             f.m_1_1_3.PerformClick()
-            typed(f.F_nameTextBox, "علی")
+            f.F_nameTextBox.Text = "علی"
             f.L_nameTextBox.Text = "احمدی"
             saved(f.save_butt)
             f.m_1_1_3.PerformClick()
-            typed(f.F_nameTextBox, "رضا")
+            f.F_nameTextBox.Text = "رضا"
             f.L_nameTextBox.Text = "رضایی"
             saved(f.save_butt)
             Assert.Equal("2", list.sum_lbl.Text)
@@ -149,9 +140,8 @@ Public Class customers_tests
                 c.txt_ellat1.Text = ""
                 c.Com_stt_acc.SelectedIndex = -1
                 ui.answering(Of validation_result)(Sub(v) refused.AddRange(v.ListBox1.Items.Cast(Of String)()), Sub() c.save_butt.PerformClick())
-                typed(c.MaskedTextBox1, "1405/02/03")
+                c.MaskedTextBox1.Text = "1405/02/03"
                 c.Com_stt_acc.SelectedIndex = 1
-                typed(c.Com_stt_acc, c.Com_stt_acc.Text)
                 c.txt_ellat1.Text = "انصراف از عضویت"
                 saved(c.save_butt)
             End Sub, Sub() list.Button1.PerformClick())
