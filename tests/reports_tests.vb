@@ -126,6 +126,9 @@ Public Class reports_tests
                               End Sub, Sub() pl.Button2.PerformClick())
         Assert.Equal("10,000", texts("karmozd_tb"))
         Assert.Equal("10,000", texts("daramad_sum"))
+        ' Opened again with the layout it saved, its details buttons stay the grid's first column, where the click looks.
+        pl.Close()
+        Assert.Equal(0, open(Of gh_sandog_sood_rep)("گزارش سود و زیان موسسه").butt_col.Index)
 
         Dim sheet As gh_traznameh_rep = open(Of gh_traznameh_rep)("گزارش کلی کارکرد موسسه ( ترازنامه)")
         sheet.from_date.Text = d1 : sheet.to_date.Text = d2
