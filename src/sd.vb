@@ -1,4 +1,5 @@
-' The "saved" notice that min_balance and vam_status_change show after a save; Button1 closes it.
+' The "saved" notice that min_balance and vam_status_change show after a save: the same notice as save_dialoge.
 Public Class sd
+    Inherits save_dialoge
 
 End Class
