@@ -447,7 +447,7 @@ Partial Class customer_karkard_rep
         'mandeh_hesab_tb_side
         '
         Me.mandeh_hesab_tb_side.BackColor = System.Drawing.Color.Beige
-        Me.mandeh_hesab_tb_side.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_listBindingSource, "balance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, "0", "N0"))
+        Me.mandeh_hesab_tb_side.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_listBindingSource, "balance", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0", "N0"))
         resources.ApplyResources(Me.mandeh_hesab_tb_side, "mandeh_hesab_tb_side")
         Me.mandeh_hesab_tb_side.Name = "mandeh_hesab_tb_side"
         Me.mandeh_hesab_tb_side.ReadOnly = True
@@ -609,7 +609,7 @@ Partial Class customer_karkard_rep
         'mandeh_hesab_tb_top
         '
         Me.mandeh_hesab_tb_top.BackColor = System.Drawing.Color.Beige
-        Me.mandeh_hesab_tb_top.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_listBindingSource, "balance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, "0", "N0"))
+        Me.mandeh_hesab_tb_top.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Customer_listBindingSource, "balance", True, System.Windows.Forms.DataSourceUpdateMode.Never, "0", "N0"))
         resources.ApplyResources(Me.mandeh_hesab_tb_top, "mandeh_hesab_tb_top")
         Me.mandeh_hesab_tb_top.ForeColor = System.Drawing.Color.Maroon
         Me.mandeh_hesab_tb_top.Name = "mandeh_hesab_tb_top"

@@ -89,7 +89,7 @@ Public Class daryafti_cheque
         ' This must be the same "variz" type and account number that Load filters on, or the new
         ' row would fall outside the list after a reload.
         factor_type.Text = "variz"
-        factor_code.Text = Val(major.temp_int_read(soft_title))
+        factor_code.Text = Val(variz_bardasht_desk.account_num_tb.Text)
         StatusTextBox.Text = "ثبت موقت"
         code_TextBox13.Text = Val(variz_bardasht_desk.account_num_tb.Text)
         name_TextBox3.Text = variz_bardasht_desk.customer_lname_tb.Text + " - " + variz_bardasht_desk.customer_fnameTextBox10.Text

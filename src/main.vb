@@ -32,6 +32,8 @@ Public Class main
     End Sub
 
     Private Sub operations_menu_build()
+        menu_add(operations_menu, "میز واریز و برداشت", Function() My.Forms.variz_bardasht_desk)
+        menu_add(operations_menu, "گزارش کارکرد حساب مشتری", Function() My.Forms.customer_karkard_rep)
     End Sub
 
     Private Sub loans_menu_build()

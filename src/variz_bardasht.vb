@@ -339,6 +339,7 @@ byepass:
     End Sub
 
     Private Sub AmalkardComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmalkardComboBox.SelectedIndexChanged
+        public_objects.major.bound_text_set(AmalkardComboBox, AmalkardComboBox.Text) ' Mono: a drop-down list raises no TextChanged
         Select Case AmalkardComboBox.SelectedIndex
             ' No selection is treated as a deposit.
             Case -1

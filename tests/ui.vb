@@ -4,9 +4,14 @@ Public Module ui
     ' Runs job; each time a form of type T is shown modally while it runs, answer(form) is called and the form closed.
     Public Sub answering(Of T As Form)(ByVal answer As Action(Of T), ByVal job As Action)
         Dim timer As New Timer With {.Interval = 50}
+        ' A form answered is not answered again while it stays shown: its answer, or its closing, may open a dialog of
+        ' its own, which ticks on.
+        Dim answered As New List(Of Form)
         AddHandler timer.Tick, Sub()
+                                   answered.RemoveAll(Function(a) Not a.Visible)
                                    For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible AndAlso f.Modal Then
+                                       If TypeOf f Is T AndAlso f.Visible AndAlso f.Modal AndAlso Not answered.Contains(f) Then
+                                           answered.Add(f)
                                            answer(DirectCast(f, T))
                                            If f.Visible Then f.Close()
                                            Exit For

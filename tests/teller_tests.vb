@@ -1,0 +1,173 @@
+Imports System.Data.Odbc
+Imports System.Reflection
+
+' The teller desk and what it opens: cash deposits and withdrawals, the blocked minimum, cheques, the activity report.
+Public Class teller_tests
+
+    Private Class lowest_draw
+        Inherits Random
+        Public Overrides Function [Next](ByVal min As Integer, ByVal max As Integer) As Integer
+            Return min
+        End Function
+    End Class
+
+    Private Shared Sub db(ByVal ParamArray sql() As String)
+        Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
+            cn.Open()
+            For Each s As String In sql
+                Using cmd As New OdbcCommand(s, cn) : cmd.ExecuteNonQuery() : End Using
+            Next
+        End Using
+    End Sub
+
+    ' A fresh database with one open account, 7001, and cash box 1 (10,000,000 in it) chosen as the default; the
+    ' edition's features on (what a passed licence check leaves).
+    Private Shared Sub one_member()
+        restore()
+        ' The desk repeats the licence check at random (1 in 10 opens), which the dongle stand-in fails: the tests'
+        ' draws never fall on it.
+        GetType(major).GetField("rnd", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, New lowest_draw())
+        db("INSERT INTO info (num, f_name, l_name, st_account) VALUES (7001, 'علی', 'رضایی', 'حساب باز')",
+           "INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1, 'صندوق مرکزی', 10000000, '1399/01/01')")
+        major.sandoq_num_write(1, soft_title)
+        major.sandoq_name_write("صندوق مرکزی", soft_title)
+        public_objects.khjhhjfz = "12"
+    End Sub
+
+    Private Shared Sub restore()
+        public_objects.khjhhjfz = ""
+        major.sandoq_num_write("", soft_title)
+        major.sandoq_name_write("", soft_title)
+        IO.File.Delete(major.pathh("\data\main_balance_min.mdf"))
+        ui.fresh_db("main")
+    End Sub
+
+    ' The screen main's operations menu opens under caption.
+    Private Shared Function open_from_main(ByVal m As main, ByVal caption As String) As Form
+        m.Show()
+        m.operations_menu.DropDownItems.OfType(Of ToolStripMenuItem)().First(Function(i) i.Text = caption).PerformClick()
+        Return m.MdiChildren.First(Function(f) f.Text = caption)
+    End Function
+
+    ' Account acc found on a desk-like screen as a user does: search by number, Enter (which loads its whole history).
+    Private Shared Sub find_account(ByVal f As Form, ByVal column As ComboBox, ByVal column_name As ComboBox, ByVal box As TextBox, ByVal acc As Integer)
+        column.SelectedIndex = column_name.Items.IndexOf("num")
+        box.Text = acc.ToString
+        f.GetType().GetMethod("TextBox1_KeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {box, New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Private Shared Function desk_on(ByVal m As main, ByVal acc As Integer) As variz_bardasht_desk
+        Dim desk As variz_bardasht_desk = open_from_main(m, "میز واریز و برداشت")
+        find_account(desk, desk.ComboBox1, desk.ComboBox2, desk.TextBox1, acc)
+        Return desk
+    End Function
+
+    ' On the desk, a new cash entry of amount today (kind 0 deposit, 1 withdrawal), saved: what its checks said.
+    Private Shared Function cash(ByVal desk As variz_bardasht_desk, ByVal kind As Integer, ByVal amount As Double) As List(Of String)
+        Dim refused As New List(Of String)
+        ui.answering(Of variz_bardasht)(Sub(f)
+                                            f.m_2_1_1_3.PerformClick()
+                                            f.AmalkardComboBox.SelectedIndex = kind
+                                            If kind = 0 Then f.VarizTextBox.Value = amount Else f.BardashtTextBox.Value = amount
+                                            ui.answering(Of validation_result)(Sub(v) refused.AddRange(v.ListBox1.Items.Cast(Of Object)().Select(Function(o) o.ToString)),
+                                                Sub() ui.answering(Of save_dialoge)(Sub(s) Return, Sub() f.save_butt.PerformClick()))
+                                            If refused.Count > 0 Then f.cancel_butt.PerformClick()
+                                        End Sub, Sub() desk.m_2_1_1.PerformClick())
+        Return refused
+    End Function
+
+    Private Shared Function balance(ByVal desk As variz_bardasht_desk) As Double
+        Return Val(desk.mandeh_hesab_tb_top.Text.Replace(",", ""))
+    End Function
+
+    ' Runs job; the message boxes it shows are closed and their texts returned.
+    Private Shared Function messages(ByVal job As Action) As List(Of String)
+        Dim said As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                                           said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            job()
+        Finally
+            timer.Dispose()
+        End Try
+        Return said
+    End Function
+
+    <Fact>
+    Public Sub a_deposit_then_a_withdrawal_change_the_desks_balance_by_their_amounts()
+        one_member()
+        Dim m As New main()
+        Try
+            Dim said = messages(Sub()
+                                    Dim desk As variz_bardasht_desk = desk_on(m, 7001)
+                                    Assert.Equal("7001", desk.account_num_tb.Text)
+                                    Assert.Equal(0.0, balance(desk))
+                                    Assert.Empty(cash(desk, 0, 500000))
+                                    Assert.Equal(500000.0, balance(desk))
+                                    Assert.Empty(cash(desk, 1, 120000))
+                                    Assert.Equal(380000.0, balance(desk))
+                                    Assert.Equal(New String() {"واریز نقدی", "برداشت نقدی"}, desk.Cyvoro.gh_customer.Select("", "radif").Select(Function(r) CStr(r("variz_type"))))
+                                End Sub)
+            Assert.Empty(said)
+        Finally
+            m.Close()
+            restore()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_withdrawal_beyond_the_balance_less_the_blocked_minimum_is_refused()
+        one_member()
+        Dim m As New main()
+        Try
+            Dim desk As variz_bardasht_desk = Nothing
+            Dim refused As List(Of String) = Nothing
+            Dim said = messages(Sub()
+                                    desk = desk_on(m, 7001)
+                                    cash(desk, 0, 500000)
+                                    ui.answering(Of min_balance)(Sub(f)
+                                                                     f.vam_mablaq.Value = 200000
+                                                                     ui.answering(Of sd)(Sub(s) Return, Sub() f.Button1.PerformClick())
+                                                                 End Sub, Sub() desk.m_2_1_4.PerformClick())
+                                    refused = cash(desk, 1, 300001)
+                                End Sub)
+            Assert.Contains(said, Function(s) s.Contains("مسدودی حساب"))
+            Assert.NotEmpty(refused)
+            Assert.Equal(500000.0, balance(desk))
+        Finally
+            m.Close()
+            restore()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub the_activity_report_holds_the_accounts_rows_in_date_order_with_the_running_balance()
+        one_member()
+        db("INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (1, 7001, 'علی', '1399/05/10', 0, 100000)",
+           "INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (2, 7001, 'علی', '1399/03/01', 400000, 0)",
+           "INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (3, 7002, 'مریم', '1399/04/20', 900000, 0)",
+           "INSERT INTO new_check (num, factor_type, pardakht_code, pardakht_date, saresid, mablaq) VALUES (1, 'variz', 7001, '1399/04/01', '1399/09/01', 50000)")
+        Dim m As New main()
+        Try
+            Dim rep As customer_karkard_rep = open_from_main(m, "گزارش کارکرد حساب مشتری")
+            find_account(rep, rep.ComboBox1, rep.ComboBox2, rep.TextBox1, 7001)
+            Dim printed As DataView = Nothing
+            ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.rows, Sub() rep.گزارشکارکردحسابمشتریToolStripMenuItem.PerformClick())
+            Assert.Equal(New String() {"1399/03/01", "1399/04/01", "1399/05/10"}, printed.Cast(Of DataRowView)().Select(Function(r) CStr(r("datee"))))
+            Assert.All(printed.Cast(Of DataRowView)(), Sub(r) Assert.Equal(7001, CInt(r("num"))))
+            Assert.Equal(New Double() {400000, 450000, 350000}, printed.Cast(Of DataRowView)().Select(Function(r) CDbl(r("mandeh"))))
+        Finally
+            m.Close()
+            restore()
+        End Try
+    End Sub
+End Class
