@@ -68,4 +68,76 @@ Partial Public Class loans_tests
         If before Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllText(ini, before)
         ui.fresh_db("main")
     End Sub
+
+    ' A loan granted on the fund's request: 1,200,000 in 12 monthly instalments of 100,000 from 1403/01/10,
+    ' with paid of them received on their due dates.
+    Private Shared Sub loan(ByVal paid As Integer)
+        db("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, varizi_vam_mablaq, karmozd_amount, aqsat_tedad, " &
+           "first_saresid, aqsat_mablaq, first_qest_mablaq, per_qest_mablaq, per_qest_karmozd, sarresid_inteval, sarresid_inteval_days, " &
+           "karmozd_take_type, karmozd_take_type_code, vam_status, vam_type_code, vam_type, request_number, datee, sandoq_num, sandoq_name) " &
+           "VALUES (1001, 5001, 'علی رضایی', 1200000, 1200000, 0, 12, '1403/01/10', 100000, 100000, 100000, 0, '1 ماه', 30, " &
+           "'تقسیم کارمزد روی اقساط', 0, 'تسویه نشده', 1001, 'قرض الحسنه', 1001, '1402/12/10', 1, 'صندوق مرکزی')")
+        For k As Integer = 1 To paid
+            db("INSERT INTO aqsat (num, vam_number, serial, saresid_date, daryaft_date, qest_amount, girandeh_account_num, sandoq_num) VALUES (" &
+               k & ", 1001, " & k & ", '" & public_objects.next_qest_cal("1403/01/10", 30, k - 1) & "', '" & public_objects.next_qest_cal("1403/01/10", 30, k - 1) & "', 100000, 5001, 1)")
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub a_loans_status_changed_in_vam_status_change_shows_in_vam_list_tasvieh()
+        Dim before As String = fund()
+        Try
+            loan(12)
+            Dim l As vam_list_tasvieh = zaltatra.My.MyProject.Forms.vam_list_tasvieh
+            l.Show()
+            l.Button2.PerformClick()
+            Assert.Equal("تسویه", l.Vam_stLabel1.Text)
+            ui.answering(Of sd)(Sub(d) d.Close(),
+                Sub() ui.answering(Of vam_status_change)(Sub(c)
+                                                             c.Vam_statusComboBox.Focus()
+                                                             c.Vam_statusComboBox.SelectedIndex = 0
+                                                             c.take_date_tb.Focus()
+                                                             c.take_date_tb.Text = "1399/12/15"
+                                                             c.Button1.Focus()
+                                                             c.Button1.PerformClick()
+                                                         End Sub, Sub() l.Button1.PerformClick()))
+            Dim v As DataRow = row("SELECT vam_status, vam_tasvieh_date FROM vam")
+            Assert.Equal("تسویه شد", v("vam_status"))
+            Assert.Equal("1399/12/15", v("vam_tasvieh_date"))
+            Assert.Equal("تسویه شد", l.Cyvoro.vamtotalrep.Rows(0)("vam_status"))
+            l.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub an_overdue_instalment_shows_in_gh_aqsat_takhir_rep_and_its_warning_sms_reaches_the_gateway()
+        Dim before As String = fund()
+        Dim gateway As String = public_objects.major.pathh("\data\sms\gateway.txt")
+        Dim sent As String = If(IO.File.Exists(gateway), IO.File.ReadAllText(gateway), Nothing)
+        Try
+            loan(3)
+            Dim r As gh_aqsat_takhir_rep = zaltatra.My.MyProject.Forms.gh_aqsat_takhir_rep
+            r.Show()
+            r.ComboBox1.SelectedIndex = 0
+            r.Button1.PerformClick()
+            r.rb_takhirdar.Checked = True
+            Assert.Equal(1, r.DataGridView2.RowCount)
+            Dim late As DataRow = r.Cyvoro.gh_aqsat_takhir.Rows(0)
+            ' Instalment 4 fell due on 1403/04/10.
+            Assert.True(CInt(late("auto_count_dirkard")) > 0)
+            Assert.Contains("1403/04/10", late("last_given_qest").ToString)
+            Assert.Equal(900000.0, late("aqsat_mandeh_sum"))
+            r.CheckBox1.Checked = True
+            ui.answering(Of olampus_ns.group_sending_program)(Sub(g) g.send_button.PerformClick(),
+                                                              Sub() r.ارسالپیامکبهجدولبالاToolStripMenuItem.PerformClick())
+            Dim lines() As String = IO.File.ReadAllLines(gateway)
+            Assert.StartsWith("09120000001" & vbTab & "اقساط شما به تاخیر افتاده است", lines(lines.Length - 1))
+            r.Close()
+        Finally
+            If sent Is Nothing Then IO.File.Delete(gateway) Else IO.File.WriteAllText(gateway, sent)
+            restore(before)
+        End Try
+    End Sub
 End Class

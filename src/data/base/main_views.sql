@@ -202,21 +202,24 @@ UNION ALL SELECT i, s, i FROM typed_zero WHERE 0;
 
 -- Loans with what has been received on them. aqsat_dar_count = instalments received; karmozd_dar_sum = commission
 -- received (per instalment when spread, all at once otherwise); vam_st 'بدهکار' while instalments remain, else 'تسویه'.
+-- aqsat_mablaq is one instalment (the first is first_qest_mablaq), so what is due is the sum of the schedule.
 CREATE VIEW vamtotalrep AS
 SELECT t.num, t.customer_account_num, t.customer_name, t.vam_mablaq, t.varizi_vam_mablaq, t.karmozd_amount,
        t.aqsat_tedad, t.first_saresid, t.aqsat_mablaq, t.first_qest_mablaq, t.per_qest_mablaq, t.per_qest_karmozd,
        t.sarresid_inteval, t.sarresid_inteval_days, t.karmozd_take_type, t.karmozd_take_type_code, t.vam_status,
        t.vam_tasvieh_date, t.vam_type_code, t.vam_type, t.request_number, t.datee, t.sandoq_num, t.sandoq_name,
        t.descc, t.aqsat_dar_count, t.SumOfqest_amount,
-       t.aqsat_mablaq - t.SumOfqest_amount AS aqsat_mandeh_sum,
+       t.aqsat_total - t.SumOfqest_amount AS aqsat_mandeh_sum,
        t.karmozd_dar_sum, t.karmozd_amount - t.karmozd_dar_sum AS karmozd_mandeh,
        t.SumOfqest_amount - t.karmozd_qest_sum AS aqsat_daryafti_pure,
-       CASE WHEN t.aqsat_mablaq - t.SumOfqest_amount > 0 THEN 'بدهکار' ELSE 'تسویه' END AS vam_st
+       CASE WHEN t.aqsat_total - t.SumOfqest_amount > 0 THEN 'بدهکار' ELSE 'تسویه' END AS vam_st
 FROM (SELECT v.num, v.customer_account_num, v.customer_name, v.vam_mablaq, v.varizi_vam_mablaq, v.karmozd_amount,
              v.aqsat_tedad, v.first_saresid, v.aqsat_mablaq, v.first_qest_mablaq, v.per_qest_mablaq, v.per_qest_karmozd,
              v.sarresid_inteval, v.sarresid_inteval_days, v.karmozd_take_type, v.karmozd_take_type_code, v.vam_status,
              v.vam_tasvieh_date, v.vam_type_code, v.vam_type, v.request_number, v.datee, v.sandoq_num, v.sandoq_name,
              v.descc,
+             CASE WHEN v.aqsat_tedad > 0 THEN IFNULL(v.first_qest_mablaq, 0.0) + (v.aqsat_tedad - 1) * IFNULL(v.aqsat_mablaq, 0.0)
+                  ELSE 0.0 END AS aqsat_total,
              (SELECT COUNT(a.num) FROM aqsat a WHERE a.vam_number = v.num) AS aqsat_dar_count,
              IFNULL((SELECT SUM(a.qest_amount) FROM aqsat a WHERE a.vam_number = v.num), 0.0) AS SumOfqest_amount,
              CASE WHEN v.karmozd_take_type_code = 0
