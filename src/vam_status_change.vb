@@ -37,10 +37,6 @@ Public Class vam_status_change
     End Sub
 
 
-    Private Sub me_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Me.Dispose()
-    End Sub
-
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Me.take_date_tb.Text = major.current_date_read("olampus")
     End Sub
