@@ -4,6 +4,17 @@ Namespace public_objects
     ' key handling, combos and pictures.
     Partial Public Module major
 
+        ' The chart's print page as the program keeps it (setting.ini, section chart: landscape, margins l r t b in
+        ' hundredths of an inch); the chart keeps its own page when none is kept.
+        Public Sub chart_sett_loader(ByVal chart As Dundas.Charting.WinControl.Chart)
+            Dim page As System.Drawing.Printing.PageSettings = chart.Printing.PrintDocument.DefaultPageSettings
+            Dim ini As olampus_ns.ini_reader.IniReader = setting_ini()
+            Dim l As String = ini.Read("chart", "landscape", "")
+            If l <> "" Then page.Landscape = (l.ToLower() = "true")
+            Dim m() As String = ini.Read("chart", "margins", "").Split(" "c)
+            If m.Length = 4 Then page.Margins = New System.Drawing.Printing.Margins(CInt(Val(m(0))), CInt(Val(m(1))), CInt(Val(m(2))), CInt(Val(m(3))))
+        End Sub
+
         ' The open main window (the MDI container), if any.
         Private Function ui_main() As main
             For Each f As Form In Application.OpenForms
@@ -84,6 +95,21 @@ Namespace public_objects
             ui_enable(panel, v6, writing)
             ui_enable(nav, True, Not writing)
             ui_enable(grid, True, Not writing)
+            Dim f As Form = If(TypeOf panel Is Control, DirectCast(panel, Control).FindForm(), Nothing)
+            ui_push_mode(If(f IsNot Nothing, f, panel), writing)
+        End Sub
+
+        ' Mono's EndEdit does not take into the record what a field shows (.NET's does): while a record is being
+        ' written, each change of a bound field of the form goes into it at once.
+        Private Sub ui_push_mode(ByVal c As Object, ByVal writing As Boolean)
+            Dim ctl As Control = TryCast(c, Control)
+            If ctl Is Nothing Then Exit Sub
+            For Each b As Binding In ctl.DataBindings
+                b.DataSourceUpdateMode = IIf(writing, DataSourceUpdateMode.OnPropertyChanged, DataSourceUpdateMode.OnValidation)
+            Next
+            For Each child As Control In ctl.Controls
+                ui_push_mode(child, writing)
+            Next
         End Sub
 
         ' The same for the cheque-module forms, where one button may stand for two (new/edit, save/cancel).
