@@ -38,6 +38,7 @@ Public Class main
         menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
         menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
         menu_add(loans_menu, "تعریف نوع وام و کارمزد و دیرکرد", Function() My.Forms.vam_type_form)
+        menu_add(loans_menu, "دریافت اقساط وام", Function() My.Forms.vam_list_aqsat)
         menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
         menu_add(loans_menu, "لیست اقساط دریافتی به تفکیک مشتریان", Function() My.Forms.aqsat_list_betafkik)
         menu_add(loans_menu, "گزارش اقساط  معوقه (عقب افتاده) مشتریان", Function() My.Forms.gh_aqsat_takhir_rep)

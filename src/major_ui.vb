@@ -106,10 +106,31 @@ Namespace public_objects
             If ctl Is Nothing Then Exit Sub
             For Each b As Binding In ctl.DataBindings
                 b.DataSourceUpdateMode = IIf(writing, DataSourceUpdateMode.OnPropertyChanged, DataSourceUpdateMode.OnValidation)
+                If TypeOf ctl Is MaskedTextBox AndAlso b.PropertyName = "Text" AndAlso Not ui_mask_bindings.Contains(b) Then
+                    ui_mask_bindings.Add(b)
+                    AddHandler b.Parse, AddressOf ui_mask_parse
+                End If
             Next
             For Each child As Control In ctl.Controls
                 ui_push_mode(child, writing)
             Next
+        End Sub
+
+        Private ReadOnly ui_mask_bindings As New HashSet(Of Binding)
+
+        ' Mono's MaskedTextBox.Text keeps the prompt and the literals whatever its TextMaskFormat says ("12_ روز" for
+        ' "000 روز"): the record gets the text .NET gives, and a number column the number.
+        Private Sub ui_mask_parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            Dim m As MaskedTextBox = TryCast(DirectCast(sender, Binding).Control, MaskedTextBox)
+            If m Is Nothing Then Exit Sub
+            Dim f As MaskFormat = m.TextMaskFormat
+            Dim text As String = m.MaskedTextProvider.ToString(f = MaskFormat.IncludePrompt OrElse f = MaskFormat.IncludePromptAndLiterals, _
+                                                               f = MaskFormat.IncludeLiterals OrElse f = MaskFormat.IncludePromptAndLiterals).Trim()
+            If e.DesiredType Is GetType(Integer) OrElse e.DesiredType Is GetType(Double) Then
+                e.Value = IIf(text = "", DBNull.Value, Convert.ChangeType(Val(text), e.DesiredType))
+            Else
+                e.Value = text
+            End If
         End Sub
 
         ' The same for the cheque-module forms, where one button may stand for two (new/edit, save/cancel).

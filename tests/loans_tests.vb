@@ -69,17 +69,17 @@ Partial Public Class loans_tests
         ui.fresh_db("main")
     End Sub
 
-    ' A loan granted on the fund's request: 1,200,000 in 12 monthly instalments of 100,000 from 1403/01/10,
-    ' with paid of them received on their due dates.
-    Private Shared Sub loan(ByVal paid As Integer)
+    ' A loan granted on the fund's request: 1,200,000 in 12 monthly instalments of 100,000 from first (1403/01/10
+    ' unless given), with paid of them received on their due dates.
+    Private Shared Sub loan(ByVal paid As Integer, Optional ByVal first As String = "1403/01/10")
         db("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, varizi_vam_mablaq, karmozd_amount, aqsat_tedad, " &
            "first_saresid, aqsat_mablaq, first_qest_mablaq, per_qest_mablaq, per_qest_karmozd, sarresid_inteval, sarresid_inteval_days, " &
            "karmozd_take_type, karmozd_take_type_code, vam_status, vam_type_code, vam_type, request_number, datee, sandoq_num, sandoq_name) " &
-           "VALUES (1001, 5001, 'علی رضایی', 1200000, 1200000, 0, 12, '1403/01/10', 100000, 100000, 100000, 0, '1 ماه', 30, " &
+           "VALUES (1001, 5001, 'علی رضایی', 1200000, 1200000, 0, 12, '" & first & "', 100000, 100000, 100000, 0, '1 ماه', 30, " &
            "'تقسیم کارمزد روی اقساط', 0, 'تسویه نشده', 1001, 'قرض الحسنه', 1001, '1402/12/10', 1, 'صندوق مرکزی')")
         For k As Integer = 1 To paid
             db("INSERT INTO aqsat (num, vam_number, serial, saresid_date, daryaft_date, qest_amount, girandeh_account_num, sandoq_num) VALUES (" &
-               k & ", 1001, " & k & ", '" & public_objects.next_qest_cal("1403/01/10", 30, k - 1) & "', '" & public_objects.next_qest_cal("1403/01/10", 30, k - 1) & "', 100000, 5001, 1)")
+               k & ", 1001, " & k & ", '" & public_objects.next_qest_cal(first, 30, k - 1) & "', '" & public_objects.next_qest_cal(first, 30, k - 1) & "', 100000, 5001, 1)")
         Next
     End Sub
 
@@ -137,6 +137,38 @@ Partial Public Class loans_tests
             r.Close()
         Finally
             If sent Is Nothing Then IO.File.Delete(gateway) Else IO.File.WriteAllText(gateway, sent)
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub an_instalment_received_late_carries_the_late_fee_of_its_loans_type()
+        Dim before As String = fund()
+        Try
+            ' The date boxes of the instalment screen take years 13xx (mask 1399/99/99).
+            loan(0, "1399/01/10")
+            Dim l As vam_list_aqsat = zaltatra.My.MyProject.Forms.vam_list_aqsat
+            l.Show()
+            l.Button2.PerformClick()
+            ui.answering(Of save_dialoge)(Sub(d) d.Close(),
+                Sub() ui.answering(Of vam_aqsat_naqd)(Sub(n)
+                                                          n.m_3_4_3.PerformClick()
+                                                          n.take_date_tb.Focus()
+                                                          n.take_date_tb.Text = "1399/01/22"
+                                                          n.save_butt.PerformClick()
+                                                      End Sub, Sub() l.Button1.PerformClick()))
+            ' 12 days after its due date, at the type's 5,000 a day.
+            Dim a As DataRow = row("SELECT * FROM aqsat")
+            Assert.Equal(1, a("serial"))
+            Assert.Equal("1399/01/10", a("saresid_date"))
+            Assert.Equal("1399/01/22", a("daryaft_date"))
+            Assert.Equal(100000.0, a("qest_amount"))
+            Assert.Equal(12, a("tedad_rooz_dirkard"))
+            Assert.Equal(60000.0, a("mablaq_dirkard"))
+            Assert.Equal(1, a("sandoq_num"))
+            Assert.Equal(1, l.Cyvoro.vamtotalrep.Rows(0)("aqsat_dar_count"))
+            l.Close()
+        Finally
             restore(before)
         End Try
     End Sub

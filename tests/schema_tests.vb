@@ -82,7 +82,8 @@ Public Class schema_tests
     <Fact>
     Public Sub a_loan_stays_owed_in_vamtotalrep_until_its_instalments_are_received()
         Try
-            execute("INSERT INTO vam (num, customer_account_num, vam_mablaq, karmozd_amount, aqsat_tedad, aqsat_mablaq, per_qest_karmozd, karmozd_take_type_code) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", 99001, 99001, 1200.0, 120.0, 12, 1320.0, 10.0, 0)
+            ' 12 instalments of 110 (aqsat_mablaq is one instalment, first_qest_mablaq the first): 1,320 due.
+            execute("INSERT INTO vam (num, customer_account_num, vam_mablaq, karmozd_amount, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, per_qest_karmozd, karmozd_take_type_code) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", 99001, 99001, 1200.0, 120.0, 12, 110.0, 110.0, 10.0, 0)
             execute("INSERT INTO aqsat (num, vam_number, serial, qest_amount) VALUES (?, ?, ?, ?)", 99001, 99001, 1, 110.0)
             ' close_account refuses while SUM([aqsat_mandeh_sum]) of the member's loans is above 0
             Dim r As DataRow = query("SELECT vamtotalrep.* FROM vamtotalrep WHERE [customer_account_num]=99001").Rows(0)
