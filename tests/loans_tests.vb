@@ -69,9 +69,10 @@ Partial Public Class loans_tests
         ui.fresh_db("main")
     End Sub
 
-    ' A loan granted on the fund's request: 1,200,000 in 12 monthly instalments of 100,000 from first (1403/01/10
-    ' unless given), with paid of them received on their due dates.
-    Private Shared Sub loan(ByVal paid As Integer, Optional ByVal first As String = "1403/01/10")
+    ' A loan granted on the fund's request: 1,200,000 in 12 monthly instalments of 100,000 from 1403/01/10, with
+    ' paid of them received on their due dates.
+    Private Shared Sub loan(ByVal paid As Integer)
+        Dim first As String = "1403/01/10"
         db("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, varizi_vam_mablaq, karmozd_amount, aqsat_tedad, " &
            "first_saresid, aqsat_mablaq, first_qest_mablaq, per_qest_mablaq, per_qest_karmozd, sarresid_inteval, sarresid_inteval_days, " &
            "karmozd_take_type, karmozd_take_type_code, vam_status, vam_type_code, vam_type, request_number, datee, sandoq_num, sandoq_name) " &
@@ -97,13 +98,13 @@ Partial Public Class loans_tests
                                                              c.Vam_statusComboBox.Focus()
                                                              c.Vam_statusComboBox.SelectedIndex = 0
                                                              c.take_date_tb.Focus()
-                                                             c.take_date_tb.Text = "1399/12/15"
+                                                             c.take_date_tb.Text = "1404/01/15"
                                                              c.Button1.Focus()
                                                              c.Button1.PerformClick()
                                                          End Sub, Sub() l.Button1.PerformClick()))
             Dim v As DataRow = row("SELECT vam_status, vam_tasvieh_date FROM vam")
             Assert.Equal("تسویه شد", v("vam_status"))
-            Assert.Equal("1399/12/15", v("vam_tasvieh_date"))
+            Assert.Equal("1404/01/15", v("vam_tasvieh_date"))
             Assert.Equal("تسویه شد", l.Cyvoro.vamtotalrep.Rows(0)("vam_status"))
             l.Close()
         Finally
@@ -145,8 +146,7 @@ Partial Public Class loans_tests
     Public Sub an_instalment_received_late_carries_the_late_fee_of_its_loans_type()
         Dim before As String = fund()
         Try
-            ' The date boxes of the instalment screen take years 13xx (mask 1399/99/99).
-            loan(0, "1399/01/10")
+            loan(0)
             Dim l As vam_list_aqsat = zaltatra.My.MyProject.Forms.vam_list_aqsat
             l.Show()
             l.Button2.PerformClick()
@@ -154,14 +154,14 @@ Partial Public Class loans_tests
                 Sub() ui.answering(Of vam_aqsat_naqd)(Sub(n)
                                                           n.m_3_4_3.PerformClick()
                                                           n.take_date_tb.Focus()
-                                                          n.take_date_tb.Text = "1399/01/22"
+                                                          n.take_date_tb.Text = "1403/01/22"
                                                           n.save_butt.PerformClick()
                                                       End Sub, Sub() l.Button1.PerformClick()))
             ' 12 days after its due date, at the type's 5,000 a day.
             Dim a As DataRow = row("SELECT * FROM aqsat")
             Assert.Equal(1, a("serial"))
-            Assert.Equal("1399/01/10", a("saresid_date"))
-            Assert.Equal("1399/01/22", a("daryaft_date"))
+            Assert.Equal("1403/01/10", a("saresid_date"))
+            Assert.Equal("1403/01/22", a("daryaft_date"))
             Assert.Equal(100000.0, a("qest_amount"))
             Assert.Equal(12, a("tedad_rooz_dirkard"))
             Assert.Equal(60000.0, a("mablaq_dirkard"))
