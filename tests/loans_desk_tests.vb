@@ -50,4 +50,39 @@ Partial Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub a_guarantor_picked_from_the_members_is_kept_with_the_desks_loan()
+        Dim before As String = fund()
+        Try
+            db("INSERT INTO info (num, f_name, l_name, fa_name, st_account, mobile) VALUES (5002, 'رضا', 'کریمی', 'حسن', 'باز', '09120000002')")
+            ' Guarantors belong to the editions above the lowest: the state a passed licence check leaves.
+            public_objects.khjhhjfz = "100"
+            Dim d As vam_desk = desk()
+            grant(d, 12)
+            Dim done As Boolean = False
+            ui.answering(Of save_dialoge)(Sub(s) s.Close(),
+                Sub() ui.answering(Of vam_zamen)(Sub(z)
+                                                     If done Then Exit Sub
+                                                     done = True
+                                                     z.new_butt.PerformClick()
+                                                     ui.answering(Of customer_select_zamen)(Sub(c)
+                                                                                                c.Button2.PerformClick()
+                                                                                                c.CustomerlistBindingSource.Position = c.CustomerlistBindingSource.Find("num", 5002)
+                                                                                                c.Button1.PerformClick()
+                                                                                            End Sub, Sub() z.Button1.PerformClick())
+                                                     z.save_butt.PerformClick()
+                                                 End Sub, Sub() d.m_3_3_4.PerformClick()))
+            Dim g As DataRow = row("SELECT * FROM vam_zamen")
+            Assert.Equal(CInt(row("SELECT num FROM vam")(0)), g("id_sanad"))
+            Assert.Equal(5002, g("acc_num"))
+            Assert.Equal("رضا", g("n_zamen"))
+            Assert.Equal("کریمی", g("f_zamen"))
+            Assert.Equal("09120000002", g("tel_m"))
+            d.Close()
+        Finally
+            public_objects.khjhhjfz = ""
+            restore(before)
+        End Try
+    End Sub
 End Class
