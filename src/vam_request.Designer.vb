@@ -269,7 +269,7 @@ Partial Class vam_request
         '
         'request_date_tb
         '
-        Me.request_date_tb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "request_date", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.request_date_tb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "request_date", True))
         Me.request_date_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.request_date_tb.Location = New System.Drawing.Point(95, 7)
         Me.request_date_tb.Mask = "0000/00/00"
@@ -281,7 +281,7 @@ Partial Class vam_request
         '
         'account_num_tb
         '
-        Me.account_num_tb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "account_num", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.account_num_tb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "account_num", True))
         Me.account_num_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.account_num_tb.Location = New System.Drawing.Point(390, 37)
         Me.account_num_tb.Name = "account_num_tb"
@@ -291,7 +291,7 @@ Partial Class vam_request
         'name_tb
         '
         Me.name_tb.BackColor = System.Drawing.Color.Gainsboro
-        Me.name_tb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.name_tb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "name", True))
         Me.name_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.name_tb.Location = New System.Drawing.Point(10, 37)
         Me.name_tb.Name = "name_tb"
@@ -303,7 +303,7 @@ Partial Class vam_request
         'mandeh_tb
         '
         Me.mandeh_tb.BackColor = System.Drawing.Color.Gainsboro
-        Me.mandeh_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "mandeh", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.mandeh_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "mandeh", True))
         Me.mandeh_tb.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.mandeh_tb.Location = New System.Drawing.Point(390, 67)
         Me.mandeh_tb.Name = "mandeh_tb"
@@ -314,7 +314,7 @@ Partial Class vam_request
         '
         'avg_mablaq_tb
         '
-        Me.avg_mablaq_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "avg_mablaq", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.avg_mablaq_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "avg_mablaq", True))
         Me.avg_mablaq_tb.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.avg_mablaq_tb.Location = New System.Drawing.Point(10, 67)
         Me.avg_mablaq_tb.Name = "avg_mablaq_tb"
@@ -323,7 +323,7 @@ Partial Class vam_request
         '
         'cash_tb
         '
-        Me.cash_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "cash", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.cash_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "cash", True))
         Me.cash_tb.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.cash_tb.Location = New System.Drawing.Point(390, 97)
         Me.cash_tb.Name = "cash_tb"
@@ -333,7 +333,7 @@ Partial Class vam_request
         'paid_status_tb
         '
         Me.paid_status_tb.BackColor = System.Drawing.Color.Gainsboro
-        Me.paid_status_tb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "paid_status", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.paid_status_tb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "paid_status", True))
         Me.paid_status_tb.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.paid_status_tb.Location = New System.Drawing.Point(10, 97)
         Me.paid_status_tb.Name = "paid_status_tb"
@@ -344,7 +344,7 @@ Partial Class vam_request
         '
         'desc
         '
-        Me.desc.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "descc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.desc.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Vam_requestBindingSource, "descc", True))
         Me.desc.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.desc.Location = New System.Drawing.Point(10, 127)
         Me.desc.MaxLength = 250

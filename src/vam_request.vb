@@ -169,6 +169,8 @@ Public Class vam_request
                 If cancel_button.Enabled Then cancel_butt_Click(sender, e)
             Case Keys.F7
                 print_button_Click(sender, e)
+            Case Keys.F9
+                search_button_Click(sender, e)
             Case Keys.Up, Keys.Down
                 If Not save_button.Enabled Then
                     DataGridView1.Select()
@@ -199,6 +201,18 @@ Public Class vam_request
         public_objects.major.sett_writer2_all(26, "data\help\movie\data\tutorial\1020\p1p_7_6_grid_to_print.wmv", "olampus")
 
         w.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The search dialog refills this form's vam_request with the requests that match (Tag "vr").
+    ''' </summary>
+    Private Sub search_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles search_button.Click
+        If save_button.Enabled Then
+            MsgBox("کاربر گرامی: ابتدا اطلاعات را ذخیره نمایید", MsgBoxStyle.Information, "")
+            Exit Sub
+        End If
+        customer_search_sub.Tag = "vr"
+        customer_search_sub.ShowDialog()
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click

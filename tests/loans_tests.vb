@@ -25,18 +25,25 @@ Partial Public Class loans_tests
     End Sub
 
     <Fact>
-    Public Sub a_request_entered_for_a_member_is_saved_waiting_with_the_members_name_and_balance()
+    Public Sub a_request_entered_for_a_member_is_saved_waiting_with_the_members_name_and_balance_and_found_by_search()
         ui.fresh_db("main")
         Try
             member()
+            db("INSERT INTO vam_request (num, account_num, name, cash, paid_status) VALUES (900, 6000, 'مریم کریمی', 500000, 'در انتظار')")
             Dim f As vam_request = zaltatra.My.MyProject.Forms.vam_request
             f.Show()
             f.m_3_1_3.PerformClick()
             f.account_num_tb.Text = "5001"
             f.cash_tb.Value = 10000000.0
             ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() f.save_button.PerformClick())
+            ui.answering(Of customer_search_sub)(Sub(s)
+                                                     s.ComboBox1.SelectedIndex = s.ComboBox2.FindStringExact("name")
+                                                     s.TextBox1.Text = "علی"
+                                                     s.Button1.PerformClick()
+                                                 End Sub, Sub() f.search_button.PerformClick())
+            Assert.Equal(1, f.Cyvoro.vam_request.Rows.Count)
             f.Close()
-            Dim r As DataRow = row("SELECT * FROM vam_request")
+            Dim r As DataRow = row("SELECT * FROM vam_request WHERE num=1001")
             Assert.Equal(1001, r("num"))
             Assert.Equal("علی رضایی", r("name"))
             Assert.Equal(10000000.0, r("cash"))
