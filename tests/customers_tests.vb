@@ -128,7 +128,7 @@ Public Class customers_tests
     <Fact>
     Public Sub an_account_close_is_refused_while_its_date_reason_or_status_is_empty_and_saved_with_them()
         sql("INSERT INTO info (num, f_name, l_name, group_code, st_account) VALUES (7, 'علی', 'احمدی', 1001, 'حساب باز')")
-        sql("INSERT INTO vam (num, customer_account_num, vam_mablaq, aqsat_mablaq, varizi_vam_mablaq, karmozd_take_type_code) VALUES (1, 7, 3000000, 3000000, 0, 1)")
+        sql("INSERT INTO vam (num, customer_account_num, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, varizi_vam_mablaq, karmozd_take_type_code) VALUES (1, 7, 3000000, 3, 1000000, 1000000, 0, 1)")
         sql("INSERT INTO aqsat (num, vam_number, qest_amount) VALUES (1, 1, 1000000)")
         Dim list As close_acc_customer_list = opened(Of close_acc_customer_list)("بستن حساب مشتریان")
         list.Button2.PerformClick()
