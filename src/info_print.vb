@@ -1,4 +1,19 @@
 Public Class info_print
+    ' Read by the pickers and the printing forms: the button bank_list_select enables (tagged with the chosen bank's
+    ' code) and the account owner it writes, the cheques to print (preview_form), the payee's "in fact" and description boxes.
+    Friend Button5 As New Button With {.Enabled = False}
+    Friend acc_owner_tb As New TextBox
+    Friend Cyvoro3 As New cyvoro3
+    Friend ReadOnly Property dar_vaghe_tb() As TextBox
+        Get
+            Return Dar_vagheTextBox
+        End Get
+    End Property
+    Friend ReadOnly Property desc_tbbb() As TextBox
+        Get
+            Return TextBox5
+        End Get
+    End Property
     ''' <summary>
     ''' Maps the key from selected_check_read to a display name. An unknown key or any error keeps
     ''' the default value.
@@ -338,5 +353,15 @@ Public Class info_print
             major.msg(ex.Message)
         End Try
 
+    End Sub
+    ' The payee and bank pickers (cu_arch_list_select, bank_list_select) fill this form's boxes: a double click on the
+    ' payee's or the bank's name opens them.
+    Private Sub girandeh_name_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles girandeh_name.DoubleClick
+        cu_arch_list_select.Tag = "inn"
+        cu_arch_list_select.ShowDialog()
+    End Sub
+
+    Private Sub bank_name_tb_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles bank_name_tb.DoubleClick
+        bank_list_select.ShowDialog()
     End Sub
 End Class

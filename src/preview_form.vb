@@ -254,4 +254,45 @@ Public Class preview_form
 
     Dim can_save As Boolean = False
 
+
+    ''' <summary>
+    ''' Makes the print rows (table info_print of ds) from the cheques chosen in grid (the current one of bs when none is
+    ''' selected): the cheque's own columns, the amounts and the date in words, the endorsement text and the account
+    ''' owner; then lays out both reports for the chosen cheque kind and shows the preview.
+    ''' </summary>
+    Public Sub sp_adder(ByVal ds As cyvoro3, ByVal dt As cyvoro3.info_printDataTable, ByVal grid As DataGridView, ByVal bs As BindingSource, ByVal info As cyvoro2.infoDataTable)
+        Dim rows As New List(Of DataRow)
+        For Each gr As DataGridViewRow In grid.SelectedRows
+            If TypeOf gr.DataBoundItem Is DataRowView Then rows.Add(CType(gr.DataBoundItem, DataRowView).Row)
+        Next
+        If rows.Count = 0 AndAlso TypeOf bs.Current Is DataRowView Then rows.Add(CType(bs.Current, DataRowView).Row)
+        dt.Clear()
+        For Each r As DataRow In rows
+            Dim p As cyvoro3.info_printRow = dt.Newinfo_printRow()
+            For Each c As DataColumn In info.Columns
+                If dt.Columns.Contains(c.ColumnName) AndAlso Not IsDBNull(r(c)) Then p(c.ColumnName) = r(c)
+            Next
+            Dim price As Double = Val(r("price").ToString)
+            p.mablaq_rial_horoof = major.Adad(price) & " ریال تمام"
+            p.mablaq_toman_horoof = major.Adad(price \ 10) & " تومان تمام"
+            p.date_behoroof = major.date2text(r("check_date").ToString)
+            p.perferaj_text = price.ToString
+            p.havalehkard_text = "**********"
+            p.qalam_text = major_me.posht_nevisi_text_read(soft_title)
+            If p.qalam_text = "" Then p.qalam_text = "فاقد هر گونه خط خوردگی می باشد"
+            p.acc_owner_name = info_print.acc_owner_tb.Text
+            p.printablee = True
+            dt.Addinfo_printRow(p)
+        Next
+        Dim check As String = major_me.selected_check_read(soft_title)
+        saver.save2dev_cheque_preview(check, cheque_setting.panel_main)
+        saver.save2dev_cheque_print(check, cp_print, cheque_setting.panel_main)
+        saver.visible_refresh(Panel2, check)
+        cp.DataSource = ds
+        cp_print.DataSource = ds
+        cp.CreateDocument()
+        PrintControl1.PrintingSystem = cp.PrintingSystem
+        chq_countLabel2.Text = cp.Pages.Count
+    End Sub
+
 End Class

@@ -376,4 +376,75 @@ Module saver
         End Select
         pic_loader_revv = pic_addres
     End Function
+    ''' <summary>
+    ''' Lays out the preview report cp as cheque_setting draws the cheque: each field of the editor's panel, loaded from
+    ''' the original layout, gives its label the same place, size and font, and the cheque picture fills the panel. A
+    ''' cheque with no saved layout keeps the editor's own places.
+    ''' </summary>
+    Public Function save2dev_cheque_preview(ByVal cheque_name As String, ByVal panell As Panel)
+        Try
+            read_chq_sett1(cheque_name)
+        Catch ex As Exception
+        End Try
+        Dim f() As TextBox = {cheque_setting.perferaj, cheque_setting.date_adad, cheque_setting.date_horoof, cheque_setting.qalam_khordegi, cheque_setting.dar_vagh, cheque_setting.price_horoof, cheque_setting.price_adad, cheque_setting.price_toman, cheque_setting.havaleh_kard}
+        Dim l() As DevExpress.XtraReports.UI.XRLabel = {cp.perferaj, cp.date_adad, cp.date_horoof, cp.poshtnevisi, cp.darvagh, cp.mablaq_horoof, cp.mablaq_adad, cp.mablaq_toman, cp.havleh}
+        For i As Integer = 0 To f.Length - 1
+            l(i).Location = f(i).Location
+            l(i).Size = f(i).Size
+            l(i).Font = f(i).Font
+        Next
+        cp.PictureBox1.Location = New Point(0, 0)
+        cp.PictureBox1.Size = panell.Size
+        If IO.File.Exists(pic_loader(cheque_name)) Then cp.PictureBox1.Image = Image.FromFile(pic_loader(cheque_name))
+        Return ""
+    End Function
+    ''' <summary>
+    ''' Lays out the printed report chp from the cheque_setting table, as save2dev_cheque does, with the picture's size
+    ''' and place from the same row. A cheque with no row keeps the report's places.
+    ''' </summary>
+    Public Function save2dev_cheque_print(ByVal cheque_name As String, ByVal chp As cheque_print2, ByVal panell As Panel)
+        Dim cheque_settingTableAdapter As New zaltatra.cyvoro2TableAdapters.cheque_settingTableAdapter
+        Dim cheque_setting As New cyvoro2.cheque_settingDataTable
+        cheque_settingTableAdapter.Fillby_name(cheque_setting, cheque_name)
+        If cheque_setting.Rows.Count = 0 Then Return ""
+        object_info(3, chp.perferaj, cheque_name)
+        object_info(10, chp.date_adad, cheque_name)
+        object_info(17, chp.date_horoof, cheque_name)
+        object_info(24, chp.poshtnevisi, cheque_name)
+        object_info(31, chp.darvagh, cheque_name)
+        object_info(38, chp.mablaq_horoof, cheque_name)
+        object_info(45, chp.mablaq_adad, cheque_name)
+        object_info(52, chp.mablaq_toman, cheque_name)
+        object_info(59, chp.havleh, cheque_name)
+        chp.PictureBox1.Location = New Point(cheque_setting.Rows(0).Item(68), cheque_setting.Rows(0).Item(69))
+        chp.PictureBox1.Size = New Size(cheque_setting.Rows(0).Item(66), cheque_setting.Rows(0).Item(67))
+        Return ""
+    End Function
+    ''' <summary>
+    ''' Keeps, per cheque, which fields preview_form prints: one entry a check box of panell (named as the report's
+    ''' label), in forms_stt.mdf.
+    ''' </summary>
+    Public Sub visible_saver(ByVal panell As Panel, ByVal cheque_name As String)
+        For Each c As Control In panell.Controls
+            If TypeOf c Is CheckBox Then public_objects.major.form_stt_saver("preview_form_" & cheque_name, c.Name, CType(c, CheckBox).Checked.ToString, "forms_stt.mdf")
+        Next
+    End Sub
+    ''' <summary>
+    ''' Sets panell's check boxes from what visible_saver kept for the cheque (checked when nothing was kept), and shows
+    ''' or hides the labels of the same names on both reports.
+    ''' </summary>
+    Public Sub visible_refresh(ByVal panell As Panel, ByVal cheque_name As String)
+        For Each c As Control In panell.Controls
+            If Not TypeOf c Is CheckBox Then Continue For
+            Dim cb As CheckBox = c
+            cb.Checked = CType(public_objects.major.form_stt_reader("preview_form_" & cheque_name, cb.Name, "True", "forms_stt.mdf"), Boolean)
+            For Each r As cheque_print2 In New cheque_print2() {cp, cp_print}
+                For Each b As DevExpress.XtraReports.UI.Band In r.Bands
+                    For Each x As DevExpress.XtraReports.UI.XRControl In b.Controls
+                        If x.Name = cb.Name Then x.Visible = cb.Checked
+                    Next
+                Next
+            Next
+        Next
+    End Sub
 End Module
