@@ -44,6 +44,17 @@ Public Class main
     End Sub
 
     Private Sub cheque_menu_build()
+        menu_add(cheque_menu, "چاپ  روی چک", Function() My.Forms.info_print)
+        menu_add(cheque_menu, "تعریف دسته چک برای بانک های موجود", Function() My.Forms.cheque_info)
+        menu_add(cheque_menu, "موعد چک ها", Function() My.Forms.moed_show_form)
+        menu_add(cheque_menu, "موعد چک ها", Function() My.Forms.today_moed_show)
+        menu_add(cheque_menu, "تنظیمات چک جدید", Function() My.Forms.new_cheq_stt)
+        menu_add(cheque_menu, "گزارش براساس نام  بانک", Function() My.Forms.rep_bank_rep)
+        menu_add(cheque_menu, "گزارش براساس نام مشتری گیرنده چک", Function() My.Forms.rep_customer_rep)
+        menu_add(cheque_menu, "گزارش براساس دسته چک", Function() My.Forms.rep_daste_check)
+        menu_add(cheque_menu, "گزارش کارکرد بانک ها", Function() My.Forms.rep_gh_bank_rep)
+        menu_add(cheque_menu, "ورود اطلاعات مشتریان", Function() My.Forms.info_archive)
+        menu_add(cheque_menu, "تعریف اطلاعات بانک", Function() My.Forms.bank_info)
     End Sub
 
     Private Sub tools_menu_build()

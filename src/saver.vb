@@ -299,6 +299,10 @@ Module saver
                 pic_addres = public_objects.major.pathh("\data\pics\private\pasargad\2.jpg")
             Case "postbank1"
                 pic_addres = public_objects.major.pathh("\data\pics\private\post_bank\1.jpg")
+            Case "d1", "d2"
+                pic_addres = public_objects.major.pathh("\data\pics\dolati\" & cheq_name & "\1.jpg")
+            Case "p1", "p2"
+                pic_addres = public_objects.major.pathh("\data\pics\private\" & cheq_name & "\1.jpg")
         End Select
         pic_loader = pic_addres
     End Function

@@ -7,8 +7,11 @@ Public Module ui
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
                                        If TypeOf f Is T AndAlso f.Visible AndAlso f.Modal Then
+                                           ' No second answer while this one runs (an answer that waits on DoEvents lets the timer tick).
+                                           timer.Stop()
                                            answer(DirectCast(f, T))
                                            If f.Visible Then f.Close()
+                                           timer.Start()
                                            Exit For
                                        End If
                                    Next

@@ -1,0 +1,118 @@
+Imports System.Data.Odbc
+
+' The cheque-printing module's jobs, through the screens as main's cheque menu opens them.
+Public Class cheque_tests
+
+    Private Shared ReadOnly forms As zaltatra.My.MyProject.MyForms = zaltatra.My.MyProject.Forms
+
+    Private Shared Sub db(ByVal ParamArray sql() As String)
+        Using cn As OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.info_PRConnectionString)
+            cn.Open()
+            For Each s As String In sql
+                Call New OdbcCommand(s, cn).ExecuteNonQuery()
+            Next
+        End Using
+    End Sub
+
+    ' Shows main and clicks the n-th item of its cheque menu.
+    Private Shared Sub open_from_main(ByVal n As Integer)
+        forms.main.Show()
+        forms.main.cheque_menu.DropDownItems(n).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ' Types text into a bound box as a user does: the value reaches the record when the box is left.
+    Private Shared Sub type_in(ByVal c As Control, ByVal text As String)
+        c.Text = text
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    Private Shared Sub close_all()
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+            f.Dispose()
+        Next
+        forms.main = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub a_cheque_written_on_a_leaf_of_a_book_marks_the_leaf_issued_and_shows_its_amount_in_words()
+        ui.fresh_db("info_PR")
+        Try
+            db("INSERT INTO bank_info (num, bank_name, shobe, account_number, first_mojoodi, owner_name) VALUES (1, 'ملی', 'مرکزی', '4455', 0, 'صندوق')")
+            open_from_main(1)
+            ui.answering(Of daste_cheque)(Sub(f)
+                                              f.new_button.PerformClick()
+                                              type_in(f.from_tb, "101")
+                                              type_in(f.to_tb, "110")
+                                              type_in(f.paper_count_tb, f.paper_count_tb.Text)
+                                              f.save_button.PerformClick()
+                                          End Sub, Sub() forms.cheque_info.Button1.PerformClick())
+
+            open_from_main(0)
+            Dim ip As info_print = forms.info_print
+            ip.new_butt.PerformClick()
+            type_in(ip.Bank_codeTextBox, "1")
+            type_in(ip.TextBox7, "105")
+            type_in(ip.date_box, "1403/05/20")
+            ip.PriceTextBox.Value = 2500000
+            ip.PriceTextBox.DataBindings(0).WriteValue()
+            Assert.Equal(public_objects.major.Adad(2500000) & " ریال ", ip.TextBox2.Text)
+            Assert.Contains("میلیون", ip.TextBox2.Text)
+            ui.answering(Of save_dialoge)(Sub(f) Return, Sub() ip.save_butt.PerformClick())
+
+            Dim leaves As New cyvoro2
+            Call New cyvoro2TableAdapters.check_st_listTableAdapter().FillBy_check_code(leaves.check_st_list, 1001)
+            Assert.Equal(10, leaves.check_st_list.Count)
+            For Each leaf As DataRow In leaves.check_st_list.Rows
+                Assert.Equal(If(CInt(leaf("paper_num")) = 105, "صادر شده", "صادر نشده"), leaf("statuss"))
+            Next
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_layout_field_moved_in_cheque_setting_is_where_preview_form_draws_it()
+        ui.fresh_db("info_PR")
+        Try
+            db("INSERT INTO info (num, check_date, price, dar_vaghe, bank_code, cheq_num) VALUES (1001, '1403/05/20', 1200000, 'علی رضایی', 1, '105')")
+            open_from_main(0)
+            forms.info_print.SimpleButton3.PerformClick()
+            forms.info_print.print_button.PerformClick()
+            forms.print_selection.cheque_list.SelectedIndex = Array.IndexOf(forms.print_selection.cheque_keys, "melli1")
+            ui.answering(Of cheque_setting)(Sub(f)
+                                                f.price_adad.Location = New Point(333, 77)
+                                                f.sett_saver()
+                                            End Sub, Sub() forms.print_selection.new_cheq_butt.PerformClick())
+
+            forms.print_selection.preview_butt.PerformClick()
+            Assert.True(forms.preview_form.Visible)
+            Assert.Equal(New Point(333, 77), cp.mablaq_adad.Location)
+            Assert.Equal(1, cp.Pages.Count)
+            Assert.Equal(public_objects.major.Adad(1200000) & " ریال تمام", forms.info_print.Cyvoro3.info_print(0).mablaq_rial_horoof)
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_cheque_due_today_lists_in_today_moed_show()
+        ui.fresh_db("info_PR")
+        Try
+            Dim today As String = public_objects.major.current_date_read(public_objects.soft_title)
+            db("INSERT INTO info (num, check_date, price) VALUES (1001, '" & today & "', 500000)",
+               "INSERT INTO info (num, check_date, price) VALUES (1002, '1301/01/01', 700000)")
+            open_from_main(3)
+            Dim t As today_moed_show = forms.today_moed_show
+            Assert.Equal(1, t.InfoDataGridView.Rows.Count)
+            Assert.Equal(1001, t.Cyvoro2.info(0).num)
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+        End Try
+    End Sub
+End Class
