@@ -183,6 +183,9 @@ Namespace public_objects
             If TypeOf ds Is DataSet Then t = DirectCast(ds, DataSet).Tables(table_name) Else t = DirectCast(ds, DataTable)
             Dim folder As String = pathh("\data\print")
             IO.Directory.CreateDirectory(folder)
+            ' A copy without the typed DataSet's XML namespace, which DataTable.ReadXml of a plain table refuses.
+            t = t.Copy()
+            t.Namespace = ""
             t.WriteXml(IO.Path.Combine(folder, table_name & ".xml"), XmlWriteMode.WriteSchema)
         End Sub
 

@@ -6,7 +6,11 @@ Public Class cheque_tests
     Private Shared ReadOnly forms As zaltatra.My.MyProject.MyForms = zaltatra.My.MyProject.Forms
 
     Private Shared Sub db(ByVal ParamArray sql() As String)
-        Using cn As OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.info_PRConnectionString)
+        db_on(zaltatra.My.MySettings.Default.info_PRConnectionString, sql)
+    End Sub
+
+    Private Shared Sub db_on(ByVal connection_string As String, ByVal ParamArray sql() As String)
+        Using cn As OdbcConnection = public_objects.db_connection(connection_string)
             cn.Open()
             For Each s As String In sql
                 Call New OdbcCommand(s, cn).ExecuteNonQuery()
@@ -110,9 +114,37 @@ Public Class cheque_tests
             Dim t As today_moed_show = forms.today_moed_show
             Assert.Equal(1, t.InfoDataGridView.Rows.Count)
             Assert.Equal(1001, t.Cyvoro2.info(0).num)
+            Dim printed As Integer = -1
+            ui.answering(Of olampus_ns.print_select)(Sub(f) printed = f.rows.Count, Sub() t.Button2.PerformClick())
+            Assert.Equal(1, printed)
         Finally
             close_all()
             ui.fresh_db("info_PR")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub the_bank_report_sums_the_chosen_banks_cheques()
+        ui.fresh_db("main")
+        Try
+            db_on(zaltatra.My.MySettings.Default.mainConnectionString,
+                  "INSERT INTO bank_info (num, bank_name, first_mojoodi, first_mojoodi_date) VALUES (1, 'ملی', 1000000, '1398/01/01'), (2, 'ملت', 0, '1398/01/01')",
+                  "INSERT INTO out_cheque_khodeman (num, factor_code, status_code, bank_code, bank_name, cheq_mablaq, sodoor_date, sanad_numm) VALUES " &
+                  "(1, 1, 1, 1, 'ملی', 300000, '1398/02/01', 1), (2, 2, 1, 1, 'ملی', 200000, '1398/03/01', 2), (3, 3, 1, 2, 'ملت', 999, '1398/03/01', 3)")
+            open_from_main(8)
+            Dim r As rep_gh_bank_rep = forms.rep_gh_bank_rep
+            r.RadioButton2.Checked = True
+            ui.answering(Of bank_select)(Sub(f) f.DialogResult = DialogResult.OK, Sub() r.Button3.PerformClick())
+            Assert.Equal("1", r.bank_code_tb.Text)
+            r.from_date.Text = "1398/01/01"
+            r.to_date.Text = "1398/12/29"
+            r.Button1.PerformClick()
+            Assert.Equal(500000.0, CDbl(r.bes_sum.Value))
+            Assert.Equal(1000000.0, CDbl(r.bed_sum_tb.Value))
+            Assert.Equal(-500000.0, CDbl(r.mandeh_sum.Value))
+        Finally
+            close_all()
+            ui.fresh_db("main")
         End Try
     End Sub
 End Class
