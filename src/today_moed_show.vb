@@ -19,8 +19,8 @@ Public Class today_moed_show
 
     Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' The cheques due on the working date.
-            InfoTableAdapter.FillBy_date_date(Cyvoro2.info, major.current_date_read(soft_title), major.current_date_read(soft_title))
+            ' The cheques due from the working date to as many days ahead as setting_moed keeps.
+            InfoTableAdapter.FillBy_date_date(Cyvoro2.info, major.current_date_read(soft_title), major.date_add(major.current_date_read(soft_title), Val(major.form_stt_reader("setting_moed", "NumericUpDown1", "3", "forms_stt.mdf"))))
             major.grid_sett_loader(Me.InfoDataGridView, Me.Name, Cyvoro2.info, True, Me.InfoBindingSource)
             ' N0 drops decimals and groups thousands, e.g. 1234567 shows as 1,234,567.
             Me.InfoDataGridView.Columns("price").DefaultCellStyle.Format = "N0"

@@ -109,7 +109,8 @@ Public Class cheque_tests
         Try
             Dim today As String = public_objects.major.current_date_read(public_objects.soft_title)
             db("INSERT INTO info (num, check_date, price) VALUES (1001, '" & today & "', 500000)",
-               "INSERT INTO info (num, check_date, price) VALUES (1002, '1301/01/01', 700000)")
+               "INSERT INTO info (num, check_date, price) VALUES (1002, '1301/01/01', 700000)",
+               "INSERT INTO info (num, check_date, price) VALUES (1003, '" & public_objects.major.date_add(today, 10) & "', 900000)")
             open_from_main(3)
             Dim t As today_moed_show = forms.today_moed_show
             Assert.Equal(1, t.InfoDataGridView.Rows.Count)
