@@ -35,12 +35,44 @@ Public Class main
     End Sub
 
     Private Sub loans_menu_build()
+        menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
+        menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
+        menu_add(loans_menu, "تعریف نوع وام و کارمزد و دیرکرد", Function() My.Forms.vam_type_form)
+        menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
+        menu_add(loans_menu, "لیست اقساط دریافتی به تفکیک مشتریان", Function() My.Forms.aqsat_list_betafkik)
+        menu_add(loans_menu, "گزارش اقساط  معوقه (عقب افتاده) مشتریان", Function() My.Forms.gh_aqsat_takhir_rep)
+        menu_add(loans_menu, "گزارش جامع اقساط دریافتی از مشتریان", Function() My.Forms.gh_aqsat_total_rep)
+        menu_add(loans_menu, "گزارش  تقاضا های وام", Function() My.Forms.gh_vam_request)
+        menu_add(loans_menu, "گزارش تعداد وام های پرداختی بر اساس نوع وام", Function() My.Forms.vam_type_rep_form)
     End Sub
 
     Private Sub banks_menu_build()
+        menu_add(banks_menu, "تعریف بانک", Function() My.Forms.bank_infoo)
+        menu_add(banks_menu, "واریز نقدی به بانک", Function() My.Forms.bank_variz_naqdi)
+        menu_add(banks_menu, "برداشت نقدی از بانک", Function() My.Forms.bank_bardasht_naqdi)
+        menu_add(banks_menu, "تعریف صندوق", Function() My.Forms.sandoq_info)
+        menu_add(banks_menu, "تعیین صندوق پیش فرض", Function() My.Forms.current_sandoq)
+        menu_add(banks_menu, "تعریف  گروه هزینه ها ", Function() My.Forms.hazineh_moeen)
+        menu_add(banks_menu, "چاپ لیست هزینه ها", Function() My.Forms.hazineh_print)
+        menu_add(banks_menu, "تعریف  گروه درآمد ها ", Function() My.Forms.income_moeen)
+        menu_add(banks_menu, "چاپ لیست درآمد ها", Function() My.Forms.income_print)
+        menu_add(banks_menu, "تعریف سال مالی", Function() My.Forms.finc_year_reg)
+        menu_add(banks_menu, "محدودیت تعداد مشتری قابل تعریف طبق سطح برنامه", Function() My.Forms.price_limit)
     End Sub
 
     Private Sub reports_menu_build()
+        menu_add(reports_menu, "گزارش کارکرد صندوق ها", Function() My.Forms.gh_sandoq_rep)
+        '        menu_add(reports_menu, "گزارش صندوق", Function() My.Forms.sandoq_rep)
+        menu_add(reports_menu, "تعداد اسناد صادره صندوق", Function() My.Forms.sandoq_asnad_list)
+        menu_add(reports_menu, "گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه", Function() My.Forms.gh_sandoq_asnad_sum)
+        menu_add(reports_menu, "گزارش سود و زیان موسسه", Function() My.Forms.gh_sandog_sood_rep)
+        menu_add(reports_menu, "گزارش کلی کارکرد موسسه ( ترازنامه)", Function() My.Forms.gh_traznameh_rep)
+        ' A new one: the balance sheet shows the default instance modally for its drill-down.
+        menu_add(reports_menu, "گزارش عملکرد و فعالیت های روزانه", Function() New gh_common_rep With {.table_name = "gh_cu"})
+        menu_add(reports_menu, "لیست فعالیت های روزانه انجام شده کاربران", Function() My.Forms.gh_rooznameh_rep)
+        '        menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
+        menu_add(reports_menu, "نمودار مقایسه ای ماهیانه وام های داده شده", Function() My.Forms.chart_rep, 0)
+        menu_add(reports_menu, "نمودار مقایسه ای ماهیانه موجودی صندوق", Function() My.Forms.chart_rep, 1)
     End Sub
 
     Private Sub cheque_menu_build()

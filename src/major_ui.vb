@@ -4,6 +4,17 @@ Namespace public_objects
     ' key handling, combos and pictures.
     Partial Public Module major
 
+        ' The chart's print page as the program keeps it (setting.ini, section chart: landscape, margins l r t b in
+        ' hundredths of an inch); the chart keeps its own page when none is kept.
+        Public Sub chart_sett_loader(ByVal chart As Dundas.Charting.WinControl.Chart)
+            Dim page As System.Drawing.Printing.PageSettings = chart.Printing.PrintDocument.DefaultPageSettings
+            Dim ini As olampus_ns.ini_reader.IniReader = setting_ini()
+            Dim l As String = ini.Read("chart", "landscape", "")
+            If l <> "" Then page.Landscape = (l.ToLower() = "true")
+            Dim m() As String = ini.Read("chart", "margins", "").Split(" "c)
+            If m.Length = 4 Then page.Margins = New System.Drawing.Printing.Margins(CInt(Val(m(0))), CInt(Val(m(1))), CInt(Val(m(2))), CInt(Val(m(3))))
+        End Sub
+
         ' The open main window (the MDI container), if any.
         Private Function ui_main() As main
             For Each f As Form In Application.OpenForms
@@ -52,14 +63,19 @@ Namespace public_objects
             Dim c As Control = TryCast(field, Control)
             If c Is Nothing Then Exit Sub
             For Each b As Binding In c.DataBindings
-                If b.PropertyName <> "Text" OrElse b.BindingManagerBase Is Nothing Then Continue For
-                Dim rv As DataRowView = Nothing
-                Try
-                    rv = TryCast(b.BindingManagerBase.Current, DataRowView)
-                Catch ex As IndexOutOfRangeException
-                End Try
-                If rv IsNot Nothing AndAlso (rv.IsNew OrElse rv.IsEdit) Then b.WriteValue()
+                If b.PropertyName = "Text" Then ui_push(b)
             Next
+        End Sub
+
+        ' The field's value goes into the record under it when that record is being written (new or in edit).
+        Private Sub ui_push(ByVal b As Binding)
+            If b.BindingManagerBase Is Nothing Then Exit Sub
+            Dim rv As DataRowView = Nothing
+            Try
+                rv = TryCast(b.BindingManagerBase.Current, DataRowView)
+            Catch ex As IndexOutOfRangeException
+            End Try
+            If rv IsNot Nothing AndAlso (rv.IsNew OrElse rv.IsEdit) Then b.WriteValue()
         End Sub
 
         ' A Button, a ToolStripItem or any control: all have Enabled.
@@ -84,6 +100,32 @@ Namespace public_objects
             ui_enable(panel, v6, writing)
             ui_enable(nav, True, Not writing)
             ui_enable(grid, True, Not writing)
+            Dim f As Form = If(TypeOf panel Is Control, DirectCast(panel, Control).FindForm(), Nothing)
+            ui_push_mode(If(f IsNot Nothing, f, panel), writing)
+        End Sub
+
+        ' Mono's EndEdit does not take into the record what a field shows (.NET's does): while a record is being
+        ' written, each change of a bound field of the form goes into it at once, as bound_text_set does.
+        Private ReadOnly ui_pushing As New Dictionary(Of Binding, EventHandler)
+
+        Private Sub ui_push_mode(ByVal c As Object, ByVal writing As Boolean)
+            Dim ctl As Control = TryCast(c, Control)
+            If ctl Is Nothing Then Exit Sub
+            For Each b As Binding In ctl.DataBindings
+                Dim p As ComponentModel.PropertyDescriptor = ComponentModel.TypeDescriptor.GetProperties(ctl)(b.PropertyName)
+                If p Is Nothing Then Continue For
+                If writing AndAlso Not ui_pushing.ContainsKey(b) AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then
+                    Dim bb As Binding = b
+                    ui_pushing(b) = Sub(s, e) ui_push(bb)
+                    p.AddValueChanged(ctl, ui_pushing(b))
+                ElseIf Not writing AndAlso ui_pushing.ContainsKey(b) Then
+                    p.RemoveValueChanged(ctl, ui_pushing(b))
+                    ui_pushing.Remove(b)
+                End If
+            Next
+            For Each child As Control In ctl.Controls
+                ui_push_mode(child, writing)
+            Next
         End Sub
 
         ' The same for the cheque-module forms, where one button may stand for two (new/edit, save/cancel).
