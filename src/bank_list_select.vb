@@ -41,6 +41,7 @@ Public Class bank_list_select
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If My.Forms.bank_info.Visible Then My.Forms.bank_info.Close() ' one open from the menu is closed first: ShowDialog refuses a shown form
         My.Forms.bank_info.ShowDialog()
         ' Reloads after the bank dialog closes so a new bank appears. ClearBeforeFill replaces
         ' rows rather than duplicating them, and permissions are applied again.

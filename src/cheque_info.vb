@@ -28,6 +28,7 @@ Public Class cheque_info
             public_objects.major.temp_int_write(Val(Me.NumTextBox.Text), public_objects.soft_title)
             public_objects.major.temp_string_write(Me.F_nameTextBox.Text, public_objects.soft_title)
             public_objects.major.temp_string1_write(Me.acc_num_tb.Text, public_objects.soft_title)
+            If daste_cheque.Visible Then daste_cheque.Close() ' one open from the menu is closed first: ShowDialog refuses a shown form
             daste_cheque.ShowDialog()
         Catch ex As System.Exception
             public_objects.major.msg(ex.ToString)
@@ -35,6 +36,7 @@ Public Class cheque_info
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If bank_info.Visible Then bank_info.Close() ' one open from the menu is closed first: ShowDialog refuses a shown form
         bank_info.ShowDialog()
         ' Refill so a bank added in bank_info shows up; the adapter clears the table first, so
         ' rows are not duplicated.

@@ -357,11 +357,13 @@ Public Class info_print
     ' The payee and bank pickers (cu_arch_list_select, bank_list_select) fill this form's boxes: a double click on the
     ' payee's or the bank's name opens them.
     Private Sub girandeh_name_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles girandeh_name.DoubleClick
+        If cu_arch_list_select.Visible Then cu_arch_list_select.Close()
         cu_arch_list_select.Tag = "inn"
         cu_arch_list_select.ShowDialog()
     End Sub
 
     Private Sub bank_name_tb_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles bank_name_tb.DoubleClick
+        If bank_list_select.Visible Then bank_list_select.Close()
         bank_list_select.ShowDialog()
     End Sub
 End Class
