@@ -89,7 +89,7 @@ Public Class cheque_tests
             forms.print_selection.cheque_list.SelectedIndex = Array.IndexOf(forms.print_selection.cheque_keys, "melli1")
             ui.answering(Of cheque_setting)(Sub(f)
                                                 f.price_adad.Location = New Point(333, 77)
-                                                f.sett_saver()
+                                                ui.answering(Of save_dialoge)(Sub(d) Return, Sub() f.save_butt.PerformClick())
                                             End Sub, Sub() forms.print_selection.new_cheq_butt.PerformClick())
 
             forms.print_selection.preview_butt.PerformClick()
