@@ -7,9 +7,9 @@ Module major_me
         Return New olampus_ns.ini_reader.IniReader(major.pathh("\data\setting.ini"))
     End Function
 
-    ' The cheque kind (saver.pic_loader's key) chosen in print_selection; major.selected_check_read reads the same key.
+    ' The cheque kind (saver.pic_loader's key) chosen in print_selection, kept where major.selected_check_read reads it.
     Public Function selected_check_read(ByVal key As String) As String
-        Return setting_ini().Read("olampus", "selected_check", "")
+        Return major.selected_check_read(key)
     End Function
 
     Public Sub selected_check_write(ByVal value As String, ByVal key As String)
