@@ -1,3 +1,18 @@
+' The teller desk repeats the licence check at random (1 in 10 opens), which the dongle stand-in fails and the program
+' ends: the tests that open it draw low, so the draw never falls on it.
+Friend Module repeat_check
+    Private Class lowest_draw
+        Inherits Random
+        Public Overrides Function [Next](ByVal min As Integer, ByVal max As Integer) As Integer
+            Return min
+        End Function
+    End Class
+
+    Public Sub draw_low()
+        GetType(major).GetField("rnd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New lowest_draw())
+    End Sub
+End Module
+
 ' Every item of main's menus opens its screen, as a user would click it: a net for the start of every job.
 Public Class menus_tests
 
@@ -20,6 +35,7 @@ Public Class menus_tests
     <Fact>
     Public Sub every_menu_item_opens_its_screen_without_error()
         ui.fresh_db("main")
+        repeat_check.draw_low()
         sql("INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1001, 'صندوق مرکزی', 500000, '1398/01/01')",
             "INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
             "INSERT INTO info (num, f_name, l_name, group_code, st_account, open_date) VALUES (1, 'علی', 'احمدی', 1001, 'حساب باز', '1398/01/01')",

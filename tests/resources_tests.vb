@@ -22,6 +22,7 @@ Public Class resources_tests
 
     ' Creates the form and runs job on it while shown, answering any dialog it opens.
     Private Shared Sub shown(ByVal name As String, ByVal job As Action(Of Form))
+        repeat_check.draw_low()
         ui.answering(Of Form)(Sub(d) Return, Sub()
                                                  Dim o As Object = Activator.CreateInstance(form_type(name))
                                                  Dim f As Form = TryCast(o, Form)
