@@ -75,8 +75,9 @@ Public Class main
         menu_add(reports_menu, "گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه", Function() My.Forms.gh_sandoq_asnad_sum)
         menu_add(reports_menu, "گزارش سود و زیان موسسه", Function() My.Forms.gh_sandog_sood_rep)
         menu_add(reports_menu, "گزارش کلی کارکرد موسسه ( ترازنامه)", Function() My.Forms.gh_traznameh_rep)
-        ' A new one: the balance sheet shows the default instance modally for its drill-down.
-        menu_add(reports_menu, "گزارش عملکرد و فعالیت های روزانه", Function() New gh_common_rep With {.table_name = "gh_cu"})
+        ' A new one: the balance sheet shows the default instance modally for its drill-down. Its Load reads the report
+        ' kind from Tag; -1 leaves the kind to the user.
+        menu_add(reports_menu, "گزارش عملکرد و فعالیت های روزانه", Function() New gh_common_rep With {.table_name = "gh_cu"}, -1)
         menu_add(reports_menu, "لیست فعالیت های روزانه انجام شده کاربران", Function() My.Forms.gh_rooznameh_rep)
         menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
         menu_add(reports_menu, "نمودار مقایسه ای ماهیانه وام های داده شده", Function() My.Forms.chart_rep, 0)
