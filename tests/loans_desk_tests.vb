@@ -85,4 +85,63 @@ Partial Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    ' Runs job, closing each report window (the report renderers' stand-in) it shows; gives how many there were.
+    Private Shared Function reports_shown(ByVal job As Action) As Integer
+        Dim count As Integer = 0
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType().Name = "report_window" AndAlso f.Visible AndAlso f.Modal Then
+                                           count += 1
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            job()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return count
+    End Function
+
+    <Fact>
+    Public Sub the_instalment_booklet_of_a_granted_loan_has_a_slip_for_each_instalment_on_its_due_date()
+        Dim before As String = fund()
+        Try
+            ' The prints belong to the editions above the lowest: the state a passed licence check leaves.
+            public_objects.khjhhjfz = "100"
+            Dim d As vam_desk = desk()
+            grant(d, 12)
+            Dim slips As DataTable = Nothing
+            Dim shown As Integer = 0
+            ui.answering(Of vam_paper_print)(Sub(p)
+                                                 If slips IsNot Nothing Then Exit Sub
+                                                 p.TabControl1.SelectedTab = p.TabPage3
+                                                 shown = reports_shown(Sub() p.Button2.PerformClick())
+                                                 slips = p.Cyvoro.vam.Copy()
+                                             End Sub, Sub() d.ToolStripMenuItem2.PerformClick())
+            Assert.Equal(1, shown)
+            Dim first As String = row("SELECT first_saresid FROM vam")(0)
+            Assert.Equal(12, slips.Rows.Count)
+            Assert.Equal(866674.0, slips.Rows(0)("aqsat_mablaq"))
+            Assert.Equal(866666.0, slips.Rows(11)("aqsat_mablaq"))
+            Assert.Equal(public_objects.next_qest_cal(first, 30, 11), slips.Rows(11)("first_saresid"))
+            ' The loan's own prints: information, with guarantors, the commitment form, the delivery receipt.
+            Assert.Equal(4, reports_shown(Sub()
+                                              d.چاپاطلاعاتوامToolStripMenuItem.PerformClick()
+                                              d.چاپاطلاعاتواموضامنینToolStripMenuItem.PerformClick()
+                                              d.فرمتعهدپرداختاقساطToolStripMenuItem.PerformClick()
+                                              d.برگهرسیدتحویلمبلغوامبهمشتریToolStripMenuItem.PerformClick()
+                                          End Sub))
+            d.Close()
+        Finally
+            public_objects.khjhhjfz = ""
+            restore(before)
+        End Try
+    End Sub
 End Class
