@@ -179,4 +179,35 @@ Partial Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub a_request_withdrawn_in_vam_request_st_change_is_summed_as_withdrawn_in_gh_vam_request()
+        Dim before As String = fund()
+        Try
+            Dim c As vam_request_st_change = zaltatra.My.MyProject.Forms.vam_request_st_change
+            c.Show()
+            c.Button1.PerformClick()
+            ' The status cell's button (column 6) of the request's row.
+            ui.answering(Of vam_request_st_list)(Sub(l)
+                                                     l.ComboBox1.SelectedIndex = 2
+                                                     l.Button1.PerformClick()
+                                                 End Sub, Sub() GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c.DataGridView1, {New DataGridViewCellEventArgs(6, 0)}))
+            ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() c.Button3.PerformClick())
+            c.Close()
+            Assert.Equal("انصراف داد", row("SELECT paid_status FROM vam_request")(0))
+
+            Dim r As gh_vam_request = zaltatra.My.MyProject.Forms.gh_vam_request
+            r.Show()
+            r.ComboBox1.SelectedIndex = 3
+            r.from_date.Text = "1403/01/01"
+            r.to_date.Text = "1403/12/29"
+            r.Button1.PerformClick()
+            Assert.Equal(1, r.Cyvoro.vam_request.Rows.Count)
+            Assert.Equal(10000000.0, CDbl(r.enserafi_tb.Value))
+            Assert.Equal(0.0, CDbl(r.bed_sum_tb.Value))
+            r.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
 End Class
