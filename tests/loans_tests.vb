@@ -210,4 +210,36 @@ Partial Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub a_loan_type_defined_with_its_commission_and_late_fee_is_counted_with_its_loans_in_vam_type_rep_form()
+        Dim before As String = fund()
+        Try
+            Dim t As vam_type_form = zaltatra.My.MyProject.Forms.vam_type_form
+            t.Show()
+            t.m_3_6_1_3.PerformClick()
+            t.sandoq_name.Text = "ضروری"
+            t.karmozd_darsad_tb.Value = 2.0
+            t.dirkard_tb.Value = 3000.0
+            ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() t.save_button.PerformClick())
+            t.Close()
+            Dim k As DataRow = row("SELECT * FROM vam_type WHERE num=1002")
+            Assert.Equal("ضروری", k("vam_name"))
+            Assert.Equal(2.0, k("karmozd_percent"))
+            Assert.Equal(3000.0, k("dirkard_mablaq"))
+
+            loan(0)
+            Dim r As vam_type_rep_form = zaltatra.My.MyProject.Forms.vam_type_rep_form
+            r.Show()
+            r.from_date.Text = "1402/12/01"
+            r.to_date.Text = "1402/12/29"
+            r.Button1.PerformClick()
+            Dim counts = r.Cyvoro.vam_type_rep.Rows.Cast(Of DataRow)().ToDictionary(Function(x) CInt(x("num")), Function(x) x("CountOfnum").ToString & "/" & x("sum_vam_mablaq").ToString)
+            Assert.Equal("1/1200000", counts(1001))
+            Assert.Equal("0/0", counts(1002))
+            r.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
 End Class
