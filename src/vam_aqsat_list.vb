@@ -1,6 +1,10 @@
 Public Class vam_aqsat_list
 
    Public Function calc() As Integer
+      ' The list that opened it shows the loan: aqsat_list_betafkik when it has this loan, else vam_list_tasvieh (same labels).
+      Dim b As aqsat_list_betafkik = My.Application.OpenForms.OfType(Of aqsat_list_betafkik)().FirstOrDefault(Function(f) f.NumLabel1.Text = CStr(Me.Tag))
+      Dim vam_list_tasvieh = If(b Is Nothing, New With {My.Forms.vam_list_tasvieh.Vam_mablaqLabel, My.Forms.vam_list_tasvieh.Karmozd_amountLabel, My.Forms.vam_list_tasvieh.Karmozd_take_type_codeLabel}, _
+                                New With {b.Vam_mablaqLabel, b.Karmozd_amountLabel, b.Karmozd_take_type_codeLabel})
       'محاسبات
       'مبلغ وام
       Dim vam_daryaft_sum As Integer = Val(vam_list_tasvieh.Vam_mablaqLabel.Text)

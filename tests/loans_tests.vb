@@ -242,4 +242,37 @@ Partial Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub instalments_received_show_per_loan_of_a_member_with_the_balance_left_and_per_period_with_their_sum()
+        Dim before As String = fund()
+        Try
+            loan(3)
+            Dim l As aqsat_list_betafkik = zaltatra.My.MyProject.Forms.aqsat_list_betafkik
+            l.Show()
+            l.Button2.PerformClick()
+            Dim balances As String() = Nothing, left As String = Nothing
+            ui.answering(Of vam_aqsat_list)(Sub(a)
+                                                If balances IsNot Nothing Then Exit Sub
+                                                balances = a.Cyvoro.aqsat.Rows.Cast(Of DataRow)().Select(Function(x) x("mandeh").ToString).ToArray()
+                                                left = a.total_mandeh_bedehi.Text
+                                            End Sub, Sub() l.Button4.PerformClick())
+            Assert.Equal({"1100000", "1000000", "900000"}, balances)
+            Assert.Equal("900,000", left)
+            l.Close()
+
+            ' Instalments 2 and 3 fell due, and were received, in months 2 and 3 of 1403.
+            Dim r As gh_aqsat_total_rep = zaltatra.My.MyProject.Forms.gh_aqsat_total_rep
+            r.Show()
+            r.all_sandoq_cb.Checked = True
+            r.from_date.Text = "1403/02/01"
+            r.to_date.Text = "1403/03/31"
+            r.Button1.PerformClick()
+            Assert.Equal(2, r.Cyvoro.gh_cu_aqsat_dayafti_pre.Rows.Count)
+            Assert.Equal(200000.0, CDbl(r.Cyvoro.gh_cu_aqsat_dayafti_pre.Compute("SUM(qest_daryafti_mablaq)", "")))
+            r.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
 End Class
