@@ -47,6 +47,7 @@ Public Class main
         menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
         menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
         menu_add(loans_menu, "تعریف نوع وام و کارمزد و دیرکرد", Function() My.Forms.vam_type_form)
+        menu_add(loans_menu, "دریافت اقساط وام", Function() My.Forms.vam_list_aqsat)
         menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
         menu_add(loans_menu, "لیست اقساط دریافتی به تفکیک مشتریان", Function() My.Forms.aqsat_list_betafkik)
         menu_add(loans_menu, "گزارش اقساط  معوقه (عقب افتاده) مشتریان", Function() My.Forms.gh_aqsat_takhir_rep)
@@ -71,7 +72,7 @@ Public Class main
 
     Private Sub reports_menu_build()
         menu_add(reports_menu, "گزارش کارکرد صندوق ها", Function() My.Forms.gh_sandoq_rep)
-        '        menu_add(reports_menu, "گزارش صندوق", Function() My.Forms.sandoq_rep)
+        menu_add(reports_menu, "گزارش صندوق", Function() My.Forms.sandoq_rep)
         menu_add(reports_menu, "تعداد اسناد صادره صندوق", Function() My.Forms.sandoq_asnad_list)
         menu_add(reports_menu, "گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه", Function() My.Forms.gh_sandoq_asnad_sum)
         menu_add(reports_menu, "گزارش سود و زیان موسسه", Function() My.Forms.gh_sandog_sood_rep)
@@ -79,12 +80,23 @@ Public Class main
         ' A new one: the balance sheet shows the default instance modally for its drill-down.
         menu_add(reports_menu, "گزارش عملکرد و فعالیت های روزانه", Function() New gh_common_rep With {.table_name = "gh_cu"})
         menu_add(reports_menu, "لیست فعالیت های روزانه انجام شده کاربران", Function() My.Forms.gh_rooznameh_rep)
-        '        menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
+        menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
         menu_add(reports_menu, "نمودار مقایسه ای ماهیانه وام های داده شده", Function() My.Forms.chart_rep, 0)
         menu_add(reports_menu, "نمودار مقایسه ای ماهیانه موجودی صندوق", Function() My.Forms.chart_rep, 1)
     End Sub
 
     Private Sub cheque_menu_build()
+        menu_add(cheque_menu, "چاپ  روی چک", Function() My.Forms.info_print)
+        menu_add(cheque_menu, "تعریف دسته چک برای بانک های موجود", Function() My.Forms.cheque_info)
+        menu_add(cheque_menu, "موعد چک ها", Function() My.Forms.moed_show_form)
+        menu_add(cheque_menu, "موعد چک ها", Function() My.Forms.today_moed_show)
+        menu_add(cheque_menu, "تنظیمات چک جدید", Function() My.Forms.new_cheq_stt)
+        menu_add(cheque_menu, "گزارش براساس نام  بانک", Function() My.Forms.rep_bank_rep)
+        menu_add(cheque_menu, "گزارش براساس نام مشتری گیرنده چک", Function() My.Forms.rep_customer_rep)
+        menu_add(cheque_menu, "گزارش براساس دسته چک", Function() My.Forms.rep_daste_check)
+        menu_add(cheque_menu, "گزارش کارکرد بانک ها", Function() My.Forms.rep_gh_bank_rep)
+        menu_add(cheque_menu, "ورود اطلاعات مشتریان", Function() My.Forms.info_archive)
+        menu_add(cheque_menu, "تعریف اطلاعات بانک", Function() My.Forms.bank_info)
     End Sub
 
     Private Sub tools_menu_build()

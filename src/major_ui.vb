@@ -120,6 +120,7 @@ Namespace public_objects
                     p.AddValueChanged(ctl, ui_pushing(b))
                     ' Mono's drop-down list raises no TextChanged when an item is chosen.
                     If TypeOf ctl Is ComboBox Then AddHandler DirectCast(ctl, ComboBox).SelectedIndexChanged, ui_pushing(b)
+                    If TypeOf ctl Is MaskedTextBox AndAlso b.PropertyName = "Text" AndAlso ui_mask_bindings.Add(b) Then AddHandler b.Parse, AddressOf ui_mask_parse
                 ElseIf Not writing AndAlso ui_pushing.ContainsKey(b) Then
                     p.RemoveValueChanged(ctl, ui_pushing(b))
                     If TypeOf ctl Is ComboBox Then RemoveHandler DirectCast(ctl, ComboBox).SelectedIndexChanged, ui_pushing(b)
@@ -129,6 +130,23 @@ Namespace public_objects
             For Each child As Control In ctl.Controls
                 ui_push_mode(child, writing)
             Next
+        End Sub
+
+        Private ReadOnly ui_mask_bindings As New HashSet(Of Binding)
+
+        ' Mono's MaskedTextBox.Text keeps the prompt and the literals whatever its TextMaskFormat says ("12_ روز" for
+        ' "000 روز"): the record gets the text .NET gives, and a number column the number.
+        Private Sub ui_mask_parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            Dim m As MaskedTextBox = TryCast(DirectCast(sender, Binding).Control, MaskedTextBox)
+            If m Is Nothing Then Exit Sub
+            Dim f As MaskFormat = m.TextMaskFormat
+            Dim text As String = m.MaskedTextProvider.ToString(f = MaskFormat.IncludePrompt OrElse f = MaskFormat.IncludePromptAndLiterals, _
+                                                               f = MaskFormat.IncludeLiterals OrElse f = MaskFormat.IncludePromptAndLiterals).Trim()
+            If e.DesiredType Is GetType(Integer) OrElse e.DesiredType Is GetType(Double) Then
+                e.Value = IIf(text = "", DBNull.Value, Convert.ChangeType(Val(text), e.DesiredType))
+            Else
+                e.Value = text
+            End If
         End Sub
 
         ' The same for the cheque-module forms, where one button may stand for two (new/edit, save/cancel).
