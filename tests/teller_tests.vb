@@ -150,6 +150,40 @@ Public Class teller_tests
     End Sub
 
     <Fact>
+    Public Sub a_cheque_received_at_the_desk_is_in_the_due_date_list_of_its_date()
+        one_member()
+        Dim m As New main()
+        Try
+            Dim said = messages(Sub()
+                                    Dim desk As variz_bardasht_desk = desk_on(m, 7001)
+                                    ui.answering(Of daryafti_cheque)(Sub(f)
+                                                                         f.m_2_1_2_3.PerformClick()
+                                                                         f.saresid_textBox.Text = "1405/11/20"
+                                                                         f.feetextbox.Value = 750000
+                                                                         f.bank_nameTextBox1.Text = "ملی"
+                                                                         f.acc_numTextBox4.Text = "123"
+                                                                         f.paper_numTextBox3.Text = "456"
+                                                                         ui.answering(Of save_dialoge)(Sub(s) Return, Sub() f.save_button.PerformClick())
+                                                                     End Sub, Sub() desk.m_2_1_2.PerformClick())
+                                    Assert.Equal(750000.0, balance(desk))
+                                End Sub)
+            Assert.Empty(said)
+            Dim list As cheque_daryafti_sarresid = open_from_main(m, "لیست چک ها ی دریافتی از مشتری بر اساس سررسید")
+            For Each due As String In New String() {"1405/11/19", "1405/11/20"}
+                list.d1_tb.Text = due
+                list.d2_tb.Text = due
+                list.Button4.PerformClick()
+                Assert.Equal(If(due = "1405/11/20", 1, 0), list.Cyvoro.new_check.Rows.Count)
+            Next
+            Assert.Equal(7001, list.Cyvoro.new_check(0).pardakht_code)
+            Assert.Equal(750000.0, CDbl(list.bed_sum_tb.Value))
+        Finally
+            m.Close()
+            restore()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub the_activity_report_holds_the_accounts_rows_in_date_order_with_the_running_balance()
         one_member()
         db("INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (1, 7001, 'علی', '1399/05/10', 0, 100000)",
