@@ -2,8 +2,8 @@ Public Class daste_cheque
     Dim deleted_num As Integer = 0
 #Region " Formclosingstate "
     Private Sub daste_cheque_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' The form closes whatever its boxes hold (Mono cancels the close when acc_num_tb, bound to the leaves list,
-        ' can't write its value; the form disposed below would leave the forms behind the dialog disabled).
+        ' The form closes whatever its boxes hold: Mono cancels the close when a box can't write its value (the empty
+        ' number boxes of a new book), and the form disposed below would then leave the forms behind the dialog disabled.
         e.Cancel = False
         Try
             Me.Dispose()

@@ -25,14 +25,6 @@ Public Class cheque_tests
         Application.DoEvents()
     End Sub
 
-    ' Types text into a bound box as a user does: the value reaches the record when the box is left.
-    Private Shared Sub type_in(ByVal c As Control, ByVal text As String)
-        c.Text = text
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
-    End Sub
-
     Private Shared Sub close_all()
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
             f.Dispose()
@@ -48,20 +40,18 @@ Public Class cheque_tests
             open_from_main(1)
             ui.answering(Of daste_cheque)(Sub(f)
                                               f.new_button.PerformClick()
-                                              type_in(f.from_tb, "101")
-                                              type_in(f.to_tb, "110")
-                                              type_in(f.paper_count_tb, f.paper_count_tb.Text)
+                                              f.from_tb.Text = "101"
+                                              f.to_tb.Text = "110"
                                               f.save_button.PerformClick()
                                           End Sub, Sub() forms.cheque_info.Button1.PerformClick())
 
             open_from_main(0)
             Dim ip As info_print = forms.info_print
             ip.new_butt.PerformClick()
-            type_in(ip.Bank_codeTextBox, "1")
-            type_in(ip.TextBox7, "105")
-            type_in(ip.date_box, "1403/05/20")
+            ip.Bank_codeTextBox.Text = "1"
+            ip.TextBox7.Text = "105"
+            ip.date_box.Text = "1403/05/20"
             ip.PriceTextBox.Value = 2500000
-            ip.PriceTextBox.DataBindings(0).WriteValue()
             Assert.Equal(public_objects.major.Adad(2500000) & " ریال ", ip.TextBox2.Text)
             Assert.Contains("میلیون", ip.TextBox2.Text)
             ui.answering(Of save_dialoge)(Sub(f) Return, Sub() ip.save_butt.PerformClick())
@@ -72,6 +62,20 @@ Public Class cheque_tests
             For Each leaf As DataRow In leaves.check_st_list.Rows
                 Assert.Equal(If(CInt(leaf("paper_num")) = 105, "صادر شده", "صادر نشده"), leaf("statuss"))
             Next
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_new_cheque_book_left_unsaved_closes_and_leaves_main_usable()
+        ui.fresh_db("info_PR")
+        Try
+            db("INSERT INTO bank_info (num, bank_name) VALUES (1, 'ملی')")
+            open_from_main(1)
+            ui.answering(Of daste_cheque)(Sub(f) f.new_button.PerformClick(), Sub() forms.cheque_info.Button1.PerformClick())
+            Assert.True(forms.main.Enabled)
         Finally
             close_all()
             ui.fresh_db("info_PR")
