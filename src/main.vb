@@ -37,12 +37,15 @@ Public Class main
     End Sub
 
     Private Sub operations_menu_build()
+        menu_add(operations_menu, "میز واریز و برداشت", Function() My.Forms.variz_bardasht_desk)
+        menu_add(operations_menu, "گزارش کارکرد حساب مشتری", Function() My.Forms.customer_karkard_rep)
     End Sub
 
     Private Sub loans_menu_build()
         menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
         menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
         menu_add(loans_menu, "تعریف نوع وام و کارمزد و دیرکرد", Function() My.Forms.vam_type_form)
+        menu_add(loans_menu, "دریافت اقساط وام", Function() My.Forms.vam_list_aqsat)
         menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
         menu_add(loans_menu, "لیست اقساط دریافتی به تفکیک مشتریان", Function() My.Forms.aqsat_list_betafkik)
         menu_add(loans_menu, "گزارش اقساط  معوقه (عقب افتاده) مشتریان", Function() My.Forms.gh_aqsat_takhir_rep)
@@ -67,7 +70,7 @@ Public Class main
 
     Private Sub reports_menu_build()
         menu_add(reports_menu, "گزارش کارکرد صندوق ها", Function() My.Forms.gh_sandoq_rep)
-        '        menu_add(reports_menu, "گزارش صندوق", Function() My.Forms.sandoq_rep)
+        menu_add(reports_menu, "گزارش صندوق", Function() My.Forms.sandoq_rep)
         menu_add(reports_menu, "تعداد اسناد صادره صندوق", Function() My.Forms.sandoq_asnad_list)
         menu_add(reports_menu, "گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه", Function() My.Forms.gh_sandoq_asnad_sum)
         menu_add(reports_menu, "گزارش سود و زیان موسسه", Function() My.Forms.gh_sandog_sood_rep)
@@ -75,7 +78,7 @@ Public Class main
         ' A new one: the balance sheet shows the default instance modally for its drill-down.
         menu_add(reports_menu, "گزارش عملکرد و فعالیت های روزانه", Function() New gh_common_rep With {.table_name = "gh_cu"})
         menu_add(reports_menu, "لیست فعالیت های روزانه انجام شده کاربران", Function() My.Forms.gh_rooznameh_rep)
-        '        menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
+        menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
         menu_add(reports_menu, "نمودار مقایسه ای ماهیانه وام های داده شده", Function() My.Forms.chart_rep, 0)
         menu_add(reports_menu, "نمودار مقایسه ای ماهیانه موجودی صندوق", Function() My.Forms.chart_rep, 1)
     End Sub

@@ -25,18 +25,25 @@ Partial Public Class loans_tests
     End Sub
 
     <Fact>
-    Public Sub a_request_entered_for_a_member_is_saved_waiting_with_the_members_name_and_balance()
+    Public Sub a_request_entered_for_a_member_is_saved_waiting_with_the_members_name_and_balance_and_found_by_search()
         ui.fresh_db("main")
         Try
             member()
+            db("INSERT INTO vam_request (num, account_num, name, cash, paid_status) VALUES (900, 6000, 'مریم کریمی', 500000, 'در انتظار')")
             Dim f As vam_request = zaltatra.My.MyProject.Forms.vam_request
             f.Show()
             f.m_3_1_3.PerformClick()
             f.account_num_tb.Text = "5001"
             f.cash_tb.Value = 10000000.0
             ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() f.save_button.PerformClick())
+            ui.answering(Of customer_search_sub)(Sub(s)
+                                                     s.ComboBox1.SelectedIndex = s.ComboBox2.FindStringExact("name")
+                                                     s.TextBox1.Text = "علی"
+                                                     s.Button1.PerformClick()
+                                                 End Sub, Sub() f.search_button.PerformClick())
+            Assert.Equal(1, f.Cyvoro.vam_request.Rows.Count)
             f.Close()
-            Dim r As DataRow = row("SELECT * FROM vam_request")
+            Dim r As DataRow = row("SELECT * FROM vam_request WHERE num=1001")
             Assert.Equal(1001, r("num"))
             Assert.Equal("علی رضایی", r("name"))
             Assert.Equal(10000000.0, r("cash"))
@@ -67,5 +74,109 @@ Partial Public Class loans_tests
         Dim ini As String = public_objects.major.pathh("\data\setting.ini")
         If before Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllText(ini, before)
         ui.fresh_db("main")
+    End Sub
+
+    ' A loan granted on the fund's request: 1,200,000 in 12 monthly instalments of 100,000 from 1403/01/10, with
+    ' paid of them received on their due dates.
+    Private Shared Sub loan(ByVal paid As Integer)
+        Dim first As String = "1403/01/10"
+        db("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, varizi_vam_mablaq, karmozd_amount, aqsat_tedad, " &
+           "first_saresid, aqsat_mablaq, first_qest_mablaq, per_qest_mablaq, per_qest_karmozd, sarresid_inteval, sarresid_inteval_days, " &
+           "karmozd_take_type, karmozd_take_type_code, vam_status, vam_type_code, vam_type, request_number, datee, sandoq_num, sandoq_name) " &
+           "VALUES (1001, 5001, 'علی رضایی', 1200000, 1200000, 0, 12, '" & first & "', 100000, 100000, 100000, 0, '1 ماه', 30, " &
+           "'تقسیم کارمزد روی اقساط', 0, 'تسویه نشده', 1001, 'قرض الحسنه', 1001, '1402/12/10', 1, 'صندوق مرکزی')")
+        For k As Integer = 1 To paid
+            db("INSERT INTO aqsat (num, vam_number, serial, saresid_date, daryaft_date, qest_amount, girandeh_account_num, sandoq_num) VALUES (" &
+               k & ", 1001, " & k & ", '" & public_objects.next_qest_cal(first, 30, k - 1) & "', '" & public_objects.next_qest_cal(first, 30, k - 1) & "', 100000, 5001, 1)")
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub a_loans_status_changed_in_vam_status_change_shows_in_vam_list_tasvieh()
+        Dim before As String = fund()
+        Try
+            loan(12)
+            Dim l As vam_list_tasvieh = zaltatra.My.MyProject.Forms.vam_list_tasvieh
+            l.Show()
+            l.Button2.PerformClick()
+            Assert.Equal("تسویه", l.Vam_stLabel1.Text)
+            ui.answering(Of sd)(Sub(d) d.Close(),
+                Sub() ui.answering(Of vam_status_change)(Sub(c)
+                                                             c.Vam_statusComboBox.Focus()
+                                                             c.Vam_statusComboBox.SelectedIndex = 0
+                                                             c.take_date_tb.Focus()
+                                                             c.take_date_tb.Text = "1404/01/15"
+                                                             c.Button1.Focus()
+                                                             c.Button1.PerformClick()
+                                                         End Sub, Sub() l.Button1.PerformClick()))
+            Dim v As DataRow = row("SELECT vam_status, vam_tasvieh_date FROM vam")
+            Assert.Equal("تسویه شد", v("vam_status"))
+            Assert.Equal("1404/01/15", v("vam_tasvieh_date"))
+            Assert.Equal("تسویه شد", l.Cyvoro.vamtotalrep.Rows(0)("vam_status"))
+            l.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub an_overdue_instalment_shows_in_gh_aqsat_takhir_rep_and_its_warning_sms_reaches_the_gateway()
+        Dim before As String = fund()
+        Dim gateway As String = public_objects.major.pathh("\data\sms\gateway.txt")
+        Dim sent As String = If(IO.File.Exists(gateway), IO.File.ReadAllText(gateway), Nothing)
+        Try
+            loan(3)
+            Dim r As gh_aqsat_takhir_rep = zaltatra.My.MyProject.Forms.gh_aqsat_takhir_rep
+            r.Show()
+            r.ComboBox1.SelectedIndex = 0
+            r.Button1.PerformClick()
+            r.rb_takhirdar.Checked = True
+            Assert.Equal(1, r.DataGridView2.RowCount)
+            Dim late As DataRow = r.Cyvoro.gh_aqsat_takhir.Rows(0)
+            ' Instalment 4 fell due on 1403/04/10.
+            Assert.True(CInt(late("auto_count_dirkard")) > 0)
+            Assert.Contains("1403/04/10", late("last_given_qest").ToString)
+            Assert.Equal(900000.0, late("aqsat_mandeh_sum"))
+            r.CheckBox1.Checked = True
+            ui.answering(Of olampus_ns.group_sending_program)(Sub(g) g.send_button.PerformClick(),
+                                                              Sub() r.ارسالپیامکبهجدولبالاToolStripMenuItem.PerformClick())
+            Dim lines() As String = IO.File.ReadAllLines(gateway)
+            Assert.StartsWith("09120000001" & vbTab & "اقساط شما به تاخیر افتاده است", lines(lines.Length - 1))
+            r.Close()
+        Finally
+            If sent Is Nothing Then IO.File.Delete(gateway) Else IO.File.WriteAllText(gateway, sent)
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub an_instalment_received_late_carries_the_late_fee_of_its_loans_type()
+        Dim before As String = fund()
+        Try
+            loan(0)
+            Dim l As vam_list_aqsat = zaltatra.My.MyProject.Forms.vam_list_aqsat
+            l.Show()
+            l.Button2.PerformClick()
+            ui.answering(Of save_dialoge)(Sub(d) d.Close(),
+                Sub() ui.answering(Of vam_aqsat_naqd)(Sub(n)
+                                                          n.m_3_4_3.PerformClick()
+                                                          n.take_date_tb.Focus()
+                                                          n.take_date_tb.Text = "1403/01/22"
+                                                          n.save_butt.PerformClick()
+                                                      End Sub, Sub() l.Button1.PerformClick()))
+            ' 12 days after its due date, at the type's 5,000 a day.
+            Dim a As DataRow = row("SELECT * FROM aqsat")
+            Assert.Equal(1, a("serial"))
+            Assert.Equal("1403/01/10", a("saresid_date"))
+            Assert.Equal("1403/01/22", a("daryaft_date"))
+            Assert.Equal(100000.0, a("qest_amount"))
+            Assert.Equal(12, a("tedad_rooz_dirkard"))
+            Assert.Equal(60000.0, a("mablaq_dirkard"))
+            Assert.Equal(1, a("sandoq_num"))
+            Assert.Equal(1, l.Cyvoro.vamtotalrep.Rows(0)("aqsat_dar_count"))
+            l.Close()
+        Finally
+            restore(before)
+        End Try
     End Sub
 End Class
