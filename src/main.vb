@@ -46,6 +46,7 @@ Public Class main
     Private Sub loans_menu_build()
         menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
         menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
+        menu_add(loans_menu, "میز وام", Function() My.Forms.vam_desk)
         menu_add(loans_menu, "تعریف نوع وام و کارمزد و دیرکرد", Function() My.Forms.vam_type_form)
         menu_add(loans_menu, "دریافت اقساط وام", Function() My.Forms.vam_list_aqsat)
         menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)
