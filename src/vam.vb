@@ -22,14 +22,34 @@ Public Class vam
     Private calculating As Boolean
 
     ''' <summary>
+    ''' Set when the dialog has put the record's first values in its fields; from then on only computed fields are
+    ''' shown again from the record.
+    ''' </summary>
+    Private loaded As Boolean
+
+    ''' <summary>
     ''' A column of the loan being written; the bound fields show it.
     ''' </summary>
     Private Sub row_set(ByVal column As String, ByVal value As Object)
         Dim rv As DataRowView = TryCast(VamBindingSource.Current, DataRowView)
         If rv Is Nothing Then Exit Sub
-        If rv(column).Equals(value) Then Exit Sub
-        rv(column) = value
-        VamBindingSource.ResetBindings(False)
+        If Not rv(column).Equals(value) Then rv(column) = value
+    End Sub
+
+    ''' <summary>
+    ''' The fields computed into the record show it again (Mono's bindings do not follow a record changed in code);
+    ''' the fields the user types in are left as they are.
+    ''' </summary>
+    Private Sub computed_fields_show()
+        For Each c As Control In New Control() {NumTextBox, request_number_tb, account_num_tb, customer_name_tb, datee_tb, vam_mablaq_tb, _
+                                                karmozd_amount_tb, varizi_vam_mablaq_tb, first_qest_mablaq_tb, aqsat_mablaq_tb, per_qest_karmozd_tb, _
+                                                per_qest_mablaq_tb, vam_status_tb, sandoq_name, sandoq_code, aqsat_tedad_tb, first_saresid_tb, desc, _
+                                                sanad_numm_lbl, sanad_numm_variz_lbl}
+            If c.Focused OrElse (loaded AndAlso TypeOf c Is TextBoxBase AndAlso Not DirectCast(c, TextBoxBase).ReadOnly AndAlso c IsNot NumTextBox) Then Continue For
+            For Each b As Binding In c.DataBindings
+                b.ReadValue()
+            Next
+        Next
     End Sub
 
     Private Sub me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -61,7 +81,6 @@ Public Class vam
                 row_set("datee", public_objects.major.current_date_read(soft_title))
                 row_set("first_saresid", public_objects.major.date_adder_persian(public_objects.major.current_date_read(soft_title), 0, 1, 0))
                 row_set("vam_status", "تسویه نشده")
-                row_set("aqsat_tedad", 12)
                 Try
                     public_objects.major.sandoq_info(sandoq_name, sandoq_code, current_sandoq)
                 Catch ex As Exception
@@ -75,13 +94,19 @@ Public Class vam
                     vam_type_cb.SelectedIndex = 0
                 End If
             Else
+                ' Mono's bindings put the fields' old contents into a record they move onto: the loan is read aside too,
+                ' and put back as stored.
+                Dim stored As New cyvoro.vamDataTable
+                VamTableAdapter.FillBy_num(stored, CInt(Val(vam_desk.vam_numLabel.Text)))
                 VamTableAdapter.FillBy_num(Cyvoro.vam, CInt(Val(vam_desk.vam_numLabel.Text)))
                 If Cyvoro.vam.Rows.Count = 0 Then
                     MsgBox("کاربر گرامی: وام انتخاب شده پیدا نشد", MsgBoxStyle.Information, "")
                     Me.Close()
                     Exit Sub
                 End If
-                Dim r As DataRow = Cyvoro.vam.Rows(0)
+                Cyvoro.vam.Rows(0).ItemArray = stored.Rows(0).ItemArray
+                Cyvoro.vam.AcceptChanges()
+                Dim r As DataRow = stored.Rows(0)
                 Dim mablaq As Double = public_objects.major.dt_compute_to_double(r("vam_mablaq"))
                 Dim karmozd As Double = public_objects.major.dt_compute_to_double(r("karmozd_amount"))
                 Dim code As Integer = public_objects.major.dt_compute_to_double(r("karmozd_take_type_code"))
@@ -100,6 +125,10 @@ Public Class vam
                     save_button.Enabled = False
                 End If
             End If
+            calculating = True
+            computed_fields_show()
+            calculating = False
+            loaded = True
             calc()
         Catch ex As Exception
             public_objects.major.msg(ex.ToString)
@@ -143,6 +172,8 @@ Public Class vam
                 row_set("sarresid_inteval", sarresid_inteval_cb.Text)
                 row_set("sarresid_inteval_days", inteval_days(sarresid_inteval_cb.SelectedIndex))
             End If
+
+            computed_fields_show()
 
             qest_list.Rows.Clear()
             If tedad > 0 AndAlso tedad <= 600 AndAlso public_objects.major.date_mask_is_full(first_saresid_tb.Text) Then

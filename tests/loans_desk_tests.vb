@@ -144,4 +144,41 @@ Partial Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    ' Answers a message box with its OK button.
+    Private Shared Sub ok(ByVal box As Form)
+        For Each c As Control In box.Controls
+            If TypeOf c Is Button AndAlso c.Text = "OK" Then DirectCast(c, Button).PerformClick() : Exit For
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub a_granted_loan_is_edited_through_the_desk_and_its_deletion_puts_the_request_back_to_waiting()
+        Dim before As String = fund()
+        Try
+            Dim d As vam_desk = desk()
+            grant(d, 12)
+            Dim done As Boolean = False
+            ui.answering(Of save_dialoge)(Sub(s) s.Close(),
+                Sub() ui.answering(Of vam)(Sub(v)
+                                               If done Then Exit Sub
+                                               done = True
+                                               v.aqsat_tedad_tb.Text = "10"
+                                               v.save_button.PerformClick()
+                                           End Sub, Sub() d.m_3_3_2.PerformClick()))
+            Dim l As DataRow = row("SELECT * FROM vam")
+            Assert.Equal(10, l("aqsat_tedad"))
+            Assert.Equal(1040000.0, l("aqsat_mablaq"))
+            Assert.Equal(1040000.0, l("first_qest_mablaq"))
+            Assert.Equal(2, CInt(row("SELECT COUNT(*) FROM sanad_table")(0)))
+
+            ui.answering(Of Form)(AddressOf ok, Sub() d.m_3_3_1.PerformClick())
+            Assert.Equal(0, CInt(row("SELECT COUNT(*) FROM vam")(0)))
+            Assert.Equal("در انتظار", row("SELECT paid_status FROM vam_request")(0))
+            Assert.Equal(0, d.Cyvoro.vamtotalrep.Rows.Count)
+            d.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
 End Class
