@@ -275,4 +275,24 @@ Partial Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub each_item_of_mains_loans_menu_opens_its_screen_under_its_own_title()
+        Dim before As String = fund()
+        Dim m As New main()
+        m.Show()
+        Try
+            For Each item As ToolStripItem In m.loans_menu.DropDownItems
+                item.PerformClick()
+                Dim f As Form = m.ActiveMdiChild
+                Assert.NotNull(f)
+                Assert.Equal(item.Text, f.Text)
+                f.Close()
+            Next
+            Assert.Equal(11, m.loans_menu.DropDownItems.Count)
+        Finally
+            m.Close()
+            restore(before)
+        End Try
+    End Sub
 End Class
