@@ -295,4 +295,41 @@ Partial Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub receiving_an_instalment_of_a_loan_paid_from_another_cash_box_warns_before_anything_is_entered()
+        Dim before As String = fund()
+        Try
+            loan(0)
+            db("INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (2, 'صندوق شعبه', 0)")
+            public_objects.major.sandoq_num_write(2, "soft_title")
+            public_objects.major.sandoq_name_write("صندوق شعبه", "soft_title")
+            Dim l As vam_list_aqsat = zaltatra.My.MyProject.Forms.vam_list_aqsat
+            l.Show()
+            l.Button2.PerformClick()
+            ' The warning shows while the screen loads: it is answered, then the screen closed.
+            Dim warned As String = Nothing
+            Dim timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms
+                                           If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso warned Is Nothing Then
+                                               warned = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                                               f.Close()
+                                               Exit For
+                                           ElseIf TypeOf f Is vam_aqsat_naqd AndAlso f.Visible AndAlso warned IsNot Nothing Then
+                                               f.Close()
+                                               Exit For
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            l.Button1.PerformClick()
+            timer.Dispose()
+            Assert.Contains("صندوق: صندوق مرکزی", warned)
+            Assert.Contains("صندوق: صندوق شعبه", warned)
+            l.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
 End Class
