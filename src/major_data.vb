@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 Namespace public_objects
 
     ' Database helpers (queries by table, aggregate and filter; the search fill; the change log; the data wipe

@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 Namespace public_objects
 
     ' Dates and numbers: Persian (Solar Hijri) dates written yyyy/mm/dd, amounts with separators and in words.

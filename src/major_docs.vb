@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 Namespace public_objects
 
     ' Part G: accounting documents (sanad), receipts, balances and the fund's sums over a date range, reached as

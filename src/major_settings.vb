@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 Namespace public_objects
 
     ' Settings (data\setting.ini), grid layouts (data\grid_layout\<key>.stt), the cross-form temporary store (in

@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 Namespace public_objects
 
     ' The members the files reach as public_objects.X (the licence state, the settings key, the database connection).

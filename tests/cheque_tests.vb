@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 ' The cheque-printing module's jobs, through the screens as main's cheque menu opens them.
 Public Class cheque_tests
 

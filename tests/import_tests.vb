@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports System.Data.Odbc
-
 ' The data import tools, each opened from main's tools menu: old-version files made here with sqlite3 (an old
 ' version's tables and column names), imported, and the rows read back under the current column names. Every test
 ' begins and ends on data\base\main.mdf and info_PR.mdf made afresh from ../src/data/base/*.sql.

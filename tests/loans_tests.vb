@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 ' The loan jobs through their screens, as main opens them: requests, loans, instalments, settlement and reports.
 Public Class loans_tests
 

@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 ' The shared helpers of public_objects.major: dates and numbers, settings, the print hand-off, the database helpers.
 Public Class major1_tests
 

@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 ' public_objects part 2: accounting documents and fund sums, the button states, the SMS list and the edition.
 Public Class major2_tests
 

@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 ' The typed DataSets made from the pieces and their TableAdapters, on database files made from the schema.
 Public Class pieces_tests
 

@@ -1,6 +1,3 @@
-Imports System.Data.Odbc
-Imports System.Reflection
-
 ' The fund's reports, opened from main's reports menu, on documents written to the base tables: cash box 1 opens
 ' 1399/02/01 with 2,000,000; member 101 deposits 500,000 and withdraws 120,000; a loan of 2,000,000 is paid with its
 ' commission spread over the instalments (10,000 each); the first instalment of 210,000 comes in. Money in: 2,710,000

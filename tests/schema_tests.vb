@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-
 ' The database stand-in: the connection strings reach the right files, the saved queries (views) give what the reports
 ' merge, and the tables hold what the program's own code reads.
 Public Class schema_tests

@@ -1,6 +1,3 @@
-Imports System.Data.Odbc
-Imports System.Reflection
-
 ' The teller desk and what it opens: cash deposits and withdrawals, the blocked minimum, cheques, the activity report.
 Public Class teller_tests
 

@@ -1,8 +1,6 @@
 ' Stand-in for ComponentOne's C1.Win.C1Input.C1TextBox (can't be had): a TextBox with a bindable Value of DataType,
 ' shown through DisplayFormat (EditFormat while it has the focus), NullText for a null Value, and ValueChanged.
 ' Also FormatInfo and the enums FormatTypeEnum, FormatInfoInheritFlags, ValueChangedBehaviorEnum that the designers set.
-Imports System.ComponentModel
-Imports System.Globalization
 
 Namespace C1.Win.C1Input
 

@@ -1,6 +1,5 @@
 ' Stand-in for DevExpress LookAndFeel (DefaultLookAndFeel, UserLookAndFeel), which can't be had: components that keep
 ' the skin name they are given (the stand-in controls draw as plain WinForms controls).
-Imports System.ComponentModel
 
 Namespace DevExpress.LookAndFeel
 

@@ -1,7 +1,6 @@
 ' Stand-in for DevExpress XtraBars (DevExpress.XtraBars, .Ribbon), which can't be had: the bar manager, bars, bar items
 ' and dock controls that preview_form's designer sets up. The items are inert components holding what is set on them;
 ' the dock controls are empty docked controls; no bar is drawn.
-Imports System.ComponentModel
 
 Namespace DevExpress.XtraBars
 

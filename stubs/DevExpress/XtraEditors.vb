@@ -2,7 +2,6 @@
 ' each editor is the nearest WinForms control (TextEdit ~ TextBox, SpinEdit ~ NumericUpDown, SimpleButton ~ Button,
 ' PanelControl ~ Panel, GroupControl ~ GroupBox, PopupContainerControl ~ a hidden Panel, PopupContainerEdit ~ a button
 ' that shows and hides its PopupControl) with the Properties, EditValue and events the program uses.
-Imports System.ComponentModel
 
 Namespace DevExpress.XtraEditors.Controls
 

@@ -3,8 +3,6 @@
 ' labels through XRBinding ("Text", Nothing, "table.column", format). CreateDocument makes the document (the texts and,
 ' per data row, the bound values); Print, PrintDialog, ShowPreviewDialog and ShowDesigner show it in one plain window.
 ' LoadLayout takes a .repx path: a missing file is no error, and the layout in it is not read.
-Imports System.ComponentModel
-Imports DevExpress.XtraPrinting
 
 Namespace DevExpress.XtraReports
     Public Enum ScriptLanguage

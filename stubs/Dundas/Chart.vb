@@ -5,7 +5,6 @@
 ' (UI.Toolbar, SetCommand/CommandUI) is not drawn: its settings are kept and the commands are not bound.
 ' (Mono's System.Windows.Forms.DataVisualization can't be handed on to: its collections' Add, DataBind and Printing
 ' throw NotImplementedException.)
-Imports System.Drawing.Printing
 
 Namespace Dundas.Charting.WinControl
 

@@ -4,7 +4,6 @@
 ' component of that name, made on first use (a StiImage for a name ending in "_img" or "_pic", else a StiText), so the
 ' texts and pictures the program sets are kept; Show and Design show them, with the registered data (RegData), in one
 ' plain modal window.
-Imports System.ComponentModel
 
 Namespace Stimulsoft.Report.Engine
     Public Enum StiEngineVersion

@@ -6,7 +6,6 @@
 ' the rows sorted as field 10 says, and prints them: a preview of a PrintDocument that draws the title, the header
 ' lines and the rows as a table. A flag "False..." means the edition doesn't allow it: the rows show, printing is
 ' refused. Fields 1, 2, 4 and 9 are passed over (the rows come from the file, not the database).
-Imports System.Drawing.Printing
 
 Namespace olampus_ns
     Public Class print_select

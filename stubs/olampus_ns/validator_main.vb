@@ -3,7 +3,6 @@
 ' <program folder>/data/base/main.mdf through ODBC, driver SQLite3) and lets the user tick the required ones; Save
 ' writes them to <program folder>/data/validator.ini, section = key, "<column>=True" for each required column (a
 ' column no longer required is set to False), where major.alarm_star_adder reads them.
-Imports System.Data.Odbc
 
 Namespace olampus_ns
     Public Class validator_main

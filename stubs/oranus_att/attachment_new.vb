@@ -4,7 +4,6 @@
 ' <last name>"), 4 section ("customer_section"). The files are kept under <program folder>/data/attachments/<table>/
 ' <record>/, each named by the title the user gives it. A flag "False..." means the edition doesn't allow it: the
 ' files list and open, adding and removing are refused.
-Imports oranus_att.public_objects
 
 Namespace oranus_att
     Public Class attachment_new

@@ -1,7 +1,6 @@
 ' Not a stand-in of its own: the one plain window that the two report renderers' stand-ins (stubs/DevExpress XtraReport,
 ' stubs/Stimulsoft StiReport) show for Show/Preview/Print/Design: the report's title, the texts set on its components
 ' (a grid of name and text) and the rows of its data (a grid; a table chosen in a combo box when there are several), with a button that prints the same on a printer.
-Imports System.Drawing.Printing
 
 Namespace stubs_render
 
