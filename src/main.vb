@@ -39,11 +39,14 @@ Public Class main
     Private Sub operations_menu_build()
         menu_add(operations_menu, "میز واریز و برداشت", Function() My.Forms.variz_bardasht_desk)
         menu_add(operations_menu, "گزارش کارکرد حساب مشتری", Function() My.Forms.customer_karkard_rep)
+        menu_add(operations_menu, "لیست چک ها ی دریافتی از مشتری بر اساس سررسید", Function() My.Forms.cheque_daryafti_sarresid)
+        menu_add(operations_menu, "لیست چک ها ی پرداختی به مشتری بر اساس سررسید", Function() My.Forms.cheque_out_mine_sarresid)
     End Sub
 
     Private Sub loans_menu_build()
         menu_add(loans_menu, "ثبت تقاضای وام", Function() My.Forms.vam_request)
         menu_add(loans_menu, "تغییر وضعیت تقاضا های وام", Function() My.Forms.vam_request_st_change)
+        menu_add(loans_menu, "میز وام", Function() My.Forms.vam_desk)
         menu_add(loans_menu, "تعریف نوع وام و کارمزد و دیرکرد", Function() My.Forms.vam_type_form)
         menu_add(loans_menu, "دریافت اقساط وام", Function() My.Forms.vam_list_aqsat)
         menu_add(loans_menu, "تسویه وام ها", Function() My.Forms.vam_list_tasvieh)

@@ -1,7 +1,5 @@
-Imports System.Data.Odbc
-
 ' The loan jobs through their screens, as main opens them: requests, loans, instalments, settlement and reports.
-Partial Public Class loans_tests
+Public Class loans_tests
 
     Private Const main_db As String = "Data Source=|DataDirectory|\data\base\main.mdf"
 
@@ -175,6 +173,340 @@ Partial Public Class loans_tests
             Assert.Equal(1, a("sandoq_num"))
             Assert.Equal(1, l.Cyvoro.vamtotalrep.Rows(0)("aqsat_dar_count"))
             l.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_request_withdrawn_in_vam_request_st_change_is_summed_as_withdrawn_in_gh_vam_request()
+        Dim before As String = fund()
+        Try
+            Dim c As vam_request_st_change = zaltatra.My.MyProject.Forms.vam_request_st_change
+            c.Show()
+            c.Button1.PerformClick()
+            ' The status cell's button (column 6) of the request's row.
+            ui.answering(Of vam_request_st_list)(Sub(l)
+                                                     l.ComboBox1.SelectedIndex = 2
+                                                     l.Button1.PerformClick()
+                                                 End Sub, Sub() GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c.DataGridView1, {New DataGridViewCellEventArgs(6, 0)}))
+            ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() c.Button3.PerformClick())
+            c.Close()
+            Assert.Equal("انصراف داد", row("SELECT paid_status FROM vam_request")(0))
+
+            Dim r As gh_vam_request = zaltatra.My.MyProject.Forms.gh_vam_request
+            r.Show()
+            r.ComboBox1.SelectedIndex = 3
+            r.from_date.Text = "1403/01/01"
+            r.to_date.Text = "1403/12/29"
+            r.Button1.PerformClick()
+            Assert.Equal(1, r.Cyvoro.vam_request.Rows.Count)
+            Assert.Equal(10000000.0, CDbl(r.enserafi_tb.Value))
+            Assert.Equal(0.0, CDbl(r.bed_sum_tb.Value))
+            r.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_loan_type_defined_with_its_commission_and_late_fee_is_counted_with_its_loans_in_vam_type_rep_form()
+        Dim before As String = fund()
+        Try
+            Dim t As vam_type_form = zaltatra.My.MyProject.Forms.vam_type_form
+            t.Show()
+            t.m_3_6_1_3.PerformClick()
+            t.sandoq_name.Text = "ضروری"
+            t.karmozd_darsad_tb.Value = 2.0
+            t.dirkard_tb.Value = 3000.0
+            ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() t.save_button.PerformClick())
+            t.Close()
+            Dim k As DataRow = row("SELECT * FROM vam_type WHERE num=1002")
+            Assert.Equal("ضروری", k("vam_name"))
+            Assert.Equal(2.0, k("karmozd_percent"))
+            Assert.Equal(3000.0, k("dirkard_mablaq"))
+
+            loan(0)
+            Dim r As vam_type_rep_form = zaltatra.My.MyProject.Forms.vam_type_rep_form
+            r.Show()
+            r.from_date.Text = "1402/12/01"
+            r.to_date.Text = "1402/12/29"
+            r.Button1.PerformClick()
+            Dim counts = r.Cyvoro.vam_type_rep.Rows.Cast(Of DataRow)().ToDictionary(Function(x) CInt(x("num")), Function(x) x("CountOfnum").ToString & "/" & x("sum_vam_mablaq").ToString)
+            Assert.Equal("1/1200000", counts(1001))
+            Assert.Equal("0/0", counts(1002))
+            r.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub instalments_received_show_per_loan_of_a_member_with_the_balance_left_and_per_period_with_their_sum()
+        Dim before As String = fund()
+        Try
+            loan(3)
+            Dim l As aqsat_list_betafkik = zaltatra.My.MyProject.Forms.aqsat_list_betafkik
+            l.Show()
+            l.Button2.PerformClick()
+            Dim balances As String() = Nothing, left As String = Nothing
+            ui.answering(Of vam_aqsat_list)(Sub(a)
+                                                If balances IsNot Nothing Then Exit Sub
+                                                balances = a.Cyvoro.aqsat.Rows.Cast(Of DataRow)().Select(Function(x) x("mandeh").ToString).ToArray()
+                                                left = a.total_mandeh_bedehi.Text
+                                            End Sub, Sub() l.Button4.PerformClick())
+            Assert.Equal({"1100000", "1000000", "900000"}, balances)
+            Assert.Equal("900,000", left)
+            l.Close()
+
+            ' Instalments 2 and 3 fell due, and were received, in months 2 and 3 of 1403.
+            Dim r As gh_aqsat_total_rep = zaltatra.My.MyProject.Forms.gh_aqsat_total_rep
+            r.Show()
+            r.all_sandoq_cb.Checked = True
+            r.from_date.Text = "1403/02/01"
+            r.to_date.Text = "1403/03/31"
+            r.Button1.PerformClick()
+            Assert.Equal(2, r.Cyvoro.gh_cu_aqsat_dayafti_pre.Rows.Count)
+            Assert.Equal(200000.0, CDbl(r.Cyvoro.gh_cu_aqsat_dayafti_pre.Compute("SUM(qest_daryafti_mablaq)", "")))
+            r.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub each_item_of_mains_loans_menu_opens_its_screen_under_its_own_title()
+        Dim before As String = fund()
+        Dim m As New main()
+        m.Show()
+        Try
+            For Each item As ToolStripItem In m.loans_menu.DropDownItems
+                item.PerformClick()
+                Dim f As Form = m.ActiveMdiChild
+                Assert.NotNull(f)
+                Assert.Equal(item.Text, f.Text)
+                f.Close()
+            Next
+            Assert.Equal(11, m.loans_menu.DropDownItems.Count)
+        Finally
+            m.Close()
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub receiving_an_instalment_of_a_loan_paid_from_another_cash_box_warns_before_anything_is_entered()
+        Dim before As String = fund()
+        Try
+            loan(0)
+            db("INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (2, 'صندوق شعبه', 0)")
+            public_objects.major.sandoq_num_write(2, "soft_title")
+            public_objects.major.sandoq_name_write("صندوق شعبه", "soft_title")
+            Dim l As vam_list_aqsat = zaltatra.My.MyProject.Forms.vam_list_aqsat
+            l.Show()
+            l.Button2.PerformClick()
+            ' The warning shows while the screen loads: it is answered, then the screen closed.
+            Dim warned As String = Nothing
+            Dim timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms
+                                           If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso warned Is Nothing Then
+                                               warned = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                                               f.Close()
+                                               Exit For
+                                           ElseIf TypeOf f Is vam_aqsat_naqd AndAlso f.Visible AndAlso warned IsNot Nothing Then
+                                               f.Close()
+                                               Exit For
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            l.Button1.PerformClick()
+            timer.Dispose()
+            Assert.Contains("صندوق: صندوق مرکزی", warned)
+            Assert.Contains("صندوق: صندوق شعبه", warned)
+            l.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    ' The loan desk with the member's request chosen, as a user picks it from the list.
+    Private Shared Function desk() As vam_desk
+        Dim d As vam_desk = zaltatra.My.MyProject.Forms.vam_desk
+        d.Show()
+        d.ComboBox1.SelectedIndex = d.ComboBox2.FindStringExact("num")
+        d.TextBox1.Text = "1001"
+        d.Button5.PerformClick()
+        Return d
+    End Function
+
+    ' Grants the desk's request a loan of count instalments through the dialog the desk opens.
+    Private Shared Function grant(ByVal d As vam_desk, ByVal count As Integer) As DataTable
+        Dim schedule As DataTable = Nothing
+        ui.answering(Of save_dialoge)(Sub(s) s.Close(),
+            Sub() ui.answering(Of vam)(Sub(v)
+                                           If schedule IsNot Nothing Then Exit Sub
+                                           v.aqsat_tedad_tb.Text = count.ToString
+                                           schedule = v.qest_list.Copy()
+                                           v.save_button.PerformClick()
+                                       End Sub, Sub() d.m_3_3_3.PerformClick()))
+        Return schedule
+    End Function
+
+    <Fact>
+    Public Sub a_loan_granted_on_a_request_gives_the_instalments_of_its_type_marks_the_request_paid_and_shows_on_the_desk()
+        Dim before As String = fund()
+        Try
+            Dim d As vam_desk = desk()
+            Dim schedule As DataTable = grant(d, 12)
+            ' 4% of 10,000,000 spread over 12 instalments: 833,333 + 33,333 each, the first takes the rest.
+            Dim v As DataRow = row("SELECT * FROM vam")
+            Assert.Equal(400000.0, v("karmozd_amount"))
+            Assert.Equal(866666.0, v("aqsat_mablaq"))
+            Assert.Equal(866674.0, v("first_qest_mablaq"))
+            Assert.Equal(12, v("aqsat_tedad"))
+            Assert.Equal(1001, v("request_number"))
+            Assert.Equal(1, v("sandoq_num"))
+            Assert.Equal(12, schedule.Rows.Count)
+            Assert.Equal(10400000.0, CDbl(schedule.Compute("SUM(qest_amount)", "")))
+            Assert.Equal(public_objects.next_qest_cal(v("first_saresid"), 30, 11), schedule.Rows(11)("saresid_date"))
+            Assert.Equal(2, CInt(row("SELECT COUNT(*) FROM sanad_table")(0)))
+            Assert.Equal("پرداخت شد", row("SELECT paid_status FROM vam_request")(0))
+            Assert.Equal(1, d.Cyvoro.vamtotalrep.Rows.Count)
+            Assert.Equal("پرداخت شد", d.request_st_tb.Text)
+            d.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_guarantor_picked_from_the_members_is_kept_with_the_desks_loan()
+        Dim before As String = fund()
+        Try
+            db("INSERT INTO info (num, f_name, l_name, fa_name, st_account, mobile) VALUES (5002, 'رضا', 'کریمی', 'حسن', 'باز', '09120000002')")
+            ' Guarantors belong to the editions above the lowest: the state a passed licence check leaves.
+            public_objects.khjhhjfz = "100"
+            Dim d As vam_desk = desk()
+            grant(d, 12)
+            Dim done As Boolean = False
+            ui.answering(Of save_dialoge)(Sub(s) s.Close(),
+                Sub() ui.answering(Of vam_zamen)(Sub(z)
+                                                     If done Then Exit Sub
+                                                     done = True
+                                                     z.new_butt.PerformClick()
+                                                     ui.answering(Of customer_select_zamen)(Sub(c)
+                                                                                                c.Button2.PerformClick()
+                                                                                                c.CustomerlistBindingSource.Position = c.CustomerlistBindingSource.Find("num", 5002)
+                                                                                                c.Button1.PerformClick()
+                                                                                            End Sub, Sub() z.Button1.PerformClick())
+                                                     z.save_butt.PerformClick()
+                                                 End Sub, Sub() d.m_3_3_4.PerformClick()))
+            Dim g As DataRow = row("SELECT * FROM vam_zamen")
+            Assert.Equal(CInt(row("SELECT num FROM vam")(0)), g("id_sanad"))
+            Assert.Equal(5002, g("acc_num"))
+            Assert.Equal("رضا", g("n_zamen"))
+            Assert.Equal("کریمی", g("f_zamen"))
+            Assert.Equal("09120000002", g("tel_m"))
+            d.Close()
+        Finally
+            public_objects.khjhhjfz = ""
+            restore(before)
+        End Try
+    End Sub
+
+    ' Runs job, closing each report window (the report renderers' stand-in) it shows; gives how many there were.
+    Private Shared Function reports_shown(ByVal job As Action) As Integer
+        Dim count As Integer = 0
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType().Name = "report_window" AndAlso f.Visible AndAlso f.Modal Then
+                                           count += 1
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            job()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return count
+    End Function
+
+    <Fact>
+    Public Sub the_instalment_booklet_of_a_granted_loan_has_a_slip_for_each_instalment_on_its_due_date()
+        Dim before As String = fund()
+        Try
+            ' The prints belong to the editions above the lowest: the state a passed licence check leaves.
+            public_objects.khjhhjfz = "100"
+            Dim d As vam_desk = desk()
+            grant(d, 12)
+            Dim slips As DataTable = Nothing
+            Dim shown As Integer = 0
+            ui.answering(Of vam_paper_print)(Sub(p)
+                                                 If slips IsNot Nothing Then Exit Sub
+                                                 p.TabControl1.SelectedTab = p.TabPage3
+                                                 shown = reports_shown(Sub() p.Button2.PerformClick())
+                                                 slips = p.Cyvoro.vam.Copy()
+                                             End Sub, Sub() d.ToolStripMenuItem2.PerformClick())
+            Assert.Equal(1, shown)
+            Dim first As String = row("SELECT first_saresid FROM vam")(0)
+            Assert.Equal(12, slips.Rows.Count)
+            Assert.Equal(866674.0, slips.Rows(0)("aqsat_mablaq"))
+            Assert.Equal(866666.0, slips.Rows(11)("aqsat_mablaq"))
+            Assert.Equal(public_objects.next_qest_cal(first, 30, 11), slips.Rows(11)("first_saresid"))
+            ' The loan's own prints: information, with guarantors, the commitment form, the delivery receipt.
+            Assert.Equal(4, reports_shown(Sub()
+                                              d.چاپاطلاعاتوامToolStripMenuItem.PerformClick()
+                                              d.چاپاطلاعاتواموضامنینToolStripMenuItem.PerformClick()
+                                              d.فرمتعهدپرداختاقساطToolStripMenuItem.PerformClick()
+                                              d.برگهرسیدتحویلمبلغوامبهمشتریToolStripMenuItem.PerformClick()
+                                          End Sub))
+            d.Close()
+        Finally
+            public_objects.khjhhjfz = ""
+            restore(before)
+        End Try
+    End Sub
+
+    ' Answers a message box with its OK button.
+    Private Shared Sub ok(ByVal box As Form)
+        For Each c As Control In box.Controls
+            If TypeOf c Is Button AndAlso c.Text = "OK" Then DirectCast(c, Button).PerformClick() : Exit For
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub a_granted_loan_is_edited_through_the_desk_and_its_deletion_puts_the_request_back_to_waiting()
+        Dim before As String = fund()
+        Try
+            Dim d As vam_desk = desk()
+            grant(d, 12)
+            Dim done As Boolean = False
+            ui.answering(Of save_dialoge)(Sub(s) s.Close(),
+                Sub() ui.answering(Of vam)(Sub(v)
+                                               If done Then Exit Sub
+                                               done = True
+                                               v.aqsat_tedad_tb.Text = "10"
+                                               v.save_button.PerformClick()
+                                           End Sub, Sub() d.m_3_3_2.PerformClick()))
+            Dim l As DataRow = row("SELECT * FROM vam")
+            Assert.Equal(10, l("aqsat_tedad"))
+            Assert.Equal(1040000.0, l("aqsat_mablaq"))
+            Assert.Equal(1040000.0, l("first_qest_mablaq"))
+            Assert.Equal(2, CInt(row("SELECT COUNT(*) FROM sanad_table")(0)))
+
+            ui.answering(Of Form)(AddressOf ok, Sub() d.m_3_3_1.PerformClick())
+            Assert.Equal(0, CInt(row("SELECT COUNT(*) FROM vam")(0)))
+            Assert.Equal("در انتظار", row("SELECT paid_status FROM vam_request")(0))
+            Assert.Equal(0, d.Cyvoro.vamtotalrep.Rows.Count)
+            d.Close()
         Finally
             restore(before)
         End Try

@@ -1,6 +1,3 @@
-Imports System.Data.Odbc
-Imports System.Reflection
-
 ' The teller desk and what it opens: cash deposits and withdrawals, the blocked minimum, cheques, the activity report.
 Public Class teller_tests
 
@@ -26,7 +23,7 @@ Public Class teller_tests
         restore()
         ' The desk repeats the licence check at random (1 in 10 opens), which the dongle stand-in fails: the tests'
         ' draws never fall on it.
-        GetType(major).GetField("rnd", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, New lowest_draw())
+        draws(New lowest_draw())
         db("INSERT INTO info (num, f_name, l_name, st_account) VALUES (7001, 'علی', 'رضایی', 'حساب باز')",
            "INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1, 'صندوق مرکزی', 10000000, '1399/01/01')")
         major.sandoq_num_write(1, soft_title)
@@ -34,7 +31,12 @@ Public Class teller_tests
         public_objects.khjhhjfz = "12"
     End Sub
 
+    Private Shared Sub draws(ByVal r As Random)
+        GetType(major).GetField("rnd", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, r)
+    End Sub
+
     Private Shared Sub restore()
+        draws(New Random())
         public_objects.khjhhjfz = ""
         major.sandoq_num_write("", soft_title)
         major.sandoq_name_write("", soft_title)
@@ -143,6 +145,40 @@ Public Class teller_tests
             Assert.Contains(said, Function(s) s.Contains("مسدودی حساب"))
             Assert.NotEmpty(refused)
             Assert.Equal(500000.0, balance(desk))
+        Finally
+            m.Close()
+            restore()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub a_cheque_received_at_the_desk_is_in_the_due_date_list_of_its_date()
+        one_member()
+        Dim m As New main()
+        Try
+            Dim said = messages(Sub()
+                                    Dim desk As variz_bardasht_desk = desk_on(m, 7001)
+                                    ui.answering(Of daryafti_cheque)(Sub(f)
+                                                                         f.m_2_1_2_3.PerformClick()
+                                                                         f.saresid_textBox.Text = "1405/11/20"
+                                                                         f.feetextbox.Value = 750000
+                                                                         f.bank_nameTextBox1.Text = "ملی"
+                                                                         f.acc_numTextBox4.Text = "123"
+                                                                         f.paper_numTextBox3.Text = "456"
+                                                                         ui.answering(Of save_dialoge)(Sub(s) Return, Sub() f.save_button.PerformClick())
+                                                                     End Sub, Sub() desk.m_2_1_2.PerformClick())
+                                    Assert.Equal(750000.0, balance(desk))
+                                End Sub)
+            Assert.Empty(said)
+            Dim list As cheque_daryafti_sarresid = open_from_main(m, "لیست چک ها ی دریافتی از مشتری بر اساس سررسید")
+            For Each due As String In New String() {"1405/11/19", "1405/11/20"}
+                list.d1_tb.Text = due
+                list.d2_tb.Text = due
+                list.Button4.PerformClick()
+                Assert.Equal(If(due = "1405/11/20", 1, 0), list.Cyvoro.new_check.Rows.Count)
+            Next
+            Assert.Equal(7001, list.Cyvoro.new_check(0).pardakht_code)
+            Assert.Equal(750000.0, CDbl(list.bed_sum_tb.Value))
         Finally
             m.Close()
             restore()
