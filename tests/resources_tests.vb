@@ -1,4 +1,5 @@
-' The forms that read their own resources (ComponentResourceManager) find them, and the four laid-out forms lay out.
+' The forms that read their own resources (ComponentResourceManager) find them, and the four laid-out forms lay out:
+' no two visible inputs of one container overlap, every visible label has a text and room for it.
 Public Class resources_tests
 
     ' The forms of settings_files_sql.md 2b; those not yet in the build are left out until they are.
@@ -22,8 +23,7 @@ Public Class resources_tests
 
     ' Creates the form and runs job on it while shown, answering any dialog it opens.
     Private Shared Sub shown(ByVal name As String, ByVal job As Action(Of Form))
-        repeat_check.draw_low()
-        ui.answering(Of Form)(Sub(d) Return, Sub()
+        repeat_check.drawing_low(Sub() ui.answering(Of Form)(Sub(d) Return, Sub()
                                                  Dim o As Object = Activator.CreateInstance(form_type(name))
                                                  Dim f As Form = TryCast(o, Form)
                                                  If f Is Nothing Then
@@ -38,7 +38,7 @@ Public Class resources_tests
                                                      f.Close()
                                                      f.Dispose()
                                                  End Try
-                                             End Sub)
+                                             End Sub))
     End Sub
 
     <Theory>
@@ -58,7 +58,7 @@ Public Class resources_tests
 
     <Theory>
     <MemberData(NameOf(laid_out_forms))>
-    Public Sub laid_out_form_has_no_overlapping_inputs_and_no_empty_labels(ByVal name As String)
+    Public Sub laid_out_form_has_no_overlapping_inputs_and_no_empty_or_cut_labels(ByVal name As String)
         shown(name, Sub(f)
                         Dim faults As New List(Of String)
                         Dim visible As List(Of Control) = all_controls(f).Where(Function(c) c.Visible).ToList()
@@ -72,6 +72,7 @@ Public Class resources_tests
                         Next
                         For Each l As Label In visible.OfType(Of Label)()
                             If l.Text.Trim() = "" Then faults.Add(l.Name & " has no text")
+                            If l.PreferredWidth > l.Width + 2 Then faults.Add(l.Name & " cuts its text: " & l.Text)
                         Next
                         Assert.True(faults.Count = 0, String.Join(vbLf, faults))
                     End Sub)
