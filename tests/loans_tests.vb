@@ -113,6 +113,18 @@ Public Class loans_tests
             Assert.Equal("تسویه شد", v("vam_status"))
             Assert.Equal("1404/01/15", v("vam_tasvieh_date"))
             Assert.Equal("تسویه شد", l.Cyvoro.vamtotalrep.Rows(0)("vam_status"))
+            ' The next loan settled opens its own record.
+            db("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, vam_status) VALUES (1002, 5001, 'علی رضایی', 100000, 1, 100000, 100000, 'تسویه نشده')",
+               "INSERT INTO aqsat (num, vam_number, serial, qest_amount) VALUES (20, 1002, 1, 100000)")
+            l.Button2.PerformClick()
+            l.VamtotalrepBindingSource.Position = l.VamtotalrepBindingSource.Find("num", 1002)
+            Dim shown As String = Nothing
+            ui.answering(Of sd)(Sub(d) d.Close(),
+                Sub() ui.answering(Of vam_status_change)(Sub(c)
+                                                             shown = c.TextBox2.Text
+                                                             c.Button2.PerformClick()
+                                                         End Sub, Sub() l.Button1.PerformClick()))
+            Assert.Equal("1002", shown)
             l.Close()
         Finally
             restore(before)
