@@ -396,8 +396,10 @@ Public Class loans_tests
     End Sub
 
     <Fact>
-    Public Sub a_guarantor_picked_from_the_members_is_kept_with_the_desks_loan()
+    Public Sub a_guarantor_picked_from_the_members_is_kept_with_the_desks_loan_with_the_pledge_its_rules_require()
         Dim before As String = fund()
+        Dim rules_file As String = public_objects.major.pathh("\data\validator.ini")
+        Dim rules As String = If(IO.File.Exists(rules_file), IO.File.ReadAllText(rules_file), Nothing)
         Try
             db("INSERT INTO info (num, f_name, l_name, fa_name, st_account, mobile) VALUES (5002, 'رضا', 'کریمی', 'حسن', 'باز', '09120000002')")
             ' Guarantors belong to the editions above the lowest: the state a passed licence check leaves.
@@ -405,27 +407,40 @@ Public Class loans_tests
             Dim d As vam_desk = desk()
             grant(d, 12)
             Dim done As Boolean = False
+            Dim refused As String = Nothing
             ui.answering(Of save_dialoge)(Sub(s) s.Close(),
                 Sub() ui.answering(Of vam_zamen)(Sub(z)
                                                      If done Then Exit Sub
                                                      done = True
+                                                     ' The fund asks every guarantor for a pledge (the cheque's number): F8 makes it required.
+                                                     ui.answering(Of olampus_ns.validator_main)(Sub(v)
+                                                                                                    v.columns_list.SetItemChecked(v.columns_list.Items.IndexOf("sanad_num"), True)
+                                                                                                    v.save_button.PerformClick()
+                                                                                                End Sub, Sub() z.ToolStripButton1.PerformClick())
                                                      z.new_butt.PerformClick()
                                                      ui.answering(Of customer_select_zamen)(Sub(c)
                                                                                                 c.Button2.PerformClick()
                                                                                                 c.CustomerlistBindingSource.Position = c.CustomerlistBindingSource.Find("num", 5002)
                                                                                                 c.Button1.PerformClick()
                                                                                             End Sub, Sub() z.Button1.PerformClick())
+                                                     refused = box_text(Sub() z.save_butt.PerformClick())
+                                                     z.txt_num_sanad.Text = "123456"
+                                                     z.check_mablaq_tb.Value = 20000000.0
                                                      z.save_butt.PerformClick()
                                                  End Sub, Sub() d.m_3_3_4.PerformClick()))
+            Assert.NotNull(refused)
             Dim g As DataRow = row("SELECT * FROM vam_zamen")
             Assert.Equal(CInt(row("SELECT num FROM vam")(0)), g("id_sanad"))
             Assert.Equal(5002, g("acc_num"))
             Assert.Equal("رضا", g("n_zamen"))
             Assert.Equal("کریمی", g("f_zamen"))
             Assert.Equal("09120000002", g("tel_m"))
+            Assert.Equal("123456", g("sanad_num"))
+            Assert.Equal(20000000.0, g("check_mablaq"))
             d.Close()
         Finally
             public_objects.khjhhjfz = ""
+            If rules Is Nothing Then IO.File.Delete(rules_file) Else IO.File.WriteAllText(rules_file, rules)
             restore(before)
         End Try
     End Sub
@@ -525,4 +540,27 @@ Public Class loans_tests
             restore(before)
         End Try
     End Sub
+
+    ' Runs job, answering the first message box it shows; gives that box's text (Nothing when none showed).
+    Private Shared Function box_text(ByVal job As Action) As String
+        Dim text As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso text Is Nothing Then
+                                           text = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            job()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return text
+    End Function
 End Class
