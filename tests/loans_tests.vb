@@ -561,4 +561,33 @@ Public Class loans_tests
         End Try
         Return text
     End Function
+
+    <Fact>
+    Public Sub a_request_with_a_loan_paid_on_it_is_not_deleted_and_one_without_is()
+        Dim before As String = fund()
+        Try
+            loan(0)
+            Dim f As vam_request = zaltatra.My.MyProject.Forms.vam_request
+            f.Show()
+            ui.answering(Of Form)(Sub(box) yes(box), Sub() f.m_3_1_1.PerformClick())
+            Assert.Contains("وام پرداخت شده", box_text(Sub() f.save_button.PerformClick()))
+            f.cancel_button.PerformClick()
+            Assert.Equal(1, CInt(row("SELECT COUNT(*) FROM vam_request")(0)))
+
+            db("DELETE FROM vam")
+            ui.answering(Of Form)(Sub(box) yes(box), Sub() f.m_3_1_1.PerformClick())
+            ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() f.save_button.PerformClick())
+            Assert.Equal(0, CInt(row("SELECT COUNT(*) FROM vam_request")(0)))
+            f.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    ' Answers a message box with its Yes button.
+    Private Shared Sub yes(ByVal box As Form)
+        For Each c As Control In box.Controls
+            If TypeOf c Is Button AndAlso c.Text = "Yes" Then DirectCast(c, Button).PerformClick() : Exit For
+        Next
+    End Sub
 End Class
