@@ -1,5 +1,6 @@
 ' The forms that read their own resources (ComponentResourceManager) find them, and the four laid-out forms lay out:
-' no two visible inputs of one container overlap, every visible label has a text and room for it.
+' no two visible inputs or labels of one container overlap or leave it, every visible label has a text, and labels, check
+' boxes and radio buttons have room for theirs.
 Public Class resources_tests
 
     ' The forms of settings_files_sql.md 2b; those not yet in the build are left out until they are.
@@ -58,21 +59,22 @@ Public Class resources_tests
 
     <Theory>
     <MemberData(NameOf(laid_out_forms))>
-    Public Sub laid_out_form_has_no_overlapping_inputs_and_no_empty_or_cut_labels(ByVal name As String)
+    Public Sub laid_out_form_has_no_overlapping_or_stray_fields_and_no_empty_or_cut_texts(ByVal name As String)
         shown(name, Sub(f)
                         Dim faults As New List(Of String)
-                        Dim visible As List(Of Control) = all_controls(f).Where(Function(c) c.Visible).ToList()
-                        For Each group In visible.Where(AddressOf is_input).GroupBy(Function(c) c.Parent)
-                            Dim inputs As List(Of Control) = group.ToList()
-                            For i As Integer = 0 To inputs.Count - 1
-                                For j As Integer = i + 1 To inputs.Count - 1
-                                    If inputs(i).Bounds.IntersectsWith(inputs(j).Bounds) Then faults.Add(inputs(i).Name & " overlaps " & inputs(j).Name)
+                        Dim fields As List(Of Control) = all_controls(f).Where(Function(c) c.Visible AndAlso (is_input(c) OrElse TypeOf c Is Label)).ToList()
+                        For Each group In fields.GroupBy(Function(c) c.Parent)
+                            Dim kin As List(Of Control) = group.ToList()
+                            For i As Integer = 0 To kin.Count - 1
+                                If Not group.Key.ClientRectangle.Contains(kin(i).Bounds) Then faults.Add(kin(i).Name & " lies outside " & group.Key.Name)
+                                For j As Integer = i + 1 To kin.Count - 1
+                                    If kin(i).Bounds.IntersectsWith(kin(j).Bounds) Then faults.Add(kin(i).Name & " overlaps " & kin(j).Name)
                                 Next
                             Next
                         Next
-                        For Each l As Label In visible.OfType(Of Label)()
-                            If l.Text.Trim() = "" Then faults.Add(l.Name & " has no text")
-                            If l.PreferredWidth > l.Width + 2 Then faults.Add(l.Name & " cuts its text: " & l.Text)
+                        For Each c As Control In fields.Where(Function(x) TypeOf x Is Label OrElse TypeOf x Is CheckBox OrElse TypeOf x Is RadioButton)
+                            If TypeOf c Is Label AndAlso c.Text.Trim() = "" Then faults.Add(c.Name & " has no text")
+                            If c.PreferredSize.Width > c.Width + 2 Then faults.Add(c.Name & " cuts its text: " & c.Text)
                         Next
                         Assert.True(faults.Count = 0, String.Join(vbLf, faults))
                     End Sub)
