@@ -62,6 +62,10 @@ Public Class resources_tests
     Public Sub laid_out_form_has_no_overlapping_or_stray_fields_and_no_empty_or_cut_texts(ByVal name As String)
         shown(name, Sub(f)
                         Dim faults As New List(Of String)
+                        ' The panels the form shows later (a member's details, a date range) are shown too.
+                        For Each p As Panel In all_controls(f).OfType(Of Panel)().Where(Function(x) Not x.Visible).ToList()
+                            p.Show()
+                        Next
                         Dim fields As List(Of Control) = all_controls(f).Where(Function(c) c.Visible AndAlso (is_input(c) OrElse TypeOf c Is Label)).ToList()
                         For Each group In fields.GroupBy(Function(c) c.Parent)
                             Dim kin As List(Of Control) = group.ToList()
