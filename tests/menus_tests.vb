@@ -1,27 +1,3 @@
-' The teller desk repeats the licence check at random (1 in 10 opens), which the dongle stand-in fails and the program
-' ends: the tests that open it draw low, so the draw never falls on it.
-Friend Module repeat_check
-    Private Class lowest_draw
-        Inherits Random
-        Public Overrides Function [Next](ByVal min As Integer, ByVal max As Integer) As Integer
-            Return min
-        End Function
-    End Class
-
-    Private Sub draws(ByVal r As Random)
-        GetType(major).GetField("rnd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, r)
-    End Sub
-
-    Public Sub drawing_low(ByVal job As Action)
-        draws(New lowest_draw())
-        Try
-            job()
-        Finally
-            draws(New Random())
-        End Try
-    End Sub
-End Module
-
 ' Every item of main's menus opens its screen, as a user would click it: a net for the start of every job.
 Public Class menus_tests
 

@@ -1,13 +1,6 @@
 ' The teller desk and what it opens: cash deposits and withdrawals, the blocked minimum, cheques, the activity report.
 Public Class teller_tests
 
-    Private Class lowest_draw
-        Inherits Random
-        Public Overrides Function [Next](ByVal min As Integer, ByVal max As Integer) As Integer
-            Return min
-        End Function
-    End Class
-
     Private Shared Sub db(ByVal ParamArray sql() As String)
         Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
             cn.Open()
@@ -23,7 +16,7 @@ Public Class teller_tests
         restore()
         ' The desk repeats the licence check at random (1 in 10 opens), which the dongle stand-in fails: the tests'
         ' draws never fall on it.
-        draws(New lowest_draw())
+        repeat_check.draws(New repeat_check.lowest_draw())
         db("INSERT INTO info (num, f_name, l_name, st_account) VALUES (7001, 'علی', 'رضایی', 'حساب باز')",
            "INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1, 'صندوق مرکزی', 10000000, '1399/01/01')")
         major.sandoq_num_write(1, soft_title)
@@ -31,12 +24,8 @@ Public Class teller_tests
         public_objects.khjhhjfz = "12"
     End Sub
 
-    Private Shared Sub draws(ByVal r As Random)
-        GetType(major).GetField("rnd", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, r)
-    End Sub
-
     Private Shared Sub restore()
-        draws(New Random())
+        repeat_check.draws(New Random())
         public_objects.khjhhjfz = ""
         major.sandoq_num_write("", soft_title)
         major.sandoq_name_write("", soft_title)

@@ -39,3 +39,27 @@ Public Module ui
         Assert.Equal(0, p.ExitCode)
     End Sub
 End Module
+
+' The teller desk repeats the licence check at random (1 in 10 opens), which the dongle stand-in fails and the program
+' ends: the tests that open it draw low, so the draw never falls on it.
+Friend Module repeat_check
+    Public Class lowest_draw
+        Inherits Random
+        Public Overrides Function [Next](ByVal min As Integer, ByVal max As Integer) As Integer
+            Return min
+        End Function
+    End Class
+
+    Public Sub draws(ByVal r As Random)
+        GetType(major).GetField("rnd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, r)
+    End Sub
+
+    Public Sub drawing_low(ByVal job As Action)
+        draws(New lowest_draw())
+        Try
+            job()
+        Finally
+            draws(New Random())
+        End Try
+    End Sub
+End Module
