@@ -13,19 +13,10 @@ Public Class banks_tests
     Private Function answering_yes(ByVal job As Action) As List(Of String)
         Dim said As New List(Of String)
         ui.answering(Of Form)(Sub(f)
-                                  ' Mono's message box draws its text itself; it keeps it in msgbox_text.
-                                  Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                  said.Add(If(text IsNot Nothing, CStr(text.GetValue(f)), f.Text))
+                                  said.Add(If(ui.box_text(f), f.Text))
                                   f.DialogResult = DialogResult.Yes
                               End Sub, job)
         Return said
-    End Function
-
-    Private Function db_count(ByVal sql As String) As Integer
-        Using cn As Odbc.OdbcConnection = db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
-            cn.Open()
-            Return CInt(New Odbc.OdbcCommand(sql, cn).ExecuteScalar())
-        End Using
     End Function
 
     ' Defines a bank on the bank screen (F2 new, F5 save) and gives back its code.
@@ -69,7 +60,7 @@ Public Class banks_tests
         m.Show()
         Try
             define_bank(m, "ملی", 500000)
-            Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_info WHERE bank_name='ملی' AND hesab_num='4455' AND first_mojoodi=500000"))
+            Assert.Equal(1, CInt(ui.sql_value("SELECT COUNT(*) FROM bank_info WHERE bank_name='ملی' AND hesab_num='4455' AND first_mojoodi=500000")))
             define_cash_box(m, "صندوق مرکزی", 0)
             major.sandoq_num_write(1, soft_title)
             major.sandoq_name_write("صندوق مرکزی", soft_title)
@@ -81,7 +72,7 @@ Public Class banks_tests
             w.fishTextEdit3.Text = "990"
             w.VarizTextBox.Value = 20000.0
             answering_yes(Sub() w.save_button.PerformClick())
-            Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_bardasht_naqdi WHERE bank_name='ملی' AND bardasht_mblaq=20000 AND sandoq_code=1"))
+            Assert.Equal(1, CInt(ui.sql_value("SELECT COUNT(*) FROM bank_bardasht_naqdi WHERE bank_name='ملی' AND bardasht_mblaq=20000 AND sandoq_code=1")))
 
             Dim banks As bank_infoo = open_screen(m, "تعریف بانک")
             Dim printed As Integer = -1
@@ -92,7 +83,7 @@ Public Class banks_tests
                                                             banks.save_button.PerformClick()
                                                         End Sub)
             Assert.Contains(said, Function(t) t.Contains("تعداد برداشت نقدی: 1"))
-            Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_info"))
+            Assert.Equal(1, CInt(ui.sql_value("SELECT COUNT(*) FROM bank_info")))
         Finally
             major.sandoq_num_write("", soft_title)
             major.sandoq_name_write("", soft_title)
@@ -115,8 +106,8 @@ Public Class banks_tests
                               banks.m_1_7_1.PerformClick()
                               banks.save_button.PerformClick()
                           End Sub)
-            Assert.Equal(1, db_count("SELECT COUNT(*) FROM bank_info WHERE bank_name='ملت'"))
-            Assert.Equal(0, db_count("SELECT COUNT(*) FROM change_log WHERE action <> 'ثبت' AND key_value <> '1001'"))
+            Assert.Equal(1, CInt(ui.sql_value("SELECT COUNT(*) FROM bank_info WHERE bank_name='ملت'")))
+            Assert.Equal(0, CInt(ui.sql_value("SELECT COUNT(*) FROM change_log WHERE action <> 'ثبت' AND key_value <> '1001'")))
         Finally
             m.Close()
             ui.fresh_db("main")

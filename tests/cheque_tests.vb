@@ -2,19 +2,7 @@
 Public Class cheque_tests
 
     Private Shared ReadOnly forms As zaltatra.My.MyProject.MyForms = zaltatra.My.MyProject.Forms
-
-    Private Shared Sub db(ByVal ParamArray sql() As String)
-        db_on(zaltatra.My.MySettings.Default.info_PRConnectionString, sql)
-    End Sub
-
-    Private Shared Sub db_on(ByVal connection_string As String, ByVal ParamArray sql() As String)
-        Using cn As OdbcConnection = public_objects.db_connection(connection_string)
-            cn.Open()
-            For Each s As String In sql
-                Call New OdbcCommand(s, cn).ExecuteNonQuery()
-            Next
-        End Using
-    End Sub
+    Private Shared ReadOnly info_PR As String = zaltatra.My.MySettings.Default.info_PRConnectionString
 
     ' Shows main and clicks the n-th item of its cheque menu.
     Private Shared Sub open_from_main(ByVal n As Integer)
@@ -34,7 +22,7 @@ Public Class cheque_tests
     Public Sub a_cheque_written_on_a_leaf_of_a_book_marks_the_leaf_issued_and_shows_its_amount_in_words()
         ui.fresh_db("info_PR")
         Try
-            db("INSERT INTO bank_info (num, bank_name, shobe, account_number, first_mojoodi, owner_name) VALUES (1, 'ملی', 'مرکزی', '4455', 0, 'صندوق')")
+            ui.run_sql_on(info_PR, "INSERT INTO bank_info (num, bank_name, shobe, account_number, first_mojoodi, owner_name) VALUES (1, 'ملی', 'مرکزی', '4455', 0, 'صندوق')")
             open_from_main(1)
             ui.answering(Of daste_cheque)(Sub(f)
                                               f.new_button.PerformClick()
@@ -70,7 +58,7 @@ Public Class cheque_tests
     Public Sub a_new_cheque_book_left_unsaved_closes_and_leaves_main_usable()
         ui.fresh_db("info_PR")
         Try
-            db("INSERT INTO bank_info (num, bank_name) VALUES (1, 'ملی')")
+            ui.run_sql_on(info_PR, "INSERT INTO bank_info (num, bank_name) VALUES (1, 'ملی')")
             open_from_main(1)
             ui.answering(Of daste_cheque)(Sub(f) f.new_button.PerformClick(), Sub() forms.cheque_info.Button1.PerformClick())
             Assert.True(forms.main.Enabled)
@@ -84,7 +72,7 @@ Public Class cheque_tests
     Public Sub a_layout_field_moved_in_cheque_setting_is_where_preview_form_draws_it()
         ui.fresh_db("info_PR")
         Try
-            db("INSERT INTO info (num, check_date, price, dar_vaghe, bank_code, cheq_num) VALUES (1001, '1403/05/20', 1200000, 'علی رضایی', 1, '105')")
+            ui.run_sql_on(info_PR, "INSERT INTO info (num, check_date, price, dar_vaghe, bank_code, cheq_num) VALUES (1001, '1403/05/20', 1200000, 'علی رضایی', 1, '105')")
             open_from_main(0)
             forms.info_print.SimpleButton3.PerformClick()
             forms.info_print.print_button.PerformClick()
@@ -110,9 +98,9 @@ Public Class cheque_tests
         ui.fresh_db("info_PR")
         Try
             Dim today As String = public_objects.major.current_date_read(public_objects.soft_title)
-            db("INSERT INTO info (num, check_date, price) VALUES (1001, '" & today & "', 500000)",
-               "INSERT INTO info (num, check_date, price) VALUES (1002, '1301/01/01', 700000)",
-               "INSERT INTO info (num, check_date, price) VALUES (1003, '" & public_objects.major.date_add(today, 10) & "', 900000)")
+            ui.run_sql_on(info_PR, "INSERT INTO info (num, check_date, price) VALUES (1001, '" & today & "', 500000)",
+                          "INSERT INTO info (num, check_date, price) VALUES (1002, '1301/01/01', 700000)",
+                          "INSERT INTO info (num, check_date, price) VALUES (1003, '" & public_objects.major.date_add(today, 10) & "', 900000)")
             open_from_main(3)
             Dim t As today_moed_show = forms.today_moed_show
             Assert.Equal(1, t.InfoDataGridView.Rows.Count)
@@ -130,10 +118,9 @@ Public Class cheque_tests
     Public Sub the_bank_report_sums_the_chosen_banks_cheques()
         ui.fresh_db("main")
         Try
-            db_on(zaltatra.My.MySettings.Default.mainConnectionString,
-                  "INSERT INTO bank_info (num, bank_name, first_mojoodi, first_mojoodi_date) VALUES (1, 'ملی', 1000000, '1398/01/01'), (2, 'ملت', 0, '1398/01/01')",
-                  "INSERT INTO out_cheque_khodeman (num, factor_code, status_code, bank_code, bank_name, cheq_mablaq, sodoor_date, sanad_numm) VALUES " &
-                  "(1, 1, 1, 1, 'ملی', 300000, '1398/02/01', 1), (2, 2, 1, 1, 'ملی', 200000, '1398/03/01', 2), (3, 3, 1, 2, 'ملت', 999, '1398/03/01', 3)")
+            ui.run_sql("INSERT INTO bank_info (num, bank_name, first_mojoodi, first_mojoodi_date) VALUES (1, 'ملی', 1000000, '1398/01/01'), (2, 'ملت', 0, '1398/01/01')",
+                       "INSERT INTO out_cheque_khodeman (num, factor_code, status_code, bank_code, bank_name, cheq_mablaq, sodoor_date, sanad_numm) VALUES " &
+                       "(1, 1, 1, 1, 'ملی', 300000, '1398/02/01', 1), (2, 2, 1, 1, 'ملی', 200000, '1398/03/01', 2), (3, 3, 1, 2, 'ملت', 999, '1398/03/01', 3)")
             open_from_main(8)
             Dim r As rep_gh_bank_rep = forms.rep_gh_bank_rep
             r.RadioButton2.Checked = True

@@ -20,13 +20,6 @@ Public Class customers_tests
         Return m.MdiChildren.OfType(Of T)().Single()
     End Function
 
-    Private Shared Sub sql(ByVal text As String)
-        Using c As Odbc.OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
-            c.Open()
-            Call New Odbc.OdbcCommand(text, c).ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function sql_ints(ByVal text As String) As List(Of Integer)
         Dim all As New List(Of Integer)
         Using c As Odbc.OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
@@ -58,8 +51,8 @@ Public Class customers_tests
 
     <Fact>
     Public Sub a_group_with_members_is_not_deleted()
-        sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
-        sql("INSERT INTO info (num, l_name, group_code) VALUES (1, 'احمدی', 1001)")
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        ui.run_sql("INSERT INTO info (num, l_name, group_code) VALUES (1, 'احمدی', 1001)")
         Dim f As customer_group_register = opened(Of customer_group_register)("تعریف گروه ")
         ui.answering(Of Form)(Sub(m) m.DialogResult = DialogResult.Yes, Sub() f.delete_butt.PerformClick())
         Dim told As String = ""
@@ -70,7 +63,7 @@ Public Class customers_tests
 
     <Fact>
     Public Sub a_member_opened_in_a_group_is_found_again_by_search()
-        sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
         public_objects.khjhhjfz = "12" ' what a passed master.hle leaves: the search is in the edition
         Try
             Dim list As customer_group_list = opened(Of customer_group_list)("افتتاح حساب مشتری ها - انتخاب گروه")
@@ -100,8 +93,8 @@ Public Class customers_tests
 
     <Fact>
     Public Sub without_a_passed_licence_check_a_new_member_beyond_the_lowest_editions_100_is_refused()
-        sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
-        sql("WITH RECURSIVE n(k) AS (SELECT 1 UNION ALL SELECT k + 1 FROM n WHERE k < 100) INSERT INTO info (num, l_name, group_code) SELECT k, 'عضو', 1001 FROM n")
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        ui.run_sql("WITH RECURSIVE n(k) AS (SELECT 1 UNION ALL SELECT k + 1 FROM n WHERE k < 100) INSERT INTO info (num, l_name, group_code) SELECT k, 'عضو', 1001 FROM n")
         Dim list As customer_group_list = opened(Of customer_group_list)("افتتاح حساب مشتری ها - انتخاب گروه")
         list.Button1.PerformClick()
         Dim f As customer_register = list.MdiParent.MdiChildren.OfType(Of customer_register)().Single()
@@ -114,8 +107,8 @@ Public Class customers_tests
 
     <Fact>
     Public Sub members_searched_by_last_name_go_to_the_list_print()
-        sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
-        sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (2, 'رضا', 'رضایی', 1001)")
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (2, 'رضا', 'رضایی', 1001)")
         Dim f As search_print_customer = opened(Of search_print_customer)("جستجو و چاپ لیست مشخصات اعضا")
         f.ComboBox1.SelectedIndex = f.ComboBox2.Items.IndexOf("l_name")
         f.TextBox1.Text = "رضا"
@@ -127,9 +120,9 @@ Public Class customers_tests
 
     <Fact>
     Public Sub an_account_close_is_refused_while_its_date_reason_or_status_is_empty_and_saved_with_them()
-        sql("INSERT INTO info (num, f_name, l_name, group_code, st_account) VALUES (7, 'علی', 'احمدی', 1001, 'حساب باز')")
-        sql("INSERT INTO vam (num, customer_account_num, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, varizi_vam_mablaq, karmozd_take_type_code) VALUES (1, 7, 3000000, 3, 1000000, 1000000, 0, 1)")
-        sql("INSERT INTO aqsat (num, vam_number, qest_amount) VALUES (1, 1, 1000000)")
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code, st_account) VALUES (7, 'علی', 'احمدی', 1001, 'حساب باز')")
+        ui.run_sql("INSERT INTO vam (num, customer_account_num, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, varizi_vam_mablaq, karmozd_take_type_code) VALUES (1, 7, 3000000, 3, 1000000, 1000000, 0, 1)")
+        ui.run_sql("INSERT INTO aqsat (num, vam_number, qest_amount) VALUES (1, 1, 1000000)")
         Dim list As close_acc_customer_list = opened(Of close_acc_customer_list)("بستن حساب مشتریان")
         list.Button2.PerformClick()
         Dim shown As String() = Nothing, refused As New List(Of String)
@@ -156,8 +149,8 @@ Public Class customers_tests
     Public Sub the_birthday_list_holds_the_member_born_today_and_the_gateway_gets_the_message()
         Dim pc As New Globalization.PersianCalendar
         Dim today As String = String.Format("1370/{0:00}/{1:00}", pc.GetMonth(Now), pc.GetDayOfMonth(Now))
-        sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, b_date) VALUES (3, 'مریم', 'کریمی', '09120000003', 1001, '" & today & "')")
-        sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, b_date) VALUES (4, 'رضا', 'رضایی', '09120000004', 1001, '1370/01/01')")
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, b_date) VALUES (3, 'مریم', 'کریمی', '09120000003', 1001, '" & today & "')")
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, b_date) VALUES (4, 'رضا', 'رضایی', '09120000004', 1001, '1370/01/01')")
         Dim gateway As String = public_objects.major.pathh("\data\sms\gateway.txt")
         If IO.File.Exists(gateway) Then IO.File.Delete(gateway)
         Dim f As customer_bdate_sendsms = opened(Of customer_bdate_sendsms)("ارسال پیامک به متولدین امروز")

@@ -17,7 +17,7 @@ Public Class dialogs_tests
     <Fact>
     Public Sub combo_item_adder_adds_to_the_items_the_form_shows_and_keeps_them_for_the_readers()
         Dim path As String = public_objects.major.pathh("\data\base\combo_info.mdf")
-        Dim before As String = If(IO.File.Exists(path), IO.File.ReadAllText(path), Nothing)
+        Dim before As String = ui.file_text(path)
         Dim owner As New Form With {.Name = "combo_owner_test"}
         Dim combo As New ComboBox With {.Name = "ComboBox2"}
         combo.Items.AddRange(New Object() {"کارمند", "آزاد"})
@@ -36,7 +36,7 @@ Public Class dialogs_tests
             Assert.Equal("معلم", ini.Read("combo_owner_test", "ComboBox2_item_2", ""))
         Finally
             owner.Close()
-            If before Is Nothing Then IO.File.Delete(path) Else IO.File.WriteAllText(path, before)
+            ui.put_back(path, before)
         End Try
     End Sub
 

@@ -43,16 +43,6 @@ Public Class import_tests
         ui.fresh_db("info_PR")
     End Sub
 
-    ' Runs each statement on the program's main.mdf.
-    Private Shared Sub exec(ByVal ParamArray sqls As String())
-        Using cn As OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
-            cn.Open()
-            For Each sql As String In sqls
-                Call New OdbcCommand(sql, cn).ExecuteNonQuery()
-            Next
-        End Using
-    End Sub
-
     ' A new database file db made by sqlite3 from sql.
     Private Shared Sub sqlite(ByVal db As String, ByVal sql As String)
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
@@ -91,17 +81,6 @@ Public Class import_tests
         End Try
     End Sub
 
-    ' Runs job, answering each message box with OK; gives the boxes' texts (Mono's message box keeps its text in
-    ' msgbox_text).
-    Private Shared Function ok_to_all(ByVal job As Action) As List(Of String)
-        Dim said As New List(Of String)
-        ui.answering(Of Form)(Sub(b)
-                                  said.Add(CStr(b.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b)))
-                                  b.DialogResult = DialogResult.OK
-                              End Sub, job)
-        Return said
-    End Function
-
     <Fact>
     Public Sub version_5_file_becomes_members_loans_instalments_guarantors_and_signature_archives()
         Dim f_path As String = old_file(old_fund)
@@ -113,7 +92,7 @@ Public Class import_tests
             Sub(f)
                 f.oo.FileName = f_path
                 f.TextBox1.Text = f_path
-                Assert.Equal(done_msg, String.Join("|", ok_to_all(Sub() f.Button2.PerformClick()).Skip(1)))
+                Assert.Equal(done_msg, String.Join("|", ui.boxes_said(Sub() f.Button2.PerformClick(), DialogResult.OK).Skip(1)))
             End Sub)
         Dim info As DataTable = rows("SELECT num, f_name, group_code, status FROM info ORDER BY num")
         Assert.Equal({101, 102}, info.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("num"))).ToArray())
@@ -145,7 +124,7 @@ Public Class import_tests
         from_menu(Of db_importer_4)("مبدل اطلاعات نسخه 4 به نسخه 2012",
             Sub(f)
                 f.oo.FileName = f_path
-                Assert.Equal(done_msg, String.Join("|", ok_to_all(Sub() f.Button2.PerformClick()).Skip(1)))
+                Assert.Equal(done_msg, String.Join("|", ui.boxes_said(Sub() f.Button2.PerformClick(), DialogResult.OK).Skip(1)))
             End Sub)
         Assert.Equal(2, rows("SELECT num FROM info WHERE group_code = 1001").Rows.Count)
         Dim vam As DataRow = rows("SELECT customer_account_num, customer_name, vam_mablaq, sandoq_num FROM vam").Rows(0)
@@ -166,7 +145,7 @@ Public Class import_tests
         from_menu(Of db_importer_4_5)("مبدل اطلاعات نسخه 4 یا 5 به نسخه 2012",
             Sub(f)
                 f.oo.FileName = f_path
-                Assert.Equal(done_msg, String.Join("|", ok_to_all(Sub() f.Button2.PerformClick())))
+                Assert.Equal(done_msg, String.Join("|", ui.boxes_said(Sub() f.Button2.PerformClick(), DialogResult.OK)))
             End Sub)
         Dim pr As String = zaltatra.My.MySettings.Default.info_PRConnectionString
         Assert.Equal("مرکزی", rows("SELECT shobe FROM bank_info", pr).Rows(0)("shobe"))
@@ -195,14 +174,14 @@ Public Class import_tests
         from_menu(Of db_converter_2012)("تبدیل اطلاعات نسخه 2012 - 2011 - نسخه 5 جدید و 4 جدید  به نسخه 2014",
             Sub(f)
                 f.TextBox2.Text = archive
-                said = ok_to_all(Sub()
-                                     f.start_butt.PerformClick()
-                                     Dim until As Date = Now.AddSeconds(20)
-                                     While Not f.start_butt.Enabled AndAlso Now < until
-                                         Application.DoEvents()
-                                         Threading.Thread.Sleep(20)
-                                     End While
-                                 End Sub)
+                said = ui.boxes_said(Sub()
+                                         f.start_butt.PerformClick()
+                                         Dim until As Date = Now.AddSeconds(20)
+                                         While Not f.start_butt.Enabled AndAlso Now < until
+                                             Application.DoEvents()
+                                             Threading.Thread.Sleep(20)
+                                         End While
+                                     End Sub, DialogResult.OK)
             End Sub)
         Return said
     End Function
@@ -210,7 +189,7 @@ Public Class import_tests
     <Fact>
     Public Sub backup_archive_of_2012_replaces_the_database_files()
         Dim backup_db As String = IO.Path.Combine(old_folder, "main.mdf")
-        exec("INSERT INTO info (num, f_name, l_name, group_code) VALUES (101, 'علی', 'رضایی', 1001), (102, 'مریم', 'احمدی', 1001)")
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (101, 'علی', 'رضایی', 1001), (102, 'مریم', 'احمدی', 1001)")
         IO.Directory.CreateDirectory(old_folder)
         IO.File.Copy(IO.Path.Combine(folder, "data", "base", "main.mdf"), backup_db)
         fresh()
@@ -245,12 +224,12 @@ Public Class import_tests
                 f.ComboBox2.SelectedIndex = 2
                 Clipboard.SetText("علی" & vbCrLf & "مریم")
                 f.Button1.PerformClick()
-                Assert.Equal("کاربر گرامی: تعداد ردیف های ذخیره شده برابر است با: 2", ok_to_all(Sub() f.Button9.PerformClick()).Last())
+                Assert.Equal("کاربر گرامی: تعداد ردیف های ذخیره شده برابر است با: 2", ui.boxes_said(Sub() f.Button9.PerformClick(), DialogResult.OK).Last())
                 Dim info As DataTable = rows("SELECT num, f_name, group_code, group_name FROM info ORDER BY num")
                 Assert.Equal(2, info.Rows.Count)
                 Assert.Equal({"5002", "مریم", "1", "کارمندان"}, info.Rows(1).ItemArray.Select(Function(v) v.ToString()).ToArray())
                 ' The restore brings back main.mdf as the save's backup found it: the group, no members.
-                ok_to_all(Sub() f.Button11.PerformClick())
+                ui.boxes_said(Sub() f.Button11.PerformClick(), DialogResult.OK)
                 Assert.Equal(0, rows("SELECT num FROM info").Rows.Count)
                 Assert.Equal(1, rows("SELECT num FROM group_register").Rows.Count)
             End Sub)
@@ -259,7 +238,7 @@ Public Class import_tests
 
     <Fact>
     Public Sub pasted_account_numbers_already_taken_or_not_numbers_are_left_out()
-        exec("INSERT INTO group_register (num, name_group) VALUES (7, 'کارمندان')", "INSERT INTO info (num, f_name, group_code) VALUES (5001, 'رضا', 3)")
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (7, 'کارمندان')", "INSERT INTO info (num, f_name, group_code) VALUES (5001, 'رضا', 3)")
         from_menu(Of importer)("مبدل اطلاعات به نرم افزار صندوق قرض الحسنه",
             Sub(f)
                 f.ComboBox1.SelectedIndex = 0
@@ -267,7 +246,7 @@ Public Class import_tests
                 Clipboard.SetText("5001" & vbCrLf & "الف" & vbCrLf & "5003")
                 f.Button1.PerformClick()
                 Assert.Equal({Color.Yellow, Color.Red, Color.LightGreen}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Style.BackColor).ToArray())
-                Assert.Equal("کاربر گرامی: تعداد ردیف های ذخیره شده برابر است با: 1", ok_to_all(Sub() f.Button9.PerformClick()).Last())
+                Assert.Equal("کاربر گرامی: تعداد ردیف های ذخیره شده برابر است با: 1", ui.boxes_said(Sub() f.Button9.PerformClick(), DialogResult.OK).Last())
             End Sub)
         Dim info As DataTable = rows("SELECT num, f_name, group_code FROM info ORDER BY num")
         Assert.Equal({"5001|رضا|3", "5003||7"}, info.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())

@@ -3,23 +3,14 @@ Public Class loans_tests
 
     Private Const main_db As String = "Data Source=|DataDirectory|\data\base\main.mdf"
 
-    Private Shared Sub db(ByVal ParamArray sql() As String)
-        Using cn As OdbcConnection = public_objects.db_connection(main_db)
-            cn.Open()
-            For Each s As String In sql
-                Using cmd As New OdbcCommand(s, cn) : cmd.ExecuteNonQuery() : End Using
-            Next
-        End Using
-    End Sub
-
     Private Shared Function row(ByVal sql As String) As DataRow
         Return public_objects.major.search_engine(sql, main_db).Rows(0)
     End Function
 
     ' A member with 2,000,000 in the account.
     Private Shared Sub member()
-        db("INSERT INTO info (num, f_name, l_name, mobile) VALUES (5001, 'علی', 'رضایی', '09120000001')",
-           "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (1, 5001, '1403/01/01', 2000000, 0)")
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, mobile) VALUES (5001, 'علی', 'رضایی', '09120000001')",
+                   "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (1, 5001, '1403/01/01', 2000000, 0)")
     End Sub
 
     <Fact>
@@ -27,7 +18,7 @@ Public Class loans_tests
         ui.fresh_db("main")
         Try
             member()
-            db("INSERT INTO vam_request (num, account_num, name, cash, paid_status) VALUES (900, 6000, 'مریم کریمی', 500000, 'در انتظار')")
+            ui.run_sql("INSERT INTO vam_request (num, account_num, name, cash, paid_status) VALUES (900, 6000, 'مریم کریمی', 500000, 'در انتظار')")
             Dim f As vam_request = zaltatra.My.MyProject.Forms.vam_request
             f.Show()
             f.m_3_1_3.PerformClick()
@@ -58,19 +49,18 @@ Public Class loans_tests
     Private Shared Function fund() As String
         ui.fresh_db("main")
         Dim ini As String = public_objects.major.pathh("\data\setting.ini")
-        Dim before As String = If(IO.File.Exists(ini), IO.File.ReadAllText(ini), Nothing)
+        Dim before As String = ui.file_text(ini)
         member()
-        db("INSERT INTO vam_type (num, vam_name, karmozd_percent, dirkard_mablaq) VALUES (1001, 'قرض الحسنه', 4, 5000)",
-           "INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (1, 'صندوق مرکزی', 50000000)",
-           "INSERT INTO vam_request (num, account_num, name, cash, paid_status, request_date) VALUES (1001, 5001, 'علی رضایی', 10000000, 'در انتظار', '1403/01/05')")
+        ui.run_sql("INSERT INTO vam_type (num, vam_name, karmozd_percent, dirkard_mablaq) VALUES (1001, 'قرض الحسنه', 4, 5000)",
+                   "INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (1, 'صندوق مرکزی', 50000000)",
+                   "INSERT INTO vam_request (num, account_num, name, cash, paid_status, request_date) VALUES (1001, 5001, 'علی رضایی', 10000000, 'در انتظار', '1403/01/05')")
         public_objects.major.sandoq_num_write(1, "soft_title")
         public_objects.major.sandoq_name_write("صندوق مرکزی", "soft_title")
         Return before
     End Function
 
     Private Shared Sub restore(ByVal before As String)
-        Dim ini As String = public_objects.major.pathh("\data\setting.ini")
-        If before Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllText(ini, before)
+        ui.put_back(public_objects.major.pathh("\data\setting.ini"), before)
         ui.fresh_db("main")
     End Sub
 
@@ -78,14 +68,14 @@ Public Class loans_tests
     ' paid of them received on their due dates.
     Private Shared Sub loan(ByVal paid As Integer)
         Dim first As String = "1403/01/10"
-        db("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, varizi_vam_mablaq, karmozd_amount, aqsat_tedad, " &
-           "first_saresid, aqsat_mablaq, first_qest_mablaq, per_qest_mablaq, per_qest_karmozd, sarresid_inteval, sarresid_inteval_days, " &
-           "karmozd_take_type, karmozd_take_type_code, vam_status, vam_type_code, vam_type, request_number, datee, sandoq_num, sandoq_name) " &
-           "VALUES (1001, 5001, 'علی رضایی', 1200000, 1200000, 0, 12, '" & first & "', 100000, 100000, 100000, 0, '1 ماه', 30, " &
-           "'تقسیم کارمزد روی اقساط', 0, 'تسویه نشده', 1001, 'قرض الحسنه', 1001, '1402/12/10', 1, 'صندوق مرکزی')")
+        ui.run_sql("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, varizi_vam_mablaq, karmozd_amount, aqsat_tedad, " &
+                   "first_saresid, aqsat_mablaq, first_qest_mablaq, per_qest_mablaq, per_qest_karmozd, sarresid_inteval, sarresid_inteval_days, " &
+                   "karmozd_take_type, karmozd_take_type_code, vam_status, vam_type_code, vam_type, request_number, datee, sandoq_num, sandoq_name) " &
+                   "VALUES (1001, 5001, 'علی رضایی', 1200000, 1200000, 0, 12, '" & first & "', 100000, 100000, 100000, 0, '1 ماه', 30, " &
+                   "'تقسیم کارمزد روی اقساط', 0, 'تسویه نشده', 1001, 'قرض الحسنه', 1001, '1402/12/10', 1, 'صندوق مرکزی')")
         For k As Integer = 1 To paid
-            db("INSERT INTO aqsat (num, vam_number, serial, saresid_date, daryaft_date, qest_amount, girandeh_account_num, sandoq_num) VALUES (" &
-               k & ", 1001, " & k & ", '" & public_objects.next_qest_cal(first, 30, k - 1) & "', '" & public_objects.next_qest_cal(first, 30, k - 1) & "', 100000, 5001, 1)")
+            ui.run_sql("INSERT INTO aqsat (num, vam_number, serial, saresid_date, daryaft_date, qest_amount, girandeh_account_num, sandoq_num) VALUES (" &
+                       k & ", 1001, " & k & ", '" & public_objects.next_qest_cal(first, 30, k - 1) & "', '" & public_objects.next_qest_cal(first, 30, k - 1) & "', 100000, 5001, 1)")
         Next
     End Sub
 
@@ -112,8 +102,8 @@ Public Class loans_tests
             Assert.Equal("1404/01/15", v("vam_tasvieh_date"))
             Assert.Equal("تسویه شد", l.Cyvoro.vamtotalrep.Rows(0)("vam_status"))
             ' The next loan settled opens its own record.
-            db("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, vam_status) VALUES (1002, 5001, 'علی رضایی', 100000, 1, 100000, 100000, 'تسویه نشده')",
-               "INSERT INTO aqsat (num, vam_number, serial, qest_amount) VALUES (20, 1002, 1, 100000)")
+            ui.run_sql("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, vam_status) VALUES (1002, 5001, 'علی رضایی', 100000, 1, 100000, 100000, 'تسویه نشده')",
+                       "INSERT INTO aqsat (num, vam_number, serial, qest_amount) VALUES (20, 1002, 1, 100000)")
             l.Button2.PerformClick()
             l.VamtotalrepBindingSource.Position = l.VamtotalrepBindingSource.Find("num", 1002)
             Dim shown As String = Nothing
@@ -133,7 +123,7 @@ Public Class loans_tests
     Public Sub an_overdue_instalment_shows_in_gh_aqsat_takhir_rep_and_its_warning_sms_reaches_the_gateway()
         Dim before As String = fund()
         Dim gateway As String = public_objects.major.pathh("\data\sms\gateway.txt")
-        Dim sent As String = If(IO.File.Exists(gateway), IO.File.ReadAllText(gateway), Nothing)
+        Dim sent As String = ui.file_text(gateway)
         Try
             loan(3)
             Dim r As gh_aqsat_takhir_rep = zaltatra.My.MyProject.Forms.gh_aqsat_takhir_rep
@@ -154,7 +144,7 @@ Public Class loans_tests
             Assert.StartsWith("09120000001" & vbTab & "اقساط شما به تاخیر افتاده است", lines(lines.Length - 1))
             r.Close()
         Finally
-            If sent Is Nothing Then IO.File.Delete(gateway) Else IO.File.WriteAllText(gateway, sent)
+            ui.put_back(gateway, sent)
             restore(before)
         End Try
     End Sub
@@ -311,7 +301,7 @@ Public Class loans_tests
         Dim before As String = fund()
         Try
             loan(0)
-            db("INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (2, 'صندوق شعبه', 0)")
+            ui.run_sql("INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (2, 'صندوق شعبه', 0)")
             public_objects.major.sandoq_num_write(2, "soft_title")
             public_objects.major.sandoq_name_write("صندوق شعبه", "soft_title")
             Dim l As vam_list_aqsat = zaltatra.My.MyProject.Forms.vam_list_aqsat
@@ -319,22 +309,9 @@ Public Class loans_tests
             l.Button2.PerformClick()
             ' The warning shows while the screen loads: it is answered, then the screen closed.
             Dim warned As String = Nothing
-            Dim timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms
-                                           If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso warned Is Nothing Then
-                                               warned = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-                                               f.Close()
-                                               Exit For
-                                           ElseIf TypeOf f Is vam_aqsat_naqd AndAlso f.Visible AndAlso warned IsNot Nothing Then
-                                               f.Close()
-                                               Exit For
-                                           End If
-                                       Next
-                                   End Sub
-            timer.Start()
-            l.Button1.PerformClick()
-            timer.Dispose()
+            ui.answering_where(Function(f) If(warned Is Nothing, ui.is_message_box(f), TypeOf f Is vam_aqsat_naqd),
+                               Sub(f) warned = If(warned, ui.box_text(f)),
+                               Sub() l.Button1.PerformClick())
             Assert.Contains("صندوق: صندوق مرکزی", warned)
             Assert.Contains("صندوق: صندوق شعبه", warned)
             l.Close()
@@ -397,9 +374,9 @@ Public Class loans_tests
     Public Sub a_guarantor_picked_from_the_members_is_kept_with_the_desks_loan_with_the_pledge_its_rules_require()
         Dim before As String = fund()
         Dim rules_file As String = public_objects.major.pathh("\data\validator.ini")
-        Dim rules As String = If(IO.File.Exists(rules_file), IO.File.ReadAllText(rules_file), Nothing)
+        Dim rules As String = ui.file_text(rules_file)
         Try
-            db("INSERT INTO info (num, f_name, l_name, fa_name, st_account, mobile) VALUES (5002, 'رضا', 'کریمی', 'حسن', 'باز', '09120000002')")
+            ui.run_sql("INSERT INTO info (num, f_name, l_name, fa_name, st_account, mobile) VALUES (5002, 'رضا', 'کریمی', 'حسن', 'باز', '09120000002')")
             ' Guarantors belong to the editions above the lowest: the state a passed licence check leaves.
             public_objects.khjhhjfz = "100"
             Dim d As vam_desk = desk()
@@ -421,7 +398,7 @@ Public Class loans_tests
                                                                                                 c.CustomerlistBindingSource.Position = c.CustomerlistBindingSource.Find("num", 5002)
                                                                                                 c.Button1.PerformClick()
                                                                                             End Sub, Sub() z.Button1.PerformClick())
-                                                     refused = box_text(Sub() z.save_butt.PerformClick())
+                                                     refused = ui.boxes_said(Sub() z.save_butt.PerformClick()).FirstOrDefault()
                                                      z.txt_num_sanad.Text = "123456"
                                                      z.check_mablaq_tb.Value = 20000000.0
                                                      z.save_butt.PerformClick()
@@ -438,7 +415,7 @@ Public Class loans_tests
             d.Close()
         Finally
             public_objects.khjhhjfz = ""
-            If rules Is Nothing Then IO.File.Delete(rules_file) Else IO.File.WriteAllText(rules_file, rules)
+            ui.put_back(rules_file, rules)
             restore(before)
         End Try
     End Sub
@@ -446,23 +423,7 @@ Public Class loans_tests
     ' Runs job, closing each report window (the report renderers' stand-in) it shows; gives how many there were.
     Private Shared Function reports_shown(ByVal job As Action) As Integer
         Dim count As Integer = 0
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = "report_window" AndAlso f.Visible AndAlso f.Modal Then
-                                           count += 1
-                                           f.Close()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            job()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
+        ui.answering_where(Function(f) f.GetType().Name = "report_window", Sub(f) count += 1, job)
         Return count
     End Function
 
@@ -502,13 +463,6 @@ Public Class loans_tests
         End Try
     End Sub
 
-    ' Answers a message box with its OK button.
-    Private Shared Sub ok(ByVal box As Form)
-        For Each c As Control In box.Controls
-            If TypeOf c Is Button AndAlso c.Text = "OK" Then DirectCast(c, Button).PerformClick() : Exit For
-        Next
-    End Sub
-
     <Fact>
     Public Sub a_granted_loan_is_edited_through_the_desk_and_its_deletion_puts_the_request_back_to_waiting()
         Dim before As String = fund()
@@ -529,7 +483,7 @@ Public Class loans_tests
             Assert.Equal(1040000.0, l("first_qest_mablaq"))
             Assert.Equal(2, CInt(row("SELECT COUNT(*) FROM sanad_table")(0)))
 
-            ui.answering(Of Form)(AddressOf ok, Sub() d.m_3_3_1.PerformClick())
+            ui.answering(Of Form)(Sub(box) ui.click_button(box, "OK"), Sub() d.m_3_3_1.PerformClick())
             Assert.Equal(0, CInt(row("SELECT COUNT(*) FROM vam")(0)))
             Assert.Equal("در انتظار", row("SELECT paid_status FROM vam_request")(0))
             Assert.Equal(0, d.Cyvoro.vamtotalrep.Rows.Count)
@@ -539,29 +493,6 @@ Public Class loans_tests
         End Try
     End Sub
 
-    ' Runs job, answering the first message box it shows; gives that box's text (Nothing when none showed).
-    Private Shared Function box_text(ByVal job As Action) As String
-        Dim text As String = Nothing
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso text Is Nothing Then
-                                           text = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-                                           f.Close()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            job()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Return text
-    End Function
-
     <Fact>
     Public Sub a_request_with_a_loan_paid_on_it_is_not_deleted_and_one_without_is()
         Dim before As String = fund()
@@ -569,25 +500,18 @@ Public Class loans_tests
             loan(0)
             Dim f As vam_request = zaltatra.My.MyProject.Forms.vam_request
             f.Show()
-            ui.answering(Of Form)(Sub(box) yes(box), Sub() f.m_3_1_1.PerformClick())
-            Assert.Contains("وام پرداخت شده", box_text(Sub() f.save_button.PerformClick()))
+            ui.answering(Of Form)(Sub(box) ui.click_button(box, "Yes"), Sub() f.m_3_1_1.PerformClick())
+            Assert.Contains("وام پرداخت شده", ui.boxes_said(Sub() f.save_button.PerformClick()).FirstOrDefault())
             f.cancel_button.PerformClick()
             Assert.Equal(1, CInt(row("SELECT COUNT(*) FROM vam_request")(0)))
 
-            db("DELETE FROM vam")
-            ui.answering(Of Form)(Sub(box) yes(box), Sub() f.m_3_1_1.PerformClick())
+            ui.run_sql("DELETE FROM vam")
+            ui.answering(Of Form)(Sub(box) ui.click_button(box, "Yes"), Sub() f.m_3_1_1.PerformClick())
             ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() f.save_button.PerformClick())
             Assert.Equal(0, CInt(row("SELECT COUNT(*) FROM vam_request")(0)))
             f.Close()
         Finally
             restore(before)
         End Try
-    End Sub
-
-    ' Answers a message box with its Yes button.
-    Private Shared Sub yes(ByVal box As Form)
-        For Each c As Control In box.Controls
-            If TypeOf c Is Button AndAlso c.Text = "Yes" Then DirectCast(c, Button).PerformClick() : Exit For
-        Next
     End Sub
 End Class

@@ -49,7 +49,7 @@ Public Class major1_tests
     <Fact>
     Public Sub settings_slots_cash_box_and_grid_layout_come_back_as_saved()
         Dim files() As String = {major.pathh("\data\setting.ini"), major.pathh("\data\grid_layout\major1_test.stt")}
-        Dim before As String = If(IO.File.Exists(files(0)), IO.File.ReadAllText(files(0)), Nothing)
+        Dim before As String = ui.file_text(files(0))
         Try
             major.sett_writer2_all(3, "5", "ch_v2010")
             major.sett_writer2_all(26, "data\help\movie\x.wmv", "olampus")
@@ -83,14 +83,14 @@ Public Class major1_tests
             End Using
         Finally
             IO.File.Delete(files(1))
-            If before Is Nothing Then IO.File.Delete(files(0)) Else IO.File.WriteAllText(files(0), before)
+            ui.put_back(files(0), before)
         End Try
     End Sub
 
     <Fact>
     Public Sub the_start_shows_the_default_cash_box_and_makes_the_data_folders()
         Dim ini As String = major.pathh("\data\setting.ini")
-        Dim before As String = If(IO.File.Exists(ini), IO.File.ReadAllText(ini), Nothing)
+        Dim before As String = ui.file_text(ini)
         Try
             major.sandoq_name_write("صندوق 2", soft_title)
             major.start_values()
@@ -98,7 +98,7 @@ Public Class major1_tests
             Assert.True(IO.Directory.Exists(major.pathh("\data\print")))
         Finally
             zaltatra.My.MyProject.Forms.main = Nothing
-            If before Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllText(ini, before)
+            ui.put_back(ini, before)
         End Try
     End Sub
 
@@ -169,15 +169,6 @@ Public Class major1_tests
         Assert.Equal(20.0, major.dt_compute_to_double(dt.Compute("SUM(bedehkar)", "")))
     End Sub
 
-    Private Sub run_sql(ByVal sql As String)
-        Using cn As OdbcConnection = db_connection(main_db)
-            cn.Open()
-            Using cmd As New OdbcCommand(sql, cn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     <Fact>
     Public Sub log_writer_records_each_change_and_the_queries_read_it_back()
         Dim dt As New DataTable("bank_info")
@@ -200,7 +191,7 @@ Public Class major1_tests
             Assert.Equal("0", major.sql_dic_return_query("change_log", "change_log.*", "key_value='9'", conn, 0)("action"))
             Assert.Equal(3, major.sql_table_return_query("[change_log]", "[change_log].*", "[action] <> 'x'", conn).Rows.Count)
         Finally
-            run_sql("DELETE FROM change_log")
+            ui.run_sql("DELETE FROM change_log")
         End Try
     End Sub
 
@@ -209,8 +200,8 @@ Public Class major1_tests
         Dim db As String = major.pathh("\data\base\main.mdf")
         IO.File.Copy(db, db & ".keep", True)
         Try
-            run_sql("CREATE TABLE major1_scratch (num INTEGER)")
-            run_sql("INSERT INTO major1_scratch VALUES (1), (2)")
+            ui.run_sql("CREATE TABLE major1_scratch (num INTEGER)")
+            ui.run_sql("INSERT INTO major1_scratch VALUES (1), (2)")
             major.deleter()
             Assert.Equal(0, CInt(major.sql_agre_query("major1_scratch", "COUNT(num)", "", main_db, -1)))
         Finally
@@ -221,9 +212,9 @@ Public Class major1_tests
 
     <Fact>
     Public Sub data_filler_refills_the_table_with_prefix_or_contained_matches()
-        run_sql("CREATE TABLE major1_scratch (num INTEGER, l_name VARCHAR(50))")
+        ui.run_sql("CREATE TABLE major1_scratch (num INTEGER, l_name VARCHAR(50))")
         Try
-            run_sql("INSERT INTO major1_scratch VALUES (1, 'rezaei'), (2, 'alirezaei'), (3, 'karimi')")
+            ui.run_sql("INSERT INTO major1_scratch VALUES (1, 'rezaei'), (2, 'alirezaei'), (3, 'karimi')")
             Dim dt As New DataTable("major1_scratch")
             dt.Columns.Add("num", GetType(Integer))
             dt.Columns.Add("l_name", GetType(String))
@@ -239,7 +230,7 @@ Public Class major1_tests
             Assert.Equal("karimi", dt.Rows(0)("l_name"))
             Assert.Equal(1, dt.Rows.Count)
         Finally
-            run_sql("DROP TABLE major1_scratch")
+            ui.run_sql("DROP TABLE major1_scratch")
         End Try
     End Sub
 End Class

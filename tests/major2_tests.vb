@@ -1,43 +1,33 @@
 ' public_objects part 2: accounting documents and fund sums, the button states, the SMS list and the edition.
 Public Class major2_tests
 
-    ' The rows a test writes, on the schema's tables.
-    Private Shared Sub db(ByVal ParamArray sql() As String)
-        Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
-            cn.Open()
-            For Each s As String In sql
-                Using cmd As New OdbcCommand(s, cn) : cmd.ExecuteNonQuery() : End Using
-            Next
-        End Using
-    End Sub
-
     <Fact>
     Public Sub an_account_balance_counts_deposits_withdrawals_loans_and_cheques_and_only_zero_lets_it_close()
         Try
-            db("INSERT INTO info (num, f_name) VALUES (990001, 'test')",
-               "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990001, 990001, '1403/01/05', 500000, 0)",
-               "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990002, 990001, '1403/01/06', 0, 120000)",
-               "INSERT INTO new_check (num, factor_type, pardakht_code, mablaq) VALUES (990001, 'variz', 990001, 200000)",
-               "INSERT INTO out_cheque_khodeman (num, factor_code, status_code, cheq_mablaq) VALUES (990001, 990001, 1, 80000)",
-               "INSERT INTO vam (num, customer_account_num, varizi_vam_mablaq) VALUES (990001, 990001, 1000000)")
+            ui.run_sql("INSERT INTO info (num, f_name) VALUES (990001, 'test')",
+                       "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990001, 990001, '1403/01/05', 500000, 0)",
+                       "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990002, 990001, '1403/01/06', 0, 120000)",
+                       "INSERT INTO new_check (num, factor_type, pardakht_code, mablaq) VALUES (990001, 'variz', 990001, 200000)",
+                       "INSERT INTO out_cheque_khodeman (num, factor_code, status_code, cheq_mablaq) VALUES (990001, 990001, 1, 80000)",
+                       "INSERT INTO vam (num, customer_account_num, varizi_vam_mablaq) VALUES (990001, 990001, 1000000)")
             Assert.Equal(1500000.0, public_objects.acc_customer_balance(990001))
             Dim why As String = ""
             Assert.False(public_objects.calc_customer_balance(990001, why))
             Assert.Contains("1,500,000", why)
-            db("INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990003, 990001, '1403/01/07', 0, 1500000)")
+            ui.run_sql("INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum) VALUES (990003, 990001, '1403/01/07', 0, 1500000)")
             Assert.True(public_objects.calc_customer_balance(990001, why))
         Finally
-            db("DELETE FROM info WHERE num=990001", "DELETE FROM givtake WHERE account_num=990001", "DELETE FROM new_check WHERE pardakht_code=990001",
-               "DELETE FROM out_cheque_khodeman WHERE factor_code=990001", "DELETE FROM vam WHERE num=990001")
+            ui.run_sql("DELETE FROM info WHERE num=990001", "DELETE FROM givtake WHERE account_num=990001", "DELETE FROM new_check WHERE pardakht_code=990001",
+                       "DELETE FROM out_cheque_khodeman WHERE factor_code=990001", "DELETE FROM vam WHERE num=990001")
         End Try
     End Sub
 
     <Fact>
     Public Sub a_deposit_and_a_withdrawal_stand_on_their_sides_in_the_trial_balance_and_the_cash_box()
         Try
-            db("INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (990001, 'test', 1000000, '1399/07/01')",
-               "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum, sandoq_num) VALUES (990011, 990011, '1399/07/05', 500000, 0, 990001)",
-               "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum, sandoq_num) VALUES (990012, 990011, '1399/07/06', 0, 120000, 990001)")
+            ui.run_sql("INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (990001, 'test', 1000000, '1399/07/01')",
+                       "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum, sandoq_num) VALUES (990011, 990011, '1399/07/05', 500000, 0, 990001)",
+                       "INSERT INTO givtake (num, account_num, [date], daryaft_sum, pardakht_sum, sandoq_num) VALUES (990012, 990011, '1399/07/06', 0, 120000, 990001)")
             Dim dt As New DataTable("traznameh_dt")
             For Each c As String In {"num", "radif", "share_hesab", "bed", "bes", "tashkhis"}
                 dt.Columns.Add(c, If(c = "bed" OrElse c = "bes", GetType(Double), GetType(Object)))
@@ -50,7 +40,7 @@ Public Class major2_tests
             Assert.Equal({120000.0, 0.0, "بد"}, {row("برداشت نقدی مشتریان")("bed"), row("برداشت نقدی مشتریان")("bes"), row("برداشت نقدی مشتریان")("tashkhis")})
             Assert.Equal(1380000.0, public_objects.mojodi_felli_save_button(990001, "variz_bardasht"))
         Finally
-            db("DELETE FROM sandoq WHERE num=990001", "DELETE FROM givtake WHERE account_num=990011")
+            ui.run_sql("DELETE FROM sandoq WHERE num=990001", "DELETE FROM givtake WHERE account_num=990011")
         End Try
     End Sub
 
@@ -58,10 +48,10 @@ Public Class major2_tests
     Public Sub an_instalment_is_late_from_its_due_date_and_its_fee_is_the_loan_types_daily_rate()
         Try
             ' Monthly instalments from 1403/01/10; two paid, so the third falls due 1403/03/10.
-            db("INSERT INTO vam_type (num, vam_name, dirkard_mablaq) VALUES (990001, 'test', 5000)",
-               "INSERT INTO vam (num, customer_account_num, first_saresid, sarresid_inteval_days, aqsat_tedad, vam_type_code) VALUES (990002, 990001, '1403/01/10', 30, 10, 990001)",
-               "INSERT INTO aqsat (num, vam_number, serial) VALUES (990001, 990002, 1)",
-               "INSERT INTO aqsat (num, vam_number, serial) VALUES (990002, 990002, 2)")
+            ui.run_sql("INSERT INTO vam_type (num, vam_name, dirkard_mablaq) VALUES (990001, 'test', 5000)",
+                       "INSERT INTO vam (num, customer_account_num, first_saresid, sarresid_inteval_days, aqsat_tedad, vam_type_code) VALUES (990002, 990001, '1403/01/10', 30, 10, 990001)",
+                       "INSERT INTO aqsat (num, vam_number, serial) VALUES (990001, 990002, 1)",
+                       "INSERT INTO aqsat (num, vam_number, serial) VALUES (990002, 990002, 2)")
             Assert.Equal("1403/03/10", public_objects.next_qest_cal("1403/01/10", 30, 2))
             Assert.Equal("1403/01/20", public_objects.next_qest_cal("1403/01/10", 10, 1))
             Dim last As String = ""
@@ -72,7 +62,7 @@ Public Class major2_tests
             Assert.Contains("وقت", last)
             Assert.Equal(60000.0, days * public_objects.sandoq_dirkard_read(990002))
         Finally
-            db("DELETE FROM vam_type WHERE num=990001", "DELETE FROM vam WHERE num=990002", "DELETE FROM aqsat WHERE vam_number=990002")
+            ui.run_sql("DELETE FROM vam_type WHERE num=990001", "DELETE FROM vam WHERE num=990002", "DELETE FROM aqsat WHERE vam_number=990002")
         End Try
     End Sub
 
@@ -81,17 +71,17 @@ Public Class major2_tests
         Try
             ' At once: 300,000 on a loan of 1403/02/01. Spread: a loan of 9,000,000 with 1,000,000 commission, so
             ' each 500,000 instalment carries 50,000 of it.
-            db("INSERT INTO vam (num, datee, vam_mablaq, karmozd_amount, karmozd_take_type_code, sandoq_num) VALUES (990003, '1403/02/01', 6000000, 300000, 1, 7)",
-               "INSERT INTO vam (num, datee, vam_mablaq, karmozd_amount, karmozd_take_type_code, sandoq_num) VALUES (990004, '1403/02/01', 9000000, 1000000, 0, 7)",
-               "INSERT INTO aqsat (num, vam_number, daryaft_date, qest_amount, sandoq_num) VALUES (990003, 990004, '1403/03/01', 500000, 7)",
-               "INSERT INTO aqsat (num, vam_number, daryaft_date, qest_amount, sandoq_num) VALUES (990004, 990004, '1403/04/01', 500000, 8)")
+            ui.run_sql("INSERT INTO vam (num, datee, vam_mablaq, karmozd_amount, karmozd_take_type_code, sandoq_num) VALUES (990003, '1403/02/01', 6000000, 300000, 1, 7)",
+                       "INSERT INTO vam (num, datee, vam_mablaq, karmozd_amount, karmozd_take_type_code, sandoq_num) VALUES (990004, '1403/02/01', 9000000, 1000000, 0, 7)",
+                       "INSERT INTO aqsat (num, vam_number, daryaft_date, qest_amount, sandoq_num) VALUES (990003, 990004, '1403/03/01', 500000, 7)",
+                       "INSERT INTO aqsat (num, vam_number, daryaft_date, qest_amount, sandoq_num) VALUES (990004, 990004, '1403/04/01', 500000, 8)")
             Assert.Equal(300000.0, public_objects.calc_karmozd_yekja("1403/01/01", "1403/12/29", 7, False))
             Assert.Equal(0.0, public_objects.calc_karmozd_yekja("1403/01/01", "1403/12/29", 8, False))
             Assert.Equal(100000.0, public_objects.calc_karmozd_taqsim_aqsat("1403/01/01", "1403/12/29", 0, True), 3)
             Assert.Equal(50000.0, public_objects.calc_karmozd_taqsim_aqsat("1403/01/01", "1403/03/31", 0, True), 3)
             Assert.Equal(50000.0, public_objects.calc_karmozd_taqsim_aqsat("1403/01/01", "1403/12/29", 8, False), 3)
         Finally
-            db("DELETE FROM vam WHERE num IN (990003, 990004)", "DELETE FROM aqsat WHERE vam_number=990004")
+            ui.run_sql("DELETE FROM vam WHERE num IN (990003, 990004)", "DELETE FROM aqsat WHERE vam_number=990004")
         End Try
     End Sub
 
@@ -115,7 +105,7 @@ Public Class major2_tests
             Assert.Contains("4  |  112 - bank  |  from bank  |  0  |  5,000", paper)
             Assert.Contains("جمع بدهکار: 75,000    جمع بستانکار: 75,000", paper)
         Finally
-            db("DELETE FROM sanad_table WHERE num=" & n.ToString)
+            ui.run_sql("DELETE FROM sanad_table WHERE num=" & n.ToString)
         End Try
     End Sub
 

@@ -1,26 +1,16 @@
 ' Every item of main's menus opens its screen, as a user would click it: a net for the start of every job.
 Public Class menus_tests
 
-    Private Shared Sub sql(ByVal ParamArray text() As String)
-        Using c As Odbc.OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
-            c.Open()
-            For Each s As String In text
-                Call New Odbc.OdbcCommand(s, c).ExecuteNonQuery()
-            Next
-        End Using
-    End Sub
-
-    ' Mono's message box keeps its text in a field of its own.
+    ' What a dialog shows: its kind, its title and a message box's text.
     Private Shared Function dialog_text(ByVal f As Form) As String
-        Dim field As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Return f.GetType().Name & " " & f.Text & If(field Is Nothing, "", " " & CStr(field.GetValue(f)))
+        Return f.GetType().Name & " " & f.Text & If(ui.is_message_box(f), " " & ui.box_text(f), "")
     End Function
 
     ' A fund with a cash box, a group, a member with a deposit, a loan kind and a bank: each screen loads its rows.
     <Fact>
     Public Sub every_menu_item_opens_its_screen_without_error()
         ui.fresh_db("main")
-        sql("INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1001, 'صندوق مرکزی', 500000, '1398/01/01')",
+        ui.run_sql("INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1001, 'صندوق مرکزی', 500000, '1398/01/01')",
             "INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
             "INSERT INTO info (num, f_name, l_name, group_code, st_account, open_date) VALUES (1, 'علی', 'احمدی', 1001, 'حساب باز', '1398/01/01')",
             "INSERT INTO givtake (num, account_num, date, amalkard, daryaft_sum, pardakht_sum, mandeh_hesab, sandoq_num, variz, bardasht) VALUES (1, 1, '1398/01/02', 'واریز', 200000, 0, 200000, 1001, 1, 0)",

@@ -1,13 +1,6 @@
 ' The typed DataSets made from the pieces and their TableAdapters, on database files made from the schema.
 Public Class pieces_tests
 
-    Private Shared Sub exec(ByVal connection_string As String, ByVal sql As String)
-        Using cn As OdbcConnection = public_objects.db_connection(connection_string)
-            cn.Open()
-            Call New OdbcCommand(sql, cn).ExecuteNonQuery()
-        End Using
-    End Sub
-
     <Fact>
     Public Sub cyvoro2_info_saves_a_new_row_and_an_edit_by_key_and_reads_them_back()
         ui.fresh_db("info_PR")
@@ -37,7 +30,7 @@ Public Class pieces_tests
 
             Dim banks As New cyvoro3TableAdapters.info_bank_nameTableAdapter
             Dim ds3 As New cyvoro3
-            exec(zaltatra.My.MySettings.Default.info_PRConnectionString, "UPDATE info SET bank_name = 'ملی'")
+            ui.run_sql_on(zaltatra.My.MySettings.Default.info_PRConnectionString, "UPDATE info SET bank_name = 'ملی'")
             banks.Fill(ds3.info_bank_name)
             Assert.Equal("ملی", ds3.info_bank_name(0).bank_name)
         Finally
@@ -75,7 +68,7 @@ Public Class pieces_tests
             Next
             Assert.Equal(1, CInt(books.count_dc_pn(101, 1001)))
             Assert.Equal(0, CInt(st.count_bc_st_pn(1001, 5, 101, "صادر نشده")))
-            exec(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO info (num, bank_code, cheq_num, price) VALUES (1, 5, '101', 500)")
+            ui.run_sql_on(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO info (num, bank_code, cheq_num, price) VALUES (1, 5, '101', 500)")
             Assert.Equal(1, CInt(st.count_bc_st_pn(1001, 5, 101, "صادر نشده")))
             Dim ds As New cyvoro2
             st.FillBy_check_code(ds.check_st_list, 1001)
@@ -93,9 +86,9 @@ Public Class pieces_tests
     Public Sub a_moved_field_is_saved_and_read_back_by_cheque_name()
         ui.fresh_db("info_PR")
         Try
-            exec(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO cheque_setting (cheque_name) VALUES ('ملی')")
-            exec(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO cheque_setting_orginal (cheque_name) VALUES ('ملی')")
-            exec(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO cheque_setting_print (cheque_name) VALUES ('ملی')")
+            ui.run_sql_on(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO cheque_setting (cheque_name) VALUES ('ملی')")
+            ui.run_sql_on(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO cheque_setting_orginal (cheque_name) VALUES ('ملی')")
+            ui.run_sql_on(zaltatra.My.MySettings.Default.info_PRConnectionString, "INSERT INTO cheque_setting_print (cheque_name) VALUES ('ملی')")
             Dim tb As New TextBox With {.Font = New Font("Tahoma", 12, FontStyle.Bold), .Location = New Point(40, 30), .Size = New Size(120, 24)}
             Dim panell As New Panel With {.Size = New Size(700, 320)}
             Dim c As New cyvoro2TableAdapters.cheque_settingTableAdapter
@@ -143,7 +136,7 @@ Public Class pieces_tests
         Try
             Dim goods As New cyvoro1TableAdapters.sanad_dasti_goodsTableAdapter
             Assert.False(goods.sum_bed(9).HasValue)
-            exec(zaltatra.My.MySettings.Default.mainConnectionString, "INSERT INTO sanad_dasti_goods (num, sanad_code, bed_perice, bes_perice) VALUES (1, 9, 1500, 0), (2, 9, 0, 1500), (3, 9, 250, 0)")
+            ui.run_sql("INSERT INTO sanad_dasti_goods (num, sanad_code, bed_perice, bes_perice) VALUES (1, 9, 1500, 0), (2, 9, 0, 1500), (3, 9, 250, 0)")
             Assert.Equal(1750L, goods.sum_bed(9).Value)
             Assert.Equal(1500L, goods.sum_bes(9).Value)
 

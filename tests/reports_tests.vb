@@ -29,16 +29,8 @@ Public Class reports_tests
     End Sub
 
     Private Shared Sub insert(ByVal table As String, ByVal cols As String, ByVal ParamArray values() As Object)
-        Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
-            cn.Open()
-            Dim marks As String = String.Join(", ", Enumerable.Repeat("?", values.Length))
-            Using cmd As New OdbcCommand("INSERT INTO " & table & " (" & cols & ") VALUES (" & marks & ")", cn)
-                For Each v As Object In values
-                    cmd.Parameters.Add(New OdbcParameter("", v))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        Dim marks As String = String.Join(", ", Enumerable.Repeat("?", values.Length))
+        ui.run_sql_with("INSERT INTO " & table & " (" & cols & ") VALUES (" & marks & ")", values)
     End Sub
 
     ' The screen the reports menu item opens.

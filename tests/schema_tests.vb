@@ -24,17 +24,6 @@ Public Class schema_tests
         Return t
     End Function
 
-    Private Shared Sub execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using cn As OdbcConnection = public_objects.db_connection(settings.mainConnectionString)
-            cn.Open()
-            Dim cmd As New OdbcCommand(sql, cn)
-            For Each v As Object In values
-                cmd.Parameters.Add(New OdbcParameter("p" & cmd.Parameters.Count, v))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     <Fact>
     Public Sub the_settings_and_the_literal_jet_strings_open_the_database_files()
         Assert.Equal(base_file("main.mdf"), file_of(settings.mainConnectionString))
@@ -49,9 +38,9 @@ Public Class schema_tests
     <Fact>
     Public Sub a_deposit_and_a_withdrawal_come_out_of_the_customer_views_and_the_balance()
         Try
-            execute("INSERT INTO info (num, f_name, l_name, st_account) VALUES (?, ?, ?, ?)", 99001, "علی", "رضایی", "حساب باز")
-            execute("INSERT INTO givtake (num, account_num, date, amalkard, daryaft_sum, pardakht_sum, sandoq_num) VALUES (?, ?, ?, ?, ?, ?, ?)", 99001, 99001, "1402/01/05", "واریز", 1000.0, 0.0, 1)
-            execute("INSERT INTO givtake (num, account_num, date, amalkard, daryaft_sum, pardakht_sum, sandoq_num) VALUES (?, ?, ?, ?, ?, ?, ?)", 99002, 99001, "1402/02/05", "برداشت", 0.0, 300.0, 1)
+            ui.run_sql_with("INSERT INTO info (num, f_name, l_name, st_account) VALUES (?, ?, ?, ?)", 99001, "علی", "رضایی", "حساب باز")
+            ui.run_sql_with("INSERT INTO givtake (num, account_num, date, amalkard, daryaft_sum, pardakht_sum, sandoq_num) VALUES (?, ?, ?, ?, ?, ?, ?)", 99001, 99001, "1402/01/05", "واریز", 1000.0, 0.0, 1)
+            ui.run_sql_with("INSERT INTO givtake (num, account_num, date, amalkard, daryaft_sum, pardakht_sum, sandoq_num) VALUES (?, ?, ?, ?, ?, ?, ?)", 99002, 99001, "1402/02/05", "برداشت", 0.0, 300.0, 1)
             ' as customer_karkard_rep merges them into gh_customer
             Dim gh As New DataTable("gh_customer")
             gh.Columns.Add("num", GetType(Integer))
@@ -72,8 +61,8 @@ Public Class schema_tests
             Assert.Equal(1, gh.Rows(1)("sandoq_num"))
             Assert.Equal(700.0, query("SELECT balance FROM customer_list WHERE num = 99001").Rows(0)(0))
         Finally
-            execute("DELETE FROM givtake WHERE num IN (99001, 99002)")
-            execute("DELETE FROM info WHERE num = 99001")
+            ui.run_sql("DELETE FROM givtake WHERE num IN (99001, 99002)")
+            ui.run_sql("DELETE FROM info WHERE num = 99001")
         End Try
     End Sub
 
@@ -81,8 +70,8 @@ Public Class schema_tests
     Public Sub a_loan_stays_owed_in_vamtotalrep_until_its_instalments_are_received()
         Try
             ' 12 instalments of 110 (aqsat_mablaq is one instalment, first_qest_mablaq the first): 1,320 due.
-            execute("INSERT INTO vam (num, customer_account_num, vam_mablaq, karmozd_amount, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, per_qest_karmozd, karmozd_take_type_code) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", 99001, 99001, 1200.0, 120.0, 12, 110.0, 110.0, 10.0, 0)
-            execute("INSERT INTO aqsat (num, vam_number, serial, qest_amount) VALUES (?, ?, ?, ?)", 99001, 99001, 1, 110.0)
+            ui.run_sql_with("INSERT INTO vam (num, customer_account_num, vam_mablaq, karmozd_amount, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, per_qest_karmozd, karmozd_take_type_code) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", 99001, 99001, 1200.0, 120.0, 12, 110.0, 110.0, 10.0, 0)
+            ui.run_sql_with("INSERT INTO aqsat (num, vam_number, serial, qest_amount) VALUES (?, ?, ?, ?)", 99001, 99001, 1, 110.0)
             ' close_account refuses while SUM([aqsat_mandeh_sum]) of the member's loans is above 0
             Dim r As DataRow = query("SELECT vamtotalrep.* FROM vamtotalrep WHERE [customer_account_num]=99001").Rows(0)
             Assert.Equal(1, r("aqsat_dar_count"))
@@ -91,11 +80,11 @@ Public Class schema_tests
             Assert.Equal(10.0, r("karmozd_dar_sum"))
             Assert.Equal(110.0, r("karmozd_mandeh"))
             Assert.Equal("بدهکار", r("vam_st"))
-            execute("UPDATE aqsat SET qest_amount = 1320.0 WHERE num = 99001")
+            ui.run_sql("UPDATE aqsat SET qest_amount = 1320.0 WHERE num = 99001")
             Assert.Equal("تسویه", query("SELECT vam_st FROM vamtotalrep WHERE num = 99001").Rows(0)(0))
         Finally
-            execute("DELETE FROM aqsat WHERE num = 99001")
-            execute("DELETE FROM vam WHERE num = 99001")
+            ui.run_sql("DELETE FROM aqsat WHERE num = 99001")
+            ui.run_sql("DELETE FROM vam WHERE num = 99001")
         End Try
     End Sub
 
@@ -146,13 +135,13 @@ Public Class schema_tests
     <Fact>
     Public Sub the_document_lines_sum_for_the_balance_check_of_a_document()
         Try
-            execute("INSERT INTO sanad_dasti_goods (num, sanad_code, code_hesab, bed_perice, bes_perice) VALUES (?, ?, ?, ?, ?)", 99001, 99001, "1011", 2500.0, 0.0)
-            execute("INSERT INTO sanad_dasti_goods (num, sanad_code, code_hesab, bed_perice, bes_perice) VALUES (?, ?, ?, ?, ?)", 99002, 99001, "10099001", 0.0, 2000.0)
+            ui.run_sql_with("INSERT INTO sanad_dasti_goods (num, sanad_code, code_hesab, bed_perice, bes_perice) VALUES (?, ?, ?, ?, ?)", 99001, 99001, "1011", 2500.0, 0.0)
+            ui.run_sql_with("INSERT INTO sanad_dasti_goods (num, sanad_code, code_hesab, bed_perice, bes_perice) VALUES (?, ?, ?, ?, ?)", 99002, 99001, "10099001", 0.0, 2000.0)
             Dim d As New cyvoro1TableAdapters.sanad_dasti_goodsTableAdapter
             Assert.Equal(2500L, d.sum_bed(99001).Value)
             Assert.Equal(2000L, d.sum_bes(99001).Value)
         Finally
-            execute("DELETE FROM sanad_dasti_goods WHERE num IN (99001, 99002)")
+            ui.run_sql("DELETE FROM sanad_dasti_goods WHERE num IN (99001, 99002)")
         End Try
     End Sub
 End Class

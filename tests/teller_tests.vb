@@ -1,15 +1,6 @@
 ' The teller desk and what it opens: cash deposits and withdrawals, the blocked minimum, cheques, the activity report.
 Public Class teller_tests
 
-    Private Shared Sub db(ByVal ParamArray sql() As String)
-        Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
-            cn.Open()
-            For Each s As String In sql
-                Using cmd As New OdbcCommand(s, cn) : cmd.ExecuteNonQuery() : End Using
-            Next
-        End Using
-    End Sub
-
     ' A fresh database with one open account, 7001, and cash box 1 (10,000,000 in it) chosen as the default; the
     ' edition's features on (what a passed licence check leaves).
     Private Shared Sub one_member()
@@ -17,8 +8,8 @@ Public Class teller_tests
         ' The desk repeats the licence check at random (1 in 10 opens), which the dongle stand-in fails: the tests'
         ' draws never fall on it.
         repeat_check.draws(New repeat_check.lowest_draw())
-        db("INSERT INTO info (num, f_name, l_name, st_account) VALUES (7001, 'علی', 'رضایی', 'حساب باز')",
-           "INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1, 'صندوق مرکزی', 10000000, '1399/01/01')")
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, st_account) VALUES (7001, 'علی', 'رضایی', 'حساب باز')",
+                   "INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1, 'صندوق مرکزی', 10000000, '1399/01/01')")
         major.sandoq_num_write(1, soft_title)
         major.sandoq_name_write("صندوق مرکزی", soft_title)
         public_objects.khjhhjfz = "12"
@@ -71,43 +62,21 @@ Public Class teller_tests
         Return Val(desk.mandeh_hesab_tb_top.Text.Replace(",", ""))
     End Function
 
-    ' Runs job; the message boxes it shows are closed and their texts returned.
-    Private Shared Function messages(ByVal job As Action) As List(Of String)
-        Dim said As New List(Of String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                                           said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                                           f.Close()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            job()
-        Finally
-            timer.Dispose()
-        End Try
-        Return said
-    End Function
-
     <Fact>
     Public Sub a_deposit_then_a_withdrawal_change_the_desks_balance_by_their_amounts()
         one_member()
         Dim m As New main()
         Try
-            Dim said = messages(Sub()
-                                    Dim desk As variz_bardasht_desk = desk_on(m, 7001)
-                                    Assert.Equal("7001", desk.account_num_tb.Text)
-                                    Assert.Equal(0.0, balance(desk))
-                                    Assert.Empty(cash(desk, 0, 500000))
-                                    Assert.Equal(500000.0, balance(desk))
-                                    Assert.Empty(cash(desk, 1, 120000))
-                                    Assert.Equal(380000.0, balance(desk))
-                                    Assert.Equal(New String() {"واریز نقدی", "برداشت نقدی"}, desk.Cyvoro.gh_customer.Select("", "radif").Select(Function(r) CStr(r("variz_type"))))
-                                End Sub)
+            Dim said = ui.boxes_said(Sub()
+                                         Dim desk As variz_bardasht_desk = desk_on(m, 7001)
+                                         Assert.Equal("7001", desk.account_num_tb.Text)
+                                         Assert.Equal(0.0, balance(desk))
+                                         Assert.Empty(cash(desk, 0, 500000))
+                                         Assert.Equal(500000.0, balance(desk))
+                                         Assert.Empty(cash(desk, 1, 120000))
+                                         Assert.Equal(380000.0, balance(desk))
+                                         Assert.Equal(New String() {"واریز نقدی", "برداشت نقدی"}, desk.Cyvoro.gh_customer.Select("", "radif").Select(Function(r) CStr(r("variz_type"))))
+                                     End Sub)
             Assert.Empty(said)
         Finally
             m.Close()
@@ -122,15 +91,15 @@ Public Class teller_tests
         Try
             Dim desk As variz_bardasht_desk = Nothing
             Dim refused As List(Of String) = Nothing
-            Dim said = messages(Sub()
-                                    desk = desk_on(m, 7001)
-                                    cash(desk, 0, 500000)
-                                    ui.answering(Of min_balance)(Sub(f)
-                                                                     f.vam_mablaq.Value = 200000
-                                                                     ui.answering(Of sd)(Sub(s) Return, Sub() f.Button1.PerformClick())
-                                                                 End Sub, Sub() desk.m_2_1_4.PerformClick())
-                                    refused = cash(desk, 1, 300001)
-                                End Sub)
+            Dim said = ui.boxes_said(Sub()
+                                         desk = desk_on(m, 7001)
+                                         cash(desk, 0, 500000)
+                                         ui.answering(Of min_balance)(Sub(f)
+                                                                          f.vam_mablaq.Value = 200000
+                                                                          ui.answering(Of sd)(Sub(s) Return, Sub() f.Button1.PerformClick())
+                                                                      End Sub, Sub() desk.m_2_1_4.PerformClick())
+                                         refused = cash(desk, 1, 300001)
+                                     End Sub)
             Assert.Contains(said, Function(s) s.Contains("مسدودی حساب"))
             Assert.NotEmpty(refused)
             Assert.Equal(500000.0, balance(desk))
@@ -145,19 +114,19 @@ Public Class teller_tests
         one_member()
         Dim m As New main()
         Try
-            Dim said = messages(Sub()
-                                    Dim desk As variz_bardasht_desk = desk_on(m, 7001)
-                                    ui.answering(Of daryafti_cheque)(Sub(f)
-                                                                         f.m_2_1_2_3.PerformClick()
-                                                                         f.saresid_textBox.Text = "1405/11/20"
-                                                                         f.feetextbox.Value = 750000
-                                                                         f.bank_nameTextBox1.Text = "ملی"
-                                                                         f.acc_numTextBox4.Text = "123"
-                                                                         f.paper_numTextBox3.Text = "456"
-                                                                         ui.answering(Of save_dialoge)(Sub(s) Return, Sub() f.save_button.PerformClick())
-                                                                     End Sub, Sub() desk.m_2_1_2.PerformClick())
-                                    Assert.Equal(750000.0, balance(desk))
-                                End Sub)
+            Dim said = ui.boxes_said(Sub()
+                                         Dim desk As variz_bardasht_desk = desk_on(m, 7001)
+                                         ui.answering(Of daryafti_cheque)(Sub(f)
+                                                                              f.m_2_1_2_3.PerformClick()
+                                                                              f.saresid_textBox.Text = "1405/11/20"
+                                                                              f.feetextbox.Value = 750000
+                                                                              f.bank_nameTextBox1.Text = "ملی"
+                                                                              f.acc_numTextBox4.Text = "123"
+                                                                              f.paper_numTextBox3.Text = "456"
+                                                                              ui.answering(Of save_dialoge)(Sub(s) Return, Sub() f.save_button.PerformClick())
+                                                                          End Sub, Sub() desk.m_2_1_2.PerformClick())
+                                         Assert.Equal(750000.0, balance(desk))
+                                     End Sub)
             Assert.Empty(said)
             Dim list As cheque_daryafti_sarresid = open_from_main(m, "لیست چک ها ی دریافتی از مشتری بر اساس سررسید")
             For Each due As String In New String() {"1405/11/19", "1405/11/20"}
@@ -177,10 +146,10 @@ Public Class teller_tests
     <Fact>
     Public Sub the_activity_report_holds_the_accounts_rows_in_date_order_with_the_running_balance()
         one_member()
-        db("INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (1, 7001, 'علی', '1399/05/10', 0, 100000)",
-           "INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (2, 7001, 'علی', '1399/03/01', 400000, 0)",
-           "INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (3, 7002, 'مریم', '1399/04/20', 900000, 0)",
-           "INSERT INTO new_check (num, factor_type, pardakht_code, pardakht_date, saresid, mablaq) VALUES (1, 'variz', 7001, '1399/04/01', '1399/09/01', 50000)")
+        ui.run_sql("INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (1, 7001, 'علی', '1399/05/10', 0, 100000)",
+                   "INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (2, 7001, 'علی', '1399/03/01', 400000, 0)",
+                   "INSERT INTO givtake (num, account_num, info, [date], daryaft_sum, pardakht_sum) VALUES (3, 7002, 'مریم', '1399/04/20', 900000, 0)",
+                   "INSERT INTO new_check (num, factor_type, pardakht_code, pardakht_date, saresid, mablaq) VALUES (1, 'variz', 7001, '1399/04/01', '1399/09/01', 50000)")
         Dim m As New main()
         Try
             Dim rep As customer_karkard_rep = open_from_main(m, "گزارش کارکرد حساب مشتری")

@@ -3,6 +3,12 @@ Public Module ui
 
     ' Runs job; each time a form of type T is shown modally while it runs, answer(form) is called and the form closed.
     Public Sub answering(Of T As Form)(ByVal answer As Action(Of T), ByVal job As Action)
+        answering_where(Function(f) TypeOf f Is T, Sub(f) answer(DirectCast(f, T)), job)
+    End Sub
+
+    ' Runs job; each time a form that is_one picks is shown modally while it runs, answer(form) is called and the form
+    ' closed.
+    Public Sub answering_where(ByVal is_one As Func(Of Form, Boolean), ByVal answer As Action(Of Form), ByVal job As Action)
         Dim timer As New Timer With {.Interval = 50}
         ' A form answered is not answered again while it stays shown: its answer, or its closing, may open a dialog of
         ' its own, which ticks on.
@@ -10,9 +16,9 @@ Public Module ui
         AddHandler timer.Tick, Sub()
                                    answered.RemoveAll(Function(a) Not a.Visible)
                                    For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible AndAlso f.Modal AndAlso Not answered.Contains(f) Then
+                                       If f.Visible AndAlso f.Modal AndAlso Not answered.Contains(f) AndAlso is_one(f) Then
                                            answered.Add(f)
-                                           answer(DirectCast(f, T))
+                                           answer(f)
                                            If f.Visible Then f.Close()
                                            Exit For
                                        End If
@@ -25,6 +31,80 @@ Public Module ui
             timer.Stop()
             timer.Dispose()
         End Try
+    End Sub
+
+    ' Whether f is Mono's message box (MsgBox, MessageBox.Show).
+    Public Function is_message_box(ByVal f As Form) As Boolean
+        Return f.GetType().Name = "MessageBoxForm"
+    End Function
+
+    ' The text of Mono's message box f, which draws its text itself and keeps it in msgbox_text; Nothing for another form.
+    Public Function box_text(ByVal f As Form) As String
+        Dim field As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return If(field Is Nothing, Nothing, CStr(field.GetValue(f)))
+    End Function
+
+    ' Runs job, answering each message box it shows with answer (Cancel: just closed); gives the boxes' texts in order.
+    Public Function boxes_said(ByVal job As Action, Optional ByVal answer As DialogResult = DialogResult.Cancel) As List(Of String)
+        Dim said As New List(Of String)
+        answering_where(AddressOf is_message_box, Sub(b)
+                                                      said.Add(box_text(b))
+                                                      b.DialogResult = answer
+                                                  End Sub, job)
+        Return said
+    End Function
+
+    ' Clicks the button of a message box with this text ("OK", "Yes", ...).
+    Public Sub click_button(ByVal box As Form, ByVal text As String)
+        For Each c As Control In box.Controls
+            If TypeOf c Is Button AndAlso c.Text = text Then DirectCast(c, Button).PerformClick() : Exit For
+        Next
+    End Sub
+
+    ' Runs each statement on main.mdf.
+    Public Sub run_sql(ByVal ParamArray sql() As String)
+        run_sql_on(zaltatra.My.MySettings.Default.mainConnectionString, sql)
+    End Sub
+
+    ' Runs each statement on the database of connection_string.
+    Public Sub run_sql_on(ByVal connection_string As String, ByVal ParamArray sql() As String)
+        Using cn As OdbcConnection = public_objects.db_connection(connection_string)
+            cn.Open()
+            For Each s As String In sql
+                Using cmd As New OdbcCommand(s, cn) : cmd.ExecuteNonQuery() : End Using
+            Next
+        End Using
+    End Sub
+
+    ' Runs one statement on main.mdf with values for its ? marks.
+    Public Sub run_sql_with(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using cn As OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
+            cn.Open()
+            Using cmd As New OdbcCommand(sql, cn)
+                For Each v As Object In values
+                    cmd.Parameters.Add(New OdbcParameter("p" & cmd.Parameters.Count, v))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ' The first value the query gives on main.mdf.
+    Public Function sql_value(ByVal sql As String) As Object
+        Using cn As OdbcConnection = public_objects.db_connection(zaltatra.My.MySettings.Default.mainConnectionString)
+            cn.Open()
+            Using cmd As New OdbcCommand(sql, cn) : Return cmd.ExecuteScalar() : End Using
+        End Using
+    End Function
+
+    ' What the file at path holds, Nothing when there is none: for put_back after a test that writes it.
+    Public Function file_text(ByVal path As String) As String
+        Return If(IO.File.Exists(path), IO.File.ReadAllText(path), Nothing)
+    End Function
+
+    ' Puts the file at path back as file_text found it (deleted when there was none).
+    Public Sub put_back(ByVal path As String, ByVal text As String)
+        If text Is Nothing Then IO.File.Delete(path) Else IO.File.WriteAllText(path, text)
     End Sub
 
     ' Makes data\base\<name>.mdf afresh from src/data/base/<name>*.sql in name order, as the build does.
