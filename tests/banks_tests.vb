@@ -3,8 +3,7 @@ Public Class banks_tests
 
     ' Clicks main's menu item with this caption and gives back the screen it opened.
     Private Function open_screen(ByVal m As main, ByVal caption As String) As Form
-        Dim item As ToolStripMenuItem = m.banks_menu.DropDownItems.OfType(Of ToolStripMenuItem)().Single(Function(i) i.Text = caption)
-        item.PerformClick()
+        ui.click_item(m.banks_menu, caption)
         Application.DoEvents()
         Return m.ActiveMdiChild
     End Function
@@ -62,8 +61,7 @@ Public Class banks_tests
             define_bank(m, "ملی", 500000)
             Assert.Equal(1, CInt(ui.sql_value("SELECT COUNT(*) FROM bank_info WHERE bank_name='ملی' AND hesab_num='4455' AND first_mojoodi=500000")))
             define_cash_box(m, "صندوق مرکزی", 0)
-            major.sandoq_num_write(1, soft_title)
-            major.sandoq_name_write("صندوق مرکزی", soft_title)
+            ui.cash_box_chosen(1, "صندوق مرکزی")
 
             Dim w As bank_bardasht_naqdi = open_screen(m, "برداشت نقدی از بانک")
             w.m_2_5_3.PerformClick()
@@ -85,8 +83,7 @@ Public Class banks_tests
             Assert.Contains(said, Function(t) t.Contains("تعداد برداشت نقدی: 1"))
             Assert.Equal(1, CInt(ui.sql_value("SELECT COUNT(*) FROM bank_info")))
         Finally
-            major.sandoq_num_write("", soft_title)
-            major.sandoq_name_write("", soft_title)
+            ui.cash_box_chosen("", "")
             m.Close()
             ui.fresh_db("main")
         End Try
@@ -121,8 +118,7 @@ Public Class banks_tests
         m.Show()
         Try
             define_cash_box(m, "صندوق مرکزی", 1000000)
-            major.sandoq_num_write(1, soft_title)
-            major.sandoq_name_write("صندوق مرکزی", soft_title)
+            ui.cash_box_chosen(1, "صندوق مرکزی")
             Dim code As Integer = define_bank(m, "ملت", 0)
             deposit(m, 300000, True)
             Assert.Equal(700000.0, mojodi_felli_save_button(1, "bank_variz_naqdi"))
@@ -137,8 +133,7 @@ Public Class banks_tests
             Assert.Equal(300000.0, rep.bes_sum.Value)
             rep.Close()
         Finally
-            major.sandoq_num_write("", soft_title)
-            major.sandoq_name_write("", soft_title)
+            ui.cash_box_chosen("", "")
             m.Close()
             ui.fresh_db("main")
         End Try
@@ -173,8 +168,7 @@ Public Class banks_tests
             Assert.Equal("2", d.sandoq_code.Text)
             d.cancel_button.PerformClick()
         Finally
-            major.sandoq_num_write("", soft_title)
-            major.sandoq_name_write("", soft_title)
+            ui.cash_box_chosen("", "")
             m.Close()
             ui.fresh_db("main")
         End Try

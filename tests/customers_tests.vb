@@ -16,7 +16,7 @@ Public Class customers_tests
     Private Shared Function opened(Of T As Form)(ByVal caption As String) As T
         Dim m As main = zaltatra.My.MyProject.Forms.main
         m.Show()
-        m.customers_menu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = caption).PerformClick()
+        ui.click_item(m.customers_menu, caption)
         Return m.MdiChildren.OfType(Of T)().Single()
     End Function
 

@@ -70,8 +70,7 @@ Public Class import_tests
         Dim m As New main()
         m.Show()
         Try
-            Dim item As ToolStripItem = m.tools_menu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = caption)
-            item.PerformClick()
+            ui.click_item(m.tools_menu, caption)
             Dim f As T = m.MdiChildren.OfType(Of T)().Single()
             Assert.Equal(caption, f.Text.Replace(" اورانوس", ""))
             job(f)

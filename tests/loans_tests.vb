@@ -54,8 +54,7 @@ Public Class loans_tests
         ui.run_sql("INSERT INTO vam_type (num, vam_name, karmozd_percent, dirkard_mablaq) VALUES (1001, 'قرض الحسنه', 4, 5000)",
                    "INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (1, 'صندوق مرکزی', 50000000)",
                    "INSERT INTO vam_request (num, account_num, name, cash, paid_status, request_date) VALUES (1001, 5001, 'علی رضایی', 10000000, 'در انتظار', '1403/01/05')")
-        public_objects.major.sandoq_num_write(1, "soft_title")
-        public_objects.major.sandoq_name_write("صندوق مرکزی", "soft_title")
+        ui.cash_box_chosen(1, "صندوق مرکزی")
         Return before
     End Function
 
@@ -302,8 +301,7 @@ Public Class loans_tests
         Try
             loan(0)
             ui.run_sql("INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (2, 'صندوق شعبه', 0)")
-            public_objects.major.sandoq_num_write(2, "soft_title")
-            public_objects.major.sandoq_name_write("صندوق شعبه", "soft_title")
+            ui.cash_box_chosen(2, "صندوق شعبه")
             Dim l As vam_list_aqsat = zaltatra.My.MyProject.Forms.vam_list_aqsat
             l.Show()
             l.Button2.PerformClick()

@@ -35,7 +35,7 @@ Public Class reports_tests
 
     ' The screen the reports menu item opens.
     Private Function open(Of T As Form)(ByVal caption As String) As T
-        m.reports_menu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = caption).PerformClick()
+        ui.click_item(m.reports_menu, caption)
         Return m.MdiChildren.OfType(Of T)().Last()
     End Function
 
@@ -81,15 +81,12 @@ Public Class reports_tests
 
     <Fact>
     Public Sub the_older_cash_box_report_without_a_cash_box_offers_the_definition_and_closes()
-        Using cn As OdbcConnection = public_objects.db_connection("Data Source=|DataDirectory|\data\base\main.mdf")
-            cn.Open()
-            Using cmd As New OdbcCommand("DELETE FROM sandoq", cn) : cmd.ExecuteNonQuery() : End Using
-        End Using
+        ui.run_sql("DELETE FROM sandoq")
         Dim offered As New List(Of Type)
         ui.answering(Of Form)(Sub(f)
                                   offered.Add(f.GetType())
                                   f.DialogResult = DialogResult.OK
-                              End Sub, Sub() m.reports_menu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "گزارش صندوق").PerformClick())
+                              End Sub, Sub() ui.click_item(m.reports_menu, "گزارش صندوق"))
         Application.DoEvents()
         Assert.Contains(GetType(sandoq_info), offered)
         Assert.Empty(m.MdiChildren.OfType(Of sandoq_rep)())

@@ -10,16 +10,14 @@ Public Class teller_tests
         repeat_check.draws(New repeat_check.lowest_draw())
         ui.run_sql("INSERT INTO info (num, f_name, l_name, st_account) VALUES (7001, 'علی', 'رضایی', 'حساب باز')",
                    "INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1, 'صندوق مرکزی', 10000000, '1399/01/01')")
-        major.sandoq_num_write(1, soft_title)
-        major.sandoq_name_write("صندوق مرکزی", soft_title)
+        ui.cash_box_chosen(1, "صندوق مرکزی")
         public_objects.khjhhjfz = "12"
     End Sub
 
     Private Shared Sub restore()
         repeat_check.draws(New Random())
         public_objects.khjhhjfz = ""
-        major.sandoq_num_write("", soft_title)
-        major.sandoq_name_write("", soft_title)
+        ui.cash_box_chosen("", "")
         IO.File.Delete(major.pathh("\data\main_balance_min.mdf"))
         ui.fresh_db("main")
     End Sub
@@ -27,7 +25,7 @@ Public Class teller_tests
     ' The screen main's operations menu opens under caption.
     Private Shared Function open_from_main(ByVal m As main, ByVal caption As String) As Form
         m.Show()
-        m.operations_menu.DropDownItems.OfType(Of ToolStripMenuItem)().First(Function(i) i.Text = caption).PerformClick()
+        ui.click_item(m.operations_menu, caption)
         Return m.MdiChildren.First(Function(f) f.Text = caption)
     End Function
 

@@ -61,6 +61,17 @@ Public Module ui
         Next
     End Sub
 
+    ' Clicks the item of menu with this caption, as a user does.
+    Public Sub click_item(ByVal menu As ToolStripMenuItem, ByVal caption As String)
+        menu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = caption).PerformClick()
+    End Sub
+
+    ' Chooses cash box num, named name, as the fund's current one in setting.ini; ("", "") takes the choice back.
+    Public Sub cash_box_chosen(ByVal num As Object, ByVal name As String)
+        major.sandoq_num_write(num, soft_title)
+        major.sandoq_name_write(name, soft_title)
+    End Sub
+
     ' Runs each statement on main.mdf.
     Public Sub run_sql(ByVal ParamArray sql() As String)
         run_sql_on(zaltatra.My.MySettings.Default.mainConnectionString, sql)
