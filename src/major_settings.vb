@@ -195,9 +195,6 @@ Namespace public_objects
             t.Namespace = ""
             Dim folder As String = pathh("\data\print")
             IO.Directory.CreateDirectory(folder)
-            ' A copy without the typed DataSet's XML namespace, which DataTable.ReadXml of a plain table refuses.
-            t = t.Copy()
-            t.Namespace = ""
             t.WriteXml(IO.Path.Combine(folder, table_name & ".xml"), XmlWriteMode.WriteSchema)
         End Sub
 
