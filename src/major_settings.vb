@@ -5,7 +5,7 @@ Namespace public_objects
     ' even a form) names the program; the program has one set of settings, so the stores do not split by it.
     Partial Public Module major
 
-        Private Function setting_ini() As olampus_ns.ini_reader.IniReader
+        Friend Function setting_ini() As olampus_ns.ini_reader.IniReader
             Return New olampus_ns.ini_reader.IniReader(pathh("\data\setting.ini"))
         End Function
 
