@@ -34,14 +34,9 @@ Namespace public_objects
 
         ' The value of one aggregate (MAX(num), SUM([x]), COUNT(num) ...); dflt when there is none.
         Public Function sql_agre_query(ByVal table As String, ByVal agre As String, ByVal where As String, ByVal conn As String, ByVal dflt As Object) As Object
-            Using cn As OdbcConnection = db_connection(conn)
-                cn.Open()
-                Using cmd As New OdbcCommand(select_text(table, agre, where), cn)
-                    Dim v As Object = cmd.ExecuteScalar()
-                    If v Is Nothing OrElse IsDBNull(v) OrElse v.ToString() = "" Then Return dflt
-                    Return v
-                End Using
-            End Using
+            Dim dt As DataTable = fill_table(select_text(table, agre, where), conn)
+            If dt.Rows.Count = 0 OrElse dt_compute_to_string(dt.Rows(0)(0)) = "" Then Return dflt
+            Return dt.Rows(0)(0)
         End Function
 
         ' The first row of the query as column name -> value text (every column dflt when no row matches).
