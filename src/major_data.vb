@@ -168,7 +168,7 @@ Namespace public_objects
 
         ' Puts the rows of dt in the order of sort (keeping those that pass filter), in place.
         Public Sub dt_datatable_merger(ByVal dt As DataTable, ByVal sort As String, ByVal filter As String)
-            Dim ordered As DataTable = New DataView(dt, If(filter, ""), If(sort, ""), DataViewRowState.CurrentRows).ToTable()
+            Dim ordered As DataTable = dt_dataview_to_datatable(dt, sort, filter)
             Dim was_saved As Boolean = dt.GetChanges() Is Nothing
             dt.Rows.Clear()
             For Each r As DataRow In ordered.Rows
