@@ -51,27 +51,26 @@ Namespace public_objects
 
         ' Buttons of a feature outside the edition are off.
         Public Sub versioning_button_with_image(ByVal btns() As Button)
-            For Each b As Button In btns
-                b.Enabled = licence_passed()
+            versioning_control(btns, Nothing)
+        End Sub
+
+        ' Menu and tool-strip items of a feature outside the edition are off.
+        Private Sub versioning_items(ByVal items As System.Collections.IEnumerable)
+            For Each it As ToolStripItem In items
+                it.Enabled = licence_passed()
             Next
         End Sub
 
         Public Sub versioning_contextmenu(ByVal cms As ContextMenuStrip)
-            For Each it As ToolStripItem In cms.Items
-                it.Enabled = licence_passed()
-            Next
+            versioning_items(cms.Items)
         End Sub
 
         Public Sub versioning_toolstrip_dropdownbutton(ByVal b As ToolStripDropDownItem)
-            For Each it As ToolStripItem In b.DropDownItems
-                it.Enabled = licence_passed()
-            Next
+            versioning_items(b.DropDownItems)
         End Sub
 
         Public Sub versioning_toolstrip_button(ByVal items() As ToolStripItem)
-            For Each it As ToolStripItem In items
-                it.Enabled = licence_passed()
-            Next
+            versioning_items(items)
         End Sub
 
         ' The cheque-printing button (Button or SimpleButton) of an edition with cheque printing.
