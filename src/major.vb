@@ -36,7 +36,8 @@ Namespace public_objects
             For Each folder As String In New String() {"\data\print", "\data\grid_layout"}
                 IO.Directory.CreateDirectory(pathh(folder))
             Next
-            If sandoq_name_read(soft_title) <> "" Then main.selected_sandoq.Text = sandoq_name_read(soft_title)
+            Dim sandoq As String = sandoq_name_read(soft_title)
+            If sandoq <> "" Then main.selected_sandoq.Text = sandoq
         End Sub
     End Module
 End Namespace
