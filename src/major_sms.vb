@@ -24,7 +24,7 @@ Namespace public_objects
             Dim values() As Object = {num, f_name, l_name, acc_num, country_code, mobile, text, sms_date, caption, group_name, group_code}
             Dim r As DataRow = sms_table().NewRow()
             For i As Integer = 0 To values.Length - 1
-                r(i) = If(values(i) Is Nothing OrElse IsDBNull(values(i)), "", values(i).ToString)
+                r(i) = dt_compute_to_string(values(i))
             Next
             sms_list.Rows.Add(r)
         End Sub
