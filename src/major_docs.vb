@@ -340,10 +340,9 @@ Namespace public_objects
                 If count Then
                     ' The list shows the count in bes ("تعداد").
                     bes = acc_sum("COUNT(*)", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, field & ">0")
-                ElseIf a("field_type").ToString = "bed" Then
-                    bed = acc_sum(a("query_action").ToString & "(" & field & ")", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
                 Else
-                    bes = acc_sum(a("query_action").ToString & "(" & field & ")", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+                    Dim amount As Double = acc_sum(a("query_action").ToString & "(" & field & ")", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+                    If a("field_type").ToString = "bed" Then bed = amount Else bes = amount
                 End If
                 dt.Rows(i)("bed") = bed
                 dt.Rows(i)("bes") = bes
