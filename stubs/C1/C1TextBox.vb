@@ -182,16 +182,15 @@ Namespace C1.Win.C1Input
         End Sub
 
         ' Takes the user's text into Value (a text that doesn't convert leaves Value as it was).
-        Private Function TakeText(ByVal show As Boolean) As Boolean
+        Private Sub TakeText(ByVal show As Boolean)
             Dim v As Object
             Try
                 v = ToDataType(MyBase.Text)
             Catch ex As Exception
-                Return False
+                Return
             End Try
             SetValue(v, show)
-            Return True
-        End Function
+        End Sub
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
