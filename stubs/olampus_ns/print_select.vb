@@ -82,7 +82,7 @@ Namespace olampus_ns
             title = field(f, 3).Trim()
             Dim flag As String = field(f, 5)
             print_allowed = flag.StartsWith("True", StringComparison.OrdinalIgnoreCase)
-            If flag.StartsWith("True", StringComparison.OrdinalIgnoreCase) Then
+            If print_allowed Then
                 feature_code = flag.Substring(4)
             ElseIf flag.StartsWith("False", StringComparison.OrdinalIgnoreCase) Then
                 feature_code = flag.Substring(5)
