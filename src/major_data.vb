@@ -14,6 +14,12 @@ Namespace public_objects
         ' The rows of sql, with values for its ? parameters in order (a statement that gives no rows is run the same way).
         Friend Function fill_table(ByVal sql As String, ByVal conn As String, ByVal ParamArray values() As Object) As DataTable
             Dim dt As New DataTable
+            fill_into(dt, sql, conn, values)
+            Return dt
+        End Function
+
+        ' Adds the rows of sql to dt (a typed table keeps its columns), with values for its ? parameters in order.
+        Private Sub fill_into(ByVal dt As DataTable, ByVal sql As String, ByVal conn As String, ByVal values() As Object)
             Using cn As OdbcConnection = db_connection(conn)
                 Using da As New OdbcDataAdapter(sql, cn)
                     For Each v As Object In values
@@ -22,8 +28,7 @@ Namespace public_objects
                     da.Fill(dt)
                 End Using
             End Using
-            Return dt
-        End Function
+        End Sub
 
         ' The rows of SELECT cols FROM table WHERE where.
         Public Function sql_table_return_query(ByVal table As String, ByVal cols As String, ByVal where As String, ByVal conn As String) As DataTable
@@ -73,13 +78,8 @@ Namespace public_objects
                     value = Val(search_text.Text)
                 End If
             End If
-            Using cn As OdbcConnection = db_connection(conn)
-                Using da As New OdbcDataAdapter(sql, cn)
-                    If value IsNot Nothing Then da.SelectCommand.Parameters.AddWithValue("p1", value)
-                    dt.Clear()
-                    da.Fill(dt)
-                End Using
-            End Using
+            dt.Clear()
+            fill_into(dt, sql, conn, If(value Is Nothing, New Object() {}, New Object() {value}))
         End Sub
 
         ' The largest num of the table (dflt when it has no rows).
