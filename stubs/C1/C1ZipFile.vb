@@ -127,7 +127,6 @@ Namespace C1.C1Zip
             Using z As Ionic.Zip.ZipFile = owner.Read()
                 If z(n) IsNot Nothing Then z.RemoveEntry(n)
                 z.CompressionLevel = owner.Level
-                If owner.Password <> "" Then z.Password = owner.Password
                 z.AddEntry(n, IO.File.ReadAllBytes(fileName))
                 z.Save()
             End Using
