@@ -6,8 +6,12 @@ Namespace public_objects
         ' The dongle counter that a passed licence check leaves (master.hle); empty while no check has passed.
         Public khjhhjfz As String = ""
 
-        ' The key under which the program keeps its settings.
-        Public soft_title As String = "olampus"
+        ' The key under which the program keeps its settings: the one the maker's library holds (olampus_ns).
+        Public ReadOnly Property soft_title() As String
+            Get
+                Return olampus_ns.public_objects.soft_title
+            End Get
+        End Property
 
         ' The folder of the program (where data\ lies).
         Public Function program_folder() As String
