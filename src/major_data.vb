@@ -11,7 +11,7 @@ Namespace public_objects
             Return sql
         End Function
 
-        ' The rows of sql, with values for its ? parameters in order (a statement that gives no rows is run the same way).
+        ' The rows of sql, with values for its ? parameters in order.
         Friend Function fill_table(ByVal sql As String, ByVal conn As String, ByVal ParamArray values() As Object) As DataTable
             Dim dt As New DataTable
             fill_into(dt, sql, conn, values)
@@ -26,6 +26,19 @@ Namespace public_objects
                         da.SelectCommand.Parameters.Add(New OdbcParameter("", If(v, DBNull.Value)))
                     Next
                     da.Fill(dt)
+                End Using
+            End Using
+        End Sub
+
+        ' Runs a statement that gives no rows (INSERT, UPDATE, DELETE), with values for its ? parameters in order.
+        Friend Sub run_sql(ByVal sql As String, ByVal conn As String, ByVal ParamArray values() As Object)
+            Using cn As OdbcConnection = db_connection(conn)
+                cn.Open()
+                Using cmd As New OdbcCommand(sql, cn)
+                    For Each v As Object In values
+                        cmd.Parameters.Add(New OdbcParameter("", If(v, DBNull.Value)))
+                    Next
+                    cmd.ExecuteNonQuery()
                 End Using
             End Using
         End Sub
@@ -92,43 +105,23 @@ Namespace public_objects
         Public Sub log_writer(ByVal dt As DataTable, ByVal key_col As String, ByVal key_caption As String, ByVal desc As String, ByVal form_title As String)
             Dim changes As DataTable = dt.GetChanges()
             If changes Is Nothing Then Return
-            Using cn As OdbcConnection = db_connection(My.Settings.mainConnectionString)
-                cn.Open()
-                For Each r As DataRow In changes.Rows
-                    Dim action As String, key As Object
-                    Select Case r.RowState
-                        Case DataRowState.Added : action = "ثبت" : key = r(key_col)
-                        Case DataRowState.Modified : action = "ویرایش" : key = r(key_col)
-                        Case Else : action = "حذف" : key = r(key_col, DataRowVersion.Original)
-                    End Select
-                    Using cmd As New OdbcCommand("INSERT INTO change_log (log_date, log_time, user_name, form_title, table_name, action, key_caption, key_value, [desc]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", cn)
-                        For Each v As Object In New Object() {current_date_read(soft_title), DateTime.Now.ToString("HH:mm:ss"), current_user_read(soft_title), form_title, dt.TableName, action, key_caption, dt_compute_to_string(key), desc}
-                            cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, v)
-                        Next
-                        cmd.ExecuteNonQuery()
-                    End Using
-                Next
-            End Using
+            For Each r As DataRow In changes.Rows
+                Dim action As String, key As Object
+                Select Case r.RowState
+                    Case DataRowState.Added : action = "ثبت" : key = r(key_col)
+                    Case DataRowState.Modified : action = "ویرایش" : key = r(key_col)
+                    Case Else : action = "حذف" : key = r(key_col, DataRowVersion.Original)
+                End Select
+                run_sql("INSERT INTO change_log (log_date, log_time, user_name, form_title, table_name, action, key_caption, key_value, [desc]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", My.Settings.mainConnectionString, _
+                        current_date_read(soft_title), DateTime.Now.ToString("HH:mm:ss"), current_user_read(soft_title), form_title, dt.TableName, action, key_caption, dt_compute_to_string(key), desc)
+            Next
         End Sub
 
         ' Erases the fund's data (every table of main.mdf but the report definitions) before an import.
         Public Sub deleter()
-            Using cn As OdbcConnection = db_connection(My.Settings.mainConnectionString)
-                cn.Open()
-                Dim tables As New List(Of String)
-                Using cmd As New OdbcCommand("SELECT name FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite%' AND name <> 'rep_table_list'", cn)
-                    Using rd As OdbcDataReader = cmd.ExecuteReader()
-                        While rd.Read()
-                            tables.Add(rd.GetString(0))
-                        End While
-                    End Using
-                End Using
-                For Each t As String In tables
-                    Using cmd As New OdbcCommand("DELETE FROM [" & t & "]", cn)
-                        cmd.ExecuteNonQuery()
-                    End Using
-                Next
-            End Using
+            For Each t As DataRow In fill_table("SELECT name FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite%' AND name <> 'rep_table_list'", My.Settings.mainConnectionString).Rows
+                run_sql("DELETE FROM [" & t(0).ToString & "]", My.Settings.mainConnectionString)
+            Next
         End Sub
 
         ' The service-pack-1 update, asked for by the flag in sp_one.dat (set after a backup is restored). The

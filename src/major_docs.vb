@@ -46,9 +46,9 @@ Namespace public_objects
                 Dim num As Integer = CInt(Val(num_lbl.Text))
                 If num <= 0 Then Exit Sub
                 If acc_number("SELECT COUNT(*) FROM sanad_table WHERE num=?", num) > 0 Then
-                    major.fill_table("UPDATE sanad_table SET sanad_type=? WHERE num=?", My.Settings.mainConnectionString, title, num)
+                    major.run_sql("UPDATE sanad_table SET sanad_type=? WHERE num=?", My.Settings.mainConnectionString, title, num)
                 Else
-                    major.fill_table("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", My.Settings.mainConnectionString, _
+                    major.run_sql("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", My.Settings.mainConnectionString, _
                                 num, title, extra, major.current_date_read(soft_title), major.current_user_read(soft_title), major.current_date_read(soft_title), Date.Now.ToString("HH:mm:ss"))
                 End If
             End If
