@@ -77,10 +77,10 @@ Namespace olampus_ns
 
         ' Splits the Tag and reads the rows written for its table, sorted as field 10 says.
         Public Sub read_tag()
-            Dim f As String() = If(Tag Is Nothing, New String() {}, CStr(Tag).Split("@"c))
-            table_name = field(f, 0)
-            title = field(f, 3).Trim()
-            Dim flag As String = field(f, 5)
+            Dim f As String() = tag_fields(Tag)
+            table_name = tag_field(f, 0)
+            title = tag_field(f, 3).Trim()
+            Dim flag As String = tag_field(f, 5)
             print_allowed = flag.StartsWith("True", StringComparison.OrdinalIgnoreCase)
             If print_allowed Then
                 feature_code = flag.Substring(4)
@@ -96,7 +96,7 @@ Namespace olampus_ns
             End If
             header_lines.Clear()
             For i As Integer = first_header To 8
-                If field(f, i).Trim() <> "" Then header_lines.Add(field(f, i).Trim())
+                If tag_field(f, i).Trim() <> "" Then header_lines.Add(tag_field(f, i).Trim())
             Next
 
             Dim table As New DataTable()
@@ -104,18 +104,13 @@ Namespace olampus_ns
             If table_name <> "" AndAlso IO.File.Exists(file) Then table.ReadXml(file)
             rows = New DataView(table)
             sort = ""
-            Dim s As String() = field(f, 10).Split(","c)
+            Dim s As String() = tag_field(f, 10).Split(","c)
             If s.Length = 2 AndAlso table.Columns.Contains(s(1).Trim()) Then
                 Dim direction As String = If(s(0).Trim().ToUpper() = "DESC", "DESC", "ASC")
                 sort = "[" & s(1).Trim() & "] " & direction
             End If
             rows.Sort = sort
         End Sub
-
-        Private Shared Function field(ByVal f As String(), ByVal i As Integer) As String
-            If i < f.Length Then Return f(i)
-            Return ""
-        End Function
 
         ' The cells of the rows as they are printed, in the order they are printed.
         Public Function print_rows() As List(Of String())

@@ -41,9 +41,9 @@ Namespace olampus_ns
         End Function
 
         Private Sub validator_main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-            Dim f As String() = If(Tag Is Nothing, New String() {}, CStr(Tag).Split("@"c))
-            table_name = If(f.Length > 0, f(0), "")
-            key = If(f.Length > 1, f(1), "")
+            Dim f As String() = tag_fields(Tag)
+            table_name = tag_field(f, 0)
+            key = tag_field(f, 1)
             Text = "فیلدهای اجباری: " & table_name
             columns_list.Items.Clear()
             If table_name = "" Then Return

@@ -58,11 +58,11 @@ Namespace oranus_att
         End Sub
 
         Private Sub attachment_new_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-            Dim f As String() = If(Tag Is Nothing, New String() {}, CStr(Tag).Split("@"c))
-            table_name = If(f.Length > 0, f(0), "")
-            record = If(f.Length > 1, f(1), "")
-            change_allowed = f.Length > 2 AndAlso f(2).StartsWith("True", StringComparison.OrdinalIgnoreCase)
-            caption_label.Text = If(f.Length > 3, f(3).Trim(), "")
+            Dim f As String() = olampus_ns.tag_fields(Tag)
+            table_name = olampus_ns.tag_field(f, 0)
+            record = olampus_ns.tag_field(f, 1)
+            change_allowed = olampus_ns.tag_field(f, 2).StartsWith("True", StringComparison.OrdinalIgnoreCase)
+            caption_label.Text = olampus_ns.tag_field(f, 3).Trim()
             Text = "ضمیمه ها " & caption_label.Text
             list_files()
         End Sub
