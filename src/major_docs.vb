@@ -13,24 +13,16 @@ Namespace public_objects
             Return major.dt_compute_to_double(dt.Rows(0)(0))
         End Function
 
-        ' A date range, and one cash box unless all: the WHERE text with its values.
-        Private Function acc_range(ByVal date_col As String, ByVal sandoq_col As String, ByVal from_d As String, ByVal to_d As String, _
-                                   ByVal sandoq_num As Integer, ByVal all As Boolean, ByVal values As List(Of Object)) As String
-            values.Add(from_d)
-            values.Add(to_d)
+        ' expr over the rows of from_sql in a date range, and of one cash box unless all (more: a further condition).
+        Private Function acc_sum(ByVal expr As String, ByVal from_sql As String, ByVal date_col As String, ByVal sandoq_col As String, _
+                                 ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, _
+                                 Optional ByVal more As String = "") As Double
+            Dim values As New List(Of Object) From {from_d, to_d}
             Dim w As String = "(" & date_col & " BETWEEN ? AND ?)"
             If Not all Then
                 w &= " AND (" & sandoq_col & "=?)"
                 values.Add(sandoq_num)
             End If
-            Return w
-        End Function
-
-        Private Function acc_sum(ByVal expr As String, ByVal from_sql As String, ByVal date_col As String, ByVal sandoq_col As String, _
-                                 ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, _
-                                 Optional ByVal more As String = "") As Double
-            Dim values As New List(Of Object)
-            Dim w As String = acc_range(date_col, sandoq_col, from_d, to_d, sandoq_num, all, values)
             If more <> "" Then w &= " AND (" & more & ")"
             Return acc_number("SELECT " & expr & " FROM " & from_sql & " WHERE " & w, values.ToArray())
         End Function
