@@ -13,24 +13,16 @@ Namespace public_objects
             Return major.dt_compute_to_double(dt.Rows(0)(0))
         End Function
 
-        ' A date range, and one cash box unless all: the WHERE text with its values.
-        Private Function acc_range(ByVal date_col As String, ByVal sandoq_col As String, ByVal from_d As String, ByVal to_d As String, _
-                                   ByVal sandoq_num As Integer, ByVal all As Boolean, ByVal values As List(Of Object)) As String
-            values.Add(from_d)
-            values.Add(to_d)
+        ' expr over the rows of from_sql in a date range, and of one cash box unless all (more: a further condition).
+        Private Function acc_sum(ByVal expr As String, ByVal from_sql As String, ByVal date_col As String, ByVal sandoq_col As String, _
+                                 ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, _
+                                 Optional ByVal more As String = "") As Double
+            Dim values As New List(Of Object) From {from_d, to_d}
             Dim w As String = "(" & date_col & " BETWEEN ? AND ?)"
             If Not all Then
                 w &= " AND (" & sandoq_col & "=?)"
                 values.Add(sandoq_num)
             End If
-            Return w
-        End Function
-
-        Private Function acc_sum(ByVal expr As String, ByVal from_sql As String, ByVal date_col As String, ByVal sandoq_col As String, _
-                                 ByVal from_d As String, ByVal to_d As String, ByVal sandoq_num As Integer, ByVal all As Boolean, _
-                                 Optional ByVal more As String = "") As Double
-            Dim values As New List(Of Object)
-            Dim w As String = acc_range(date_col, sandoq_col, from_d, to_d, sandoq_num, all, values)
             If more <> "" Then w &= " AND (" & more & ")"
             Return acc_number("SELECT " & expr & " FROM " & from_sql & " WHERE " & w, values.ToArray())
         End Function
@@ -46,9 +38,9 @@ Namespace public_objects
                 Dim num As Integer = CInt(Val(num_lbl.Text))
                 If num <= 0 Then Exit Sub
                 If acc_number("SELECT COUNT(*) FROM sanad_table WHERE num=?", num) > 0 Then
-                    major.fill_table("UPDATE sanad_table SET sanad_type=? WHERE num=?", My.Settings.mainConnectionString, title, num)
+                    major.run_sql("UPDATE sanad_table SET sanad_type=? WHERE num=?", My.Settings.mainConnectionString, title, num)
                 Else
-                    major.fill_table("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", My.Settings.mainConnectionString, _
+                    major.run_sql("INSERT INTO sanad_table (num, sanad_type, [desc], datee, user_name, system_date, system_time) VALUES (?, ?, ?, ?, ?, ?, ?)", My.Settings.mainConnectionString, _
                                 num, title, extra, major.current_date_read(soft_title), major.current_user_read(soft_title), major.current_date_read(soft_title), Date.Now.ToString("HH:mm:ss"))
                 End If
             End If
@@ -340,10 +332,9 @@ Namespace public_objects
                 If count Then
                     ' The list shows the count in bes ("تعداد").
                     bes = acc_sum("COUNT(*)", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all, field & ">0")
-                ElseIf a("field_type").ToString = "bed" Then
-                    bed = acc_sum(a("query_action").ToString & "(" & field & ")", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
                 Else
-                    bes = acc_sum(a("query_action").ToString & "(" & field & ")", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+                    Dim amount As Double = acc_sum(a("query_action").ToString & "(" & field & ")", a("table_name").ToString, "datee", "sandoq_num", from_d, to_d, sandoq_num, all)
+                    If a("field_type").ToString = "bed" Then bed = amount Else bes = amount
                 End If
                 dt.Rows(i)("bed") = bed
                 dt.Rows(i)("bes") = bes
