@@ -115,6 +115,23 @@ Public Class cheque_tests
     End Sub
 
     <Fact>
+    Public Sub a_state_chosen_in_cheque_current_state_reaches_the_cheque_row_in_moed_show_form()
+        ui.fresh_db("info_PR")
+        Try
+            Dim today As String = public_objects.major.current_date_read(public_objects.soft_title)
+            ui.run_sql_on(info_PR, "INSERT INTO info (num, check_date, price) VALUES (1001, '" & today & "', 500000)")
+            open_from_main(2)
+            Dim m As moed_show_form = forms.moed_show_form
+            Assert.Equal(1, m.InfoDataGridView.Rows.Count)
+            ui.answering(Of cheque_current_state)(Sub(f) f.ComboBox1.SelectedIndex = 1, Sub() m.Button3.PerformClick())
+            Assert.Equal("پاس شد", m.Cyvoro2.info.FindBynum(1001)("statuss"))
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub the_bank_report_sums_the_chosen_banks_cheques()
         ui.fresh_db("main")
         Try
