@@ -258,7 +258,8 @@ Public Class preview_form
     ''' <summary>
     ''' Makes the print rows (table info_print of ds) from the cheques chosen in grid (the current one of bs when none is
     ''' selected): the cheque's own columns, the amounts and the date in words, the endorsement text and the account
-    ''' owner; then lays out both reports for the chosen cheque kind and shows the preview.
+    ''' owner and number of the cheque's own bank; then lays out both reports for the chosen cheque kind and shows the
+    ''' preview.
     ''' </summary>
     Public Sub sp_adder(ByVal ds As cyvoro3, ByVal dt As cyvoro3.info_printDataTable, ByVal grid As DataGridView, ByVal bs As BindingSource, ByVal info As cyvoro2.infoDataTable)
         Dim rows As New List(Of DataRow)
@@ -267,6 +268,7 @@ Public Class preview_form
         Next
         If rows.Count = 0 AndAlso TypeOf bs.Current Is DataRowView Then rows.Add(CType(bs.Current, DataRowView).Row)
         dt.Clear()
+        info_print.Bank_infoTableAdapter.Fill(info_print.Cyvoro2.bank_info)
         For Each r As DataRow In rows
             Dim p As cyvoro3.info_printRow = dt.Newinfo_printRow()
             For Each c As DataColumn In info.Columns
@@ -280,7 +282,8 @@ Public Class preview_form
             p.havalehkard_text = "**********"
             p.qalam_text = major_me.posht_nevisi_text_read(soft_title)
             If p.qalam_text = "" Then p.qalam_text = "فاقد هر گونه خط خوردگی می باشد"
-            p.acc_owner_name = info_print.acc_owner_tb.Text
+            Dim bank As cyvoro2.bank_infoRow = info_print.Cyvoro2.bank_info.FindBynum(Val(r("bank_code").ToString))
+            If bank IsNot Nothing Then p.acc_owner_name = bank("owner_name") & "  " & bank("account_number")
             p.printablee = True
             dt.Addinfo_printRow(p)
         Next

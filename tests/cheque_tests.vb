@@ -94,6 +94,35 @@ Public Class cheque_tests
     End Sub
 
     <Fact>
+    Public Sub a_cheque_prints_the_account_of_its_own_bank_not_of_the_bank_picked_last()
+        Dim ini As String = public_objects.major.pathh("\data\setting.ini")
+        Dim before As String = ui.file_text(ini)
+        ui.fresh_db("info_PR")
+        Try
+            ui.run_sql_on(info_PR, "INSERT INTO bank_info (num, bank_name, account_number, owner_name) VALUES (1, 'ملت', '1234567', 'صندوق'), (2, 'صادرات', '7654321', 'صندوق')",
+                          "INSERT INTO info (num, check_date, price, bank_code, cheq_num) VALUES (1001, '1403/05/20', 1200000, 1, '105')")
+            open_from_main(0)
+            Dim ip As info_print = forms.info_print
+            ip.SimpleButton3.PerformClick()
+            ip.new_butt.PerformClick()
+            ui.answering(Of bank_list_select)(Sub(f)
+                                                  f.Bank_infoBindingSource.Position = 1
+                                                  f.Button1.PerformClick()
+                                              End Sub, Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ip.bank_name_tb, {EventArgs.Empty}))
+            Assert.Equal("صندوق  7654321", ip.acc_owner_tb.Text)
+            ip.cancel_butt.PerformClick()
+            ip.print_button.PerformClick()
+            forms.print_selection.cheque_list.SelectedIndex = Array.IndexOf(forms.print_selection.cheque_keys, "melat1")
+            forms.print_selection.preview_butt.PerformClick()
+            Assert.Equal("صندوق  1234567", ip.Cyvoro3.info_print(0).acc_owner_name)
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+            ui.put_back(ini, before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub a_cheque_due_today_lists_in_today_moed_show()
         ui.fresh_db("info_PR")
         Try
