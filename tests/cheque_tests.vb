@@ -123,6 +123,22 @@ Public Class cheque_tests
     End Sub
 
     <Fact>
+    Public Sub cheque_setting_opens_the_cheque_area_landscape()
+        ui.fresh_db("info_PR")
+        Try
+            open_from_main(0)
+            forms.info_print.print_button.PerformClick()
+            forms.print_selection.cheque_list.SelectedIndex = Array.IndexOf(forms.print_selection.cheque_keys, "melli1")
+            Dim size As Size
+            ui.answering(Of cheque_setting)(Sub(f) size = f.panel_main.Size, Sub() forms.print_selection.new_cheq_butt.PerformClick())
+            Assert.Equal(New Size(827, 354), size)
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub a_cheque_due_today_lists_in_today_moed_show()
         ui.fresh_db("info_PR")
         Try
