@@ -92,7 +92,6 @@ Public Class main
         menu_add(cheque_menu, "تعریف دسته چک برای بانک های موجود", Function() My.Forms.cheque_info)
         menu_add(cheque_menu, "موعد چک ها", Function() My.Forms.moed_show_form)
         menu_add(cheque_menu, "موعد چک ها", Function() My.Forms.today_moed_show)
-        menu_add(cheque_menu, "تنظیمات چک جدید", Function() My.Forms.new_cheq_stt)
         menu_add(cheque_menu, "گزارش براساس نام  بانک", Function() My.Forms.rep_bank_rep)
         menu_add(cheque_menu, "گزارش براساس نام مشتری گیرنده چک", Function() My.Forms.rep_customer_rep)
         menu_add(cheque_menu, "گزارش براساس دسته چک", Function() My.Forms.rep_daste_check)

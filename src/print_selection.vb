@@ -71,8 +71,6 @@ Public Class print_selection
         If cheque_list.SelectedIndex < Array.IndexOf(cheque_keys, "d1") Then
             cheque_setting.ShowDialog()
         Else
-            ' new_cheq_stt reads the kind when it loads: one open from the menu is closed first.
-            If new_cheq_stt.Visible Then new_cheq_stt.Close()
             new_cheq_stt.ShowDialog()
         End If
     End Sub

@@ -139,6 +139,16 @@ Public Class cheque_tests
     End Sub
 
     <Fact>
+    Public Sub the_cheque_menu_leaves_new_cheque_settings_to_print_selection()
+        Try
+            forms.main.Show()
+            Assert.DoesNotContain("تنظیمات چک جدید", forms.main.cheque_menu.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
+        Finally
+            close_all()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub a_cheque_due_today_lists_in_today_moed_show()
         ui.fresh_db("info_PR")
         Try
@@ -183,7 +193,7 @@ Public Class cheque_tests
             ui.run_sql("INSERT INTO bank_info (num, bank_name, first_mojoodi, first_mojoodi_date) VALUES (1, 'ملی', 1000000, '1398/01/01'), (2, 'ملت', 0, '1398/01/01')",
                        "INSERT INTO out_cheque_khodeman (num, factor_code, status_code, bank_code, bank_name, cheq_mablaq, sodoor_date, sanad_numm) VALUES " &
                        "(1, 1, 1, 1, 'ملی', 300000, '1398/02/01', 1), (2, 2, 1, 1, 'ملی', 200000, '1398/03/01', 2), (3, 3, 1, 2, 'ملت', 999, '1398/03/01', 3)")
-            open_from_main(8)
+            open_from_main(7)
             Dim r As rep_gh_bank_rep = forms.rep_gh_bank_rep
             r.RadioButton2.Checked = True
             ui.answering(Of bank_select)(Sub(f) f.DialogResult = DialogResult.OK, Sub() r.Button3.PerformClick())
