@@ -187,6 +187,23 @@ Public Class cheque_tests
     End Sub
 
     <Fact>
+    Public Sub a_state_chosen_in_today_moed_show_is_there_when_the_screen_opens_again()
+        ui.fresh_db("info_PR")
+        Try
+            Dim today As String = public_objects.major.current_date_read(public_objects.soft_title)
+            ui.run_sql_on(info_PR, "INSERT INTO info (num, check_date, price) VALUES (1001, '" & today & "', 500000)")
+            open_from_main(3)
+            ui.answering(Of cheque_current_state)(Sub(f) f.ComboBox1.SelectedIndex = 2, Sub() forms.today_moed_show.Button3.PerformClick())
+            close_all()
+            open_from_main(3)
+            Assert.Equal("برگشت خورد", forms.today_moed_show.InfoDataGridView.Rows(0).Cells("statuss").Value.ToString)
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub the_bank_report_sums_the_chosen_banks_cheques()
         ui.fresh_db("main")
         Try
