@@ -11422,12 +11422,21 @@ Partial Public Class cyvoro2
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
             Me.columndatee = New Global.System.Data.DataColumn("datee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndatee)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("sharh", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             Me.columnbedehkar = New Global.System.Data.DataColumn("bedehkar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnbedehkar)
             Me.columnbestankar = New Global.System.Data.DataColumn("bestankar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnbestankar)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("sandoq_num", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("sandoq_name", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("sanad_numm", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("sanad_numm_variz", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("variz_type", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("tedad_rooz_dirkard_count", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
             Me.columndatee.MaxLength = 255
         End Sub
         

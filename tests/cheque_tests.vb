@@ -221,6 +221,8 @@ Public Class cheque_tests
             Assert.Equal(500000.0, CDbl(r.bes_sum.Value))
             Assert.Equal(1000000.0, CDbl(r.bed_sum_tb.Value))
             Assert.Equal(-500000.0, CDbl(r.mandeh_sum.Value))
+            Dim first As DataGridViewRow = r.DataGridView2.Rows(0)
+            Assert.Equal("ملی|موجودی اول دوره|موجودی اول دوره", first.Cells("name").Value & "|" & first.Cells("sharh").Value & "|" & first.Cells("variz_type").Value)
         Finally
             close_all()
             ui.fresh_db("main")
