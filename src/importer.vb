@@ -292,7 +292,7 @@ fin:
         show_hide_progress(1, "در حال تغییر گروه...")
         Try
             ' Only the first ListBox1.Items.Count rows are updated.
-            For l = 0 To ListBox1.Items.Count - 1
+            For l = 0 To Math.Min(ListBox1.Items.Count, DataGridView1.Rows.Count) - 1
                 DataGridView1.Rows(l).Cells(5).Value = ComboBox1.SelectedValue
                 DataGridView1.Rows(l).Cells(6).Value = ComboBox1.Text
             Next

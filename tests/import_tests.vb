@@ -251,4 +251,18 @@ Public Class import_tests
         Assert.Equal({"5001|رضا|3", "5003||7"}, info.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
         IO.File.Delete(IO.Path.Combine(folder, "data", "base", "main_bak.mdf"))
     End Sub
+
+    <Fact>
+    Public Sub a_group_chosen_after_the_table_below_is_emptied_gives_no_error()
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (7, 'کارمندان'), (8, 'بازنشستگان')")
+        from_menu(Of importer)("مبدل اطلاعات به نرم افزار صندوق قرض الحسنه",
+            Sub(f)
+                f.ComboBox1.SelectedIndex = 0
+                f.ComboBox2.SelectedIndex = 2
+                Clipboard.SetText("علی" & vbCrLf & "مریم")
+                f.Button1.PerformClick()
+                f.Button10.PerformClick()
+                Assert.Empty(ui.boxes_said(Sub() f.ComboBox1.SelectedIndex = 1))
+            End Sub)
+    End Sub
 End Class
