@@ -649,10 +649,9 @@ nat8jaye_avvalie:
         End Try
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' deleter runs before the file check at the If below. Pressing Ok clears the data even
-        ' when the chosen file is then rejected.
+        ' deleter runs after the file check at the If below, so a rejected file leaves the data
+        ' as it was.
         If MsgBox("اخطار: همه اطلاعاتی که در این برنامه  ثبت کرده اید  هنگام تبدیل پاک خواهد شد.", MsgBoxStyle.OkCancel, "اخطار جدی") = MsgBoxResult.Ok Then
-            public_objects.deleter()
 
             Me.ListBox1.Items.Clear()
             Panel3.Show()
@@ -663,6 +662,7 @@ nat8jaye_avvalie:
                 ' Only a file named exactly main.mdf is accepted, and the comparison is
                 ' case-sensitive.
                 If System.IO.File.Exists(oo.FileName) And System.IO.Path.GetFileName(oo.FileName) = "main.mdf" Then
+                    public_objects.deleter()
                     Me.Enabled = False
                     ' This is one tick per conversion step called below. Keep it equal to the
                     ' number of steps.

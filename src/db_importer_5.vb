@@ -859,7 +859,6 @@ Public Class db_importer_5
         If MsgBox("اخطار: همه اطلاعاتی که در این برنامه  ثبت کرده اید  هنگام تبدیل پاک خواهد شد.", MsgBoxStyle.OkCancel, "اخطار جدی") = MsgBoxResult.Cancel Then
             Exit Sub
         End If
-        deleter()
         ListBox1.Items.Clear()
         Panel3.Show()
         Try
@@ -867,6 +866,7 @@ Public Class db_importer_5
             ' Starting also requires the file to be named exactly "main.mdf", which is stricter
             ' than the check in Button1_Click.
             If File.Exists(oo.FileName) And Path.GetFileName(oo.FileName) = "main.mdf" Then
+                deleter()
                 ' The form stays disabled through the run because the DoEvents calls inside each
                 ' step would otherwise let clicks start a second run.
                 Me.Enabled = False

@@ -135,6 +135,15 @@ Public Class import_tests
     End Sub
 
     <Fact>
+    Public Sub a_conversion_started_without_a_file_leaves_the_funds_data_as_it_was()
+        ui.run_sql("INSERT INTO info (num, f_name) VALUES (101, 'علی')")
+        Dim refused As String = "اخطار: همه اطلاعاتی که در این برنامه  ثبت کرده اید  هنگام تبدیل پاک خواهد شد.|فایل انتخاب شده معتبر نیست"
+        from_menu(Of db_importer_4)("مبدل اطلاعات نسخه 4 به نسخه 2012", Sub(f) Assert.Equal(refused, String.Join("|", ui.boxes_said(Sub() f.Button2.PerformClick(), DialogResult.OK))))
+        from_menu(Of db_importer_5)("مبدل اطلاعات نسخه 5 به نسخه 2012", Sub(f) Assert.Equal(refused, String.Join("|", ui.boxes_said(Sub() f.Button2.PerformClick(), DialogResult.OK))))
+        Assert.Equal(1, rows("SELECT num FROM info").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub version_4_or_5_file_gives_the_cheque_modules_banks_and_cheques_with_their_state()
         Dim f_path As String = old_file(
             "CREATE TABLE bank_info (num INTEGER PRIMARY KEY, bank_name VARCHAR(255), shobe VARCHAR(255), account_number VARCHAR(255), first_mojoodi DOUBLE, owner_name VARCHAR(255));" &
