@@ -117,9 +117,10 @@ Namespace public_objects
             Next
         End Sub
 
-        ' Erases the fund's data (every table of main.mdf but the report definitions) before an import.
+        ' Erases the fund's data before an import: every table of main.mdf but the report definitions and the groups,
+        ' cash boxes, loan types and expense headings, which the converted rows name.
         Public Sub deleter()
-            For Each t As DataRow In fill_table("SELECT name FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite%' AND name <> 'rep_table_list'", My.Settings.mainConnectionString).Rows
+            For Each t As DataRow In fill_table("SELECT name FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite%' AND name NOT IN ('rep_table_list', 'group_register', 'sandoq', 'vam_type', 'hazineh_moeen')", My.Settings.mainConnectionString).Rows
                 run_sql("DELETE FROM [" & t(0).ToString & "]", My.Settings.mainConnectionString)
             Next
         End Sub

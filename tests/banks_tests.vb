@@ -114,6 +114,7 @@ Public Class banks_tests
     <Fact>
     Public Sub a_deposit_moves_the_amount_from_the_cash_box_to_the_bank()
         ui.fresh_db("main")
+        ui.run_sql("DELETE FROM sandoq")
         Dim m As main = zaltatra.My.MyProject.Forms.main
         m.Show()
         Try
@@ -142,6 +143,7 @@ Public Class banks_tests
     <Fact>
     Public Sub a_cash_box_defined_is_selectable_as_default_and_the_next_deposit_uses_it()
         ui.fresh_db("main")
+        ui.run_sql("DELETE FROM sandoq")
         Dim m As main = zaltatra.My.MyProject.Forms.main
         m.Show()
         Try

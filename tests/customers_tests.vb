@@ -46,12 +46,13 @@ Public Class customers_tests
         saved(f.save_butt)
         Dim dt As New fenbetor_givetake.group_registerDataTable
         Call New fenbetor_givetakeTableAdapters.group_registerTableAdapter().Fill(dt)
-        Assert.Equal({"کارمندان", "سهام", "1002"}, {dt(0).name_group, dt(0).acc_type, dt(0).acc_type_code.ToString})
+        Dim g As fenbetor_givetake.group_registerRow = dt.FindBynum(1002)
+        Assert.Equal({"کارمندان", "سهام", "1002"}, {g.name_group, g.acc_type, g.acc_type_code.ToString})
     End Sub
 
     <Fact>
     Public Sub a_group_with_members_is_not_deleted()
-        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        ui.run_sql("INSERT OR REPLACE INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
         ui.run_sql("INSERT INTO info (num, l_name, group_code) VALUES (1, 'احمدی', 1001)")
         Dim f As customer_group_register = opened(Of customer_group_register)("تعریف گروه ")
         ui.answering(Of Form)(Sub(m) m.DialogResult = DialogResult.Yes, Sub() f.delete_butt.PerformClick())
@@ -63,7 +64,7 @@ Public Class customers_tests
 
     <Fact>
     Public Sub a_member_opened_in_a_group_is_found_again_by_search()
-        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        ui.run_sql("INSERT OR REPLACE INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
         public_objects.khjhhjfz = "12" ' what a passed master.hle leaves: the search is in the edition
         Try
             Dim list As customer_group_list = opened(Of customer_group_list)("افتتاح حساب مشتری ها - انتخاب گروه")
@@ -93,7 +94,7 @@ Public Class customers_tests
 
     <Fact>
     Public Sub without_a_passed_licence_check_a_new_member_beyond_the_lowest_editions_100_is_refused()
-        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        ui.run_sql("INSERT OR REPLACE INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
         ui.run_sql("WITH RECURSIVE n(k) AS (SELECT 1 UNION ALL SELECT k + 1 FROM n WHERE k < 100) INSERT INTO info (num, l_name, group_code) SELECT k, 'عضو', 1001 FROM n")
         Dim list As customer_group_list = opened(Of customer_group_list)("افتتاح حساب مشتری ها - انتخاب گروه")
         list.Button1.PerformClick()

@@ -84,7 +84,7 @@ Public Class cyvoro_tests
         gr.Fill(ds.group_register)
         Assert.Equal("کارمندان", ds.group_register.Rows(0)(1))
         Assert.Equal(1, gr.DeleteQuery(5))
-        Assert.False(gr.max_num().HasValue)
+        Assert.Equal(1001, gr.max_num().Value)
     End Sub
 
     <Fact>

@@ -67,18 +67,31 @@ Public Class import_tests
 
     ' Opens the screen through its item in main's tools menu, as a user does; job works on it while main is open.
     Private Shared Sub from_menu(Of T As Form)(ByVal caption As String, ByVal job As Action(Of T))
+        on_main(Sub(m)
+                    ui.click_item(m.tools_menu, caption)
+                    Dim f As T = m.MdiChildren.OfType(Of T)().Single()
+                    Assert.Equal(caption, f.Text.Replace(" اورانوس", ""))
+                    job(f)
+                    f.Close()
+                End Sub)
+    End Sub
+
+    ' Runs job on a main window shown for it.
+    Private Shared Sub on_main(ByVal job As Action(Of main))
         Dim m As New main()
         m.Show()
         Try
-            ui.click_item(m.tools_menu, caption)
-            Dim f As T = m.MdiChildren.OfType(Of T)().Single()
-            Assert.Equal(caption, f.Text.Replace(" اورانوس", ""))
-            job(f)
-            f.Close()
+            job(m)
         Finally
             m.Close()
         End Try
     End Sub
+
+    ' The member groups' list, opened from main's members menu.
+    Private Shared Function group_list(ByVal m As main) As customer_group_list
+        ui.click_item(m.customers_menu, "افتتاح حساب مشتری ها - انتخاب گروه")
+        Return m.MdiChildren.OfType(Of customer_group_list)().Single()
+    End Function
 
     <Fact>
     Public Sub version_5_file_becomes_members_loans_instalments_guarantors_and_signature_archives()
@@ -118,7 +131,7 @@ Public Class import_tests
     End Sub
 
     <Fact>
-    Public Sub version_4_file_becomes_members_a_loan_its_instalment_and_guarantor()
+    Public Sub version_4_file_becomes_members_of_a_group_with_a_loan_its_instalment_guarantor_and_cash_box()
         Dim f_path As String = old_file(old_fund)
         from_menu(Of db_importer_4)("مبدل اطلاعات نسخه 4 به نسخه 2012",
             Sub(f)
@@ -132,6 +145,14 @@ Public Class import_tests
         Assert.Equal({"1", "1388/05/03", "1001"}, qest.ItemArray.Select(Function(v) v.ToString()).ToArray())
         Assert.Equal(2, rows("SELECT num FROM givtake").Rows.Count)
         Assert.Equal("حسن", rows("SELECT n_zamen FROM vam_zamen").Rows(0)("n_zamen"))
+        ' The group and the cash box the converted rows name are there: the group list reaches both members, the
+        ' cash-box chooser offers the cash box.
+        on_main(Sub(m)
+                    Assert.Equal("2", group_list(m).sum_lbl.Text)
+                    Assert.Empty(ui.boxes_said(Sub() ui.click_item(m.banks_menu, "تعیین صندوق پیش فرض")))
+                    Dim chooser As current_sandoq = m.MdiChildren.OfType(Of current_sandoq)().Single()
+                    Assert.Equal("صندوق مرکزی", chooser.ComboBox1.GetItemText(chooser.ComboBox1.Items(0)))
+                End Sub)
     End Sub
 
     <Fact>
@@ -225,7 +246,7 @@ Public Class import_tests
                                                    v.vahed_box.Text = "کارمندان"
                                                    v.Button1.PerformClick()
                                                End Sub, Sub() f.Button7.PerformClick())
-                f.ComboBox1.SelectedIndex = 0
+                f.ComboBox1.SelectedIndex = 1
                 f.ComboBox2.SelectedIndex = 0
                 Clipboard.SetText("5001" & vbCrLf & "5002")
                 f.Button1.PerformClick()
@@ -235,11 +256,11 @@ Public Class import_tests
                 Assert.Equal("کاربر گرامی: تعداد ردیف های ذخیره شده برابر است با: 2", ui.boxes_said(Sub() f.Button9.PerformClick(), DialogResult.OK).Last())
                 Dim info As DataTable = rows("SELECT num, f_name, group_code, group_name FROM info ORDER BY num")
                 Assert.Equal(2, info.Rows.Count)
-                Assert.Equal({"5002", "مریم", "1", "کارمندان"}, info.Rows(1).ItemArray.Select(Function(v) v.ToString()).ToArray())
-                ' The restore brings back main.mdf as the save's backup found it: the group, no members.
+                Assert.Equal({"5002", "مریم", "1002", "کارمندان"}, info.Rows(1).ItemArray.Select(Function(v) v.ToString()).ToArray())
+                ' The restore brings back main.mdf as the save's backup found it: the groups, no members.
                 ui.boxes_said(Sub() f.Button11.PerformClick(), DialogResult.OK)
                 Assert.Equal(0, rows("SELECT num FROM info").Rows.Count)
-                Assert.Equal(1, rows("SELECT num FROM group_register").Rows.Count)
+                Assert.Equal(2, rows("SELECT num FROM group_register").Rows.Count)
             End Sub)
         IO.File.Delete(IO.Path.Combine(folder, "data", "base", "main_bak.mdf"))
     End Sub

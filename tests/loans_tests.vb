@@ -51,7 +51,7 @@ Public Class loans_tests
         Dim ini As String = public_objects.major.pathh("\data\setting.ini")
         Dim before As String = ui.file_text(ini)
         member()
-        ui.run_sql("INSERT INTO vam_type (num, vam_name, karmozd_percent, dirkard_mablaq) VALUES (1001, 'قرض الحسنه', 4, 5000)",
+        ui.run_sql("INSERT OR REPLACE INTO vam_type (num, vam_name, karmozd_percent, dirkard_mablaq) VALUES (1001, 'قرض الحسنه', 4, 5000)",
                    "INSERT INTO sandoq (num, sandoq_name, first_cash) VALUES (1, 'صندوق مرکزی', 50000000)",
                    "INSERT INTO vam_request (num, account_num, name, cash, paid_status, request_date) VALUES (1001, 5001, 'علی رضایی', 10000000, 'در انتظار', '1403/01/05')")
         ui.cash_box_chosen(1, "صندوق مرکزی")

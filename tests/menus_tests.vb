@@ -10,8 +10,8 @@ Public Class menus_tests
     <Fact>
     Public Sub every_menu_item_opens_its_screen_without_error()
         ui.fresh_db("main")
-        ui.run_sql("INSERT INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1001, 'صندوق مرکزی', 500000, '1398/01/01')",
-            "INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
+        ui.run_sql("INSERT OR REPLACE INTO sandoq (num, sandoq_name, first_cash, first_mojoodi_date) VALUES (1001, 'صندوق مرکزی', 500000, '1398/01/01')",
+            "INSERT OR REPLACE INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
             "INSERT INTO info (num, f_name, l_name, group_code, st_account, open_date) VALUES (1, 'علی', 'احمدی', 1001, 'حساب باز', '1398/01/01')",
             "INSERT INTO givtake (num, account_num, date, amalkard, daryaft_sum, pardakht_sum, mandeh_hesab, sandoq_num, variz, bardasht) VALUES (1, 1, '1398/01/02', 'واریز', 200000, 0, 200000, 1001, 1, 0)",
             "INSERT INTO vam_type (num, vam_name, karmozd_percent, dirkard_mablaq) VALUES (1, 'ازدواج', 2, 0)",

@@ -538,6 +538,12 @@ INSERT INTO rep_table_list VALUES (44, 'taraz', 'gh_hazineh', 'SUM', 'bedehkar',
 INSERT INTO rep_table_list VALUES (45, 'taraz', 'gh_bank_variz_naqdi', 'SUM', 'bedehkar', 'bed', 'واریز نقدی به بانک', 15);
 INSERT INTO rep_table_list VALUES (46, 'taraz', 'gh_bank_bardasht_naqdi', 'SUM', 'bestankar', 'bes', 'برداشت نقدی از بانک', 14);
 
+-- The member group, cash box and loan type that the conversions from versions 4 and 5 give their members, deposits
+-- and loans (db_importer_4/5: 1001 each); an import's wipe (major.deleter) leaves them.
+INSERT INTO group_register VALUES (1001, 'حساب قرض الحسنه', 0, '', 'قرض الحسنه', 1001);
+INSERT INTO sandoq VALUES (1001, 'صندوق مرکزی', 0, '', '', '', '');
+INSERT INTO vam_type VALUES (1001, 'قرض الحسنه', 0, 0, '');
+
 -- Column types for the views; it has no rows. Through ODBC a view column that is an expression or a constant takes its
 -- type from the first row, and is a String when there is none, which DataTable.Merge into a typed table rejects. Each
 -- view therefore ends with "UNION ALL SELECT <i, m or s per column> FROM typed_zero WHERE 0": SQLite gives a compound
