@@ -251,6 +251,7 @@ Public Class db_importer_4
 
                 y = public_objects.major.dt_compute_to_string(table_name.Rows(i).Item("amalkard"))
                 Dim x2 As String = "نامشخص"
+                key_word = ""
                 ' Text holding both words counts as a deposit, because the deposit word is tested
                 ' first. The old text is kept in desc only when it is more than the bare word.
                 If y.Contains("واریز") Then

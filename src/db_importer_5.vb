@@ -433,6 +433,7 @@ Public Class db_importer_5
             For i As Integer = 0 To table_name.Rows.Count - 1
                 amaliyat = major.dt_compute_to_string(table_name.Rows(i).Item("amalkard"))
                 amal_type = "نامشخص"
+                vaz_9jh = ""
                 ' A text that contains the type word but is longer than it, for example "واریز
                 ' ماهانه", is kept whole so it survives in the description.
                 If amaliyat.Contains("واریز") Then

@@ -7,8 +7,9 @@ Public Class import_tests
     Private ReadOnly folder As String = public_objects.program_folder()
     Private ReadOnly old_folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "zaltatra_import_" & Guid.NewGuid().ToString("N"))
 
-    ' An old fund file (versions 4 and 5): two members, a cash box, a loan request, an instalment, a deposit and a
-    ' loan with its guarantor, under the old names (givtake variz/bardasht, vam girandeh_account_num/name/date/...).
+    ' An old fund file (versions 4 and 5): two members, a cash box, a loan request, an instalment, two deposits (the
+    ' second of a kind that names neither deposit nor withdrawal) and a loan with its guarantor, under the old names
+    ' (givtake variz/bardasht, vam girandeh_account_num/name/date/...).
     Private Const old_fund As String =
         "CREATE TABLE info (num INTEGER PRIMARY KEY, f_name VARCHAR(255), l_name VARCHAR(255), open_date VARCHAR(10), mobile VARCHAR(255), group_code INTEGER, group_name VARCHAR(255));" &
         "INSERT INTO info VALUES (101, 'علی', 'رضایی', '1388/01/10', '0912', 1, 'عمومی'), (102, 'مریم', 'احمدی', '1388/02/11', '0913', 1, 'عمومی');" &
@@ -23,7 +24,7 @@ Public Class import_tests
         "CREATE TABLE aqsat (num INTEGER PRIMARY KEY, vam_number INTEGER, serial INTEGER, saresid_date VARCHAR(10), daryaft_date VARCHAR(10), qest_amount DOUBLE, girandeh_account_num INTEGER, name VARCHAR(255), user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8));" &
         "INSERT INTO aqsat VALUES (1, 1, 1, '1388-05-01', '1388-05-03', 110000, 101, 'علی رضایی', 'admin', '1388/05/03', '10:20:30');" &
         "CREATE TABLE givtake (num INTEGER PRIMARY KEY, account_num INTEGER, info VARCHAR(255), [date] VARCHAR(10), amalkard VARCHAR(255), serial INTEGER, variz DOUBLE, bardasht DOUBLE, user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8));" &
-        "INSERT INTO givtake VALUES (1, 102, 'مریم احمدی', '1388-02-11', 'واریز ماهانه', 1, 200000, 0, 'admin', '1388/02/11', '09:00:00');" &
+        "INSERT INTO givtake VALUES (1, 102, 'مریم احمدی', '1388-02-11', 'واریز ماهانه', 1, 200000, 0, 'admin', '1388/02/11', '09:00:00'), (2, 102, 'مریم احمدی', '1388-02-12', 'انتقال', 2, 50000, 0, 'admin', '1388/02/12', '09:30:00');" &
         "CREATE TABLE vam (num INTEGER PRIMARY KEY, girandeh_account_num INTEGER, name VARCHAR(255), [date] VARCHAR(10), mablaq DOUBLE, [desc] VARCHAR(255), karmozd DOUBLE, aqsat_tedad INTEGER, aqsat_mablaq DOUBLE, first_saresid VARCHAR(10), chek_dadeh_ya_na INTEGER, zamen1 VARCHAR(255), zamen2 VARCHAR(255), tasfieh_date VARCHAR(10), hesab_saheb_name VARCHAR(255), user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8), sandoq_num INTEGER, sandoq_name VARCHAR(255));" &
         "INSERT INTO vam VALUES (1, 101, 'علی رضایی', '1388-04-01', 1200000, 'وام ازدواج', 120000, 12, 110000, '1388-05-01', 1, 'حسن', 'کریمی', '1389-04-01', 'حسن کریمی', 'admin', '1388/04/01', '11:00:00', 1001, 'صندوق مرکزی');"
 
@@ -118,7 +119,8 @@ Public Class import_tests
         Assert.True(CInt(qest("sanad_numm")) > 0)
         Dim giv As DataTable = rows("SELECT account_num, amalkard, daryaft_sum, pardakht_sum, [desc] FROM givtake ORDER BY num")
         Assert.Equal({"102", "واریز", "200000", "0", "واریز ماهانه-09:00:00"}, giv.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
-        Assert.Equal(1200000.0, giv.Rows(1)("pardakht_sum"))
+        Assert.Equal("-09:30:00", giv.Rows(1)("desc"))
+        Assert.Equal(1200000.0, giv.Rows(2)("pardakht_sum"))
         Dim zamen As DataRow = rows("SELECT n_zamen, f_zamen, id_sanad, address FROM vam_zamen").Rows(0)
         Assert.Equal({"حسن", "کریمی", "1", "تاریخ تسویه:1389-04-01 - صاحب حساب چک: حسن کریمی"}, zamen.ItemArray.Select(Function(v) v.ToString()).ToArray())
         Assert.Equal(0.0, rows("SELECT first_cash FROM sandoq").Rows(0)("first_cash"))
@@ -143,7 +145,8 @@ Public Class import_tests
         Assert.Equal({"101", "علی رضایی", "1200000", "1001"}, vam.ItemArray.Select(Function(v) v.ToString()).ToArray())
         Dim qest As DataRow = rows("SELECT vam_number, daryaft_date, sandoq_num FROM aqsat").Rows(0)
         Assert.Equal({"1", "1388/05/03", "1001"}, qest.ItemArray.Select(Function(v) v.ToString()).ToArray())
-        Assert.Equal(2, rows("SELECT num FROM givtake").Rows.Count)
+        Assert.Equal(3, rows("SELECT num FROM givtake").Rows.Count)
+        Assert.Equal({"واریز ماهانه", ""}, rows("SELECT [desc] FROM givtake WHERE num <= 2 ORDER BY num").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray())
         Assert.Equal("حسن", rows("SELECT n_zamen FROM vam_zamen").Rows(0)("n_zamen"))
         ' The group and the cash box the converted rows name are there: the group list reaches both members, the
         ' cash-box chooser offers the cash box.
