@@ -5191,6 +5191,8 @@ Partial Public Class cyvoro
         
         Private columnsystem_date As Global.System.Data.DataColumn
         
+        Private columnsystem_time As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -5354,6 +5356,7 @@ Partial Public Class cyvoro
             Me.columnfirst_mojoodi_date = MyBase.Columns("first_mojoodi_date")
             Me.columnuser_name = MyBase.Columns("user_name")
             Me.columnsystem_date = MyBase.Columns("system_date")
+            Me.columnsystem_time = MyBase.Columns("system_time")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5371,6 +5374,8 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columnuser_name)
             Me.columnsystem_date = New Global.System.Data.DataColumn("system_date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsystem_date)
+            Me.columnsystem_time = New Global.System.Data.DataColumn("system_time", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsystem_time)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnnum}, true))
             Me.columnnum.AllowDBNull = false
             Me.columnnum.Unique = true
@@ -5378,6 +5383,7 @@ Partial Public Class cyvoro
             Me.columnfirst_mojoodi_date.MaxLength = 255
             Me.columnuser_name.MaxLength = 255
             Me.columnsystem_date.MaxLength = 255
+            Me.columnsystem_time.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -125,7 +125,7 @@ Public Class db_importer_5
                 table_name.Rows(i).Item("first_mojoodi_date") = major.current_date_read("olampus")
                 table_name.Rows(i).Item("user_name") = major.current_user_read("olampus")
                 table_name.Rows(i).Item("system_date") = major.current_date_read("olampus")
-                table_name.Rows(i).Item("system_date") = Format(Now(), "HH:mm:ss")
+                table_name.Rows(i).Item("system_time") = Format(Now(), "HH:mm:ss")
                 percent_tb.Text = (i + 1).ToString()
                 Application.DoEvents()
             Next

@@ -123,7 +123,9 @@ Public Class import_tests
         Assert.Equal(1200000.0, giv.Rows(2)("pardakht_sum"))
         Dim zamen As DataRow = rows("SELECT n_zamen, f_zamen, id_sanad, address FROM vam_zamen").Rows(0)
         Assert.Equal({"حسن", "کریمی", "1", "تاریخ تسویه:1389-04-01 - صاحب حساب چک: حسن کریمی"}, zamen.ItemArray.Select(Function(v) v.ToString()).ToArray())
-        Assert.Equal(0.0, rows("SELECT first_cash FROM sandoq").Rows(0)("first_cash"))
+        Dim box As DataRow = rows("SELECT first_cash, system_time FROM sandoq").Rows(0)
+        Assert.Equal(0.0, box("first_cash"))
+        Assert.Matches("^\d\d:\d\d:\d\d$", box("system_time").ToString())
         Assert.Equal("کرایه|متفرقه|هدیه|عمومی", String.Join("|", rows("SELECT descc, hazineh_moeen_name FROM hazineh").Rows(0).ItemArray.Concat(rows("SELECT descc, hazineh_moeen_name FROM income").Rows(0).ItemArray)))
         Dim z As New C1.C1Zip.C1ZipFile With {.Password = "422422"}
         z.Open(zip)
