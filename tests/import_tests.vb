@@ -95,10 +95,12 @@ Public Class import_tests
     End Function
 
     <Fact>
-    Public Sub version_5_file_becomes_members_loans_instalments_guarantors_and_signature_archives()
+    Public Sub version_5_file_becomes_members_loans_instalments_guarantors_and_signatures_on_the_members_screen()
         Dim f_path As String = old_file(old_fund)
         IO.Directory.CreateDirectory(IO.Path.Combine(old_folder, "data", "pics", "signature"))
-        IO.File.WriteAllBytes(IO.Path.Combine(old_folder, "data", "pics", "signature", "101.jpg"), New Byte() {255, 216, 255, 217})
+        Using b As New Bitmap(4, 4)
+            b.Save(IO.Path.Combine(old_folder, "data", "pics", "signature", "101.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
         Dim zip As String = IO.Path.Combine(folder, "data", "base", "zip_data", "customer_info101.zip")
         IO.File.Delete(zip)
         from_menu(Of db_importer_5)("مبدل اطلاعات نسخه 5 به نسخه 2012",
@@ -127,10 +129,14 @@ Public Class import_tests
         Assert.Equal(0.0, box("first_cash"))
         Assert.Matches("^\d\d:\d\d:\d\d$", box("system_time").ToString())
         Assert.Equal("کرایه|متفرقه|هدیه|عمومی", String.Join("|", rows("SELECT descc, hazineh_moeen_name FROM hazineh").Rows(0).ItemArray.Concat(rows("SELECT descc, hazineh_moeen_name FROM income").Rows(0).ItemArray)))
-        Dim z As New C1.C1Zip.C1ZipFile With {.Password = "422422"}
-        z.Open(zip)
-        Assert.True(z.Entries.Contains("data/0.jpg"))
-        z.Close()
+        ' The member's signature shows on the member's screen (its group's accounts, F2 on the group list).
+        on_main(Sub(m)
+                    group_list(m).Button1.PerformClick()
+                    Dim member As customer_register = m.MdiChildren.OfType(Of customer_register)().Single()
+                    Assert.Equal("101", member.NumLabel1.Text)
+                    member.Button3.PerformClick()
+                    Assert.NotNull(member.PictureBox1.Image)
+                End Sub)
         IO.File.Delete(zip)
     End Sub
 

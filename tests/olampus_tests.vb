@@ -54,8 +54,8 @@ Public Class olampus_tests
 
     <Fact>
     Public Sub an_attachment_added_to_a_record_lists_loads_as_its_picture_and_removes()
-        Dim folder As String = data("attachments", "customer_info", "99901")
-        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        Dim archive As String = data("base", "zip_data", "customer_info99901.zip")
+        IO.File.Delete(archive)
         Dim source As String = data("olampus_test_sign.png")
         Using b As New Bitmap(4, 4)
             b.Save(source, Imaging.ImageFormat.Png)
@@ -72,6 +72,7 @@ Public Class olampus_tests
             Assert.Null(oranus_att.public_objects.att_selectable_loader("customer_info", "99901", "نمون"))
         Finally
             a.Close()
+            IO.File.Delete(archive)
         End Try
     End Sub
 
@@ -87,7 +88,7 @@ Public Class olampus_tests
         a.Close()
         Assert.True(told)
         Assert.Null(stored)
-        Assert.False(IO.Directory.Exists(data("attachments", "customer_info", "99903")))
+        Assert.False(IO.File.Exists(data("base", "zip_data", "customer_info99903.zip")))
     End Sub
 
     <Fact>

@@ -1,8 +1,8 @@
 ' Replacement for oranus_att.attachment_new of the maker's attachment library (can't be had): the dialog that attaches
 ' files to a record, lists, opens and removes them. Its Tag has 5 '@'-separated fields: 0 table ("customer_info"),
 ' 1 record (the account number), 2 permission flag and feature code ("True6"/"False6"), 3 caption (" -عضو آقای / خانم :
-' <last name>"), 4 section ("customer_section"). The files are kept under <program folder>/data/attachments/<table>/
-' <record>/, each named by the title the user gives it. A flag "False..." means the edition doesn't allow it: the
+' <last name>"), 4 section ("customer_section"). The files are kept in the record's archive (see public_objects.vb),
+' each under the title the user gives it. A flag "False..." means the edition doesn't allow it: the
 ' files list and open, adding and removing are refused.
 
 Namespace oranus_att
@@ -67,22 +67,15 @@ Namespace oranus_att
             list_files()
         End Sub
 
-        Private Function folder() As String
-            Return record_folder(table_name, record)
-        End Function
-
-        ' Fills the list with the record's files (the item's Tag holds the file's path).
+        ' Fills the list with the record's files, each as its title and extension (the item's Tag holds its entry).
         Public Sub list_files()
             files_list.Items.Clear()
-            If table_name = "" OrElse record = "" OrElse Not IO.Directory.Exists(folder()) Then Return
-            Dim files As String() = IO.Directory.GetFiles(folder())
-            Array.Sort(files, StringComparer.Ordinal)
-            For Each f As String In files
-                Dim info As New IO.FileInfo(f)
-                Dim item As New ListViewItem(info.Name)
-                item.SubItems.Add(Math.Ceiling(info.Length / 1024).ToString())
-                item.SubItems.Add(info.LastWriteTime.ToString("yyyy/MM/dd HH:mm"))
-                item.Tag = f
+            If table_name = "" OrElse record = "" Then Return
+            For Each a As String() In attachments(table_name, record)
+                Dim item As New ListViewItem(a(1) & IO.Path.GetExtension(a(0)))
+                item.SubItems.Add(a(2))
+                item.SubItems.Add(a(3))
+                item.Tag = a(0)
                 files_list.Items.Add(item)
             Next
         End Sub
@@ -93,30 +86,49 @@ Namespace oranus_att
             Return True
         End Function
 
-        ' Copies the file into the record's folder under the title (the file's own name if the title is empty; a
-        ' number is added to a title already used) and lists it. Returns the stored file's path.
+        ' Puts the file into the record's archive as the first free number under the title (the file's own name if the
+        ' title is empty) and lists it. Returns its entry.
         Public Function add_file(ByVal source As String, ByVal title As String) As String
             If refused() Then Return Nothing
             Dim name As String = safe_name(title)
             If name = "" Then name = IO.Path.GetFileNameWithoutExtension(source)
-            Dim ext As String = IO.Path.GetExtension(source)
-            IO.Directory.CreateDirectory(folder())
-            Dim target As String = IO.Path.Combine(folder(), name & ext)
-            Dim n As Integer = 2
-            While IO.File.Exists(target)
-                target = IO.Path.Combine(folder(), name & " (" & n & ")" & ext)
-                n += 1
-            End While
-            IO.File.Copy(source, target)
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(archive(table_name, record)))
+            Dim entry As String
+            Using z As New Ionic.Zip.ZipFile(archive(table_name, record))
+                Dim used As New List(Of String)(z.EntryFileNames.Select(Function(e) IO.Path.GetFileNameWithoutExtension(e)))
+                Dim n As Integer = 0
+                While used.Contains(n.ToString())
+                    n += 1
+                End While
+                entry = "data/" & n & IO.Path.GetExtension(source).ToLower()
+                z.Password = zip_password
+                z.AddEntry(entry, IO.File.ReadAllBytes(source))
+                Dim t As Dictionary(Of String, String) = titles(z)
+                t(n.ToString()) = name
+                saved(z, t)
+            End Using
             list_files()
-            Return target
+            Return entry
         End Function
 
-        ' Deletes the attached file and lists the rest.
-        Public Sub remove_file(ByVal path As String)
+        ' Takes the attachment's entry and its title out of the record's archive and lists the rest.
+        Public Sub remove_file(ByVal entry As String)
             If refused() Then Return
-            IO.File.Delete(path)
+            Using z As New Ionic.Zip.ZipFile(archive(table_name, record))
+                Dim t As Dictionary(Of String, String) = titles(z)
+                t.Remove(IO.Path.GetFileNameWithoutExtension(entry))
+                z.RemoveEntry(entry)
+                saved(z, t)
+            End Using
             list_files()
+        End Sub
+
+        ' Writes the titles t as the archive's list.stt and saves the archive.
+        Private Sub saved(ByVal z As Ionic.Zip.ZipFile, ByVal t As Dictionary(Of String, String))
+            If z(list_entry) IsNot Nothing Then z.RemoveEntry(list_entry)
+            z.Password = zip_password
+            z.AddEntry(list_entry, System.Text.Encoding.UTF8.GetBytes(String.Join(vbCrLf, t.Select(Function(p) p.Key & "=" & p.Value))))
+            z.Save()
         End Sub
 
         Private Function selected_file() As String
@@ -140,7 +152,7 @@ Namespace oranus_att
             Dim f As String = selected_file()
             If f Is Nothing Then Return
             Try
-                Process.Start(f)
+                Process.Start(temp_copy(table_name, record, f, safe_name(files_list.SelectedItems(0).Text)))
             Catch ex As Exception
                 MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading)
             End Try
@@ -149,7 +161,7 @@ Namespace oranus_att
         Private Sub remove_button_Click(ByVal sender As Object, ByVal e As EventArgs)
             Dim f As String = selected_file()
             If f Is Nothing OrElse refused() Then Return
-            If MessageBox.Show("ضمیمه «" & IO.Path.GetFileName(f) & "» حذف شود؟", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading) = DialogResult.Yes Then remove_file(f)
+            If MessageBox.Show("ضمیمه «" & files_list.SelectedItems(0).Text & "» حذف شود؟", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading) = DialogResult.Yes Then remove_file(f)
         End Sub
     End Class
 End Namespace
