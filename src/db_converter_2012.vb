@@ -136,7 +136,7 @@ Public Class db_converter_2012
             ' swallowed, and the success message still follows.
             If IO.File.Exists(major.pathh("\data\base\info_PR_old.mdf")) Then
 
-                My.Computer.FileSystem.DeleteFile(major.pathh("\data\base\info_PR.mdf"), Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(major.pathh("\data\base\info_PR.mdf"))
 
                 System.IO.File.Copy(major.pathh("\data\base\info_PR_old.mdf"), major.pathh("\data\base\info_PR.mdf"), True)
 

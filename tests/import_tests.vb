@@ -36,6 +36,7 @@ Public Class import_tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         fresh()
+        IO.File.Delete(IO.Path.Combine(folder, "data", "base", "info_PR_old.mdf"))
         If IO.Directory.Exists(old_folder) Then IO.Directory.Delete(old_folder, True)
     End Sub
 
@@ -233,11 +234,15 @@ Public Class import_tests
         IO.Directory.CreateDirectory(old_folder)
         IO.File.Copy(IO.Path.Combine(folder, "data", "base", "main.mdf"), backup_db)
         fresh()
-        Dim said As List(Of String) = convert(backup_archive(backup_db, "data\base\main.mdf", IO.Path.Combine(folder, "data", "base", "info_PR.mdf"), "data\base\info_PR.mdf"))
+        ' The cheque module's database of the backup comes as info_PR_old.mdf, which takes info_PR.mdf's place.
+        Dim cheques_db As String = IO.Path.Combine(old_folder, "info_PR_old.mdf")
+        sqlite(cheques_db, "CREATE TABLE bank_info (num INTEGER PRIMARY KEY, shobe VARCHAR(255)); INSERT INTO bank_info VALUES (1, 'مرکزی');")
+        Dim said As List(Of String) = convert(backup_archive(backup_db, "data\base\main.mdf", IO.Path.Combine(folder, "data", "base", "info_PR.mdf"), "data\base\info_PR.mdf", cheques_db, "data\base\info_PR_old.mdf"))
         Assert.Equal("دریافت اطلاعات با موفقیت به پایان رسید", String.Join("|", said))
         Dim info As DataTable = rows("SELECT num, l_name FROM info ORDER BY num")
         Assert.Equal(2, info.Rows.Count)
         Assert.Equal("احمدی", info.Rows(1)("l_name"))
+        Assert.Equal("مرکزی", rows("SELECT shobe FROM bank_info", zaltatra.My.MySettings.Default.info_PRConnectionString).Rows(0)("shobe"))
     End Sub
 
     <Fact>
