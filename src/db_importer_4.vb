@@ -251,6 +251,7 @@ Public Class db_importer_4
 
                 y = public_objects.major.dt_compute_to_string(table_name.Rows(i).Item("amalkard"))
                 Dim x2 As String = "نامشخص"
+                key_word = ""
                 ' Text holding both words counts as a deposit, because the deposit word is tested
                 ' first. The old text is kept in desc only when it is more than the bare word.
                 If y.Contains("واریز") Then
@@ -649,10 +650,9 @@ nat8jaye_avvalie:
         End Try
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' deleter runs before the file check at the If below. Pressing Ok clears the data even
-        ' when the chosen file is then rejected.
+        ' deleter runs after the file check at the If below, so a rejected file leaves the data
+        ' as it was.
         If MsgBox("اخطار: همه اطلاعاتی که در این برنامه  ثبت کرده اید  هنگام تبدیل پاک خواهد شد.", MsgBoxStyle.OkCancel, "اخطار جدی") = MsgBoxResult.Ok Then
-            public_objects.deleter()
 
             Me.ListBox1.Items.Clear()
             Panel3.Show()
@@ -663,6 +663,7 @@ nat8jaye_avvalie:
                 ' Only a file named exactly main.mdf is accepted, and the comparison is
                 ' case-sensitive.
                 If System.IO.File.Exists(oo.FileName) And System.IO.Path.GetFileName(oo.FileName) = "main.mdf" Then
+                    public_objects.deleter()
                     Me.Enabled = False
                     ' This is one tick per conversion step called below. Keep it equal to the
                     ' number of steps.

@@ -125,7 +125,7 @@ Public Class db_importer_5
                 table_name.Rows(i).Item("first_mojoodi_date") = major.current_date_read("olampus")
                 table_name.Rows(i).Item("user_name") = major.current_user_read("olampus")
                 table_name.Rows(i).Item("system_date") = major.current_date_read("olampus")
-                table_name.Rows(i).Item("system_date") = Format(Now(), "HH:mm:ss")
+                table_name.Rows(i).Item("system_time") = Format(Now(), "HH:mm:ss")
                 percent_tb.Text = (i + 1).ToString()
                 Application.DoEvents()
             Next
@@ -433,6 +433,7 @@ Public Class db_importer_5
             For i As Integer = 0 To table_name.Rows.Count - 1
                 amaliyat = major.dt_compute_to_string(table_name.Rows(i).Item("amalkard"))
                 amal_type = "نامشخص"
+                vaz_9jh = ""
                 ' A text that contains the type word but is longer than it, for example "واریز
                 ' ماهانه", is kept whole so it survives in the description.
                 If amaliyat.Contains("واریز") Then
@@ -859,7 +860,6 @@ Public Class db_importer_5
         If MsgBox("اخطار: همه اطلاعاتی که در این برنامه  ثبت کرده اید  هنگام تبدیل پاک خواهد شد.", MsgBoxStyle.OkCancel, "اخطار جدی") = MsgBoxResult.Cancel Then
             Exit Sub
         End If
-        deleter()
         ListBox1.Items.Clear()
         Panel3.Show()
         Try
@@ -867,6 +867,7 @@ Public Class db_importer_5
             ' Starting also requires the file to be named exactly "main.mdf", which is stricter
             ' than the check in Button1_Click.
             If File.Exists(oo.FileName) And Path.GetFileName(oo.FileName) = "main.mdf" Then
+                deleter()
                 ' The form stays disabled through the run because the DoEvents calls inside each
                 ' step would otherwise let clicks start a second run.
                 Me.Enabled = False
