@@ -455,7 +455,7 @@ Public Class variz_bardasht_desk
             ' The entry form receives the account number, balance and "first-last" name through
             ' these temp values rather than through parameters.
             major.temp_integer_write(Val(Me.account_num_tb.Text).ToString, soft_title)
-            major.temp_integer2_write(Val(Me.mandeh_hesab_tb_top.Text).ToString, soft_title)
+            major.temp_integer2_write(Val(Me.mandeh_hesab_tb_top.Text.Replace(",", "")).ToString, soft_title)
             Dim first_name As String = customer_fnameTextBox10.Text
             Dim last_name As String = customer_lname_tb.Text
 

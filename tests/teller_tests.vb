@@ -108,6 +108,27 @@ Public Class teller_tests
     End Sub
 
     <Fact>
+    Public Sub the_cash_form_of_an_account_with_a_blocked_minimum_opens_without_a_message()
+        one_member()
+        Dim m As New main()
+        Try
+            Dim said = ui.boxes_said(Sub()
+                                         Dim desk As variz_bardasht_desk = desk_on(m, 7001)
+                                         cash(desk, 0, 3000000)
+                                         ui.answering(Of min_balance)(Sub(f)
+                                                                          f.vam_mablaq.Value = 200000
+                                                                          ui.answering(Of sd)(Sub(s) Return, Sub() f.Button1.PerformClick())
+                                                                      End Sub, Sub() desk.m_2_1_4.PerformClick())
+                                         ui.answering(Of variz_bardasht)(Sub(f) Return, Sub() desk.m_2_1_1.PerformClick())
+                                     End Sub)
+            Assert.Empty(said)
+        Finally
+            m.Close()
+            restore()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub a_cheque_received_at_the_desk_is_in_the_due_date_list_of_its_date()
         one_member()
         Dim m As New main()
