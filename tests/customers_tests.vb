@@ -106,6 +106,23 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub the_group_picker_shows_its_member_counts_over_its_lines()
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
+                   "INSERT INTO info (num, l_name, group_code, st_account) VALUES (1, 'احمدی', 1001, 'حساب باز')",
+                   "INSERT INTO info (num, l_name, group_code, st_account) VALUES (2, 'رضایی', 1001, 'حساب بسته ')")
+        Dim f As New group_select
+        Dim seen As New List(Of String)
+        ui.answering(Of group_select)(Sub(d)
+                                          For Each l As Label In {d.total_count_Label2, d.acceptable_Label2, d.none_acceptable_Label7}
+                                              Dim top As Control = l.Parent.GetChildAtPoint(New Point(l.Left + l.Width \ 2, l.Top + l.Height \ 2))
+                                              seen.Add(If(top Is l, l.Text, top.Name))
+                                          Next
+                                      End Sub, Sub() f.ShowDialog())
+        f.Dispose()
+        Assert.Equal({"2", "1", "1"}, seen)
+    End Sub
+
+    <Fact>
     Public Sub members_searched_by_last_name_go_to_the_list_print()
         ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
         ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (2, 'رضا', 'رضایی', 1001)")

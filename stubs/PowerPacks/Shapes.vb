@@ -49,7 +49,11 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
             MyBase.OnParentChanged(e)
-            If Parent IsNot Nothing Then SendToBack()
+            If Parent IsNot Nothing Then
+                SendToBack()
+                ' The designer adds the container before the controls it lies behind.
+                AddHandler Parent.ControlAdded, Sub() SendToBack()
+            End If
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
