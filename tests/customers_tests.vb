@@ -136,6 +136,30 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub the_group_sms_of_the_member_list_sends_the_message_written_in_its_box()
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, group_name) VALUES (5, 'علی', 'احمدی', '09120000005', 1001, 'عمومی')")
+        Dim gateway As String = public_objects.major.pathh("\data\sms\gateway.txt"), ini As String = public_objects.major.pathh("\data\setting.ini")
+        Dim sent As String = ui.file_text(gateway), settings As String = ui.file_text(ini)
+        Try
+            IO.File.Delete(gateway)
+            Call New olampus_ns.ini_reader.IniReader(ini).Write("olampus", "company_name", "صندوق امید") ' the fund's name, as olampus_ns.setting keeps it
+            Dim f As search_print_customer = opened(Of search_print_customer)("جستجو و چاپ لیست مشخصات اعضا")
+            f.Button3.PerformClick()
+            Dim shown As String = Nothing
+            ui.answering(Of olampus_ns.group_sending_program)(Sub(g)
+                                                                  shown = g.text_box.Text
+                                                                  g.text_box.Text = "جلسه ماهانه" & shown.TrimStart(" "c)
+                                                                  g.send_button.PerformClick()
+                                                              End Sub, Sub() f.ارسالپیامکبهجدولبالاToolStripMenuItem.PerformClick())
+            Assert.Equal(" " & vbCrLf & "صندوق امید", shown)
+            Assert.Equal({"09120000005" & vbTab & "جلسه ماهانه\nصندوق امید"}, IO.File.ReadAllLines(gateway))
+        Finally
+            ui.put_back(gateway, sent)
+            ui.put_back(ini, settings)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub an_account_close_is_refused_while_its_date_reason_or_status_is_empty_and_saved_with_them()
         ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code, st_account) VALUES (7, 'علی', 'احمدی', 1001, 'حساب باز')")
         ui.run_sql("INSERT INTO vam (num, customer_account_num, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, varizi_vam_mablaq, karmozd_take_type_code) VALUES (1, 7, 3000000, 3, 1000000, 1000000, 0, 1)")

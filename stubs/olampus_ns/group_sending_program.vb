@@ -1,6 +1,7 @@
 ' Replacement for olampus_ns.group_sending_program of the maker's library (can't be had): sends one SMS to each
 ' member of the list that major.sms_xml_saver wrote (DataTable "sms_list" in <program folder>/data/sms/sms_list.xml).
-' Its Tag is the caption of the sending. Send hands each row's mobile and text to the SMS gateway
+' Its Tag is the caption of the sending. The message box shows the list's text (the callers hand each row the same),
+' for the user to write the message into; Send hands each row's mobile and the box's text to the SMS gateway
 ' (olampus_ns.sms_gateway), one call a row with a mobile number, and shows how many were sent.
 Namespace olampus_ns
     Public Class group_sending_program
@@ -11,6 +12,7 @@ Namespace olampus_ns
 
         Public caption_label As New Label
         Public grid As New DataGridView
+        Public text_box As New TextBox With {.Multiline = True, .ScrollBars = ScrollBars.Vertical, .Dock = DockStyle.Bottom, .Height = 80}
         Public result_label As New Label
         Public send_button As New Button
         Public close_button As New Button
@@ -37,6 +39,7 @@ Namespace olampus_ns
             buttons.Controls.AddRange(New Control() {send_button, close_button, result_label})
             Controls.Add(grid)
             Controls.Add(caption_label)
+            Controls.Add(text_box)
             Controls.Add(buttons)
             CancelButton = close_button
             AddHandler send_button.Click, AddressOf send_button_Click
@@ -49,6 +52,7 @@ Namespace olampus_ns
             If IO.File.Exists(file) Then list.ReadXml(file)
             grid.DataSource = list
             result_label.Text = "تعداد: " & list.Rows.Count
+            If list.Rows.Count > 0 AndAlso list.Columns.Contains("text") Then text_box.Text = list.Rows(0)("text").ToString().Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
         End Sub
 
         Private Sub send_button_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -56,7 +60,7 @@ Namespace olampus_ns
             For Each r As DataRow In list.Rows
                 Dim mobile As String = If(list.Columns.Contains("mobile"), r("mobile").ToString().Trim(), "")
                 If mobile = "" Then Continue For
-                sms_gateway.send(mobile, If(list.Columns.Contains("text"), r("text").ToString(), ""))
+                sms_gateway.send(mobile, text_box.Text)
                 sent_count += 1
             Next
             result_label.Text = sent_count & " پیامک از " & list.Rows.Count & " ارسال شد"
