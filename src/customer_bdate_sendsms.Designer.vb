@@ -29,6 +29,7 @@ Partial Class customer_bdate_sendsms
         Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(customer_bdate_sendsms))
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.print_strip = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.چاپکارتاعضاءToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.گزارشهایدلخواهToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -97,6 +98,13 @@ Partial Class customer_bdate_sendsms
         Me.DataGridView1.Size = New System.Drawing.Size(737, 404)
         Me.DataGridView1.TabIndex = 16
         Me.DataGridView1.TabStop = False
+        '
+        'print_strip
+        '
+        Me.print_strip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.چاپکارتاعضاءToolStripMenuItem, Me.ToolStripSeparator1, Me.گزارشهایدلخواهToolStripMenuItem})
+        Me.print_strip.Name = "print_strip"
+        Me.print_strip.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.print_strip.Size = New System.Drawing.Size(169, 54)
         '
         'چاپکارتاعضاءToolStripMenuItem
         '

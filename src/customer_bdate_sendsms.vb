@@ -66,6 +66,11 @@ Public Class customer_bdate_sendsms
         button_context_menu(Button2, sms_send_menu)
     End Sub
 
+    ' The print button's click prints the list; its right button opens print_strip.
+    Private Sub Button4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button4.MouseUp
+        If e.Button = MouseButtons.Right Then button_context_menu(Button4, print_strip)
+    End Sub
+
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If DataGridView1.Rows.Count = 0 Then
             MsgBox("کاربر گرامی : اطلاعاتی برای چاپ وجود ندارد", MsgBoxStyle.Information, "")

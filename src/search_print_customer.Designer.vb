@@ -37,6 +37,7 @@ Partial Class search_print_customer
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
+        Me.print_strip = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.چاپکارتاعضاءToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.گزارشهایدلخواهToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -197,6 +198,12 @@ Partial Class search_print_customer
         Me.Label2.Size = New System.Drawing.Size(19, 16)
         Me.Label2.TabIndex = 33
         Me.Label2.Text = "="
+        '
+        'print_strip
+        '
+        Me.print_strip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.چاپکارتاعضاءToolStripMenuItem, Me.ToolStripSeparator1, Me.گزارشهایدلخواهToolStripMenuItem})
+        Me.print_strip.Name = "print_strip"
+        Me.print_strip.Size = New System.Drawing.Size(169, 54)
         '
         'چاپکارتاعضاءToolStripMenuItem
         '

@@ -149,6 +149,12 @@ Public Class search_print_customer
         public_objects.major.button_context_menu(Button2, sms_send_menu)
     End Sub
 
+    'چاپ کارت اعضاء و گزارش های دلخواه
+    ' The print button's click prints the list; its right button opens print_strip.
+    Private Sub Button4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button4.MouseUp
+        If e.Button = MouseButtons.Right Then public_objects.major.button_context_menu(Button4, print_strip)
+    End Sub
+
     'تصویر کوچک عضو
     Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         Try

@@ -136,6 +136,22 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub the_print_buttons_right_button_opens_the_member_cards_and_custom_reports_of_both_member_lists()
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
+        Dim s As search_print_customer = opened(Of search_print_customer)("جستجو و چاپ لیست مشخصات اعضا")
+        Dim b As customer_bdate_sendsms = opened(Of customer_bdate_sendsms)("ارسال پیامک به متولدین امروز")
+        Dim printed As New List(Of String)
+        For Each f As Tuple(Of Button, Button, ContextMenuStrip) In {Tuple.Create(s.Button3, s.Button4, s.print_strip), Tuple.Create(b.Button3, b.Button4, b.print_strip)}
+            f.Item1.PerformClick()
+            GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Item2, New Object() {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+            Assert.True(f.Item3.Visible)
+            Assert.Equal({"چاپ کارت اعضاء", "", "گزارش های دلخواه"}, f.Item3.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
+            ui.answering(Of olampus_ns.print_select)(Sub(p) printed.Add(p.title), Sub() f.Item3.Items(2).PerformClick())
+        Next
+        Assert.Equal({"مشخصات اعضاء", "مشخصات اعضاء"}, printed)
+    End Sub
+
+    <Fact>
     Public Sub the_group_sms_of_the_member_list_sends_the_message_written_in_its_box()
         ui.run_sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, group_name) VALUES (5, 'علی', 'احمدی', '09120000005', 1001, 'عمومی')")
         Dim gateway As String = public_objects.major.pathh("\data\sms\gateway.txt"), ini As String = public_objects.major.pathh("\data\setting.ini")
