@@ -56,6 +56,14 @@ Public Class teller_tests
         Return refused
     End Function
 
+    ' On the desk, the account's blocked minimum set to amount and saved.
+    Private Shared Sub blocked_minimum(ByVal desk As variz_bardasht_desk, ByVal amount As Double)
+        ui.answering(Of min_balance)(Sub(f)
+                                         f.vam_mablaq.Value = amount
+                                         ui.answering(Of sd)(Sub(s) Return, Sub() f.Button1.PerformClick())
+                                     End Sub, Sub() desk.m_2_1_4.PerformClick())
+    End Sub
+
     Private Shared Function balance(ByVal desk As variz_bardasht_desk) As Double
         Return Val(desk.mandeh_hesab_tb_top.Text.Replace(",", ""))
     End Function
@@ -83,45 +91,23 @@ Public Class teller_tests
     End Sub
 
     <Fact>
-    Public Sub a_withdrawal_beyond_the_balance_less_the_blocked_minimum_is_refused()
+    Public Sub the_cash_form_of_a_blocked_account_opens_without_a_message_and_refuses_a_withdrawal_beyond_the_balance_less_the_minimum()
         one_member()
         Dim m As New main()
         Try
             Dim desk As variz_bardasht_desk = Nothing
             Dim refused As List(Of String) = Nothing
-            Dim said = ui.boxes_said(Sub()
-                                         desk = desk_on(m, 7001)
-                                         cash(desk, 0, 500000)
-                                         ui.answering(Of min_balance)(Sub(f)
-                                                                          f.vam_mablaq.Value = 200000
-                                                                          ui.answering(Of sd)(Sub(s) Return, Sub() f.Button1.PerformClick())
-                                                                      End Sub, Sub() desk.m_2_1_4.PerformClick())
-                                         refused = cash(desk, 1, 300001)
-                                     End Sub)
+            Dim opened = ui.boxes_said(Sub()
+                                           desk = desk_on(m, 7001)
+                                           cash(desk, 0, 500000)
+                                           blocked_minimum(desk, 200000)
+                                           ui.answering(Of variz_bardasht)(Sub(f) Return, Sub() desk.m_2_1_1.PerformClick())
+                                       End Sub)
+            Assert.Empty(opened)
+            Dim said = ui.boxes_said(Sub() refused = cash(desk, 1, 300001))
             Assert.Contains(said, Function(s) s.Contains("مسدودی حساب"))
             Assert.NotEmpty(refused)
             Assert.Equal(500000.0, balance(desk))
-        Finally
-            m.Close()
-            restore()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub the_cash_form_of_an_account_with_a_blocked_minimum_opens_without_a_message()
-        one_member()
-        Dim m As New main()
-        Try
-            Dim said = ui.boxes_said(Sub()
-                                         Dim desk As variz_bardasht_desk = desk_on(m, 7001)
-                                         cash(desk, 0, 3000000)
-                                         ui.answering(Of min_balance)(Sub(f)
-                                                                          f.vam_mablaq.Value = 200000
-                                                                          ui.answering(Of sd)(Sub(s) Return, Sub() f.Button1.PerformClick())
-                                                                      End Sub, Sub() desk.m_2_1_4.PerformClick())
-                                         ui.answering(Of variz_bardasht)(Sub(f) Return, Sub() desk.m_2_1_1.PerformClick())
-                                     End Sub)
-            Assert.Empty(said)
         Finally
             m.Close()
             restore()
