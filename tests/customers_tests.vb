@@ -107,6 +107,23 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub the_group_picker_shows_its_member_counts_over_its_lines()
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
+                   "INSERT INTO info (num, l_name, group_code, st_account) VALUES (1, 'احمدی', 1001, 'حساب باز')",
+                   "INSERT INTO info (num, l_name, group_code, st_account) VALUES (2, 'رضایی', 1001, 'حساب بسته ')")
+        Dim f As New group_select
+        Dim seen As New List(Of String)
+        ui.answering(Of group_select)(Sub(d)
+                                          For Each l As Label In {d.total_count_Label2, d.acceptable_Label2, d.none_acceptable_Label7}
+                                              Dim top As Control = l.Parent.GetChildAtPoint(New Point(l.Left + l.Width \ 2, l.Top + l.Height \ 2))
+                                              seen.Add(If(top Is l, l.Text, top.Name))
+                                          Next
+                                      End Sub, Sub() f.ShowDialog())
+        f.Dispose()
+        Assert.Equal({"2", "1", "1"}, seen)
+    End Sub
+
+    <Fact>
     Public Sub members_searched_by_last_name_go_to_the_list_print()
         ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
         ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (2, 'رضا', 'رضایی', 1001)")
@@ -117,6 +134,46 @@ Public Class customers_tests
         Dim printed As List(Of String()) = Nothing
         ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.print_rows(), Sub() f.Button4.PerformClick())
         Assert.Equal({"2"}, printed.Select(Function(r) r(0)))
+    End Sub
+
+    <Fact>
+    Public Sub the_print_buttons_right_button_opens_the_member_cards_and_custom_reports_of_both_member_lists()
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
+        Dim s As search_print_customer = opened(Of search_print_customer)("جستجو و چاپ لیست مشخصات اعضا")
+        Dim b As customer_bdate_sendsms = opened(Of customer_bdate_sendsms)("ارسال پیامک به متولدین امروز")
+        Dim printed As New List(Of String)
+        For Each f As Tuple(Of Button, Button, ContextMenuStrip) In {Tuple.Create(s.Button3, s.Button4, s.print_strip), Tuple.Create(b.Button3, b.Button4, b.print_strip)}
+            f.Item1.PerformClick()
+            GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Item2, New Object() {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+            Assert.True(f.Item3.Visible)
+            Assert.Equal({"چاپ کارت اعضاء", "", "گزارش های دلخواه"}, f.Item3.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
+            ui.answering(Of olampus_ns.print_select)(Sub(p) printed.Add(p.title), Sub() f.Item3.Items(2).PerformClick())
+        Next
+        Assert.Equal({"مشخصات اعضاء", "مشخصات اعضاء"}, printed)
+    End Sub
+
+    <Fact>
+    Public Sub the_group_sms_of_the_member_list_sends_the_message_written_in_its_box()
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, mobile, group_code, group_name) VALUES (5, 'علی', 'احمدی', '09120000005', 1001, 'عمومی')")
+        Dim gateway As String = public_objects.major.pathh("\data\sms\gateway.txt"), ini As String = public_objects.major.pathh("\data\setting.ini")
+        Dim sent As String = ui.file_text(gateway), settings As String = ui.file_text(ini)
+        Try
+            IO.File.Delete(gateway)
+            Call New olampus_ns.ini_reader.IniReader(ini).Write("olampus", "company_name", "صندوق امید") ' the fund's name, as olampus_ns.setting keeps it
+            Dim f As search_print_customer = opened(Of search_print_customer)("جستجو و چاپ لیست مشخصات اعضا")
+            f.Button3.PerformClick()
+            Dim shown As String = Nothing
+            ui.answering(Of olampus_ns.group_sending_program)(Sub(g)
+                                                                  shown = g.text_box.Text
+                                                                  g.text_box.Text = "جلسه ماهانه" & shown.TrimStart(" "c)
+                                                                  g.send_button.PerformClick()
+                                                              End Sub, Sub() f.ارسالپیامکبهجدولبالاToolStripMenuItem.PerformClick())
+            Assert.Equal(" " & vbCrLf & "صندوق امید", shown)
+            Assert.Equal({"09120000005" & vbTab & "جلسه ماهانه\nصندوق امید"}, IO.File.ReadAllLines(gateway))
+        Finally
+            ui.put_back(gateway, sent)
+            ui.put_back(ini, settings)
+        End Try
     End Sub
 
     <Fact>
