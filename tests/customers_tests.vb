@@ -108,8 +108,7 @@ Public Class customers_tests
 
     <Fact>
     Public Sub the_group_picker_shows_its_member_counts_over_its_lines()
-        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
-                   "INSERT INTO info (num, l_name, group_code, st_account) VALUES (1, 'احمدی', 1001, 'حساب باز')",
+        ui.run_sql("INSERT INTO info (num, l_name, group_code, st_account) VALUES (1, 'احمدی', 1001, 'حساب باز')",
                    "INSERT INTO info (num, l_name, group_code, st_account) VALUES (2, 'رضایی', 1001, 'حساب بسته ')")
         Dim f As New group_select
         Dim seen As New List(Of String)
