@@ -13,6 +13,9 @@ Public Class vam_status_change
         ' Val gives 0 for empty or non-numeric label text, so the fill then looks up loan number
         ' 0.
         Me.VamTableAdapter.FillBy_num(Me.Cyvoro.vam, CInt(Val(vam_list_tasvieh.NumLabel1.Text)))
+        ' Under Mono, Validate and EndEdit below take no field's value: major's write mode takes each change.
+        major.editbutt(Me.VamBindingSource, Me.Cyvoro.vam)
+        major.butt_show_hide(Nothing, False, Nothing, False, Nothing, False, Nothing, False, Nothing, False, Me, False, "new_edit")
     End Sub
 
     Private Sub f5Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

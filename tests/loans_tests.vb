@@ -91,14 +91,13 @@ Public Class loans_tests
                 Sub() ui.answering(Of vam_status_change)(Sub(c)
                                                              c.Vam_statusComboBox.Focus()
                                                              c.Vam_statusComboBox.SelectedIndex = 0
-                                                             c.take_date_tb.Focus()
-                                                             c.take_date_tb.Text = "1404/01/15"
-                                                             c.Button1.Focus()
+                                                             c.Button4.PerformClick()
+                                                             c.TextBox1.Focus()
+                                                             c.TextBox1.Text = "با چک"
                                                              c.Button1.PerformClick()
                                                          End Sub, Sub() l.Button1.PerformClick()))
-            Dim v As DataRow = row("SELECT vam_status, vam_tasvieh_date FROM vam")
-            Assert.Equal("تسویه شد", v("vam_status"))
-            Assert.Equal("1404/01/15", v("vam_tasvieh_date"))
+            Dim v As DataRow = row("SELECT vam_status, vam_tasvieh_date, vam_tasvieh_desc FROM vam")
+            Assert.Equal({"تسویه شد", public_objects.major.current_date_read("olampus"), "با چک"}, {v(0), v(1), v(2)})
             Assert.Equal("تسویه شد", l.Cyvoro.vamtotalrep.Rows(0)("vam_status"))
             ' The next loan settled opens its own record.
             ui.run_sql("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, vam_status) VALUES (1002, 5001, 'علی رضایی', 100000, 1, 100000, 100000, 'تسویه نشده')",
