@@ -304,6 +304,7 @@ Partial Class vam_request
         '
         Me.mandeh_tb.BackColor = System.Drawing.Color.Gainsboro
         Me.mandeh_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "mandeh", True))
+        Me.mandeh_tb.DataType = GetType(Double)
         Me.mandeh_tb.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.mandeh_tb.Location = New System.Drawing.Point(390, 67)
         Me.mandeh_tb.Name = "mandeh_tb"
@@ -315,6 +316,7 @@ Partial Class vam_request
         'avg_mablaq_tb
         '
         Me.avg_mablaq_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "avg_mablaq", True))
+        Me.avg_mablaq_tb.DataType = GetType(Double)
         Me.avg_mablaq_tb.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.avg_mablaq_tb.Location = New System.Drawing.Point(10, 67)
         Me.avg_mablaq_tb.Name = "avg_mablaq_tb"
@@ -324,6 +326,7 @@ Partial Class vam_request
         'cash_tb
         '
         Me.cash_tb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Vam_requestBindingSource, "cash", True))
+        Me.cash_tb.DataType = GetType(Double)
         Me.cash_tb.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.cash_tb.Location = New System.Drawing.Point(390, 97)
         Me.cash_tb.Name = "cash_tb"

@@ -23,7 +23,15 @@ Public Class loans_tests
             f.Show()
             f.m_3_1_3.PerformClick()
             f.account_num_tb.Text = "5001"
-            f.cash_tb.Value = 10000000.0
+            ' An amount typed and cleared is asked for.
+            f.cash_tb.Focus()
+            f.cash_tb.Text = "500000"
+            f.cash_tb.Text = ""
+            f.avg_mablaq_tb.Focus()
+            Assert.Equal({"کاربر گرامی:مبلغ درخواستی وارد نشده است"}, ui.boxes_said(Sub() f.save_button.PerformClick()))
+            f.cash_tb.Focus()
+            f.cash_tb.Text = "10000000"
+            f.avg_mablaq_tb.Focus()
             ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() f.save_button.PerformClick())
             ui.answering(Of customer_search_sub)(Sub(s)
                                                      s.ComboBox1.SelectedIndex = s.ComboBox2.FindStringExact("name")
