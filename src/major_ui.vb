@@ -164,9 +164,15 @@ Namespace public_objects
             If nxt < first_num Then nxt = first_num
             bs.AllowNew = True
             Dim added As Object = bs.AddNew()
+            Dim rv As DataRowView = TryCast(added, DataRowView)
+            ' A field that can't show an empty value (a NumericUpDown's Value) keeps what it shows and the new record takes
+            ' it, as .NET's EndEdit would; Mono's binding throws on the empty value when the record becomes current.
+            For Each b As Binding In bs.CurrencyManager.Bindings
+                Dim p As ComponentModel.PropertyDescriptor = ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
+                If rv IsNot Nothing AndAlso p.PropertyType.IsValueType AndAlso IsDBNull(rv(b.BindingMemberInfo.BindingField)) Then rv(b.BindingMemberInfo.BindingField) = p.GetValue(b.Control)
+            Next
             ' Mono's BindingSource may leave the position on the old record: the new one (last) becomes current.
             If bs.Current IsNot added Then bs.Position = bs.Count - 1
-            Dim rv As DataRowView = TryCast(added, DataRowView)
             If rv IsNot Nothing AndAlso rv.Row.Table.Columns.Contains("num") AndAlso Not rv.Row.Table.Columns("num").ReadOnly Then rv("num") = nxt
             If num_ctl IsNot Nothing Then bound_text_set(num_ctl, nxt.ToString)
         End Sub

@@ -175,6 +175,30 @@ Public Class banks_tests
     End Sub
 
     <Fact>
+    Public Sub two_financial_years_are_added_one_after_the_other()
+        ui.fresh_db("main")
+        Dim m As main = zaltatra.My.MyProject.Forms.main
+        m.Show()
+        Try
+            Dim f As finc_year_reg = open_screen(m, "تعریف سال مالی")
+            For Each y As Integer In {1403, 1404}
+                f.new_button.PerformClick()
+                f.NumericUpDown1.Focus()
+                f.NumericUpDown1.Value = y
+                f.MaskedTextBox1.Focus()
+                f.MaskedTextBox1.Text = y & "/01/01"
+                f.register_date_tb.Focus()
+                f.register_date_tb.Text = y & "/12/29"
+                f.save_button.PerformClick()
+            Next
+            Assert.Equal(2, CInt(ui.sql_value("SELECT COUNT(*) FROM finc_year_list WHERE (year_num, start_date) IN ((1403, '1403/01/01'), (1404, '1404/01/01'))")))
+        Finally
+            m.Close()
+            ui.fresh_db("main")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub an_expense_group_added_lists_in_the_expense_list_filter()
         ui.fresh_db("main")
         public_objects.khjhhjfz = "12" ' what a passed master.hle leaves: group definition is in the edition
