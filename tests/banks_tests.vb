@@ -40,14 +40,15 @@ Public Class banks_tests
         boxes.Close()
     End Sub
 
-    ' A new deposit (F2) of amount from the default cash box to the bank picked with F8; saved with F5 when save.
-    Private Function deposit(ByVal m As main, ByVal amount As Double, ByVal save As Boolean) As bank_variz_naqdi
+    ' A new deposit (F2) of amount (Nothing: none) from the default cash box to the bank picked with F8; saved with F5
+    ' when save.
+    Private Function deposit(ByVal m As main, ByVal amount As Object, ByVal save As Boolean) As bank_variz_naqdi
         Dim d As bank_variz_naqdi = open_screen(m, "واریز نقدی به بانک")
         d.m_2_4_3.PerformClick()
         ui.answering(Of bank_select)(Sub(b) b.DialogResult = DialogResult.OK, Sub() d.Button3.PerformClick())
         d.take_date_tb.Text = "1399/02/01"
         d.fish_numTextEdit3.Text = "778"
-        d.VarizTextBox.Value = amount
+        If amount IsNot Nothing Then d.VarizTextBox.Value = amount
         If save Then answering_yes(Sub() d.save_button.PerformClick())
         Return d
     End Function
@@ -163,9 +164,11 @@ Public Class banks_tests
             Assert.Equal("صندوق شعبه", m.selected_sandoq.Text)
 
             define_bank(m, "ملت", 0)
-            Dim d As bank_variz_naqdi = deposit(m, 100, False)
+            Dim d As bank_variz_naqdi = deposit(m, Nothing, False)
             Assert.Equal("صندوق شعبه", d.sandoq_name.Text)
             Assert.Equal("2", d.sandoq_code.Text)
+            ' Saved with no amount, it asks for the amount.
+            Assert.Equal({"کاربر گرامی : مبلغ واریز مشخص نشده است"}, ui.boxes_said(Sub() d.save_button.PerformClick()))
             d.cancel_button.PerformClick()
         Finally
             ui.cash_box_chosen("", "")
