@@ -39,6 +39,8 @@ Public Class gh_sandog_sood_rep
     End Sub
     Private Sub me_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.SandoqTableAdapter.Fill(Me.Cyvoro.sandoq)
+        ' Mono leaves the bound list without a choice after the fill: it stands on the current cash box, as in .NET.
+        Me.ComboBox1.SelectedIndex = Me.SandoqBindingSource.Position
         Try
             public_objects.major.grid_sett_loader(Me.DataGridView2, Me.Name, Me.Cyvoro.sandoq_sood, True, Me.BindingSource1)
             Me.DataGridView2.Columns.Item("bed").DefaultCellStyle.Format = "n0"

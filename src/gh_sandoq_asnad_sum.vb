@@ -42,6 +42,8 @@ Public Class gh_sandoq_asnad_sum
     Private Sub me_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         public_objects.sp1_sandoq_taraz_updater()
         Me.SandoqTableAdapter.Fill(Me.Cyvoro.sandoq)
+        ' Mono leaves the bound list without a choice after the fill: it stands on the current cash box, as in .NET.
+        Me.ComboBox1.SelectedIndex = Me.SandoqBindingSource.Position
         Try
             public_objects.major.grid_sett_loader(DataGridView2, Me.Name, Cyvoro.traznameh_dt, True, BindingSource1)
             ' The "bed" and "bes" columns exist only once the loader has bound the table; if

@@ -11,6 +11,7 @@ Public Class reports_tests
     Public Sub New()
         ui.fresh_db("main")
         insert("sandoq", "num, sandoq_name, first_cash, first_mojoodi_date", 1, "صندوق 1", 2000000.0, d1)
+        insert("sandoq", "num, sandoq_name, first_cash, first_mojoodi_date", 2, "صندوق 2", 0.0, d1) ' and an empty one
         insert("info", "num, f_name, l_name", 101, "علی", "رضایی")
         insert("givtake", "num, account_num, info, [date], daryaft_sum, pardakht_sum, sandoq_num, sandoq_name", 1, 101, "علی رضایی", "1399/02/05", 500000.0, 0.0, 1, "صندوق 1")
         insert("givtake", "num, account_num, info, [date], daryaft_sum, pardakht_sum, sandoq_num, sandoq_name", 2, 101, "علی رضایی", "1399/02/06", 0.0, 120000.0, 1, "صندوق 1")
