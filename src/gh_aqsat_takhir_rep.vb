@@ -90,6 +90,8 @@ Public Class gh_aqsat_takhir_rep
             ' Marks the computed columns as unchanged, so they are not seen as pending edits of
             ' the loaded rows.
             Cyvoro.gh_aqsat_takhir.AcceptChanges()
+            ' Back to the first row: under Mono a filter that shrinks the list leaves the position beyond it.
+            Gh_aqsat_takhirBindingSource.Position = 0
 
         Catch ex As Exception
             public_objects.major.show_hide_progress(2, "در حال محاسبه اقساط معوقه")
