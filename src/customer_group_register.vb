@@ -55,6 +55,8 @@ Public Class customer_group_register
         Catch ex As Exception
             public_objects.major.msg(ex.ToString)
         End Try
+        ' Browsing before the groups come in, so that showing them writes nothing into them.
+        public_objects.major.butt_show_hide(new_butt, True, edit_butt, True, delete_butt, True, save_butt, True, cancel_butt, True, GroupBox1, True, "save_cancel", Group_registerDataGridView, Group_registerDataGridView)
         Me.Group_registerTableAdapter.Fill(Me.Fenbetor_givetake.group_register)
 
     End Sub

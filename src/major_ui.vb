@@ -107,11 +107,16 @@ Namespace public_objects
         ' Mono's EndEdit does not take into the record what a field shows (.NET's does): while a record is being
         ' written, each change of a bound field of the form goes into it at once, as bound_text_set does.
         Private ReadOnly ui_pushing As New Dictionary(Of Binding, EventHandler)
+        ' Mono's bindings also write what they show into the record shown (when it is shown, when a field is left): while
+        ' no record is written they write nothing, and get their own mode back for writing.
+        Private ReadOnly ui_browsing As New Dictionary(Of Binding, DataSourceUpdateMode)
 
         Private Sub ui_push_mode(ByVal c As Object, ByVal writing As Boolean)
             Dim ctl As Control = TryCast(c, Control)
             If ctl Is Nothing Then Exit Sub
             For Each b As Binding In ctl.DataBindings
+                If writing AndAlso ui_browsing.ContainsKey(b) Then b.DataSourceUpdateMode = ui_browsing(b) : ui_browsing.Remove(b)
+                If Not writing AndAlso Not ui_browsing.ContainsKey(b) Then ui_browsing(b) = b.DataSourceUpdateMode : b.DataSourceUpdateMode = DataSourceUpdateMode.Never
                 Dim p As ComponentModel.PropertyDescriptor = ComponentModel.TypeDescriptor.GetProperties(ctl)(b.PropertyName)
                 If p Is Nothing Then Continue For
                 If writing AndAlso Not ui_pushing.ContainsKey(b) AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then

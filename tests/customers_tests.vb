@@ -50,6 +50,19 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub groups_looked_through_are_not_logged_as_edited_by_the_next_save()
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
+                   "INSERT INTO group_register (num, name_group, darsad_karmozd) VALUES (1002, 'کارمندان', 2)")
+        Dim f As customer_group_register = opened(Of customer_group_register)("تعریف گروه ")
+        f.Group_registerDataGridView.CurrentCell = f.Group_registerDataGridView.Rows(1).Cells(0)
+        f.Group_registerDataGridView.CurrentCell = f.Group_registerDataGridView.Rows(0).Cells(0)
+        f.new_butt.PerformClick()
+        f.TextBox2.Text = "بازنشستگان"
+        saved(f.save_butt)
+        Assert.Equal({1003}, sql_ints("SELECT CAST(key_value AS INTEGER) FROM change_log"))
+    End Sub
+
+    <Fact>
     Public Sub a_group_with_members_is_not_deleted()
         ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
         ui.run_sql("INSERT INTO info (num, l_name, group_code) VALUES (1, 'احمدی', 1001)")
