@@ -107,11 +107,16 @@ Namespace public_objects
         ' Mono's EndEdit does not take into the record what a field shows (.NET's does): while a record is being
         ' written, each change of a bound field of the form goes into it at once, as bound_text_set does.
         Private ReadOnly ui_pushing As New Dictionary(Of Binding, EventHandler)
+        ' Mono's bindings also write what they show into the record shown (when it is shown, when a field is left): while
+        ' no record is written they write nothing, and get their own mode back for writing.
+        Private ReadOnly ui_browsing As New Dictionary(Of Binding, DataSourceUpdateMode)
 
         Private Sub ui_push_mode(ByVal c As Object, ByVal writing As Boolean)
             Dim ctl As Control = TryCast(c, Control)
             If ctl Is Nothing Then Exit Sub
             For Each b As Binding In ctl.DataBindings
+                If writing AndAlso ui_browsing.ContainsKey(b) Then b.DataSourceUpdateMode = ui_browsing(b) : ui_browsing.Remove(b)
+                If Not writing AndAlso Not ui_browsing.ContainsKey(b) Then ui_browsing(b) = b.DataSourceUpdateMode : b.DataSourceUpdateMode = DataSourceUpdateMode.Never
                 Dim p As ComponentModel.PropertyDescriptor = ComponentModel.TypeDescriptor.GetProperties(ctl)(b.PropertyName)
                 If p Is Nothing Then Continue For
                 If writing AndAlso Not ui_pushing.ContainsKey(b) AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then
@@ -164,9 +169,15 @@ Namespace public_objects
             If nxt < first_num Then nxt = first_num
             bs.AllowNew = True
             Dim added As Object = bs.AddNew()
+            Dim rv As DataRowView = TryCast(added, DataRowView)
+            ' A field that can't show an empty value (a NumericUpDown's Value) keeps what it shows and the new record takes
+            ' it, as .NET's EndEdit would; Mono's binding throws on the empty value when the record becomes current.
+            For Each b As Binding In bs.CurrencyManager.Bindings
+                Dim p As ComponentModel.PropertyDescriptor = ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
+                If rv IsNot Nothing AndAlso p.PropertyType.IsValueType AndAlso IsDBNull(rv(b.BindingMemberInfo.BindingField)) Then rv(b.BindingMemberInfo.BindingField) = p.GetValue(b.Control)
+            Next
             ' Mono's BindingSource may leave the position on the old record: the new one (last) becomes current.
             If bs.Current IsNot added Then bs.Position = bs.Count - 1
-            Dim rv As DataRowView = TryCast(added, DataRowView)
             If rv IsNot Nothing AndAlso rv.Row.Table.Columns.Contains("num") AndAlso Not rv.Row.Table.Columns("num").ReadOnly Then rv("num") = nxt
             If num_ctl IsNot Nothing Then bound_text_set(num_ctl, nxt.ToString)
         End Sub

@@ -23,7 +23,15 @@ Public Class loans_tests
             f.Show()
             f.m_3_1_3.PerformClick()
             f.account_num_tb.Text = "5001"
-            f.cash_tb.Value = 10000000.0
+            ' An amount typed and cleared is asked for.
+            f.cash_tb.Focus()
+            f.cash_tb.Text = "500000"
+            f.cash_tb.Text = ""
+            f.avg_mablaq_tb.Focus()
+            Assert.Equal({"کاربر گرامی:مبلغ درخواستی وارد نشده است"}, ui.boxes_said(Sub() f.save_button.PerformClick()))
+            f.cash_tb.Focus()
+            f.cash_tb.Text = "10000000"
+            f.avg_mablaq_tb.Focus()
             ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() f.save_button.PerformClick())
             ui.answering(Of customer_search_sub)(Sub(s)
                                                      s.ComboBox1.SelectedIndex = s.ComboBox2.FindStringExact("name")
@@ -91,14 +99,13 @@ Public Class loans_tests
                 Sub() ui.answering(Of vam_status_change)(Sub(c)
                                                              c.Vam_statusComboBox.Focus()
                                                              c.Vam_statusComboBox.SelectedIndex = 0
-                                                             c.take_date_tb.Focus()
-                                                             c.take_date_tb.Text = "1404/01/15"
-                                                             c.Button1.Focus()
+                                                             c.Button4.PerformClick()
+                                                             c.TextBox1.Focus()
+                                                             c.TextBox1.Text = "با چک"
                                                              c.Button1.PerformClick()
                                                          End Sub, Sub() l.Button1.PerformClick()))
-            Dim v As DataRow = row("SELECT vam_status, vam_tasvieh_date FROM vam")
-            Assert.Equal("تسویه شد", v("vam_status"))
-            Assert.Equal("1404/01/15", v("vam_tasvieh_date"))
+            Dim v As DataRow = row("SELECT vam_status, vam_tasvieh_date, vam_tasvieh_desc FROM vam")
+            Assert.Equal({"تسویه شد", public_objects.major.current_date_read("olampus"), "با چک"}, {v(0), v(1), v(2)})
             Assert.Equal("تسویه شد", l.Cyvoro.vamtotalrep.Rows(0)("vam_status"))
             ' The next loan settled opens its own record.
             ui.run_sql("INSERT INTO vam (num, customer_account_num, customer_name, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, vam_status) VALUES (1002, 5001, 'علی رضایی', 100000, 1, 100000, 100000, 'تسویه نشده')",
@@ -125,12 +132,14 @@ Public Class loans_tests
         Dim sent As String = ui.file_text(gateway)
         Try
             loan(3)
+            ' And a loan like it that falls due years from now, listed after it.
+            ui.run_sql("CREATE TEMP TABLE t AS SELECT * FROM vam", "UPDATE t SET num = 1002, first_saresid = '1499/01/10'", "INSERT INTO vam SELECT * FROM t")
             Dim r As gh_aqsat_takhir_rep = zaltatra.My.MyProject.Forms.gh_aqsat_takhir_rep
             r.Show()
             r.ComboBox1.SelectedIndex = 0
             r.Button1.PerformClick()
             r.rb_takhirdar.Checked = True
-            Assert.Equal(1, r.DataGridView2.RowCount)
+            Assert.Equal({"1", "1"}, {r.count_lbl.Text, r.DataGridView2.RowCount.ToString})
             Dim late As DataRow = r.Cyvoro.gh_aqsat_takhir.Rows(0)
             ' Instalment 4 fell due on 1403/04/10.
             Assert.True(CInt(late("auto_count_dirkard")) > 0)
