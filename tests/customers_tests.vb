@@ -52,8 +52,7 @@ Public Class customers_tests
 
     <Fact>
     Public Sub groups_looked_through_are_not_logged_as_edited_by_the_next_save()
-        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')",
-                   "INSERT INTO group_register (num, name_group, darsad_karmozd) VALUES (1002, 'کارمندان', 2)")
+        ui.run_sql("INSERT INTO group_register (num, name_group, darsad_karmozd) VALUES (1002, 'کارمندان', 2)")
         Dim f As customer_group_register = opened(Of customer_group_register)("تعریف گروه ")
         f.Group_registerDataGridView.CurrentCell = f.Group_registerDataGridView.Rows(1).Cells(0)
         f.Group_registerDataGridView.CurrentCell = f.Group_registerDataGridView.Rows(0).Cells(0)
