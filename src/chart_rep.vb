@@ -349,7 +349,7 @@ Public Class chart_rep
 
 
             Case 18
-                temp = calc_qest(d, d1, 0, False)
+                temp = calc_qest(d, d1, 0, True)
             Case 19
                 temp = calc_qest_count(d, d1)
 
@@ -373,7 +373,7 @@ Public Class chart_rep
                 temp = calc_dirkard_count(d, d1)
             Case 34
 
-                temp = calc_karmozd_taqsim_aqsat(d, d1, 0, False) + calc_karmozd_yekja(d, d1, 0, False)
+                temp = calc_karmozd_taqsim_aqsat(d, d1, 0, True) + calc_karmozd_yekja(d, d1, 0, True)
             Case 36
 
 

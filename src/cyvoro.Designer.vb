@@ -13676,6 +13676,7 @@ Partial Public Class cyvoro
             MyBase.Columns.Add(Me.columnauto_count_dirkard)
             Me.columnlast_given_qest = New Global.System.Data.DataColumn("last_given_qest", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnlast_given_qest)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnnum}, true))
             Me.columncustomer_name.MaxLength = 255
             Me.columnfirst_saresid.MaxLength = 255
             Me.columnsandoq_name.MaxLength = 255
@@ -14583,7 +14584,7 @@ Partial Public Class cyvoro
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnradif = MyBase.Columns("radif")
-            Me.columntitle = MyBase.Columns("title")
+            Me.columntitle = MyBase.Columns("share_hesab")
             Me.columnbed = MyBase.Columns("bed")
             Me.columnbes = MyBase.Columns("bes")
             Me.columntashkhis = MyBase.Columns("tashkhis")
@@ -14594,7 +14595,7 @@ Partial Public Class cyvoro
         Private Sub InitClass()
             Me.columnradif = New Global.System.Data.DataColumn("radif", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnradif)
-            Me.columntitle = New Global.System.Data.DataColumn("title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columntitle = New Global.System.Data.DataColumn("share_hesab", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntitle)
             Me.columnbed = New Global.System.Data.DataColumn("bed", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnbed)

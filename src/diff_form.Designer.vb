@@ -223,8 +223,7 @@ Partial Class diff_form
         '
         'BindingSource1
         '
-        Me.BindingSource1.DataMember = "diff_dt"
-        Me.BindingSource1.DataSource = Me.DataSet1
+        Me.BindingSource1.DataSource = Me.diff_dt
         '
         'DataSet1
         '

@@ -84,7 +84,7 @@ Public Class main
         menu_add(reports_menu, "لیست فعالیت های روزانه انجام شده کاربران", Function() My.Forms.gh_rooznameh_rep)
         menu_add(reports_menu, "گزارش کارکرد بانک ها", Function() My.Forms.gh_bank_rep)
         menu_add(reports_menu, "نمودار مقایسه ای ماهیانه وام های داده شده", Function() My.Forms.chart_rep, 0)
-        menu_add(reports_menu, "نمودار مقایسه ای ماهیانه موجودی صندوق", Function() My.Forms.chart_rep, 1)
+        menu_add(reports_menu, "نمودار مقایسه ای ماهیانه موجودی صندوق", Function() New chart_rep, 1)
     End Sub
 
     Private Sub cheque_menu_build()

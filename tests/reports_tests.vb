@@ -137,6 +137,53 @@ Public Class reports_tests
     End Sub
 
     <Fact>
+    Public Sub profit_and_loss_rows_show_their_titles()
+        Dim pl As gh_sandog_sood_rep = open(Of gh_sandog_sood_rep)("گزارش سود و زیان موسسه")
+        pl.from_date.Text = d1 : pl.to_date.Text = d2
+        pl.Button1.PerformClick()
+        Dim title As String = pl.Cyvoro.sandoq_sood.titleColumn.ColumnName
+        Assert.Equal({"جمع کارمزد دریافتی بصورت یکجا", "جمع کارمزد دریافتی تقسیم شده روی اقساط", "جمع دیرکرد وام", "جمع درآمد", "جمع هزینه"},
+                     pl.DataGridView2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(title).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub the_reconciliation_grid_shows_and_prints_a_row_per_account()
+        open(Of gh_traznameh_rep)("گزارش کلی کارکرد موسسه ( ترازنامه)").Button2.PerformClick()
+        Dim diff As diff_form = m.MdiChildren.OfType(Of diff_form)().Single()
+        diff.from_date.Text = d1 : diff.to_date.Text = d2
+        diff.Button1.PerformClick()
+        Assert.Equal(16, diff.DataGridView2.Rows.Count)
+        Dim printed As DataView = Nothing
+        ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.rows, Sub() diff.Button3.PerformClick())
+        printed.RowFilter = "share_hesab='واریز نقدی مشتریان'"
+        Assert.Equal({500000.0, 500000.0, 0.0}, {CDbl(printed(0)("kol_mablaq")), CDbl(printed(0)("tarif_mablaq")), CDbl(printed(0)("diff"))})
+    End Sub
+
+    ' Loans paid into the member's account are money into the cash box, as the cash-box report counts them.
+    <Fact>
+    Public Sub the_cash_box_document_sums_count_the_loans_paid_into_accounts()
+        ui.run_sql("UPDATE vam SET varizi_vam_mablaq = 2000000")
+        Dim sum As gh_sandoq_asnad_sum = open(Of gh_sandoq_asnad_sum)("گزارش جمع ریالی اسناد صادره صندوق های تعریف شده برنامه")
+        sum.from_date.Text = d1 : sum.to_date.Text = d2
+        sum.Button1.PerformClick()
+        Assert.Equal({2120000.0, 4710000.0, 2590000.0}, sums(sum.bed_sum_tb.Value, sum.bes_sum.Value, sum.mandeh_sum.Value))
+    End Sub
+
+    ' The loan's instalments of 210,000 fall due monthly from 1399/03/10; one is paid, so it is overdue. Printed with F9,
+    ' the list keeps its one row.
+    <Fact>
+    Public Sub the_overdue_list_keeps_its_one_row_after_printing()
+        ui.run_sql("UPDATE vam SET first_saresid = '1399/03/10', sarresid_inteval_days = 30, first_qest_mablaq = 210000, aqsat_mablaq = 210000")
+        ui.click_item(m.loans_menu, "گزارش اقساط  معوقه (عقب افتاده) مشتریان")
+        Dim late As gh_aqsat_takhir_rep = m.MdiChildren.OfType(Of gh_aqsat_takhir_rep)().Single()
+        late.Button1.PerformClick()
+        Assert.Equal(1890000.0, late.Cyvoro.gh_aqsat_takhir.Rows(0)("aqsat_mandeh_sum"))
+        Dim printed As Integer = 0
+        ui.answering(Of olampus_ns.print_select)(Sub(p) printed = p.rows.Count, Sub() late.Button2.PerformClick())
+        Assert.Equal({1, 1}, {printed, late.DataGridView2.Rows.Count})
+    End Sub
+
+    <Fact>
     Public Sub daily_operations_and_the_users_journal_match_the_documents_and_print_their_rows()
         Dim ops As gh_common_rep = open(Of gh_common_rep)("گزارش عملکرد و فعالیت های روزانه")
         ops.from_date.Text = d1 : ops.to_date.Text = d2
@@ -173,16 +220,30 @@ Public Class reports_tests
     End Sub
 
     <Fact>
-    Public Sub the_charts_show_the_months_loans_and_cash_box_balance()
+    Public Sub the_loans_chart_shows_the_instalments_and_commissions_received_in_every_cash_box()
+        Dim loans As chart_rep = open(Of chart_rep)("نمودار مقایسه ای ماهیانه وام های داده شده")
+        loans.year_Numeric.Value = 1399 : loans.from_month1.Value = 2 : loans.to_month1.Value = 2
+        Dim month As New List(Of Double)
+        For Each type As Integer In {18, 34}
+            loans.vam_chart_type_cb.SelectedIndex = type
+            loans.Button26.PerformClick()
+            month.Add(CDbl(DirectCast(loans.Chart1.DataSource, DataTable).Rows(0)("ay")))
+        Next
+        Assert.Equal({210000.0, 10000.0}, month)
+    End Sub
+
+    <Fact>
+    Public Sub the_charts_show_the_months_loans_and_cash_box_balance_each_in_its_own_window()
         Dim loans As chart_rep = open(Of chart_rep)("نمودار مقایسه ای ماهیانه وام های داده شده")
         loans.year_Numeric.Value = 1399 : loans.from_month1.Value = 2 : loans.to_month1.Value = 2
         loans.vam_chart_type_cb.SelectedIndex = 0
         loans.Button26.PerformClick()
         Assert.Equal(2000000.0, DirectCast(loans.Chart1.DataSource, DataTable).Rows(0)("ay"))
-        loans.Close()
 
-        Dim balance As chart_rep = open(Of chart_rep)("نمودار مقایسه ای ماهیانه موجودی صندوق")
-        Assert.Equal(1, balance.TabControl1.SelectedIndex)
+        ' With the loans chart open, the cash-box chart opens in a window of its own.
+        ui.click_item(m.reports_menu, "نمودار مقایسه ای ماهیانه موجودی صندوق")
+        Dim balance As chart_rep = m.MdiChildren.OfType(Of chart_rep)().Single(Function(c) c IsNot loans)
+        Assert.Equal({0, 1}, {loans.TabControl1.SelectedIndex, balance.TabControl1.SelectedIndex})
         balance.year_Num2.Value = 1399 : balance.from_month.Value = 2 : balance.to_month.Value = 2
         balance.Button7.PerformClick()
         Assert.Equal(590000.0, DirectCast(balance.Chart1.DataSource, DataTable).Rows(0)("ay"))

@@ -520,6 +520,7 @@ INSERT INTO rep_table_list VALUES (20, 'taraz_asnad_sandoq_sum', 'gh_daramad', '
 INSERT INTO rep_table_list VALUES (21, 'taraz_asnad_sandoq_sum', 'gh_hazineh', 'SUM', 'bedehkar', 'bed', 'هزینه', 10);
 INSERT INTO rep_table_list VALUES (22, 'taraz_asnad_sandoq_sum', 'gh_sa_bank_bardasht_naqdi', 'SUM', 'bestankar', 'bes', 'برداشت نقدی از بانک', 11);
 INSERT INTO rep_table_list VALUES (23, 'taraz_asnad_sandoq_sum', 'gh_sa_bank_variz_naqdi', 'SUM', 'bedehkar', 'bed', 'واریز نقدی به بانک', 12);
+INSERT INTO rep_table_list VALUES (24, 'taraz_asnad_sandoq_sum', 'gh_cu_vam_variz', 'SUM', 'bestankar', 'bes', 'واریز وام به حساب مشتریان', 13);
 
 INSERT INTO rep_table_list VALUES (31, 'taraz', 'gh_sandoq_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره صندوق', 13);
 INSERT INTO rep_table_list VALUES (32, 'taraz', 'gh_bank_first_mojoodi', 'SUM', 'bedehkar', 'bed', 'موجودی اول دوره بانک', 12);
