@@ -93,9 +93,10 @@ Namespace public_objects
 
     Partial Public Module major
 
-        ' The permission field of a print or attachment dialog's Tag: 1 when the edition line v allows it, else 0.
+        ' The permission flag of a print or attachment dialog's Tag: True when the edition line v allows it, else False
+        ' (the dialogs read "True37", "False37").
         Public Function version_permission_enabler(ByVal v As Object) As Object
-            Return IIf(licence_passed() AndAlso v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso Val(v.ToString) <> 0, 1, 0)
+            Return licence_passed() AndAlso v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso Val(v.ToString) <> 0
         End Function
     End Module
 End Namespace

@@ -119,6 +119,24 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub the_members_list_prints_after_a_passed_licence_check_and_is_refused_without_one()
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
+        Dim f As search_print_customer = opened(Of search_print_customer)("جستجو و چاپ لیست مشخصات اعضا")
+        f.Button3.PerformClick()
+        Dim said As New List(Of String)
+        Try
+            For Each passed As String In {"12", ""} ' "12": what a passed master.hle leaves
+                public_objects.khjhhjfz = passed
+                ui.answering(Of olampus_ns.print_select)(Sub(p) said.AddRange(ui.boxes_said(Sub() p.print_button.PerformClick())), Sub() f.Button4.PerformClick())
+            Next
+        Finally
+            public_objects.khjhhjfz = ""
+        End Try
+        ' Mono has no printer: a print let through stops at the printer.
+        Assert.Equal({"کاربر گرامی: چاپگری نصب نشده است", "کاربر گرامی: چاپ در این نسخه از برنامه امکان پذیر نیست"}, said)
+    End Sub
+
+    <Fact>
     Public Sub an_account_close_is_refused_while_its_date_reason_or_status_is_empty_and_saved_with_them()
         ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code, st_account) VALUES (7, 'علی', 'احمدی', 1001, 'حساب باز')")
         ui.run_sql("INSERT INTO vam (num, customer_account_num, vam_mablaq, aqsat_tedad, aqsat_mablaq, first_qest_mablaq, varizi_vam_mablaq, karmozd_take_type_code) VALUES (1, 7, 3000000, 3, 1000000, 1000000, 0, 1)")

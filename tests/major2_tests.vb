@@ -170,14 +170,14 @@ Public Class major2_tests
         Assert.False(ctl.Enabled)
         Assert.True(lock.Visible)
         Assert.False(menu.Items(0).Enabled)
-        Assert.Equal("0", public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).ToString)
+        Assert.Equal("False", public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).ToString)
         Assert.Equal(public_objects.max_price(1), public_objects.max_price(public_objects.line_calc()))
         Try
             public_objects.khjhhjfz = "12" ' what a passed master.hle leaves
             public_objects.versioning_control(New Control() {ctl}, New PictureBox() {lock})
             Assert.True(ctl.Enabled)
             Assert.False(lock.Visible)
-            Assert.Equal("1", public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).ToString)
+            Assert.Equal("True", public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).ToString)
             Assert.True(public_objects.max_price(public_objects.line_calc()) > public_objects.max_price(1))
         Finally
             public_objects.khjhhjfz = ""
