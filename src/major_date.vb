@@ -29,9 +29,10 @@ Namespace public_objects
             Return today_persian()
         End Function
 
-        ' True when a date box holds all its digits: yyyy/mm/dd.
+        ' True when a date box holds all its digits: yyyy/mm/dd, none of the three left at the prompt 0 (an empty box
+        ' reads 0000/00/00).
         Public Function date_mask_is_full(ByVal text As String) As Boolean
-            Return System.Text.RegularExpressions.Regex.IsMatch(If(text, ""), "^\d{4}/\d{2}/\d{2}$")
+            Return System.Text.RegularExpressions.Regex.IsMatch(If(text, ""), "^(?!0000)\d{4}/(?!00)\d{2}/(?!00)\d{2}$")
         End Function
 
         ' True for a complete, real Persian date; otherwise says which date is wrong and gives False.

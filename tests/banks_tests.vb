@@ -90,6 +90,30 @@ Public Class banks_tests
     End Sub
 
     <Fact>
+    Public Sub an_empty_date_gets_the_forms_message_on_the_bank_screen_and_its_report()
+        ui.fresh_db("main")
+        Dim m As main = zaltatra.My.MyProject.Forms.main
+        m.Show()
+        Try
+            Dim banks As bank_infoo = open_screen(m, "تعریف بانک")
+            banks.m_1_7_3.PerformClick()
+            banks.bank_name_tb.Text = "ملی"
+            banks.acc_num_tb.Text = "4455"
+            banks.register_date_tb.Text = ""
+            Assert.Equal({"کاربر گرامی: تاریخ اول دوره به درستی وارد نشده است"}, answering_yes(Sub() banks.save_button.PerformClick()))
+            Assert.Equal(0, CInt(ui.sql_value("SELECT COUNT(*) FROM bank_info")))
+
+            ui.click_item(m.reports_menu, "گزارش کارکرد بانک ها")
+            Dim rep As gh_bank_rep = m.ActiveMdiChild
+            rep.to_date.Text = "1399/12/29"
+            Assert.Equal({"کاربر گرامی : لطفا تاریخ را بصورت صحیح وارد کنید  "}, answering_yes(Sub() rep.Button1.PerformClick()))
+        Finally
+            m.Close()
+            ui.fresh_db("main")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub deleting_a_bank_leaves_the_other_banks_unwritten()
         ui.fresh_db("main")
         Dim m As main = zaltatra.My.MyProject.Forms.main
