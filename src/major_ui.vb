@@ -120,6 +120,9 @@ Namespace public_objects
                     p.AddValueChanged(ctl, ui_pushing(b))
                     ' Mono's drop-down list raises no TextChanged when an item is chosen.
                     If TypeOf ctl Is ComboBox Then AddHandler DirectCast(ctl, ComboBox).SelectedIndexChanged, ui_pushing(b)
+                    ' Nor does it leave the item of the record before when the box comes to show an empty value: it stands on
+                    ' no item then, so that choosing that item is a change.
+                    If TypeOf ctl Is ComboBox AndAlso ctl.Text = "" Then combobox_reset(ctl, -1)
                     If TypeOf ctl Is MaskedTextBox AndAlso b.PropertyName = "Text" AndAlso ui_mask_bindings.Add(b) Then AddHandler b.Parse, AddressOf ui_mask_parse
                 ElseIf Not writing AndAlso ui_pushing.ContainsKey(b) Then
                     p.RemoveValueChanged(ctl, ui_pushing(b))
@@ -340,7 +343,11 @@ Namespace public_objects
             Return False
         End Function
 
+        ' The box chooses item index. Mono keeps a drop-down list on the item of the record before, and choosing the
+        ' same index again raises no change: from no item, the choice changes (as under .NET), so the record being
+        ' written gets it.
         Public Sub combobox_reset(ByVal cb As ComboBox, ByVal index As Integer)
+            cb.SelectedIndex = -1
             cb.SelectedIndex = index
         End Sub
 

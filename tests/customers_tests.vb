@@ -92,6 +92,22 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub a_member_entered_after_another_keeps_the_sex_and_job_shown()
+        ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
+        Dim list As customer_group_list = opened(Of customer_group_list)("افتتاح حساب مشتری ها - انتخاب گروه")
+        list.Button1.PerformClick()
+        Dim f As customer_register = list.MdiParent.MdiChildren.OfType(Of customer_register)().Single()
+        For Each name As String In {"احمدی", "رضایی"}
+            f.m_1_1_3.PerformClick()
+            f.ComboBox2.SelectedIndex = 2
+            f.L_nameTextBox.Text = name
+            saved(f.save_butt)
+        Next
+        Dim shown As String = "مرد," & f.ComboBox2.Items(2).ToString
+        Assert.Equal(shown & ";" & shown, ui.sql_value("SELECT group_concat(sex || ',' || job, ';') FROM info"))
+    End Sub
+
+    <Fact>
     Public Sub without_a_passed_licence_check_a_new_member_beyond_the_lowest_editions_100_is_refused()
         ui.run_sql("INSERT INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
         ui.run_sql("WITH RECURSIVE n(k) AS (SELECT 1 UNION ALL SELECT k + 1 FROM n WHERE k < 100) INSERT INTO info (num, l_name, group_code) SELECT k, 'عضو', 1001 FROM n")

@@ -83,6 +83,23 @@ Public Class teller_tests
     End Sub
 
     <Fact>
+    Public Sub two_deposits_in_a_row_are_both_stored_as_deposits()
+        one_member()
+        Dim m As New main()
+        Try
+            ui.boxes_said(Sub()
+                              Dim desk As variz_bardasht_desk = desk_on(m, 7001)
+                              cash(desk, 0, 500000)
+                              cash(desk, 0, 200000)
+                          End Sub)
+            Assert.Equal("واریز,واریز", ui.sql_value("SELECT group_concat(amalkard) FROM givtake"))
+        Finally
+            m.Close()
+            restore()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub a_withdrawal_beyond_the_balance_less_the_blocked_minimum_is_refused()
         one_member()
         Dim m As New main()
