@@ -105,6 +105,21 @@ Public Class customers_tests
     End Sub
 
     <Fact>
+    Public Sub a_member_entered_after_another_keeps_the_sex_and_job_shown()
+        Dim list As customer_group_list = opened(Of customer_group_list)("افتتاح حساب مشتری ها - انتخاب گروه")
+        list.Button1.PerformClick()
+        Dim f As customer_register = list.MdiParent.MdiChildren.OfType(Of customer_register)().Single()
+        For Each name As String In {"احمدی", "رضایی"}
+            f.m_1_1_3.PerformClick()
+            f.ComboBox2.SelectedIndex = 2
+            f.L_nameTextBox.Text = name
+            saved(f.save_butt)
+        Next
+        Dim shown As String = "مرد," & f.ComboBox2.Items(2).ToString
+        Assert.Equal(shown & ";" & shown, ui.sql_value("SELECT group_concat(sex || ',' || job, ';') FROM info"))
+    End Sub
+
+    <Fact>
     Public Sub without_a_passed_licence_check_a_new_member_beyond_the_lowest_editions_100_is_refused()
         ui.run_sql("INSERT OR REPLACE INTO group_register (num, name_group) VALUES (1001, 'عمومی')")
         ui.run_sql("WITH RECURSIVE n(k) AS (SELECT 1 UNION ALL SELECT k + 1 FROM n WHERE k < 100) INSERT INTO info (num, l_name, group_code) SELECT k, 'عضو', 1001 FROM n")
@@ -185,6 +200,24 @@ Public Class customers_tests
             ui.put_back(gateway, sent)
             ui.put_back(ini, settings)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub the_members_list_prints_after_a_passed_licence_check_and_is_refused_without_one()
+        ui.run_sql("INSERT INTO info (num, f_name, l_name, group_code) VALUES (1, 'علی', 'احمدی', 1001)")
+        Dim f As search_print_customer = opened(Of search_print_customer)("جستجو و چاپ لیست مشخصات اعضا")
+        f.Button3.PerformClick()
+        Dim said As New List(Of String)
+        Try
+            For Each passed As String In {"12", ""} ' "12": what a passed master.hle leaves
+                public_objects.khjhhjfz = passed
+                ui.answering(Of olampus_ns.print_select)(Sub(p) said.AddRange(ui.boxes_said(Sub() p.print_button.PerformClick())), Sub() f.Button4.PerformClick())
+            Next
+        Finally
+            public_objects.khjhhjfz = ""
+        End Try
+        ' Mono has no printer: a print let through stops at the printer.
+        Assert.Equal({"کاربر گرامی: چاپگری نصب نشده است", "کاربر گرامی: چاپ در این نسخه از برنامه امکان پذیر نیست"}, said)
     End Sub
 
     <Fact>
