@@ -30,6 +30,7 @@ Public Class cheque_info
             public_objects.major.temp_string1_write(Me.acc_num_tb.Text, public_objects.soft_title)
             If daste_cheque.Visible Then daste_cheque.Close() ' one open from the menu is closed first: ShowDialog refuses a shown form
             daste_cheque.ShowDialog()
+            daste_cheque.Dispose()
         Catch ex As System.Exception
             public_objects.major.msg(ex.ToString)
         End Try

@@ -67,7 +67,7 @@ Public Class cheque_out_mine
 
         Try
 
-            Me.Dispose()
+            If Modal Then e.Cancel = False Else Me.Dispose()
 
         Catch ex As Exception
 

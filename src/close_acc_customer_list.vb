@@ -122,6 +122,7 @@ Public Class close_acc_customer_list
             ' ShowDialog blocks until the close-account form is closed, so the reload below runs
             ' only after any status change.
             close_account.ShowDialog()
+            close_account.Dispose()
 
             Me.Customer_listTableAdapter.Fill(Me.Cyvoro.customer_list)
             ' The saved position is a row index, not a key, so after the reload it selects

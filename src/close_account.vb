@@ -2,7 +2,7 @@ Public Class close_account
 
     Private Sub me_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
-            Me.Dispose()
+            If Modal Then e.Cancel = False Else Me.Dispose()
         Catch ex As Exception
         End Try
     End Sub

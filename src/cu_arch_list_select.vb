@@ -57,6 +57,7 @@ Public Class cu_arch_list_select
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If info_archive.Visible Then info_archive.Close() ' one open from the menu is closed first: ShowDialog refuses a shown form
         info_archive.ShowDialog()
+        info_archive.Dispose()
         ' Reloads so records defined in the dialog appear; this also drops any active filter.
         me_Load(sender, e)
     End Sub

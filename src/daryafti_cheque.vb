@@ -49,7 +49,7 @@ Public Class daryafti_cheque
         Try
             ' Any error in saving grid settings or disposing is ignored, so closing is never
             ' blocked.
-            Me.Dispose()
+            If Modal Then e.Cancel = False Else Me.Dispose()
         Catch ex As Exception
         End Try
     End Sub

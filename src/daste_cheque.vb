@@ -6,7 +6,7 @@ Public Class daste_cheque
         ' number boxes of a new book), and the form disposed below would then leave the forms behind the dialog disabled.
         e.Cancel = False
         Try
-            Me.Dispose()
+            If Not Modal Then Me.Dispose()
         Catch ex As Exception
 
         End Try

@@ -12,7 +12,7 @@ Public Class gh_common_rep
         Catch ex As Exception
         End Try
         Try
-            Dispose()
+            If Modal Then e.Cancel = False Else Dispose()
         Catch ex As Exception
         End Try
     End Sub

@@ -288,6 +288,7 @@ Public Class gh_sandog_sood_rep
             gh_sandoq_comm_rep.all_sandoq_CheckBox3.Checked = Me.all_sandoq_cb.Checked
             gh_sandoq_comm_rep.sandoq_code_lbl.Text = Me.ComboBox1.SelectedValue.ToString
             gh_sandoq_comm_rep.ShowDialog()
+            gh_sandoq_comm_rep.Dispose()
         End If
     End Sub
 

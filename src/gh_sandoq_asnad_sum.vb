@@ -163,6 +163,7 @@ Public Class gh_sandoq_asnad_sum
             gh_sandoq_comm_rep.sandoq_code_lbl.Text = ComboBox1.SelectedValue.ToString
 
             gh_sandoq_comm_rep.ShowDialog()
+            gh_sandoq_comm_rep.Dispose()
         End If
 
     End Sub

@@ -12,7 +12,7 @@ Public Class gh_sandoq_comm_rep
 
         End Try
         Try
-            MyBase.Dispose()
+            If Modal Then e.Cancel = False Else MyBase.Dispose()
         Catch ex As Exception
 
         End Try

@@ -210,6 +210,7 @@ Public Class gh_traznameh_rep
             gh_common_rep.Button5.Hide()
 
             gh_common_rep.ShowDialog()
+            gh_common_rep.Dispose()
 
         End If
 

@@ -17,7 +17,7 @@ Public Class info_archive
         Catch ex As Exception
         End Try
         Try
-            Me.Dispose()
+            If Modal Then e.Cancel = False Else Me.Dispose()
         Catch ex As Exception
         End Try
     End Sub

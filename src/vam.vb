@@ -262,12 +262,13 @@ Public Class vam
     End Sub
 
     ''' <summary>
-    ''' The dialog is the default instance the desk opens; it goes with its Tag and mode when closed.
+    ''' The dialog is the default instance the desk opens; it goes with its Tag and mode when closed. Shown modally it
+    ''' goes once ShowDialog has returned (the desk disposes it): a dialog disposed inside Mono's modal loop can leave it waiting.
     ''' </summary>
     Private Sub me_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             public_objects.major.cancelbutt(VamBindingSource, Cyvoro.vam)
-            Me.Dispose()
+            If Modal Then e.Cancel = False Else Me.Dispose()
         Catch ex As Exception
         End Try
     End Sub

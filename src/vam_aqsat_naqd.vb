@@ -246,7 +246,7 @@ Public Class vam_aqsat_naqd
     Private Sub aqsat_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             Call price_disabler()
-            Me.Dispose()
+            If Modal Then e.Cancel = False Else Me.Dispose()
         Catch ex As Exception
 
         End Try
@@ -488,6 +488,7 @@ Public Class vam_aqsat_naqd
 
     Private Sub f9ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         vam_type_form.ShowDialog()
+        vam_type_form.Dispose()
         ' The daily rate is re-read after the settings dialog closes, so a changed rate shows at
         ' once.
         dirkard_ruzanehLabel22.Text = sandoq_dirkard_read(Val(vam_list_aqsat.NumLabel1.Text)).ToString & " ریال"

@@ -386,6 +386,7 @@ Public Class vam_desk
             ' list and the loans so the new loan and its status show up.
             vam.action_type_lbl.Text = "new"
             vam.ShowDialog()
+            vam.Dispose()
             data_loader2(sender, e)
 
 
@@ -432,6 +433,7 @@ Public Class vam_desk
         End If
         Try
             vam_zamen.ShowDialog()
+            vam_zamen.Dispose()
 
         Catch ex As Exception
             msg(ex.ToString)
@@ -470,6 +472,7 @@ Public Class vam_desk
 
             vam.action_type_lbl.Text = "edit"
             vam.ShowDialog()
+            vam.Dispose()
             ' Only the loans are reloaded; the request list keeps its rows.
             customer_data_loader()
 

@@ -24,6 +24,7 @@ Public Class vam_list_aqsat
             End If
 
             vam_aqsat_naqd.ShowDialog()
+            vam_aqsat_naqd.Dispose()
             ' Fill clears the table first (ClearBeforeFill), which moves the current row, so the
             ' position is saved and put back to keep the same loan selected after a payment.
             Dim I As Integer = VamtotalrepBindingSource.Position

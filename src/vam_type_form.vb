@@ -102,7 +102,7 @@ Public Class vam_type_form
         End Try
 
         Try
-            Me.Dispose()
+            If Modal Then e.Cancel = False Else Me.Dispose()
         Catch ex As Exception
 
         End Try

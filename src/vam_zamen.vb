@@ -55,7 +55,7 @@ Public Class vam_zamen
         Catch ex As Exception
         End Try
         Try
-            MyBase.Dispose()
+            If Modal Then e.Cancel = False Else MyBase.Dispose()
         Catch ex As Exception
         End Try
     End Sub

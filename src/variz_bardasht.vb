@@ -268,7 +268,7 @@ byepass:
 
         Try
 
-            Me.Dispose()
+            If Modal Then e.Cancel = False Else Me.Dispose()
         Catch ex As Exception
         End Try
     End Sub
