@@ -418,6 +418,27 @@ Public Class loans_tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub a_guarantor_begun_and_left_unsaved_closes_its_dialog_gives_the_desk_back_and_opens_afresh_next_time()
+        Dim before As String = fund()
+        Try
+            public_objects.khjhhjfz = "100"
+            Dim d As vam_desk = desk()
+            grant(d, 12)
+            ' Closed with its new record's boxes empty, which Mono's validation refuses to write.
+            ui.answering(Of vam_zamen)(Sub(z) z.new_butt.PerformClick(), Sub() d.m_3_3_4.PerformClick())
+            Assert.True(d.Enabled)
+            Dim saving As Boolean = True
+            ui.answering(Of vam_zamen)(Sub(z) saving = z.save_butt.Enabled, Sub() d.m_3_3_4.PerformClick())
+            Assert.False(saving)
+            Assert.Equal(0, CInt(row("SELECT COUNT(*) FROM vam_zamen")(0)))
+            d.Close()
+        Finally
+            public_objects.khjhhjfz = ""
+            restore(before)
+        End Try
+    End Sub
+
     ' Runs job, closing each report window (the report renderers' stand-in) it shows; gives how many there were.
     Private Shared Function reports_shown(ByVal job As Action) As Integer
         Dim count As Integer = 0
