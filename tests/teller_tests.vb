@@ -108,23 +108,24 @@ Public Class teller_tests
     End Sub
 
     <Fact>
-    Public Sub the_cash_form_of_a_blocked_account_opens_without_a_message_and_refuses_a_withdrawal_beyond_the_balance_less_the_minimum()
+    Public Sub the_cash_form_of_a_blocked_account_refuses_a_withdrawal_beyond_the_balance_less_the_minimum_and_stores_one_within_without_a_message()
         one_member()
         Dim m As New main()
         Try
             Dim desk As variz_bardasht_desk = Nothing
             Dim refused As List(Of String) = Nothing
-            Dim opened = ui.boxes_said(Sub()
-                                           desk = desk_on(m, 7001)
-                                           cash(desk, 0, 500000)
-                                           blocked_minimum(desk, 200000)
-                                           ui.answering(Of variz_bardasht)(Sub(f) Return, Sub() desk.m_2_1_1.PerformClick())
-                                       End Sub)
-            Assert.Empty(opened)
-            Dim said = ui.boxes_said(Sub() refused = cash(desk, 1, 300001))
+            Dim said = ui.boxes_said(Sub()
+                                         desk = desk_on(m, 7001)
+                                         cash(desk, 0, 3000000)
+                                         blocked_minimum(desk, 2000000)
+                                         refused = cash(desk, 1, 1500000)
+                                     End Sub)
             Assert.Contains(said, Function(s) s.Contains("مسدودی حساب"))
             Assert.NotEmpty(refused)
-            Assert.Equal(500000.0, balance(desk))
+            ' Neither "new" nor the withdrawal within the balance less the minimum says anything.
+            Assert.Empty(ui.boxes_said(Sub() Assert.Empty(cash(desk, 1, 800000))))
+            Assert.Equal(2200000.0, balance(desk))
+            Assert.Equal(800000.0, CDbl(ui.sql_value("SELECT sum(pardakht_sum) FROM givtake")))
         Finally
             m.Close()
             restore()
