@@ -202,7 +202,7 @@ Public Class bank_bardasht_naqdi
 
 
             '###############################################
-            If Val(Me.VarizTextBox.Value) = 0 Then
+            If major.dt_compute_to_double(Me.VarizTextBox.Value) = 0 Then
                 MsgBox("کاربر گرامی : مبلغ برداشت مشخص نشده است", MsgBoxStyle.Information, "")
                 Exit Sub
             End If

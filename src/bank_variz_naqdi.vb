@@ -207,7 +207,7 @@ Public Class bank_variz_naqdi
                 Exit Sub
             End If
 
-            If Val(VarizTextBox.Value) = 0 Then
+            If major.dt_compute_to_double(VarizTextBox.Value) = 0 Then
                 MsgBox("کاربر گرامی : مبلغ واریز مشخص نشده است", MsgBoxStyle.Information, "")
                 Exit Sub
             End If

@@ -216,7 +216,7 @@ Public Class cheque_out_mine
                     Exit Sub
                 End If
 
-                If Val(Me.mablaq_cheque.Value) = 0 Then
+                If major.dt_compute_to_double(Me.mablaq_cheque.Value) = 0 Then
                     MsgBox("کاربر گرامی : مبلغ چک مشخص نشده است", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "")
                     Exit Sub
                 End If

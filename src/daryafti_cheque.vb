@@ -143,7 +143,7 @@ Public Class daryafti_cheque
                 Exit Sub
             End If
             ' An empty amount shows NullText "0" and is rejected the same way as a zero amount.
-            If Val(feetextbox.Value) = 0 Then
+            If major.dt_compute_to_double(feetextbox.Value) = 0 Then
                 MsgBox("کاربر گرامی : مبلغ چک مشخص نشده است", MsgBoxStyle.Information, "")
                 Exit Sub
             End If

@@ -62,7 +62,7 @@ Namespace C1.Win.C1Input
         Inherits System.Windows.Forms.TextBox
         Implements ISupportInitialize
 
-        Private _value As Object = Nothing
+        Private _value As Object = DBNull.Value
         Private _data_type As Type = GetType(String)
         Private _null_text As String = ""
         Private showing As Boolean      ' the text is being set from the value
@@ -138,14 +138,13 @@ Namespace C1.Win.C1Input
             RaiseEvent ValueChanged(Me, e)
         End Sub
 
-        ' Converts a value (or the user's text) to DataType; empty text is a null value. A null Value is Nothing, as
-        ' .NET's formatting binding gives it for DBNull: the callers take it as 0 (Val, arithmetic).
+        ' Converts a value (or the user's text) to DataType; empty text is a null value.
         Private Function ToDataType(ByVal v As Object) As Object
-            If v Is Nothing OrElse IsDBNull(v) Then Return Nothing
+            If v Is Nothing OrElse IsDBNull(v) Then Return DBNull.Value
             If _data_type Is GetType(String) OrElse _data_type Is GetType(Object) Then Return v
             If TypeOf v Is String Then
                 Dim s As String = DirectCast(v, String).Trim()
-                If s = "" Then Return Nothing
+                If s = "" Then Return DBNull.Value
                 If IsNumericType(_data_type) Then
                     Dim d As Double
                     If Not Double.TryParse(s, NumberStyles.Any, CultureInfo.CurrentCulture, d) AndAlso _
