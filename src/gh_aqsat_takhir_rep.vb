@@ -168,6 +168,8 @@ Public Class gh_aqsat_takhir_rep
 
     Private Sub rb_takhirdar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_takhirdar.CheckedChanged
         Try
+            ' Back to the first row first: under Mono a filter that shrinks the list leaves the position beyond it.
+            Gh_aqsat_takhirBindingSource.Position = 0
             ' Shows only rows whose computed late count is above zero. RowCount equals data rows
             ' because adding rows is disabled.
             Gh_aqsat_takhirBindingSource.Filter = "[auto_count_dirkard]>0"

@@ -132,14 +132,18 @@ Public Class loans_tests
         Dim sent As String = ui.file_text(gateway)
         Try
             loan(3)
-            ' And a loan like it that falls due years from now, listed after it.
-            ui.run_sql("CREATE TEMP TABLE t AS SELECT * FROM vam", "UPDATE t SET num = 1002, first_saresid = '1499/01/10'", "INSERT INTO vam SELECT * FROM t")
+            ' A second loan like it, and a third that falls due years from now, listed after them.
+            ui.run_sql("CREATE TEMP TABLE t AS SELECT * FROM vam", "UPDATE t SET num = 1002", "INSERT INTO vam SELECT * FROM t",
+                       "UPDATE t SET num = 1003, first_saresid = '1499/01/10'", "INSERT INTO vam SELECT * FROM t")
             Dim r As gh_aqsat_takhir_rep = zaltatra.My.MyProject.Forms.gh_aqsat_takhir_rep
             r.Show()
             r.ComboBox1.SelectedIndex = 0
             r.Button1.PerformClick()
+            ' Standing on the third row, the one not late, when the late ones are chosen.
+            r.DataGridView2.CurrentCell = r.DataGridView2.Rows(2).Cells(0)
             r.rb_takhirdar.Checked = True
-            Assert.Equal({"1", "1"}, {r.count_lbl.Text, r.DataGridView2.RowCount.ToString})
+            Assert.Equal({"2", "2"}, {r.count_lbl.Text, r.DataGridView2.RowCount.ToString})
+            Assert.Empty(ui.boxes_said(Sub() r.DataGridView2.CurrentCell = r.DataGridView2.Rows(1).Cells(0)))
             Dim late As DataRow = r.Cyvoro.gh_aqsat_takhir.Rows(0)
             ' Instalment 4 fell due on 1403/04/10.
             Assert.True(CInt(late("auto_count_dirkard")) > 0)
