@@ -132,6 +132,7 @@ Public Class vam_aqsat_naqd
     Private Sub cancel_butt_Click(sender As Object, e As EventArgs) Handles cancel_butt.Click
         Call major.butt_show_hide(m_3_4_3, True, m_3_4_2, True, m_3_4_1, True, save_butt, True, cancel_butt, True, GroupBox1, True, "save_cancel", DataGridView1, DataGridView1)
         major.cancelbutt(AqsatBindingSource, Cyvoro.aqsat)
+        m_3_4_1.Tag = ""
         major.user_info(Operator_numLabel1, System_dateLabel1, System_timeLabel1, soft_title)
         Try
             calc()
@@ -223,6 +224,7 @@ Public Class vam_aqsat_naqd
         Call major.butt_show_hide(m_3_4_3, True, m_3_4_2, True, m_3_4_1, True, save_butt, True, cancel_butt, True, GroupBox1, True, "save_cancel", DataGridView1, DataGridView1)
 
         AqsatBindingSource.AllowNew = False
+        m_3_4_1.Tag = ""
         major.show_hide_progress(2)
         major.user_info(Operator_numLabel1, System_dateLabel1, System_timeLabel1, soft_title)
         Try

@@ -189,6 +189,41 @@ Public Class loans_tests
     End Sub
 
     <Fact>
+    Public Sub after_an_instalment_is_deleted_the_same_dialog_stores_a_new_one_and_an_edit()
+        Dim before As String = fund()
+        Try
+            loan(2)
+            Dim l As vam_list_aqsat = zaltatra.My.MyProject.Forms.vam_list_aqsat
+            l.Show()
+            l.Button2.PerformClick()
+            ' Each save's notice answered on its own, as the same notice shows again at once.
+            Dim save As Action(Of vam_aqsat_naqd) = Sub(n) ui.answering(Of save_dialoge)(Sub(d) d.Close(), Sub() n.save_butt.PerformClick())
+            ' Instalment 2 deleted and saved, then a new one received and instalment 1 edited; the boxes answered Yes.
+            Dim said As List(Of String) = ui.boxes_said(Sub() ui.answering(Of vam_aqsat_naqd)(Sub(n)
+                                                          n.AqsatBindingSource.Position = n.AqsatBindingSource.Find("num", 2)
+                                                          n.m_3_4_1.PerformClick()
+                                                          save(n)
+                                                          n.m_3_4_3.PerformClick()
+                                                          n.take_date_tb.Focus()
+                                                          n.take_date_tb.Text = "1403/02/12"
+                                                          save(n)
+                                                          n.AqsatBindingSource.Position = n.AqsatBindingSource.Find("num", 1)
+                                                          n.m_3_4_2.PerformClick()
+                                                          n.TextBox1.Focus()
+                                                          n.TextBox1.Text = "نقد"
+                                                          save(n)
+                                                      End Sub, Sub() l.Button1.PerformClick()), DialogResult.Yes)
+            Assert.Equal({"آیا مطمئن هستید میخواهید اطلاعات مورد نظر را حذف کنید؟"}, said)
+            Assert.Equal(2, CInt(row("SELECT COUNT(*) FROM aqsat")(0)))
+            Assert.Equal("1403/02/12", row("SELECT daryaft_date FROM aqsat WHERE serial = 2")(0))
+            Assert.Equal("نقد", row("SELECT descc FROM aqsat WHERE num = 1")(0))
+            l.Close()
+        Finally
+            restore(before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub a_request_withdrawn_in_vam_request_st_change_is_summed_as_withdrawn_in_gh_vam_request()
         Dim before As String = fund()
         Try
