@@ -104,11 +104,11 @@ Public Class bank_bardasht_naqdi
             ' If the dialog is cancelled, the bank fields keep their previous values.
             bank_select.ShowDialog()
             If bank_select.DialogResult = Windows.Forms.DialogResult.OK Then
-                ' Val keeps only the leading number. A picked account "0012345" is stored as
-                ' "12345", and a missing bank code becomes 0, which the check at 1234 rejects.
+                ' Val keeps only the leading number of the bank code. A missing bank code
+                ' becomes 0, which the check at 1234 rejects.
                 bank_code.Text = Val(bank_select.bank_code.Text)
                 bank_name.Text = bank_select.bank_name.Text
-                account_num.Text = Val(bank_select.acc_num_TextBox.Text)
+                account_num.Text = bank_select.acc_num_TextBox.Text
                 take_date_tb.Focus()
             End If
         Catch ex As Exception
@@ -260,7 +260,7 @@ Public Class bank_bardasht_naqdi
             ' ClearBeforeFill is set, so the grid is replaced with only today's records.
             Me.Bank_bardasht_naqdiTableAdapter.FillBy_date(Me.Cyvoro2.bank_bardasht_naqdi, major.current_date_read(soft_title))
         Catch ex As Exception
-
+            major.msg(ex.ToString)
         End Try
 
     End Sub
@@ -270,7 +270,7 @@ Public Class bank_bardasht_naqdi
             ' This reloads every record, replacing any date-filtered view.
             Me.Bank_bardasht_naqdiTableAdapter.Fill(Me.Cyvoro2.bank_bardasht_naqdi)
         Catch ex As Exception
-
+            major.msg(ex.ToString)
         End Try
 
     End Sub
