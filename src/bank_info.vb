@@ -16,7 +16,7 @@ Public Class bank_info
                     Bank_infoBindingSource.MovePrevious()
                 End If
             Case Keys.Down
-                If TabControl1.SelectedIndex = 1 Then
+                If TabControl1.SelectedIndex = 0 Then
                     Bank_infoBindingSource.MoveNext()
                 End If
             Case Keys.Enter 'تایید
@@ -28,9 +28,10 @@ Public Class bank_info
 
     Private Sub bank_info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' Load errors are swallowed; the form then opens with empty grids.
+            ' Load errors are reported to the user; the form then opens with empty grids.
             Me.Bank_infoTableAdapter.Fill(Me.Cyvoro2.bank_info)
         Catch ex As System.Exception
+            Call public_objects.major.msg(ex.ToString)
         End Try
     End Sub
     Private Sub new_butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles new_butt.Click
@@ -89,6 +90,7 @@ Public Class bank_info
     Private Sub enterButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Position indexes the table's Rows directly, so the grid's current row is read by
         ' position; Item(1) goes to the name box and Item(0) to the code box.
+        If Me.Bank_infoBindingSource.Position < 0 Then Exit Sub
         info_print.bank_name_tb.Text = Me.Cyvoro2.bank_info.Rows(Me.Bank_infoBindingSource.Position).Item(1)
         ' Val turns the code text into a number, reading leading digits only, and gives 0 for text
         ' that does not start with a number.
