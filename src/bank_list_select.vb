@@ -25,6 +25,7 @@ Public Class bank_list_select
         Try
             Me.Bank_infoTableAdapter.Fill(Me.Cyvoro2.bank_info)
         Catch ex As Exception
+            public_objects.major.msg(ex.ToString)
         End Try
         public_objects.butt_permission(New Button() {Button3, Button4}, New PictureBox() {Button3_pb, Button4_pb})
     End Sub
