@@ -113,10 +113,10 @@ Public Class bank_variz_naqdi
             bank_select.ShowDialog()
             If bank_select.DialogResult = Windows.Forms.DialogResult.OK Then
                 ' Val keeps only the leading numeric part. "00123" becomes 123, so leading zeros
-                ' in a code or account number are lost.
+                ' in the bank code are lost.
                 bank_code.Text = Val(bank_select.bank_code.Text)
                 bank_name.Text = bank_select.bank_name.Text
-                account_num.Text = Val(bank_select.acc_num_TextBox.Text)
+                account_num.Text = bank_select.acc_num_TextBox.Text
                 take_date_tb.Focus()
             End If
 
@@ -285,9 +285,10 @@ Public Class bank_variz_naqdi
         Try
 
             ' ClearBeforeFill is True, so after a successful fill the table holds only rows dated
-            ' today. Errors are ignored.
+            ' today. Errors are shown to the user.
             Bank_variz_naqdiTableAdapter.FillBy_date(Cyvoro.bank_variz_naqdi, major.current_date_read(soft_title))
         Catch ex As Exception
+            major.msg(ex.ToString)
         End Try
 
     End Sub
@@ -296,6 +297,7 @@ Public Class bank_variz_naqdi
         Try
             Bank_variz_naqdiTableAdapter.Fill(Cyvoro.bank_variz_naqdi)
         Catch ex As Exception
+            major.msg(ex.ToString)
         End Try
     End Sub
 
