@@ -55,7 +55,7 @@ Public Class chart_rep
             Me.ComboBox3.DataSource = haditmp.sandoq
             Me.ComboBox3.ValueMember = "num"
             Me.ComboBox3.DisplayMember = "sandoq_name"
-            Me.Text = vam_chart_typelabel.Text
+            If TabControl1.SelectedIndex = 0 Then Me.Text = vam_chart_typelabel.Text
         Catch ex As Exception
             major.msg(ex.ToString)
 
