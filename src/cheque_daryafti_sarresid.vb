@@ -114,6 +114,7 @@ Public Class cheque_daryafti_sarresid
         Catch ex As Exception
             msg(ex.ToString)
         End Try
+        calc()
         show_hide_progress(2)
     End Sub
 
