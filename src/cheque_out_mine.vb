@@ -262,9 +262,10 @@ Public Class cheque_out_mine
             End If
 
         Catch ex As Exception
-            ' An exception in the checks is only reported; execution still goes on to the update
+            ' An exception in the checks is reported and the save stops before the update
             ' below.
             major.msg(ex.ToString)
+            Exit Sub
         End Try
         major.show_hide_progress(1)
         Try
