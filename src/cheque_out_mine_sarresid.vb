@@ -134,6 +134,7 @@ Public Class cheque_out_mine_sarresid
         Catch ex As Exception
             public_objects.major.msg(ex.ToString)
         End Try
+        calc()
         public_objects.major.show_hide_progress(2)
     End Sub
 
