@@ -90,7 +90,7 @@ Public Class cheque_setting
             OpenFileDialog1.ShowDialog()
             PictureBox.Load(OpenFileDialog1.FileName)
         Catch ex As Exception
-
+            OpenFileDialog1.FileName = "OpenFileDialog1"
         End Try
       
     End Sub
@@ -515,6 +515,10 @@ Public Class cheque_setting
             ' Rotates the shown image 270 degrees only so temp.jpg is written turned. Timer1 adds
             ' the last 90 degrees one second later. Without that tick the on-screen image stays
             ' sideways.
+            If Timer1.Enabled Then
+                Timer1.Enabled = False
+                PictureBox.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
+            End If
             PictureBox.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
             PictureBox.Refresh()
             ' The rotated copy goes to data\temp.jpg as JPEG, replacing any earlier file there.
@@ -588,9 +592,10 @@ Public Class cheque_setting
             ' Modal, so the report is disposed only after the preview window closes.
             rpt.ShowPreviewDialog()
 
-            rpt.Dispose()
         Catch ex As Exception
             public_objects.major.msg(ex.ToString)
+        Finally
+            rpt.Dispose()
         End Try
 200:    public_objects.major.show_hide_progress(2)
 
