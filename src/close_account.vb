@@ -115,7 +115,7 @@ Public Class close_account
 
             ' Only a warning: the save goes on either way. Val stops at the first comma, so
             ' "1,500" gives 1; the commas are stripped before the amounts are compared.
-            If Val(account_balance_tb.Text) > 0 AndAlso (Val(account_balance_tb.Text.Replace(",", "")) > 0 Or _
+            If (Val(account_balance_tb.Text.Replace(",", "")) > 0 Or _
                 Val(aqsat_remain_sum_tb.Text.Replace(",", "")) > 0) Then
 
                 MessageBox.Show("کاربر گرامی : " + vbCrLf + "موجودی این حساب: " + major.format_number(account_balance_tb.Text) + " ریال " + vbCrLf + "جمع اقساط مانده: " + _
