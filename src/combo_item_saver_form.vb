@@ -80,6 +80,7 @@ Public Class combo_item_saver_form
                     Text = (i + 1).ToString & "از : " & TreeView1.Nodes.Count.ToString
                 Next
 111:
+                f.Dispose()
             Next
         Catch ex As Exception
             ' Any exception ends the whole run, but entries already written for earlier forms stay
