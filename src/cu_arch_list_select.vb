@@ -27,7 +27,7 @@ Public Class cu_arch_list_select
             Me.Archive_infoTableAdapter.Fill(Cyvoro2.archive_info)
 
         Catch ex As Exception
-
+            public_objects.major.msg(ex.Message)
         End Try
     End Sub
 
