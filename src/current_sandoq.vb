@@ -10,8 +10,8 @@ Public Class current_sandoq
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
-            major.sandoq_num_write(ComboBox1.SelectedValue, "soft_title")
-            major.sandoq_name_write(ComboBox1.Text, "soft_title")
+            major.sandoq_num_write(ComboBox1.SelectedValue, soft_title)
+            major.sandoq_name_write(ComboBox1.Text, soft_title)
             save_dialoge.ShowDialog()
 
         Catch ex As Exception
@@ -46,6 +46,7 @@ Public Class current_sandoq
             End If
             ComboBox1.Focus()
         Catch ex As Exception
+            major.msg(ex.ToString)
         End Try
     End Sub
 
