@@ -122,7 +122,7 @@ Public Class customer_bdate_sendsms
                 id = dt_compute_to_double(row("num"))
                 q = sql_dic_return_query(Cyvoro.info.TableName, Cyvoro.info.TableName & ".*", "num=" & id.ToString, My.Settings.mainConnectionString, 0)
 
-                sms_list_adder(row("num"), q("f_name"), q("l_name"), q("num"), 98, q("mobile"), "تولدتان مبارک" & vbNewLine & company_name_read("olampus"), current_date_read("olampus"), "ارسال به اعضاء در تاریخ : " & current_date_read("olampus"), q("group_name"), Val(q("group_code")), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>")
+                sms_list_adder(row("num"), q("f_name"), q("l_name"), q("num"), 98, q("mobile"), "تولدتان مبارک" & vbNewLine & company_name_read("olampus"), current_date_read("olampus"), "ارسال به اعضاء در تاریخ : " & current_date_read("olampus"), q("group_name"), Val(q("group_code")), My.Settings.mainConnectionString)
 
 
             Next row
@@ -147,7 +147,7 @@ Public Class customer_bdate_sendsms
         ' moblie_lbl follows the binding source's current row, so this targets that member. Val
         ' drops leading zeros: "0123" becomes "123".
         If moblie_lbl.Text <> "" Then
-            sms_sender.Tag = Val(moblie_lbl.Text).ToString & "@" & "از افتتاح حساب شما متشکریم" & vbNewLine & company_name_read("olampus")
+            sms_sender.Tag = Val(moblie_lbl.Text).ToString & "@" & "تولدتان مبارک" & vbNewLine & company_name_read("olampus")
         End If
 
         sms_sender.Show()
