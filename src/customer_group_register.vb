@@ -66,7 +66,7 @@ Public Class customer_group_register
             Dim max_num As Integer
             ' The highest num comes from the database, not the loaded table, so every stored group
             ' counts toward the next code.
-            max_num = public_objects.major.sql_agre_query(Fenbetor_givetake.group_register.TableName, "MAX(num) AS max_num", "", "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=<password>", 0)
+            max_num = public_objects.major.sql_agre_query(Fenbetor_givetake.group_register.TableName, "MAX(num) AS max_num", "", My.Settings.mainConnectionString, 0)
             public_objects.major.newbutt(Group_registerBindingSource, Fenbetor_givetake.group_register, num_tb, max_num, 1001)
             public_objects.major.butt_show_hide(new_butt, True, edit_butt, True, delete_butt, True, save_butt, True, cancel_butt, True, GroupBox1, True, "new_edit", Group_registerDataGridView, Group_registerDataGridView)
             public_objects.major.user_info(Operator_numLabel1, System_dateLabel1, System_timeLabel1, public_objects.soft_title)
@@ -79,6 +79,7 @@ Public Class customer_group_register
             TextBox2.Focus()
 
         Catch ex As Exception
+            public_objects.major.msg(ex.ToString)
 
         End Try
     End Sub
