@@ -261,7 +261,7 @@ Public Class customer_karkard_rep
             End If
             ' Numeric search is an exact match on Val of the text, so "12a" searches 12 and "abc"
             ' searches 0.
-            If dt.Columns(combo_column_name.Text).DataType Is System.Type.GetType("System.Int32") Or dt.Columns(combo_column_name.Text).DataType Is System.Type.GetType("System.Int32") Then
+            If dt.Columns(combo_column_name.Text).DataType Is System.Type.GetType("System.Int32") Or dt.Columns(combo_column_name.Text).DataType Is System.Type.GetType("System.Int64") Then
                 str = combo_column_name.Text & " = " & Val(search_text.Text).ToString
             End If
         Catch ex As Exception
@@ -499,6 +499,7 @@ Public Class customer_karkard_rep
                 major.show_hide_progress(2)
 
                 print.ShowDialog()
+                print.Dispose()
             Catch ex As Exception
                 major.show_hide_progress(2)
                 major.msg(ex.ToString)
@@ -548,6 +549,7 @@ Public Class customer_karkard_rep
                 major.show_hide_progress(2)
 
                 print.ShowDialog()
+                print.Dispose()
             Catch ex As Exception
                 major.show_hide_progress(2)
                 major.msg(ex.ToString)
@@ -634,6 +636,7 @@ Public Class customer_karkard_rep
                 major.show_hide_progress(2)
 
                 print.ShowDialog()
+                print.Dispose()
             Catch ex As Exception
                 major.show_hide_progress(2)
                 major.msg(ex.ToString)
@@ -666,6 +669,7 @@ Public Class customer_karkard_rep
         major.sett_writer2_all(26, "data\help\movie\data\tutorial\1020\p1p_7_6_grid_to_print.wmv", "olampus")
 
         print.ShowDialog()
+        print.Dispose()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
