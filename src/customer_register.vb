@@ -116,8 +116,8 @@ Public Class customer_register
     Private Sub save_butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles save_butt.Click
         Dim cust_ballance_result As String = ""
         ' When m_1_1_1.Tag is "del" the pending change is a deletion. The balance is checked again
-        ' for deleted_num, and the attachment archive is removed before the table update. That
-        ' file removal is not undone if the update then fails.
+        ' for deleted_num, and the attachment archive is removed only after the table update
+        ' succeeds.
         If m_1_1_1.Tag = "del" Then
             If Not calc_customer_balance(Val(deleted_num), cust_ballance_result) Then
                 MessageBox.Show(cust_ballance_result, "", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
@@ -126,17 +126,6 @@ Public Class customer_register
             End If
             ''''''''' zip deleting type
 
-            Try
-                ' For example, deleted_num 25 gives \data\base\zip_data\customer_info25.zip. A
-                ' missing file or a failed delete is ignored.
-                Dim dir_adr = major.pathh("\data\base\zip_data\customer_info" & deleted_num.ToString & ".zip")
-                If IO.File.Exists(dir_adr) Then
-                    IO.File.Delete(dir_adr)
-
-                End If
-            Catch ex As Exception
-
-            End Try
         Else
             ' Validation rules are looked up per group. For example, group code 3 gives the key
             ' "customer_register_3". The same key is used by alarm_star_adder and by the validator
@@ -191,6 +180,19 @@ Public Class customer_register
                     major.log_writer(Cyvoro.info, "num", "شماره حساب", "", Text)
                     InfoTableAdapter.Update(Cyvoro.info)
                     Cyvoro.info.AcceptChanges()
+                    If m_1_1_1.Tag = "del" Then
+                        Try
+                            ' For example, deleted_num 25 gives \data\base\zip_data\customer_info25.zip. A
+                            ' missing file or a failed delete is ignored.
+                            Dim dir_adr = major.pathh("\data\base\zip_data\customer_info" & deleted_num.ToString & ".zip")
+                            If IO.File.Exists(dir_adr) Then
+                                IO.File.Delete(dir_adr)
+
+                            End If
+                        Catch ex As Exception
+
+                        End Try
+                    End If
                     save_dialoge.ShowDialog()
 
                 Else
@@ -550,7 +552,7 @@ Public Class customer_register
 
 
                 mydic1 = major.sql_dic_return_query(Cyvoro.info.TableName, Cyvoro.info.TableName & ".*", "num=" & cus_code.ToString, My.Settings.mainConnectionString, 0)
-                major.sms_list_adder(r("num"), mydic1("f_name"), mydic1("l_name"), mydic1("num"), 98, mydic1("mobile"), "از افتتاح حساب شما متشکریم" & vbNewLine & major.company_name_read("olampus"), major.current_date_read("olampus"), "پیام افتتاح حساب در تاریخ : " & major.current_date_read("olampus"), mydic1("group_name"), Val(mydic1("group_code")), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
+                major.sms_list_adder(r("num"), mydic1("f_name"), mydic1("l_name"), mydic1("num"), 98, mydic1("mobile"), "از افتتاح حساب شما متشکریم" & vbNewLine & major.company_name_read("olampus"), major.current_date_read("olampus"), "پیام افتتاح حساب در تاریخ : " & major.current_date_read("olampus"), mydic1("group_name"), Val(mydic1("group_code")), My.Settings.mainConnectionString)
             Next r
             ' The list is saved to XML after the loop and before the sending dialog opens.
             major.sms_xml_saver()
