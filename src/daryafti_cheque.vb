@@ -66,12 +66,13 @@ Public Class daryafti_cheque
             ' The list holds only "variz" rows for the account number on variz_bardasht_desk. Text
             ' that is empty or not a number gives Val 0, so it loads the rows for account 0.
             Me.New_checkTableAdapter.FillBy_factor_code(Me.Cyvoro.new_check, "variz", CInt(Val(variz_bardasht_desk.account_num_tb.Text)))
-            ' Save skips its field checks while this tag is "del", so it is cleared here to start
-            ' with validation on.
-            m_2_1_2_1.Tag = ""
-            feetextbox.ValueChangedBehavior = C1.Win.C1Input.ValueChangedBehaviorEnum.FireOnAnyChange
         Catch ex As Exception
+            major.msg(ex.ToString)
         End Try
+        ' Save skips its field checks while this tag is "del", so it is cleared here to start
+        ' with validation on.
+        m_2_1_2_1.Tag = ""
+        feetextbox.ValueChangedBehavior = C1.Win.C1Input.ValueChangedBehaviorEnum.FireOnAnyChange
         Call menu_status1(m_2_1_2_1, m_2_1_2_2, m_2_1_2_3)
         ver_sub()
     End Sub
