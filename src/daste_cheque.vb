@@ -1,5 +1,6 @@
 Public Class daste_cheque
     Dim deleted_num As Integer = 0
+    Dim ds_failed As Boolean = False
 #Region " Formclosingstate "
     Private Sub daste_cheque_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The form closes whatever its boxes hold: Mono cancels the close when a box can't write its value (the empty
@@ -95,6 +96,7 @@ Public Class daste_cheque
     End Sub
     Sub ds_creator()
         public_objects.major.show_hide_progress(1, "در حال ایجاد دسته چک ها")
+        ds_failed = False
         Try
             Dim from_paper As Integer = Val(from_tb.Text)
             Dim to_paper As Integer = Val(to_tb.Text)
@@ -118,6 +120,7 @@ Public Class daste_cheque
                 Application.DoEvents()
             Next
         Catch ex As Exception
+            ds_failed = True
             public_objects.major.msg(ex.ToString)
             public_objects.major.show_hide_progress(2, "در حال ایجاد دسته چک ها")
         End Try
@@ -125,10 +128,12 @@ Public Class daste_cheque
     End Sub
     Sub ds_deleter()
         public_objects.major.show_hide_progress(1, "در حال حذف دسته چک ها")
+        ds_failed = False
         Try
             ' Removes every leaf whose book number is deleted_num, in one query.
             Me.Dase_check_listTableAdapter.DeleteQuery(deleted_num)
         Catch ex As Exception
+            ds_failed = True
             public_objects.major.msg(ex.ToString)
             public_objects.major.show_hide_progress(2, "در حال حذف دسته چک ها")
         End Try
@@ -169,6 +174,7 @@ Public Class daste_cheque
         If delete_button.Tag = "del" Then
             If sodoor_check_checker() Then
                 ds_deleter()
+                If ds_failed Then Exit Sub
             Else
                 MsgBox("کاربر گرامی: برای این دسته چک در حال حاضر چک صادر شده است" + vbNewLine + "نمی توانید آنرا حذف نمایید", MsgBoxStyle.Information, "")
                 Exit Sub
@@ -195,6 +201,7 @@ Public Class daste_cheque
             ' Leaves are created before the bank_cheque row is written. If that later update
             ' fails, the leaves stay.
             ds_creator()
+            If ds_failed Then Exit Sub
         End If
         
         public_objects.major.show_hide_progress(1)
