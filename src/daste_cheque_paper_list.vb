@@ -64,7 +64,7 @@ Public Class daste_cheque_paper_list
         Try
             ' ColumnIndex is the position in Columns, not DisplayIndex; del_col is the only
             ' designer column.
-            If e.ColumnIndex = 0 Then 'del btn
+            If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then 'del btn
                 ' Status and number come from labels bound to the binding source's current row,
                 ' not from e.RowIndex, so the clicked row must already be current.
                 If ch_status_lbl.Text <> "صادر نشده" Then
