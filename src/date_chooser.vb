@@ -10,7 +10,7 @@ Public Class date_chooser
     End Sub
 
     Private Sub date_chooser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        MaskedTextBox1.Focus()
+        Me.ActiveControl = MaskedTextBox1
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
