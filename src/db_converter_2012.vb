@@ -40,6 +40,7 @@ Public Class db_converter_2012
                 ' rejected before extraction begins.
                 If Not aa.Entries.Contains("data/base/info_PR.mdf") Then
                     MsgBox("کاربر گرامی: فایل انتخاب شده فایل پشتیبانی نسخه 2012 نیست", MsgBoxStyle.Information, "")
+                    aa.Close()
                     start_butt.Enabled = True
                     Panel1.Hide()
                     Exit Sub
@@ -67,7 +68,7 @@ Public Class db_converter_2012
         oo.ShowDialog()
 
         ' A cancelled dialog keeps its previous FileName, so this check still runs on it.
-        If System.IO.Path.GetExtension(oo.FileName) <> ".sa2" Then
+        If Not String.Equals(System.IO.Path.GetExtension(oo.FileName), ".sa2", System.StringComparison.OrdinalIgnoreCase) Then
             MsgBox("کاربر گرامی:فایل انتخاب شده مجاز نیست", MsgBoxStyle.Information, "")
             Exit Sub
         End If
@@ -131,9 +132,15 @@ Public Class db_converter_2012
         ' The archive is closed before the database files are swapped.
         aa.Close()
 
+        If e.Error IsNot Nothing Then
+            major.msg(e.Error.ToString)
+            start_butt.Enabled = True
+            Exit Sub
+        End If
+
         Try
             ' If the archive brought info_PR_old.mdf, it replaces info_PR.mdf. Errors here are
-            ' swallowed, and the success message still follows.
+            ' reported, and the success message is skipped.
             If IO.File.Exists(major.pathh("\data\base\info_PR_old.mdf")) Then
 
                 My.Computer.FileSystem.DeleteFile(major.pathh("\data\base\info_PR.mdf"))
@@ -146,11 +153,14 @@ Public Class db_converter_2012
         Catch ex As Exception
 
 
+            major.msg(ex.ToString)
+            start_butt.Enabled = True
+            Exit Sub
         End Try
 
         MsgBox("دریافت اطلاعات با موفقیت به پایان رسید", MsgBoxStyle.Information, "پایان کار")
         start_butt.Enabled = True
-        ' The update flag is written before the update runs, after every completed extraction.
+        ' The update flag is written before the update runs, after every successful extraction.
         version_writer_for_update_sp1()
         sp1_access_query_update()
     End Sub
