@@ -4,6 +4,9 @@
 ''' </summary>
 Public Class db_importer_4_5
 
+    ' Set by the conversion helpers when they catch an exception.
+    Private conv_failed As Boolean
+
 #Region "control"
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -43,20 +46,20 @@ Public Class db_importer_4_5
             ListBox1.Items.Add("------------------------------------------------")
             ListBox1.Items.Add("در حال تبدیل نامه های صادره لطفا صبور باشید ...")
 
-            'first clear the bank_info
-            Bank_infoTableAdapter.DeleteQuery_all()
-
             'connect to the given database
             connectionString = "Provider=Microsoft.Jet.OLEDB.4.0;" + _
                                       "Data Source=" + old_file_path + ";Persist Security Info=True;" + _
                                       "Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
-            ' DeleteQuery_all has already run, so whatever it removed stays removed even if
-            ' reading the old file fails here.
+            ' DeleteQuery_all runs only after the old rows are read and merged, so a failed read
+            ' leaves the current rows in place.
             dt_temp_fr_swap = public_objects.major.search_engine("SELECT  " + table_name.TableName + ".*  FROM " + table_name.TableName, connectionString)
 
 
             'Begin to Update records
             table_name.Merge(dt_temp_fr_swap)
+
+            'first clear the bank_info
+            Bank_infoTableAdapter.DeleteQuery_all()
             For i As Integer = 0 To table_name.Rows.Count - 1
                 ' Added rows make Update issue an INSERT for every row. SetAdded requires each
                 ' merged row to be Unchanged, or it throws.
@@ -82,6 +85,7 @@ Public Class db_importer_4_5
             ListBox1.Items.Add("تعداد : ( " & result & " ) عدد نام بانک با موفقیت تبدیل شد")
 
         Catch ex As Exception
+            conv_failed = True
             ' The UI is restored here because Button2_Click disabled the form and showed the
             ' progress before calling this method.
             public_objects.major.show_hide_progress(2, "در حال تبدیل اطلاعات")
@@ -107,8 +111,6 @@ Public Class db_importer_4_5
             db.Clear()
             ListBox1.Items.Add("------------------------------------------------")
             ListBox1.Items.Add("در حال تبدیل نامه های وارده لطفا صبور باشید ...")
-            'first clear the info
-            InfoTableAdapter.DeleteQuery_all()
 
             'connect to the given database
             connectionString = "Provider=Microsoft.Jet.OLEDB.4.0;" + _
@@ -118,6 +120,8 @@ Public Class db_importer_4_5
 
             'Begin to Update records
             table_name.Merge(dt_temp_fr_swap)
+            'first clear the info
+            InfoTableAdapter.DeleteQuery_all()
             Dim alarm_result As String
 
             For i As Integer = 0 To table_name.Rows.Count - 1
@@ -163,6 +167,7 @@ Public Class db_importer_4_5
 
 
         Catch ex As Exception
+            conv_failed = True
             public_objects.major.show_hide_progress(2, "در حال تبدیل اطلاعات")
             Me.Enabled = True
 
@@ -347,13 +352,16 @@ Public Class db_importer_4_5
                 public_objects.major.show_hide_progress(1, "در حال تبدیل اطلاعات")
 
                 ' Each helper catches and reports its own exceptions. If one fails, this method
-                ' still runs the next helper and still shows the completion message.
+                ' still runs the next helper but skips the completion message.
+                conv_failed = False
                 tables_conv_bank_info(oo.FileName, Cyvoro2.bank_info)
+                ' A failing helper re-enables the form, so it is disabled again for the next one.
+                Me.Enabled = False
                 tables_conv_info_table(oo.FileName, Cyvoro2.info)
 
                 public_objects.major.show_hide_progress(2, "در حال تبدیل اطلاعات")
                 Me.Enabled = True
-                MsgBox("کاربر گرامی : تبدیل اطلاعات با موفقیت به اتمام رسید", MsgBoxStyle.Information, "")
+                If Not conv_failed Then MsgBox("کاربر گرامی : تبدیل اطلاعات با موفقیت به اتمام رسید", MsgBoxStyle.Information, "")
 
             Else
                 public_objects.major.show_hide_progress(2, "در حال تبدیل اطلاعات")
