@@ -59,7 +59,6 @@ Public Class gh_aqsat_total_rep
         Dim form_type_msg As String = "گزارش " & ComboBox1.Text
         Dim main_table_name As String = Cyvoro.gh_cu_aqsat_dayafti_pre.TableName
         Cyvoro.gh_cu_aqsat_dayafti_pre.Merge(Cyvoro.gh_cu_aqsat_dayafti_pre)
-        date_msg = Me.Text
         ' Parameters for the print dialog are packed as '@'-separated positional fields, so order
         ' and count must match where the Tag is read.
         frm1.Tag = main_table_name & "@num<1100@" & My.Settings.mainConnectionString & "@" & form_type_msg & "@p@" & public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).toString & "37@" & from_date_msg & "@" & to_date_msg & "@" & date_msg & "@True@ASC,num"
