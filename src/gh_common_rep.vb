@@ -65,6 +65,7 @@ Public Class gh_common_rep
         ' main_table empty.
         If table_name = "gh_bank" Then
             main_table = Cyvoro.gh_bank.TableName
+            Cyvoro.gh_bank.Clear()
             Cyvoro.gh_bank.Merge(Cyvoro.gh_rooznameh)
         End If
         If table_name = "gh_cu" Then
@@ -72,17 +73,19 @@ Public Class gh_common_rep
         End If
         If table_name = "gh_vam" Then
             main_table = Cyvoro.gh_vam.TableName
+            Cyvoro.gh_vam.Clear()
             Cyvoro.gh_vam.Merge(Cyvoro.gh_rooznameh)
         End If
         If table_name = "gh_income" Then
             main_table = Cyvoro.gh_income.TableName
+            Cyvoro.gh_income.Clear()
             Cyvoro.gh_income.Merge(Cyvoro.gh_rooznameh)
         End If
         If table_name = "gh_sandoq" Then
             main_table = Cyvoro.gh_sandoq.TableName
+            Cyvoro.gh_sandoq.Clear()
             Cyvoro.gh_sandoq.Merge(Cyvoro.gh_rooznameh)
         End If
-        header_txt = Me.Text
         ' All print settings travel to print_select as one '@'-joined string built in a fixed
         ' order.
         print_select_frm.Tag = main_table & "@num<1100@" & My.Settings.mainConnectionString & "@" & num_title_txt & "@p@" & major.version_permission_enabler(ver_line_reader(37)).ToString & "37@" & header_txt1 & "@" & header_txt2 & "@" & header_txt & "@" & "True@ASC,num"
