@@ -13,13 +13,13 @@ Public Class group_select
             DataGridView1.Focus()
             ComboBox111.SelectedIndex = -1
         Catch ex As Exception
-
+            msg(ex.ToString)
         End Try
         show_hide_progress(2)
         search_combo_loader(Cyvoro.customer_list, ComboBox2, ComboBox3)
         ' Setting index 0 raises SelectedIndexChanged, which loads the first group's members and
         ' counts them.
-        ComboBox111.SelectedIndex = 0
+        If ComboBox111.Items.Count > 0 Then ComboBox111.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
         CheckBox222.Checked = False
         CheckBox1.Checked = False
@@ -44,8 +44,8 @@ Public Class group_select
     End Sub
 
     Private Sub f2Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' The search runs only while a group is selected in ComboBox111.
-        If ComboBox111.SelectedIndex = -1 Then
+        ' The search runs only while a search column is selected in ComboBox3.
+        If ComboBox3.SelectedIndex = -1 Then
             MsgBox("کاربر گرامی: نوع آیتم جستجو انتخاب نشده است", MsgBoxStyle.Information, "")
             Exit Sub
         End If
