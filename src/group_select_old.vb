@@ -13,6 +13,7 @@ Public Class group_select_old
             Me.group_registerBindingSource.Position = Val(group_replacee.Tag)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         major.show_hide_progress(2)
@@ -33,7 +34,7 @@ Public Class group_select_old
 
             Case Keys.Enter
 
-                Me.group_registerBindingSource.Position = Val(group_replacee.Tag) - 1
+                Me.group_registerBindingSource.EndEdit()
                 Me.DialogResult = Windows.Forms.DialogResult.OK
 
 
