@@ -45,7 +45,7 @@ Public Class hazineh_moeen
             VahedTableAdapter.Fill(Cyvoro.hazineh_moeen, If(Me.Tag IsNot Nothing, Me.Tag.ToString, "g"))
             vahed_box.Focus()
         Catch ex As Exception
-
+            public_objects.major.msg(ex.ToString)
         End Try
         ver_sub()
     End Sub
@@ -55,7 +55,7 @@ Public Class hazineh_moeen
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Any failure is swallowed, leaving the typed name in place.
+        ' Any failure is reported, leaving the typed name in place.
         Try
             If vahed_box.Text = "" Then
                 MsgBox("لطفا نام هزینه را وارد نمایید")
@@ -67,7 +67,7 @@ Public Class hazineh_moeen
             VahedTableAdapter.Fill(Cyvoro.hazineh_moeen, If(Me.Tag IsNot Nothing, Me.Tag.ToString, "g"))
             vahed_box.ResetText()
         Catch ex As Exception
-
+            public_objects.major.msg(ex.ToString)
         End Try
     End Sub
 
