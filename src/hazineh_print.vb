@@ -75,6 +75,7 @@ Public Class hazineh_print
         Catch ex As Exception
             public_objects.major.show_hide_progress(2)
             public_objects.major.msg(ex.ToString)
+            Exit Sub
         End Try
         '////////////چاپ/////////
         If (Cyvoro.hazineh).Rows.Count = 0 Then
@@ -103,6 +104,7 @@ Public Class hazineh_print
         public_objects.major.show_hide_progress(2)
         print_select_int.ShowDialog()
         public_objects.major.show_hide_progress(2)
+        print_select_int.Dispose()
     End Sub
     Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked = True Then
