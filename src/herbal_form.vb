@@ -80,6 +80,7 @@ Public Class herbal_form
 
             html_end = ""
         Catch ex As Exception
+            public_objects.major.msg(ex.ToString)
         End Try
 
     End Sub
