@@ -88,7 +88,9 @@ Public Class hesab_paper_print
             ' prints without it.
             Try
                 bg_arm = report1.GetComponentByName("arm_img")
-                bg_arm.Image = System.Drawing.Image.FromFile(major.pathh("\data\pics\arm.jpg"))
+                Using img As System.Drawing.Image = System.Drawing.Image.FromFile(major.pathh("\data\pics\arm.jpg"))
+                    bg_arm.Image = New System.Drawing.Bitmap(img)
+                End Using
                 ' The picture is turned to suit the cover, which is printed lengthwise.
                 bg_arm.ImageRotation = Stimulsoft.Report.Components.StiImageRotation.Rotate90CCW
             Catch ex As Exception
@@ -228,6 +230,7 @@ Public Class hesab_paper_print
         Catch ex As Exception
             major.show_hide_progress(2, "در حال آماده سازی گزارش...")
             major.msg(ex.ToString)
+            Exit Sub
         End Try
 
         '--------------------------------Fill Reports
