@@ -86,9 +86,9 @@ Public Class importer
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim temp As TextBox = New TextBox
+        tt(sender)
         Button1.Enabled = False
         show_hide_progress(1, "در حال دریافت و آماده سازی اطلاعات")
-        tt(sender)
         ListBox1.Items.Clear()
         temp.Clear()
         ' TextBox.Lines splits the clipboard text on line breaks, one list item per line.
@@ -100,10 +100,10 @@ Public Class importer
         ' (on this column) and Button10 clear this flag.
         If ComboBox2.SelectedIndex = 0 And ListBox1.Items.Count > 0 Then acc_num_selected = True
         b1_Click(ComboBox2.SelectedIndex + 1)
-        tt(sender)
         show_hide_progress(2, "در حال دریافت و آماده سازی اطلاعات")
         show_hide_progress(1, "در حال تعیین شماره های مشکل دار و تکراری")
         show_hide_progress(2, "در حال تعیین شماره های مشکل دار و تکراری")
+        tt(sender)
         Button1.Enabled = True
     End Sub
 
@@ -177,7 +177,7 @@ Public Class importer
         j = e.ColumnIndex
         ' Column 0 is the delete button column.
         If j = 0 Then
-            If j > -1 Then
+            If we > -1 Then
                 DataGridView1.Rows.RemoveAt(we)
                 total_Label5.Text = DataGridView1.Rows.Count
             End If
