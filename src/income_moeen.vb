@@ -33,7 +33,7 @@ Public Class income_moeen
             VahedTableAdapter.Fill(Cyvoro.hazineh_moeen, "d")
             vahed_box.Focus()
         Catch ex As Exception
-
+            public_objects.major.msg(ex.ToString)
         End Try
         ' This still runs when Fill throws.
         ver_sub()
@@ -58,7 +58,7 @@ Public Class income_moeen
             VahedTableAdapter.Fill(Cyvoro.hazineh_moeen, "d")
             vahed_box.ResetText()
         Catch ex As Exception
-
+            public_objects.major.msg(ex.ToString)
         End Try
 
     End Sub
