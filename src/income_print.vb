@@ -50,6 +50,7 @@ Public Class income_print
         Catch ex As Exception
             public_objects.major.show_hide_progress(2)
             public_objects.major.msg(ex.ToString)
+            Exit Sub
         End Try
         ' Stop here when the query returned no rows, so the preview never opens with an empty
         ' table.
@@ -66,6 +67,7 @@ Public Class income_print
             ' The progress display is hidden before ShowDialog because the modal preview blocks
             ' until it is closed.
             public_objects.major.show_hide_progress(2) : .ShowDialog() : public_objects.major.show_hide_progress(2)
+            .Dispose()
         End With
     End Sub
 
