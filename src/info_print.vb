@@ -230,7 +230,7 @@ Public Class info_print
         ' With YesNo, any answer other than No means Yes, so only Yes deletes.
         If MsgBox("آیا مطمئن هستید میخواهید اطلاعات مورد نظر را حذف کنید؟", MsgBoxStyle.YesNo, "اخطار جدی") <> vbNo Then
             major.deletebutt_uni(InfoBindingSource, Cyvoro2.info, delete_butt)
-            major.butt_show_hide_uni(new_butt, True, new_butt, True, delete_butt, True, save_butt, True, save_butt, True, main_panel, True, "new_edit")
+            major.butt_show_hide_uni(new_butt, True, edit_butt, True, delete_butt, True, save_butt, True, cancel_butt, True, main_panel, True, "new_edit")
         End If
         soft_version(Button1)
     End Sub
