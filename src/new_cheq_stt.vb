@@ -10,7 +10,13 @@ Public Class new_cheq_stt
         End If
 
         Dim bckimage As Drawing.Bitmap = major.pic_loader(adress, False)
-        Button2.Image = Image.FromFile(adress)
+        Dim oldImage As Image = Button2.Image
+        Using fs As New IO.FileStream(adress, IO.FileMode.Open, IO.FileAccess.Read)
+            Using tmp As Image = Image.FromStream(fs)
+                Button2.Image = New Drawing.Bitmap(tmp)
+            End Using
+        End Using
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         Label5.Text = ch_name
         bckimage = Nothing
