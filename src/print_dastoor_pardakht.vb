@@ -27,6 +27,7 @@ Public Class print_dastoor_pardakht
             show_hide_progress(2)
             da.ShowPreviewDialog()
         Catch ex As Exception
+            show_hide_progress(2)
             msg(ex.ToString)
         End Try
     End Sub
@@ -49,6 +50,7 @@ Public Class print_dastoor_pardakht
             show_hide_progress(2)
             da.ShowPreviewDialog()
         Catch ex As Exception
+            show_hide_progress(2)
             msg(ex.ToString)
         End Try
     End Sub
