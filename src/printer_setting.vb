@@ -16,9 +16,10 @@ Public Class printer_setting
             'تلرانس چاپگر از رو سمت راست چک را ذخیره کن
             major.sett_writer2_all(4, right_tolerans.Value.ToString, "ch_v2010")
 
-            ' Shown only if every write succeeded; a failure is swallowed without any message.
+            ' Shown only if every write succeeded; a failure shows its error message instead.
             save_dialoge.ShowDialog()
         Catch ex As Exception
+            major.msg(ex.ToString)
         End Try
     End Sub
     Private Sub me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
