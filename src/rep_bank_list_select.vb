@@ -6,7 +6,7 @@ Public Class rep_bank_list_select
             ' form already holds a positive bank code; Val gives 0 for empty or non-numeric text.
             If Val(rep_daste_check.Bank_codeTextBox.Text) > 0 Then
                 rep_daste_check.Button5.Enabled = True
-                rep_daste_check.Button5.Tag = bank_codeLabel1.Text
+                rep_daste_check.Button5.Tag = rep_daste_check.Bank_codeTextBox.Text
             Else
                 rep_daste_check.Button5.Enabled = False
 
@@ -38,7 +38,7 @@ Public Class rep_bank_list_select
         Try
             Me.Bank_infoTableAdapter.Fill(Me.Cyvoro2.bank_info)
         Catch ex As Exception
-
+            public_objects.major.msg(ex.ToString)
         End Try
     End Sub
 
