@@ -202,7 +202,7 @@ Public Class rep_gh_bank_rep
                 ' Val turns a non-numeric code into 0.
                 Me.bank_code_tb.Text = Val(bank_select.bank_code.Text)
                 bank_name.Text = bank_select.bank_name.Text
-                Me.account_num.Text = Val(bank_select.acc_num_TextBox.Text)
+                Me.account_num.Text = bank_select.acc_num_TextBox.Text
             End If
         Catch ex As Exception
 
