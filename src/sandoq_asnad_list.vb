@@ -4,11 +4,11 @@ Public Class sandoq_asnad_list
 
         Try
 
-            ' This fills the combo's list; any load error is swallowed, leaving the list empty.
+            ' This fills the combo's list; a load error is shown to the user and leaves the list empty.
             Me.SandoqTableAdapter.Fill(Me.Cyvoro.sandoq)
 
         Catch ex As Exception
-
+            major.msg(ex.ToString)
         End Try
 
     End Sub
