@@ -36,6 +36,7 @@ Public Class sandoq_rep
             End If
             ComboBox1.Focus()
         Catch ex As Exception
+            public_objects.major.msg(ex.ToString)
         End Try
 
     End Sub
