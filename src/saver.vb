@@ -81,7 +81,7 @@ Module saver
             Case 3
                 Return FontStyle.Regular
             Case 4
-                Return FontStyle.Strikeout
+                Return FontStyle.Underline
             Case 5
                 Return FontStyle.Underline
         End Select
@@ -92,10 +92,9 @@ Module saver
     ''' height. Rows(0) throws when no row matches cheque_name, and a DBNull in a position or size
     ''' column fails the Integer conversion.
     ''' </summary>
-    Public Function object_info(ByVal a1 As Integer, ByVal tb As DevExpress.XtraReports.UI.XRLabel, ByVal cheque_name As String)
+    Public Function object_info(ByVal a1 As Integer, ByVal tb As DevExpress.XtraReports.UI.XRLabel, ByVal cheque_name As String, Optional ByVal pic As DevExpress.XtraReports.UI.XRPictureBox = Nothing)
         Dim cheque_settingTableAdapter As New zaltatra.cyvoro2TableAdapters.cheque_settingTableAdapter
         Dim cheque_setting As New cyvoro2.cheque_settingDataTable
-        Dim chp As New cheque_print
         Dim font_name As String
         Dim font_style As Integer
         Dim font_size As Single
@@ -148,8 +147,8 @@ Module saver
         h = cheque_setting.Rows(0).Item(67)
 
 
-        chp.PictureBox1.Location = New Point(X_cheq_picture, y_cheq_picture)
-        chp.PictureBox1.Size = New Size(w, h)
+        If pic IsNot Nothing Then pic.Location = New Point(X_cheq_picture, y_cheq_picture)
+        If pic IsNot Nothing Then pic.Size = New Size(w, h)
 
         Return ""
     End Function
@@ -161,7 +160,7 @@ Module saver
     Public Function save2dev_cheque(ByVal cheque_name As String, ByVal chp As cheque_print)
 
 
-        object_info(3, chp.perferaj, cheque_name)
+        object_info(3, chp.perferaj, cheque_name, chp.PictureBox1)
 
         object_info(10, chp.date_adad, cheque_name)
         object_info(17, chp.date_horoof, cheque_name)
