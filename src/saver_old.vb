@@ -113,7 +113,7 @@ Module saver_old
         ta_chq_org.UpdateQuery_picture(panell.Width, panell.Height, 0, 0, cheque_type)
     End Function
     ''' <summary>
-    ''' Maps the stored style code: 1 Bold, 2 Italic, 3 Regular, 4 Strikeout, 5 Underline. Any other
+    ''' Maps the stored style code: 1 Bold, 2 Italic, 3 Regular, 4 Underline, 5 Underline. Any other
     ''' code falls through and returns the default FontStyle value, which is Regular. Only a single
     ''' style can come back.
     ''' </summary>
@@ -126,7 +126,7 @@ Module saver_old
             Case 3
                 Return FontStyle.Regular
             Case 4
-                Return FontStyle.Strikeout
+                Return FontStyle.Underline
             Case 5
                 Return FontStyle.Underline
 
@@ -358,7 +358,7 @@ Module saver_old
 #Region "pic_cloner"
     ''' <summary>
     ''' Copies c over o, deletes c and returns o. If c is absent, nothing changes and o is returned.
-    ''' An IOException from the copy or the delete returns c, and if only the delete failed, o
+    ''' An IOException or UnauthorizedAccessException from the copy or the delete returns c, and if only the delete failed, o
     ''' already holds the copy. Other exceptions are caught and o is returned.
     ''' </summary>
     Public Function pic_clone(ByVal o As String, ByVal c As String) As String
@@ -369,7 +369,7 @@ Module saver_old
                 File.Delete(c)
             End If
         Catch ex As Exception
-            If ex.GetType Is GetType(System.IO.IOException) Then f_n_name = c
+            If TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException Then f_n_name = c
         End Try
         Return f_n_name
     End Function
@@ -479,8 +479,11 @@ Module saver_old
         End Select
         If File.Exists(path) Then
             fsm = New FileStream(path, FileMode.Open, FileAccess.Read)
-            pic = System.Drawing.Bitmap.FromStream(fsm)
-            fsm.Close()
+            Try
+                pic = System.Drawing.Bitmap.FromStream(fsm)
+            Finally
+                fsm.Close()
+            End Try
         Else
             pic = Nothing
         End If
