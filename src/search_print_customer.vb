@@ -77,12 +77,14 @@ Public Class search_print_customer
                 aa = Global.oranus_att.public_objects.att_selectable_loader_filename("customer_info", numLabel3.Text, "عکس متقا", public_objects.major.pathh("\data\pics\no_customer.jpg"))
             Catch ex As Exception
                 public_objects.major.msg(ex.ToString)
+                aa = ""
             End Try
-            If System.IO.File.Exists(aa) Then
-                Cyvoro.info.Rows(i).Item("pic_path") = public_objects.major.BmpToBytes_MemStream(System.Drawing.Bitmap.FromFile(aa))
-            Else
-                Cyvoro.info.Rows(i).Item("pic_path") = public_objects.major.BmpToBytes_MemStream(System.Drawing.Bitmap.FromFile(aa))
+            If Not System.IO.File.Exists(aa) Then
+                aa = public_objects.major.pathh("\data\pics\no_customer.jpg")
             End If
+            Using bmp As System.Drawing.Image = System.Drawing.Bitmap.FromFile(aa)
+                Cyvoro.info.Rows(i).Item("pic_path") = public_objects.major.BmpToBytes_MemStream(bmp)
+            End Using
             ' Commits the image write so the filled column does not leave every row marked as
             ' modified.
             Cyvoro.info.AcceptChanges()
@@ -218,7 +220,7 @@ Public Class search_print_customer
                 "ارسال به اعضاء در تاریخ : " + public_objects.major.current_date_read("olampus"), _
                 xxx1.Item("group_name"), _
                 CInt(Val(xxx1.Item("group_code"))), _
-                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD" _
+                My.Settings.mainConnectionString _
                 )
 
             Next
