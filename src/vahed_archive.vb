@@ -48,6 +48,7 @@ Public Class vahed_archive
             Me.Group_registerTableAdapter.Fill(Me.Cyvoro.group_register)
             vahed_box.Focus()
         Catch ex As Exception
+            major.msg(ex.ToString)
         End Try
     End Sub
 
@@ -67,6 +68,7 @@ Public Class vahed_archive
             vahed_box.ResetText()
 
         Catch ex As Exception
+            major.msg(ex.ToString)
         End Try
 
     End Sub
