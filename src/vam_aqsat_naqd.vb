@@ -157,6 +157,12 @@ Public Class vam_aqsat_naqd
 
                 End Try
 
+                ' When a saved row is being edited, its stored amount is already part of the
+                ' paid sum, so it is added back before comparing the new amount.
+                Dim cur_row As DataRowView = TryCast(AqsatBindingSource.Current, DataRowView)
+                If cur_row IsNot Nothing AndAlso cur_row.Row.HasVersion(DataRowVersion.Original) Then
+                    mablaq_mande = mablaq_mande + major.dt_compute_to_double(cur_row.Row.Item("qest_amount", DataRowVersion.Original))
+                End If
                 ' This refuses an amount larger than what is still owed. Example: with a balance
                 ' of 200,000, entering 250,000 is rejected.
                 If mablaq_mande - major.dt_compute_to_double(C1TextBox1.Value) < 0 Then
@@ -175,7 +181,8 @@ Public Class vam_aqsat_naqd
             End If
 
         Catch ex As Exception
-
+            major.msg(ex.ToString)
+            Exit Sub
         End Try
         major.show_hide_progress(1)
         Try
