@@ -74,12 +74,12 @@ Public Class vam_desk
 
         Select Case e.KeyCode
             Case Keys.F2
-                f2Button2_Click(sender, e)
+                If m_3_3_3.Enabled Then f2Button2_Click(sender, e)
             Case Keys.F3
-                f3Button9_Click(sender, e)
+                If m_3_3_2.Enabled Then f3Button9_Click(sender, e)
 
             Case Keys.F4
-                f4Button3_Click(sender, e)
+                If m_3_3_1.Enabled Then f4Button3_Click(sender, e)
             Case Keys.F5
 
                 ' The key calls the handler directly, bypassing the button's Enabled state, so F5
