@@ -1,4 +1,6 @@
 Public Class vam_list_tasvieh
+    ' Which search last filled the table: 0 all, 1 loan number, 2 customer number, 3 customer name.
+    Private last_search As Integer = 0
     '---------------------------------------------------------------------------------------------------------close det
     Private Sub me_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
@@ -20,8 +22,8 @@ Public Class vam_list_tasvieh
                 Exit Sub
             End If
             ' Fill clears and reloads the table, which resets the binding position. The current
-            ' row index is kept in Me.Tag so the same row can be selected again after the reload.
-            Me.Tag = VamtotalrepBindingSource.Position.ToString
+            ' loan number is kept in Me.Tag so the same loan can be selected again after the reload.
+            Me.Tag = NumLabel1.Text
             ' NumLabel1 is bound to num of the current row, so the dialog gets that row's loan
             ' number.
             vam_status_change.Tag = NumLabel1.Text
@@ -30,16 +32,25 @@ Public Class vam_list_tasvieh
             major.msg(ex.ToString)
         End Try
         Try
-            VamtotalrepTableAdapter.Fill(Cyvoro.vamtotalrep)
-            ' The saved index is an index into the list, not a loan number. If the reload changes
-            ' row order or count, a different loan may end up selected.
-            VamtotalrepBindingSource.Position = CInt(Val(Me.Tag.ToString))
+            Select Case last_search
+                Case 1
+                    TextBox1_TextChanged(TextBox1, EventArgs.Empty)
+                Case 2
+                    TextBox2_TextChanged(TextBox2, EventArgs.Empty)
+                Case 3
+                    TextBox3_TextChanged(TextBox3, EventArgs.Empty)
+                Case Else
+                    VamtotalrepTableAdapter.Fill(Cyvoro.vamtotalrep)
+            End Select
+            ' The last search is repeated and the saved loan number is looked up in the reloaded list.
+            VamtotalrepBindingSource.Position = VamtotalrepBindingSource.Find("num", CInt(Val(Me.Tag.ToString)))
         Catch ex As Exception
         End Try
     End Sub
     '---------------------------------------------------------------------------------------------------------return all
     Private Sub f12Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
+            last_search = 0
             VamtotalrepTableAdapter.Fill(Cyvoro.vamtotalrep)
         Catch ex As Exception
             MsgBox("بروز خطا. قادر به خواندن اطلاعات  نیستم")
@@ -99,6 +110,7 @@ Public Class vam_list_tasvieh
             ' Val reads the leading digits and returns 0 for empty or non-numeric text, so "12abc"
             ' searches loan 12 and a cleared box searches 0. A value too large for Integer throws
             ' in CInt and is shown through major.msg.
+            last_search = 1
             VamtotalrepTableAdapter.FillBy_num(Cyvoro.vamtotalrep, CInt(Val(TextBox1.Text)))
         Catch ex As Exception
             major.msg(ex.ToString)
@@ -111,6 +123,7 @@ Public Class vam_list_tasvieh
     '----------------------------------------------------------------------------------------------------------search
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         Try
+            last_search = 2
             VamtotalrepTableAdapter.FillBy_customer_num(Cyvoro.vamtotalrep, CInt(Val(TextBox2.Text)))
         Catch ex As Exception
             major.msg(ex.ToString)
@@ -131,6 +144,7 @@ Public Class vam_list_tasvieh
         Try
             ' With CheckBox1 unchecked, "ali" becomes "ali%" (starts with). When checked, it
             ' becomes "%ali%" (contains). Empty text gives "%".
+            last_search = 3
             VamtotalrepTableAdapter.FillBy_customer_name(Cyvoro.vamtotalrep, adad & TextBox3.Text & "%")
         Catch ex As Exception
             major.msg(ex.ToString)
