@@ -78,7 +78,9 @@ Public Class vam_paper_print
             ' still prints.
             Try
                 p1 = CType(report.GetComponentByName("arm_img"), Stimulsoft.Report.Components.StiImage)
-                p1.Image = Image.FromFile(public_objects.major.pathh("\data\pics\arm.jpg"))
+                Using img As Image = Image.FromFile(public_objects.major.pathh("\data\pics\arm.jpg"))
+                    p1.Image = New Bitmap(img)
+                End Using
                 ' The emblem is rotated to match the half sheet fed lengthwise.
                 p1.ImageRotation = Stimulsoft.Report.Components.StiImageRotation.Rotate90CCW
             Catch ex As Exception
@@ -139,7 +141,7 @@ Public Class vam_paper_print
 
         Try
             ' Reads the form's Tag, as the inside-cover print does. If no loan matches, Rows(0)
-            ' throws, the error is shown, and the second block still builds the report.
+            ' throws, the error is shown, and nothing is printed.
             Dim vam_num As Integer = Val(Tag.ToString)
             vamta.FillBy_num(Cyvoro.vam, vam_num)
             Dim qest_first_textboxdate As String = Cyvoro.vam.Rows(0).Item(7)
@@ -179,8 +181,8 @@ Public Class vam_paper_print
         Catch ex As Exception
             public_objects.major.show_hide_progress(2, "در حال آماده سازی گزارش...")
             public_objects.major.msg(ex.ToString)
+            Return
         End Try
-        ' This block runs even when building the rows failed.
         Try
 
             Stimulsoft.Report.StiConfig.LoadLocalization(public_objects.major.pathh("\data\rep\lang\fa.xml"))
@@ -271,6 +273,7 @@ Public Class vam_paper_print
         Catch ex As Exception
             public_objects.major.show_hide_progress(2, "در حال آماده سازی گزارش...")
             public_objects.major.msg(ex.ToString)
+            Return
         End Try
         Try
 
