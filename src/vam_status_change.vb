@@ -29,7 +29,7 @@ Public Class vam_status_change
             sd.ShowDialog()
         Catch lk As Exception
             major.msg(lk.ToString)
-            Exit Try
+            Exit Sub
         End Try
 
         Me.DialogResult = DialogResult.OK
