@@ -363,12 +363,13 @@ Public Class vam_zamen
         Dim text As New Stimulsoft.Report.Components.StiText
         Dim SimpleText1 As New Stimulsoft.Report.Components.StiText
         Dim report As New Stimulsoft.Report.StiReport
+        Dim r As System.Data.DataRow = Nothing
 
         ' With no guarantor rows, a placeholder row is added so the undertaking form still has a
-        ' row to print.
+        ' row to print. It is taken out again once printing ends.
         Try
             If Cyvoro.vam_zamen.Rows.Count = 0 Then
-                Dim r As System.Data.DataRow = Cyvoro.vam_zamen.NewRow
+                r = Cyvoro.vam_zamen.NewRow
                 r.Item(0) = "0"
                 r.Item(1) = "-"
                 r.Item(4) = "-"
@@ -391,6 +392,7 @@ Public Class vam_zamen
         Catch ex As Exception
             major.msg(ex.ToString)
         End Try
+        If r IsNot Nothing AndAlso r.RowState = System.Data.DataRowState.Added Then Cyvoro.vam_zamen.Rows.Remove(r)
         ' Called again outside the Try so the progress display closes even when the report fails.
         major.show_hide_progress(2, "در حال آماده سازی گزارش...")
     End Sub
