@@ -83,7 +83,7 @@ Public Class variz_bardasht
         public_objects.major.cancelbutt(GivtakeBindingSource, Cyvoro.givtake)
         public_objects.major.user_info(Operator_numLabel1, System_dateLabel1, System_timeLabel1, public_objects.soft_title)
         GroupBox1.Enabled = False
-        m_2_1_1_1.Tag = "edit"
+        m_2_1_1_1.Tag = ""
 
     End Sub
 
@@ -202,6 +202,7 @@ byepass:
             End If
         Catch ex As Exception
             public_objects.major.msg(ex.ToString)
+            Exit Sub
         End Try
         Try
             ' Refreshes the cash-box name and code before saving. Both boxes are bound to
