@@ -19,11 +19,11 @@ Public Class banks_tests
     End Function
 
     ' Defines a bank on the bank screen (F2 new, F5 save) and gives back its code.
-    Private Function define_bank(ByVal m As main, ByVal name As String, ByVal opening As Double) As Integer
+    Private Function define_bank(ByVal m As main, ByVal name As String, ByVal opening As Double, Optional ByVal account As String = "4455") As Integer
         Dim banks As bank_infoo = open_screen(m, "تعریف بانک")
         banks.m_1_7_3.PerformClick()
         banks.bank_name_tb.Text = name
-        banks.acc_num_tb.Text = "4455"
+        banks.acc_num_tb.Text = account
         banks.first_mojoodi_tb.Value = opening
         answering_yes(Sub() banks.save_button.PerformClick())
         Return CInt(banks.NumTextBox.Text)
@@ -145,9 +145,11 @@ Public Class banks_tests
         Try
             define_cash_box(m, "صندوق مرکزی", 1000000)
             ui.cash_box_chosen(1, "صندوق مرکزی")
-            Dim code As Integer = define_bank(m, "ملت", 0)
+            Dim code As Integer = define_bank(m, "ملت", 0, "0044-55")
             deposit(m, 300000, True)
             Assert.Equal(700000.0, mojodi_felli_save_button(1, "bank_variz_naqdi"))
+            ' The picked bank's account number is saved as written, leading zeros and dash kept.
+            Assert.Equal("0044-55", ui.sql_value("SELECT account_number FROM bank_variz_naqdi"))
 
             Dim rep As New gh_bank_rep With {.MdiParent = m}
             rep.Show()
