@@ -160,6 +160,12 @@ Public Class teller_tests
             Next
             Assert.Equal(7001, list.Cyvoro.new_check(0).pardakht_code)
             Assert.Equal(750000.0, CDbl(list.bed_sum_tb.Value))
+            ' After a search that finds none, "all cheques" totals the rows it loads.
+            list.d1_tb.Text = "1405/11/19"
+            list.d2_tb.Text = "1405/11/19"
+            list.Button4.PerformClick()
+            list.Button1.PerformClick()
+            Assert.Equal(750000.0, CDbl(list.bed_sum_tb.Value))
         Finally
             m.Close()
             restore()
