@@ -54,6 +54,31 @@ Public Class cheque_tests
         End Try
     End Sub
 
+    ' A delete in info_print waits for save: cancel brings the cheque back, save removes it.
+    <Fact>
+    Public Sub a_cheque_deleted_in_info_print_comes_back_on_cancel_and_is_gone_on_save()
+        ui.fresh_db("info_PR")
+        Try
+            ui.run_sql_on(info_PR, "INSERT INTO info (num, check_date, price, bank_code, cheq_num) VALUES (1001, '1403/05/20', 1200000, 1, '105')")
+            open_from_main(0)
+            Dim ip As info_print = forms.info_print
+            ip.SimpleButton3.PerformClick()
+            ui.answering(Of Form)(Sub(m) m.DialogResult = DialogResult.Yes, Sub() ip.delete_butt.PerformClick())
+            Assert.True(ip.cancel_butt.Enabled)
+            ip.cancel_butt.PerformClick()
+            Assert.Equal(1, ip.Cyvoro2.info.Rows.Count)
+            ui.answering(Of Form)(Sub(m) m.DialogResult = DialogResult.Yes, Sub() ip.delete_butt.PerformClick())
+            Assert.True(ip.save_butt.Enabled)
+            ui.answering(Of save_dialoge)(Sub(f) Return, Sub() ip.save_butt.PerformClick())
+            Dim back As New cyvoro2
+            Call New cyvoro2TableAdapters.infoTableAdapter().Fill(back.info)
+            Assert.Equal(0, back.info.Count)
+        Finally
+            close_all()
+            ui.fresh_db("info_PR")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub a_new_cheque_book_left_unsaved_closes_and_leaves_main_usable()
         ui.fresh_db("info_PR")
@@ -79,12 +104,14 @@ Public Class cheque_tests
             forms.print_selection.cheque_list.SelectedIndex = Array.IndexOf(forms.print_selection.cheque_keys, "melli1")
             ui.answering(Of cheque_setting)(Sub(f)
                                                 f.price_adad.Location = New Point(333, 77)
+                                                f.price_adad.Font = New Font(f.price_adad.Font, FontStyle.Underline)
                                                 ui.answering(Of save_dialoge)(Sub(d) Return, Sub() f.save_butt.PerformClick())
                                             End Sub, Sub() forms.print_selection.new_cheq_butt.PerformClick())
 
             forms.print_selection.preview_butt.PerformClick()
             Assert.True(forms.preview_form.Visible)
             Assert.Equal(New Point(333, 77), cp.mablaq_adad.Location)
+            Assert.Equal(FontStyle.Underline, cp.mablaq_adad.Font.Style)
             Assert.Equal(1, cp.Pages.Count)
             Assert.Equal(public_objects.major.Adad(1200000) & " ریال تمام", forms.info_print.Cyvoro3.info_print(0).mablaq_rial_horoof)
         Finally
