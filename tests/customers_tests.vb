@@ -227,7 +227,7 @@ Public Class customers_tests
         ui.run_sql("INSERT INTO aqsat (num, vam_number, qest_amount) VALUES (1, 1, 1000000)")
         Dim list As close_acc_customer_list = opened(Of close_acc_customer_list)("بستن حساب مشتریان")
         list.Button2.PerformClick()
-        Dim shown As String() = Nothing, refused As New List(Of String)
+        Dim shown As String() = Nothing, refused As New List(Of String), warned As List(Of String) = Nothing
         ui.answering(Of close_account)(
             Sub(c)
                 shown = {c.account_balance_tb.Text, c.vam_sum_tb.Text, c.aqsat_remain_sum_tb.Text}
@@ -238,9 +238,11 @@ Public Class customers_tests
                 c.MaskedTextBox1.Text = "1405/02/03"
                 c.Com_stt_acc.SelectedIndex = 1
                 c.txt_ellat1.Text = "انصراف از عضویت"
-                saved(c.save_butt)
+                warned = ui.boxes_said(Sub() saved(c.save_butt))
             End Sub, Sub() list.Button1.PerformClick())
         Assert.Equal({"0", "3000000", "2000000"}, shown)
+        ' Balance 0 but 2,000,000 of instalments unpaid: the save warns of them, then goes on.
+        Assert.Equal({"کاربر گرامی : " & vbCrLf & "موجودی این حساب: 0 ریال " & vbCrLf & "جمع اقساط مانده: 2,000,000ریال می باشد."}, warned)
         Assert.Equal(3, refused.Count)
         Dim row As cyvoro.infoRow = New cyvoroTableAdapters.infoTableAdapter().GetData()(0)
         Assert.Equal({"حساب بسته ", "انصراف از عضویت", "1405/02/03"}, {row.st_account, row.ellat_close_acc, row.date_close})
@@ -260,5 +262,10 @@ Public Class customers_tests
         Assert.Equal({3}, f.Cyvoro.info.Rows.Cast(Of cyvoro.infoRow)().Select(Function(r) r.num))
         ui.answering(Of olampus_ns.group_sending_program)(Sub(g) g.send_button.PerformClick(), Sub() f.ارسالپیامکبهجدولبالاToolStripMenuItem.PerformClick())
         Assert.StartsWith("09120000003" & vbTab & "تولدتان مبارک\n", IO.File.ReadAllText(gateway))
+        ' The selected row's own SMS carries the same birthday greeting.
+        f.ارسالپیامکبهردیفانتخابیToolStripMenuItem.PerformClick()
+        Dim one As olampus_ns.unit_sms_sender = Application.OpenForms.OfType(Of olampus_ns.unit_sms_sender)().Single()
+        one.Close()
+        Assert.Equal({"9120000003", "تولدتان مبارک"}, {one.mobile_box.Text, one.text_box.Lines(0)})
     End Sub
 End Class
