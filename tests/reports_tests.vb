@@ -138,6 +138,25 @@ Public Class reports_tests
         Assert.Equal(70000.0, CDbl(diff.diff_sum.Value))
     End Sub
 
+    ' The instalment list behind the balance sheet, printed twice, prints its one row each time, under the report date.
+    <Fact>
+    Public Sub the_balance_sheets_detail_list_prints_its_rows_once_each_time()
+        Dim sheet As gh_traznameh_rep = open(Of gh_traznameh_rep)("گزارش کلی کارکرد موسسه ( ترازنامه)")
+        sheet.from_date.Text = d1 : sheet.to_date.Text = d2
+        sheet.Button1.PerformClick()
+        Dim printed As New List(Of Integer), headers As List(Of String) = Nothing
+        ui.answering(Of gh_common_rep)(Sub(d)
+                                           For i As Integer = 1 To 2
+                                               ui.answering(Of olampus_ns.print_select)(Sub(p)
+                                                                                            printed.Add(p.rows.Count)
+                                                                                            headers = p.header_lines
+                                                                                        End Sub, Sub() d.Button2.PerformClick())
+                                           Next
+                                       End Sub, Sub() click_details(sheet.DataGridView2, 4))
+        Assert.Equal({1, 1}, printed)
+        Assert.StartsWith("تاریخ گزارش: ", headers(2))
+    End Sub
+
     <Fact>
     Public Sub profit_and_loss_rows_show_their_titles()
         Dim pl As gh_sandog_sood_rep = open(Of gh_sandog_sood_rep)("گزارش سود و زیان موسسه")
