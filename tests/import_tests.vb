@@ -195,6 +195,19 @@ Public Class import_tests
         Assert.Equal("در جریان وصول", cheques.Rows(1)("statuss"))
     End Sub
 
+    <Fact>
+    Public Sub a_file_without_the_bank_table_keeps_the_cheque_modules_banks_and_says_no_success()
+        Dim pr As String = zaltatra.My.MySettings.Default.info_PRConnectionString
+        ui.run_sql_on(pr, "INSERT INTO bank_info (num, bank_name, shobe) VALUES (1, 'ملی', 'مرکزی')")
+        Dim f_path As String = old_file("CREATE TABLE info (num INTEGER PRIMARY KEY, girandeh VARCHAR(255), alarm_result VARCHAR(255));")
+        from_menu(Of db_importer_4_5)("مبدل اطلاعات نسخه 4 یا 5 به نسخه 2012",
+            Sub(f)
+                f.oo.FileName = f_path
+                Assert.DoesNotContain(done_msg, ui.boxes_said(Sub() f.Button2.PerformClick(), DialogResult.OK))
+            End Sub)
+        Assert.Equal("مرکزی", rows("SELECT shobe FROM bank_info", pr).Rows(0)("shobe"))
+    End Sub
+
     ' A 2011/2012 backup archive (password zip) holding the given files under their entry names.
     Private Function backup_archive(ByVal ParamArray entries As String()) As String
         Dim archive As String = IO.Path.Combine(old_folder, "backup.sa2")
