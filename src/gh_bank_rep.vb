@@ -197,7 +197,7 @@ Public Class gh_bank_rep
                 ' "0".
                 bank_code_tb.Text = CStr(Val(bank_select.bank_code.Text))
                 bank_name.Text = bank_select.bank_name.Text
-                account_num.Text = CStr(Val(bank_select.acc_num_TextBox.Text))
+                account_num.Text = bank_select.acc_num_TextBox.Text
             End If
         Catch ex As Exception
 
