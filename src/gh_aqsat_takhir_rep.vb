@@ -241,7 +241,7 @@ Public Class gh_aqsat_takhir_rep
                 customer_num = public_objects.major.dt_compute_to_double(r("customer_account_num"))
                 rec = public_objects.major.sql_dic_return_query(Cyvoro.info.TableName, Cyvoro.info.TableName & ".*", "num=" & customer_num.ToString, My.Settings.mainConnectionString, 0)
                 public_objects.major.sms_list_adder(r("num"), rec("f_name"), rec("l_name"), rec("num"), 98, rec("mobile"), "اقساط شما به تاخیر افتاده است.لطفا آنها را پرداخت نمایید" & vbCrLf & public_objects.major.company_name_read("olampus"), public_objects.major.current_date_read("olampus"), _
-                               "ارسال به متاخرین اقساط در تاریخ : " & public_objects.major.current_date_read("olampus"), rec("group_name"), Val(rec("group_code")), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\data\base\main.mdf;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
+                               "ارسال به متاخرین اقساط در تاریخ : " & public_objects.major.current_date_read("olampus"), rec("group_name"), Val(rec("group_code")), My.Settings.mainConnectionString)
 100:
             Next
 
