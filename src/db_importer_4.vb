@@ -1,4 +1,6 @@
 Public Class db_importer_4
+    ' Set by the conversion steps when they catch an exception; Button2 then says no success.
+    Private conv_failed As Boolean
     ''' <summary>
     ''' One zip object is shared by att_saver and coppier. att_saver opens it, and coppier adds
     ''' entries to it.
@@ -83,9 +85,8 @@ Public Class db_importer_4
             ListBox1.Items.Add("تعداد : ( " + ta + " ) عدد اطلاعات اعضاء با موفقیت تبدیل شد")
 
         Catch ex As Exception
-            ' Button2 disables the form while converting. It is enabled again here so an error
-            ' does not leave it locked.
-            Me.Enabled = True
+            ' Button2 disables the form while converting and enables it again at its end.
+            conv_failed = True
             public_objects.major.msg(ex.ToString)
         End Try
 
@@ -137,7 +138,7 @@ Public Class db_importer_4
             ListBox1.Items.Add("تعداد : ( " + ta + " ) عدد اطلاعات تقاضاهای وام با موفقیت تبدیل شد")
 
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             public_objects.major.msg(ex.ToString)
         End Try
 
@@ -210,7 +211,7 @@ Public Class db_importer_4
             ListBox1.Items.Add("تعداد : ( " + ta + " ) عدد اطلاعات اقساط با موفقیت تبدیل شد")
 
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             public_objects.major.msg(ex.ToString)
         End Try
 
@@ -325,7 +326,7 @@ Public Class db_importer_4
             ListBox1.Items.Add("تعداد : ( " + ta + " ) عدد اطلاعات واریز و برداشت ها با موفقیت تبدیل شد")
 
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             public_objects.major.msg(ex.ToString)
         End Try
 
@@ -486,7 +487,7 @@ Public Class db_importer_4
             ListBox1.Items.Add("تعداد : ( " + ta + " ) عدد اطلاعات وام ها با موفقیت تبدیل شد")
             ListBox1.Items.Add("تعداد : ( " + ta2 + " ) عدد اطلاعات برداشت مبلغ وام و پرداخت به مشتری با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             public_objects.major.msg(ex.ToString)
         End Try
 
@@ -586,7 +587,7 @@ nat8jaye_avvalie:
             ListBox1.Items.Add("تعداد : ( " + ta + " ) عدد اطلاعات ضامن ها با موفقیت تبدیل شد")
 
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             public_objects.major.msg(ex.ToString)
         End Try
 
@@ -671,7 +672,8 @@ nat8jaye_avvalie:
                     ProgressBar2.Value = 0
 
                     ' Each step catches and reports its own errors. A failed step does not stop
-                    ' the later steps, and the success message is still shown.
+                    ' the later steps, but the success message is then not shown.
+                    conv_failed = False
                     Me.tables_conv_info_table(oo.FileName, Cyvoro.info)
                     ProgressBar2.Value += 1
                     Me.tables_conv_vam_request_table(oo.FileName, Cyvoro.vam_request)
@@ -689,7 +691,7 @@ nat8jaye_avvalie:
                     ProgressBar2.Value += 1
 
                     Me.Enabled = True
-                    MsgBox("کاربر گرامی : تبدیل اطلاعات با موفقیت به اتمام رسید", MsgBoxStyle.Information, "")
+                    If Not conv_failed Then MsgBox("کاربر گرامی : تبدیل اطلاعات با موفقیت به اتمام رسید", MsgBoxStyle.Information, "")
                 Else
                     MsgBox("فایل انتخاب شده معتبر نیست", MsgBoxStyle.Information, "")
                 End If

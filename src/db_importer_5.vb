@@ -4,6 +4,8 @@ Imports System.IO.IsolatedStorage
 Imports olampus_ns.ini_reader
 
 Public Class db_importer_5
+    ' Set by the conversion steps when they catch an exception; Button2 then says no success.
+    Private conv_failed As Boolean
 
     ''' <summary>
     ''' One zip object is shared by att_saver and coppier, which both act on the archive it last
@@ -92,7 +94,7 @@ Public Class db_importer_5
 
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات اعضاء با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -144,7 +146,7 @@ Public Class db_importer_5
 
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات صندوق ها با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -192,7 +194,7 @@ Public Class db_importer_5
 
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات تقاضاهای وام با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -259,7 +261,7 @@ Public Class db_importer_5
 
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات هزینه ها با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -318,7 +320,7 @@ Public Class db_importer_5
 
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات درآمد ها با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -390,7 +392,7 @@ Public Class db_importer_5
 
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات اقساط با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -500,7 +502,7 @@ Public Class db_importer_5
 
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات واریز و برداشت ها با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -656,7 +658,7 @@ Public Class db_importer_5
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات وام ها با موفقیت تبدیل شد")
             ListBox1.Items.Add("تعداد : ( " & number_affect_givtake & " ) عدد اطلاعات برداشت مبلغ وام و پرداخت به مشتری با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -740,7 +742,7 @@ Public Class db_importer_5
 
             ListBox1.Items.Add("تعداد : ( " & number_affect & " ) عدد اطلاعات ضامن ها با موفقیت تبدیل شد")
         Catch ex As Exception
-            Me.Enabled = True
+            conv_failed = True
             major.msg(ex.ToString())
         End Try
     End Sub
@@ -875,6 +877,7 @@ Public Class db_importer_5
                 ' catches its own errors, so a failing table does not stop the later ones.
                 ProgressBar2.Maximum = 10
                 ProgressBar2.Value = 0
+                conv_failed = False
                 Call signature_convertor()
                 ProgressBar2.Value += 1
                 Call tables_conv_info_table(oo.FileName, Cyvoro.info)
@@ -902,7 +905,7 @@ Public Class db_importer_5
                 ProgressBar2.Value += 1
 
                 Me.Enabled = True
-                MsgBox("کاربر گرامی : تبدیل اطلاعات با موفقیت به اتمام رسید", MsgBoxStyle.Information, "")
+                If Not conv_failed Then MsgBox("کاربر گرامی : تبدیل اطلاعات با موفقیت به اتمام رسید", MsgBoxStyle.Information, "")
             Else
                 MsgBox("فایل انتخاب شده معتبر نیست", MsgBoxStyle.Information, "")
             End If
