@@ -119,6 +119,10 @@ Public Class loans_tests
                                                              c.Button2.PerformClick()
                                                          End Sub, Sub() l.Button1.PerformClick()))
             Assert.Equal("1002", shown)
+            ' A loan found by its number is still the one listed and chosen when its dialog closes.
+            l.TextBox1.Text = "1002"
+            ui.answering(Of vam_status_change)(Sub(c) c.Button2.PerformClick(), Sub() l.Button1.PerformClick())
+            Assert.Equal({"1", "1002"}, {l.Cyvoro.vamtotalrep.Rows.Count.ToString, l.NumLabel1.Text})
             l.Close()
         Finally
             restore(before)
@@ -438,6 +442,8 @@ Public Class loans_tests
                                                                                                     v.columns_list.SetItemChecked(v.columns_list.Items.IndexOf("sanad_num"), True)
                                                                                                     v.save_button.PerformClick()
                                                                                                 End Sub, Sub() z.ToolStripButton1.PerformClick())
+                                                     ' The commitment form printed while the loan has no guarantor yet leaves no row behind.
+                                                     reports_shown(Sub() z.فرمتعهدپرداختاقساطToolStripMenuItem.PerformClick())
                                                      z.new_butt.PerformClick()
                                                      ui.answering(Of customer_select_zamen)(Sub(c)
                                                                                                 c.Button2.PerformClick()
@@ -450,6 +456,7 @@ Public Class loans_tests
                                                      z.save_butt.PerformClick()
                                                  End Sub, Sub() d.m_3_3_4.PerformClick()))
             Assert.NotNull(refused)
+            Assert.Equal(1, CInt(row("SELECT COUNT(*) FROM vam_zamen")(0)))
             Dim g As DataRow = row("SELECT * FROM vam_zamen")
             Assert.Equal(CInt(row("SELECT num FROM vam")(0)), g("id_sanad"))
             Assert.Equal(5002, g("acc_num"))
