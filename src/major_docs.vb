@@ -1,6 +1,6 @@
 Namespace public_objects
 
-    ' Part G: accounting documents (sanad), receipts, balances and the fund's sums over a date range, reached as
+    ' Accounting documents (sanad), receipts, balances and the fund's sums over a date range, reached as
     ' public_objects.X. Dates are Persian 'yyyy/mm/dd' strings, compared as text.
     Public Module accounts
 

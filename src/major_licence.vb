@@ -1,6 +1,6 @@
 Namespace public_objects
 
-    ' Part I: the edition. Everything here reads what the licence check leaves (khjhhjfz, set only by a passed
+    ' The edition. Everything here reads what the licence check leaves (khjhhjfz, set only by a passed
     ' master.hle): without a passed check every edition-gated feature is off and the customer limit is the lowest.
     Public Module licence
 

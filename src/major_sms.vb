@@ -1,6 +1,6 @@
 Namespace public_objects
 
-    ' major, part H: the list of text messages to send. sms_list_adder adds to it; sms_xml_saver writes it to
+    ' The list of text messages to send. sms_list_adder adds to it; sms_xml_saver writes it to
     ' data\sms\sms_list.xml (with its schema), which olampus_ns.group_sending_program reads and sends.
     Partial Public Module major
 

@@ -1,6 +1,6 @@
 Namespace public_objects
 
-    ' major, part C: what the screens share for messages, progress, the new/edit/delete/save/cancel buttons,
+    ' What the screens share for messages, progress, the new/edit/delete/save/cancel buttons,
     ' key handling, combos and pictures.
     Partial Public Module major
 

@@ -1,4 +1,4 @@
-' The customers' jobs (issue 12) through their screens as main's menu opens them.
+' The customers' jobs through their screens as main's menu opens them.
 Public Class customers_tests
     Implements IDisposable
 

@@ -1,4 +1,4 @@
-' public_objects part 2: accounting documents and fund sums, the button states, the SMS list and the edition.
+' public_objects: accounting documents and fund sums, the button states, the SMS list and the edition.
 Public Class major2_tests
 
     <Fact>
