@@ -147,7 +147,7 @@ Namespace public_objects
         ' 60, ... days) moves by calendar months and keeps the day; any other moves by days.
         Public Function next_qest_cal(ByVal first_due As String, ByVal interval_days As Integer, ByVal serial As Integer) As String
             If interval_days > 0 AndAlso interval_days Mod 30 = 0 Then
-                Return major.date_adder_persian(first_due, 0, CInt(interval_days \ 30) * serial, 0)
+                Return major.date_adder_persian(first_due, 0, (interval_days \ 30) * serial, 0)
             End If
             Return major.date_add(first_due, interval_days * serial)
         End Function
