@@ -199,19 +199,19 @@ Public Class bank_infoo
             MsgBox("کاربر گرامی : اطلاعاتی برای چاپ وجود ندارد", MsgBoxStyle.Information, "")
             Exit Sub
         End If
-        Dim folan_form As New olampus_ns.print_select
+        Dim print_select_form As New olampus_ns.print_select
 
         Dim title_1 As String = "تاریخ گزارش: " & major.current_date_read("olampus")
         Dim title_2 As String = "ساعت چاپ: " & Format(Now, "HH:mm:ss")
         Dim title_3 As String = "نام کاربر: " & major.current_user_read("olampus")
         ' print_select reads its parameters from this "@"-separated string, so field order
         ' matters. The last field sorts by num ascending.
-        folan_form.Tag = Me.Cyvoro.bank_info.TableName & "@num<1100@" & _
+        print_select_form.Tag = Me.Cyvoro.bank_info.TableName & "@num<1100@" & _
         My.Settings.mainConnectionString & "@ لیست بانک ها @p@" & major.version_permission_enabler(ver_line_reader(37)).ToString & "37@" & title_1 & "@" & title_2 & "@" & title_3 & "@True@ASC,num"
         ' The data is written to XML before the dialog opens.
         Call major.grid_print_data_to_xml(Cyvoro, Me.Cyvoro.bank_info.TableName)
         Call major.sett_writer2_all(26, "data\help\movie\data\tutorial\1020\p1p_7_6_grid_to_print.wmv", "olampus")
-        folan_form.ShowDialog()
+        print_select_form.ShowDialog()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

@@ -51,17 +51,17 @@ Public Class gh_bank_rep
         If Me.DataGridView2.Rows.Count.Equals(0) Then
             MsgBox("کاربر گرامی : اطلاعاتی برای چاپ وجود ندارد", MsgBoxStyle.Information, "")
         Else
-            Dim aaa As New olampus_ns.print_select
+            Dim print_select_form As New olampus_ns.print_select
             Dim d1 As String = "از تاریخ: " & Me.from_date.Text
             Dim d2 As String = "تا تاریخ: " & Me.to_date.Text
             Dim db_date As String = "تاریخ گزارش: " & public_objects.major.current_date_read("olampus")
             Dim Report_gruop_top_name As String = "گزارش کارگرد بانک "
-            aaa.Tag = Me.Cyvoro.gh_bank.TableName & "@num<1100" & "@" & My.Settings.mainConnectionString & "@" & Report_gruop_top_name & "@p@" & public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).ToString & "37" & "@" & d1 & "@" & d2 & "@" & db_date & "@True@ASC,num"
+            print_select_form.Tag = Me.Cyvoro.gh_bank.TableName & "@num<1100" & "@" & My.Settings.mainConnectionString & "@" & Report_gruop_top_name & "@p@" & public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).ToString & "37" & "@" & d1 & "@" & d2 & "@" & db_date & "@True@ASC,num"
             ' The table is written before ShowDialog, so the dialog opens after the data is in
             ' place.
             public_objects.major.grid_print_data_to_xml(Me.Cyvoro, Me.Cyvoro.gh_bank.TableName)
             public_objects.major.sett_writer2_all(26, "data\help\movie\data\tutorial\1020\p1p_7_6_grid_to_print.wmv", "olampus")
-            aaa.ShowDialog()
+            print_select_form.ShowDialog()
         End If
     End Sub
 

@@ -111,12 +111,12 @@ Public Class moed_show_form
             MsgBox("کاربر گرامی : اطلاعاتی برای چاپ وجود ندارد", MsgBoxStyle.Information, "")
             Exit Sub
         End If
-        Dim forcheck As New olampus_ns.print_select
+        Dim print_select_form As New olampus_ns.print_select
         ' The print selector reads these "@"-separated fields by position.
-        forcheck.Tag = Me.Cyvoro2.info.TableName + "@num<1100@" + My.Settings.mainConnectionString + "@ لیست مشخصات چک ها @p@" + public_objects.major.version_permission_enabler(4).ToString + "vch_2012_4"
+        print_select_form.Tag = Me.Cyvoro2.info.TableName + "@num<1100@" + My.Settings.mainConnectionString + "@ لیست مشخصات چک ها @p@" + public_objects.major.version_permission_enabler(4).ToString + "vch_2012_4"
         public_objects.major.grid_print_data_to_xml(Me.Cyvoro2, Me.Cyvoro2.info.TableName)
         public_objects.major.sett_writer2_all(26, "\data\help\movie\data\tutorial\1006\p2p_6_2_report_generator_desc.wmv", "olampus")
-        forcheck.ShowDialog()
+        print_select_form.ShowDialog()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged

@@ -191,7 +191,7 @@ Public Class rep_bank_rep
             MsgBox("کاربر گرامی : اطلاعاتی برای چاپ وجود ندارد", MsgBoxStyle.Information, "")
             Exit Sub
         End If
-        Dim frmx As New olampus_ns.print_select
+        Dim print_select_form As New olampus_ns.print_select
         Dim first_date_line, second_date_line, third_date_line, report_po As String
 
         first_date_line = "از تاریخ: " & Me.MaskedTextBox1.Text
@@ -200,10 +200,10 @@ Public Class rep_bank_rep
         third_date_line = "تاریخ گزارش: " & current_date_read("olampus")
         report_po = "گزارش چک های صادره به مشتریان "
         ' The fields are joined with @ in a fixed order; print_select gets them only through Tag.
-        frmx.Tag = Cyvoro2.info.TableName & "@" & "num<1100@" & My.Settings.mainConnectionString & "@" & report_po & "@" & "p@" & version_permission_enabler(4).ToString & "vch_2012_4@" & first_date_line & "@" & second_date_line & "@" & third_date_line
+        print_select_form.Tag = Cyvoro2.info.TableName & "@" & "num<1100@" & My.Settings.mainConnectionString & "@" & report_po & "@" & "p@" & version_permission_enabler(4).ToString & "vch_2012_4@" & first_date_line & "@" & second_date_line & "@" & third_date_line
         grid_print_data_to_xml(Cyvoro2, Cyvoro2.info.TableName)
         sett_writer2_all(26, "\data\help\movie\data\tutorial\1006\p2p_6_2_report_generator_desc.wmv", "olampus")
-        frmx.ShowDialog()
+        print_select_form.ShowDialog()
 
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click

@@ -73,16 +73,16 @@ Public Class rep_daste_check
             MsgBox("کاربر گرامی : اطلاعاتی برای چاپ وجود ندارد", MsgBoxStyle.Information, "")
             Exit Sub
         End If
-        Dim print_selecy_frm As New olampus_ns.print_select, search_text As String = "", filter_text As String = "", s_date As String = "", e_date As String = ""
+        Dim print_select_form As New olampus_ns.print_select, search_text As String = "", filter_text As String = "", s_date As String = "", e_date As String = ""
         s_date = "تاریخ گزارش: " & public_objects.major.current_date_read("olampus")
         e_date = "گزارش چک های صادره به مشتریان "
         ' Fields are positional and "@"-separated, so their order must not change and no value may
         ' contain "@".
-        print_selecy_frm.Tag = Me.Cyvoro2.check_st_list.TableName & "@num<1100@" & My.Settings.mainConnectionString & "@" & e_date & "@p@" & public_objects.major.version_permission_enabler(4).ToString & "vch_2012_4@" & search_text & "@" & filter_text & "@" & s_date
+        print_select_form.Tag = Me.Cyvoro2.check_st_list.TableName & "@num<1100@" & My.Settings.mainConnectionString & "@" & e_date & "@p@" & public_objects.major.version_permission_enabler(4).ToString & "vch_2012_4@" & search_text & "@" & filter_text & "@" & s_date
         public_objects.major.grid_print_data_to_xml(Me.Cyvoro2, Me.Cyvoro2.check_st_list.TableName)
 
         public_objects.major.sett_writer2_all(26, "\data\help\movie\data\tutorial\1006\p2p_6_2_report_generator_desc.wmv", "olampus")
-        print_selecy_frm.ShowDialog()
+        print_select_form.ShowDialog()
 
     End Sub
 

@@ -59,18 +59,18 @@ ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
             MsgBox(MSGG, MsgBoxStyle.Information, "")
             Exit Sub
         End If
-        Dim msg As New olampus_ns.print_select
+        Dim print_select_form As New olampus_ns.print_select
         Dim i6 = "از تاریخ: " & from_date.Text
         Dim i7 = "تا تاریخ: " & to_date.Text
         Dim i8 = "تاریخ گزارش: " & public_objects.major.current_date_read("olampus")
         Dim i15 = Me.Text
         ' The '@'-separated field order is read by print_select and must stay fixed.
-        msg.Tag = Cyvoro.vam_type_rep.TableName & "@" & "num<1100" & "@" & My.Settings.mainConnectionString & "@" & i15 & "@" & "p@" & public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).ToString & "37@" & i6 & "@" & i7 & "@" & i8 & "@" & "True@ASC,num"
+        print_select_form.Tag = Cyvoro.vam_type_rep.TableName & "@" & "num<1100" & "@" & My.Settings.mainConnectionString & "@" & i15 & "@" & "p@" & public_objects.major.version_permission_enabler(public_objects.ver_line_reader(37)).ToString & "37@" & i6 & "@" & i7 & "@" & i8 & "@" & "True@ASC,num"
         ' The table data is written out before the print dialog opens.
         public_objects.major.grid_print_data_to_xml(Cyvoro, Cyvoro.vam_type_rep.TableName)
         public_objects.major.sett_writer2_all(26, "data\help\movie\data\tutorial\1020\p1p_7_6_grid_to_print.wmv", "olampus")
 
-        msg.ShowDialog()
+        print_select_form.ShowDialog()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
