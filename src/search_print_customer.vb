@@ -48,7 +48,7 @@ Public Class search_print_customer
     'چاپ کارت اعضاء
     Private Sub چاپکارتاعضاءToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles چاپکارتاعضاءToolStripMenuItem.Click
         Dim img As New Stimulsoft.Report.Components.StiImage
-        Dim xxxx As New Stimulsoft.Report.Components.StiImage
+        Dim customer_pic As New Stimulsoft.Report.Components.StiImage
         Global.oranus_att.public_objects.del_temp_zamimeh()
 
         If DataGridView1.RowCount = 0 Then
@@ -59,7 +59,7 @@ Public Class search_print_customer
         Dim rep_path As String = Application.StartupPath + "\data\rep\customer_card.mrt"
         StiReport1.Load(rep_path)
         CType(StiReport1.GetComponentByName("logo_pic"), Stimulsoft.Report.Components.StiImage).File = Application.StartupPath + "\data\pics\arm.jpg"
-        xxxx = CType(StiReport1.GetComponentByName("customer_pic"), Stimulsoft.Report.Components.StiImage)
+        customer_pic = CType(StiReport1.GetComponentByName("customer_pic"), Stimulsoft.Report.Components.StiImage)
         If Cyvoro.info.Columns.Item("pic_path") Is Nothing Then
             ' The image column is added only once, as Byte(). The report reads it through the
             ' DataColumn set after the loop.
@@ -89,7 +89,7 @@ Public Class search_print_customer
             ' modified.
             Cyvoro.info.AcceptChanges()
         Next
-        xxxx.DataColumn = "customer_info.pic_path"
+        customer_pic.DataColumn = "customer_info.pic_path"
         StiReport1.Show(True)
     End Sub
    
@@ -120,11 +120,11 @@ Public Class search_print_customer
         End If
         public_objects.major.show_hide_object_progress(0, Button5, "در حال آماده سازی ضمیمه ها ...")
 
-        Dim xxx2 As New Global.oranus_att.attachment_new
+        Dim attachment_form As New Global.oranus_att.attachment_new
         ' This is an @-separated string whose field order the attachment form depends on. The
         ' member number and last name come from the currently bound row.
-        xxx2.Tag = "customer_info" + "@" + numLabel3.Text + "@" + public_objects.major.version_permission_enabler(public_objects.ver_line_reader(6)).ToString() + "6@ -عضو آقای / خانم :  " + lnameLabel4.Text + "@customer_section"
-        xxx2.ShowDialog()
+        attachment_form.Tag = "customer_info" + "@" + numLabel3.Text + "@" + public_objects.major.version_permission_enabler(public_objects.ver_line_reader(6)).ToString() + "6@ -عضو آقای / خانم :  " + lnameLabel4.Text + "@customer_section"
+        attachment_form.ShowDialog()
         ' Mode 1 runs only after the modal dialog closes, undoing the mode 0 call above.
         public_objects.major.show_hide_object_progress(1, Button5, "در حال آماده سازی ضمیمه ها ...")
     End Sub
@@ -196,7 +196,7 @@ Public Class search_print_customer
             MsgBox("کاربر گرامی : مشترکی برای ارسال پیامک وجود ندارد", MsgBoxStyle.Information, "")
             Exit Sub
         End If
-        Dim xxx1 As Dictionary(Of String, String) = New Dictionary(Of String, String)
+        Dim rec As Dictionary(Of String, String) = New Dictionary(Of String, String)
         Dim ii As Integer
         Dim g As New olampus_ns.group_sending_program
         ' A failure on any row aborts the whole batch, so sms_xml_saver is never called and the
@@ -207,19 +207,19 @@ Public Class search_print_customer
             ' record.
             For Each crow As DataRow In Cyvoro.info
                 ii = CInt(public_objects.major.dt_compute_to_double(crow.Item("num")))
-                xxx1 = public_objects.major.sql_dic_return_query(Cyvoro.info.TableName, Cyvoro.info.TableName + ".*", "num=" + ii.ToString, My.Settings.mainConnectionString, 0)
+                rec = public_objects.major.sql_dic_return_query(Cyvoro.info.TableName, Cyvoro.info.TableName + ".*", "num=" + ii.ToString, My.Settings.mainConnectionString, 0)
                 public_objects.major.sms_list_adder( _
                 CInt(crow.Item("num")), _
-                xxx1.Item("f_name"), _
-                xxx1.Item("l_name"), _
-                CInt(xxx1.Item("num")), _
+                rec.Item("f_name"), _
+                rec.Item("l_name"), _
+                CInt(rec.Item("num")), _
                 98, _
-                xxx1.Item("mobile"), _
+                rec.Item("mobile"), _
                 " " + vbNewLine + public_objects.major.company_name_read("olampus"), _
                 public_objects.major.current_date_read("olampus"), _
                 "ارسال به اعضاء در تاریخ : " + public_objects.major.current_date_read("olampus"), _
-                xxx1.Item("group_name"), _
-                CInt(Val(xxx1.Item("group_code"))), _
+                rec.Item("group_name"), _
+                CInt(Val(rec.Item("group_code"))), _
                 My.Settings.mainConnectionString _
                 )
 
