@@ -425,8 +425,8 @@ Public Class cheque_out_mine
     End Sub
 
     Private Sub چاپرسیدToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles چاپرسیدToolStripMenuItem.Click
-        Dim ttpc As String
-        ttpc = "پرداخت چک به " & Me.Moshtari_nameTextBox.Text & " - " &
+        Dim receipt_text As String
+        receipt_text = "پرداخت چک به " & Me.Moshtari_nameTextBox.Text & " - " &
                             "از بانک: " & Me.bank_name.Text & " - " &
                             "شماره حساب : " & Me.account_num.Text & " -" &
                             "شماره برگه: " & Me.TextBox3.Text & " - " &
@@ -434,7 +434,7 @@ Public Class cheque_out_mine
                           Me.TextBox1.Text
         ' Val of the amount is used here, while the accounting document uses dt_compute_to_double.
         resid_rep(Val(Me.Label13.Text), Me.register_date_tb.Text, "پرداخت چک به مشتری",
-                  ttpc,
+                  receipt_text,
                   Val(Me.mablaq_cheque.Value))
     End Sub
 
