@@ -82,8 +82,8 @@ Public Class finc_year_reg
 
 
         ' With an empty table max_num yields Nothing, so GetValueOrDefault passes 0.
-        Dim iddd = Finc_year_listTableAdapter.max_num()
-        public_objects.major.newbutt(Finc_year_listBindingSource, Cyvoro.finc_year_list, NumTextBox, iddd.GetValueOrDefault, 1001)
+        Dim max_num = Finc_year_listTableAdapter.max_num()
+        public_objects.major.newbutt(Finc_year_listBindingSource, Cyvoro.finc_year_list, NumTextBox, max_num.GetValueOrDefault, 1001)
 
 
         public_objects.major.butt_show_hide(new_button, True, edit_button, True, delete_button, True, save_button, True, cancel_button, True, Panel4, True, "new_edit", DataGridView1, DataGridView1)
