@@ -43,7 +43,7 @@ Public Class cu_arch_list_select
             info_print.girandeh_name.Text = Me.GirandehLabel1.Text
 
             info_print.girandeh_add.Text = Me.AddLabel1.Text
-            info_print.desc_tbbb.Text = Me.DescLabel1.Text
+            info_print.desc_tb.Text = Me.DescLabel1.Text
             info_print.girandeh_tel.Text = Me.TelLabel1.Text
         End If
         If Me.Tag = "rep" Then

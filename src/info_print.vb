@@ -9,7 +9,7 @@ Public Class info_print
             Return Dar_vagheTextBox
         End Get
     End Property
-    Friend ReadOnly Property desc_tbbb() As TextBox
+    Friend ReadOnly Property desc_tb() As TextBox
         Get
             Return TextBox5
         End Get

@@ -2,7 +2,7 @@ Public Class print_letter
     Private Sub f2SimpleButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton8.Click
         major.show_hide_progress(1)
         Try
-            major.print_letter_sub(info_print.girandeh_name.Text, info_print.girandeh_add.Text, info_print.girandeh_tel.Text, info_print.desc_tbbb.Text)
+            major.print_letter_sub(info_print.girandeh_name.Text, info_print.girandeh_add.Text, info_print.girandeh_tel.Text, info_print.desc_tb.Text)
         Catch ex As Exception
             major.msg(ex.Message)
         End Try
