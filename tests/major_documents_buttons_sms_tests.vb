@@ -1,5 +1,5 @@
 ' public_objects: accounting documents and fund sums, the button states, the SMS list and the edition.
-Public Class major2_tests
+Public Class major_documents_buttons_sms_tests
 
     <Fact>
     Public Sub an_account_balance_counts_deposits_withdrawals_loans_and_cheques_and_only_zero_lets_it_close()

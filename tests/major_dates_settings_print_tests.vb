@@ -1,5 +1,5 @@
 ' The shared helpers of public_objects.major: dates and numbers, settings, the print hand-off, the database helpers.
-Public Class major1_tests
+Public Class major_dates_settings_print_tests
 
     Private Const main_db As String = "Data Source=|DataDirectory|\data\base\main.mdf"
 
