@@ -88,9 +88,7 @@ Public Class hesab_paper_print
             ' prints without it.
             Try
                 bg_arm = report1.GetComponentByName("arm_img")
-                Using img As System.Drawing.Image = System.Drawing.Image.FromFile(major.pathh("\data\pics\arm.jpg"))
-                    bg_arm.Image = New System.Drawing.Bitmap(img)
-                End Using
+                bg_arm.Image = major.pic_loader(major.pathh("\data\pics\arm.jpg"), False)
                 ' The picture is turned to suit the cover, which is printed lengthwise.
                 bg_arm.ImageRotation = Stimulsoft.Report.Components.StiImageRotation.Rotate90CCW
             Catch ex As Exception

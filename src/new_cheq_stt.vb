@@ -11,11 +11,7 @@ Public Class new_cheq_stt
 
         Dim bckimage As Drawing.Bitmap = major.pic_loader(adress, False)
         Dim oldImage As Image = Button2.Image
-        Using fs As New IO.FileStream(adress, IO.FileMode.Open, IO.FileAccess.Read)
-            Using tmp As Image = Image.FromStream(fs)
-                Button2.Image = New Drawing.Bitmap(tmp)
-            End Using
-        End Using
+        Button2.Image = bckimage
         If oldImage IsNot Nothing Then oldImage.Dispose()
 
         Label5.Text = ch_name

@@ -147,8 +147,10 @@ Module saver
         h = cheque_setting.Rows(0).Item(67)
 
 
-        If pic IsNot Nothing Then pic.Location = New Point(X_cheq_picture, y_cheq_picture)
-        If pic IsNot Nothing Then pic.Size = New Size(w, h)
+        If pic IsNot Nothing Then
+            pic.Location = New Point(X_cheq_picture, y_cheq_picture)
+            pic.Size = New Size(w, h)
+        End If
 
         Return ""
     End Function

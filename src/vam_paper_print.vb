@@ -78,9 +78,7 @@ Public Class vam_paper_print
             ' still prints.
             Try
                 p1 = CType(report.GetComponentByName("arm_img"), Stimulsoft.Report.Components.StiImage)
-                Using img As Image = Image.FromFile(public_objects.major.pathh("\data\pics\arm.jpg"))
-                    p1.Image = New Bitmap(img)
-                End Using
+                p1.Image = public_objects.major.pic_loader(public_objects.major.pathh("\data\pics\arm.jpg"), False)
                 ' The emblem is rotated to match the half sheet fed lengthwise.
                 p1.ImageRotation = Stimulsoft.Report.Components.StiImageRotation.Rotate90CCW
             Catch ex As Exception
