@@ -257,7 +257,7 @@ Public Class customer_karkard_rep
         str = ""
         Try
             If dt.Columns(combo_column_name.Text).DataType Is System.Type.GetType("System.String") Then
-                str = combo_column_name.Text & " LIKE '" & search_mode & Replace(search_text.Text, "'", "''") & "%'"
+                str = combo_column_name.Text & " LIKE '" & search_mode & Replace(System.Text.RegularExpressions.Regex.Replace(search_text.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
             End If
             ' Numeric search is an exact match on Val of the text, so "12a" searches 12 and "abc"
             ' searches 0.

@@ -441,8 +441,9 @@ Public Class db_importer_4
                 drd("date") = table_name.Rows(i).Item("datee")
                 drd("amalkard") = "برداشت"
                 drd("give_type") = ""
-                ' serial_max reads only rows already saved, not rows added earlier in this loop.
-                drd("serial") = GivtakeTableAdapter.serial_max(CInt(public_objects.major.dt_compute_to_double(table_name.Rows(i).Item("customer_account_num")))).GetValueOrDefault() + 1
+                ' serial_max reads only rows already saved, so the rows added earlier in this loop for
+                ' the same account are counted on top.
+                drd("serial") = GivtakeTableAdapter.serial_max(CInt(public_objects.major.dt_compute_to_double(table_name.Rows(i).Item("customer_account_num")))).GetValueOrDefault() + 1 + Cyvoro.givtake.Select("account_num = " & drd("account_num").ToString).Length
                 drd("user_name") = table_name.Rows(i).Item("user_name")
                 drd("system_date") = table_name.Rows(i).Item("system_date")
                 drd("system_time") = table_name.Rows(i).Item("system_time")
@@ -618,9 +619,8 @@ nat8jaye_avvalie:
             Dim arch As String = public_objects.major.pathh("\data\base\zip_data\" & parent_name & parent_num & ".zip")
             If IO.File.Exists(arch) = True Then
                 IO.File.Delete(arch)
-            Else
-                ff.Create(arch)
             End If
+            ff.Create(arch)
             ff.Password = "ZIP_PASSWORD_PLACEHOLDER"
             ff.CompressionLevel = C1.C1Zip.CompressionLevelEnum.DefaultCompression
             ff.Open(arch)

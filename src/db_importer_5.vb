@@ -615,9 +615,10 @@ Public Class db_importer_5
                 givt_row.Item("date") = table_name.Rows(i).Item("datee")
                 givt_row.Item("amalkard") = "برداشت"
                 givt_row.Item("give_type") = ""
-                ' serial is the highest serial on that account in the database plus one. An empty
-                ' account gives 0, so its serial is 1.
-                givt_row.Item("serial") = GivtakeTableAdapter.serial_max(CInt(major.dt_compute_to_double(table_name.Rows(i).Item("customer_account_num")))).GetValueOrDefault + 1
+                ' serial is the highest serial on that account in the database plus one, plus the
+                ' rows built earlier in this loop for the same account. An empty account gives 0, so
+                ' its first serial is 1.
+                givt_row.Item("serial") = GivtakeTableAdapter.serial_max(CInt(major.dt_compute_to_double(table_name.Rows(i).Item("customer_account_num")))).GetValueOrDefault + 1 + Cyvoro.givtake.Select("account_num = " & givt_row.Item("account_num").ToString).Length
                 givt_row.Item("user_name") = table_name.Rows(i).Item("user_name")
                 givt_row.Item("system_date") = table_name.Rows(i).Item("system_date")
                 givt_row.Item("system_time") = table_name.Rows(i).Item("system_time")

@@ -291,7 +291,7 @@ Public Class vam_desk
         filter_query = ""
         Try
             If dt.Columns(combo_column_name.Text).DataType Is GetType(String) Then _
-            filter_query = combo_column_name.Text & " LIKE '" & s_type & search_text.Text.Replace("'", "''") & "%'"
+            filter_query = combo_column_name.Text & " LIKE '" & s_type & System.Text.RegularExpressions.Regex.Replace(search_text.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
             If dt.Columns(combo_column_name.Text).DataType Is GetType(Int32) Or dt.Columns(combo_column_name.Text).DataType Is GetType(Int32) Then _
            filter_query = combo_column_name.Text & " = " & Val(search_text.Text).ToString
         Catch ex As Exception

@@ -322,7 +322,7 @@ Public Class variz_bardasht_desk
         Try
             If dt.Columns(combo_column_name.Text).DataType Is GetType(String) Then
                 ' Quotes are doubled so the typed text stays inside the LIKE literal.
-                qu1 = combo_column_name.Text & " LIKE '" & col_ch & Replace(search_text.Text, "'", "''") & "%'"
+                qu1 = combo_column_name.Text & " LIKE '" & col_ch & Replace(System.Text.RegularExpressions.Regex.Replace(search_text.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
             End If
 
             If dt.Columns(combo_column_name.Text).DataType Is GetType(Int32) Or dt.Columns(combo_column_name.Text).DataType Is GetType(Integer) Then

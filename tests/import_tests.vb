@@ -28,6 +28,10 @@ Public Class import_tests
         "CREATE TABLE vam (num INTEGER PRIMARY KEY, girandeh_account_num INTEGER, name VARCHAR(255), [date] VARCHAR(10), mablaq DOUBLE, [desc] VARCHAR(255), karmozd DOUBLE, aqsat_tedad INTEGER, aqsat_mablaq DOUBLE, first_saresid VARCHAR(10), chek_dadeh_ya_na INTEGER, zamen1 VARCHAR(255), zamen2 VARCHAR(255), tasfieh_date VARCHAR(10), hesab_saheb_name VARCHAR(255), user_name VARCHAR(255), system_date VARCHAR(10), system_time VARCHAR(8), sandoq_num INTEGER, sandoq_name VARCHAR(255));" &
         "INSERT INTO vam VALUES (1, 101, 'علی رضایی', '1388-04-01', 1200000, 'وام ازدواج', 120000, 12, 110000, '1388-05-01', 1, 'حسن', 'کریمی', '1389-04-01', 'حسن کریمی', 'admin', '1388/04/01', '11:00:00', 1001, 'صندوق مرکزی');"
 
+    ' A second loan of member 101, for the fund file above.
+    Private Const second_loan As String =
+        "INSERT INTO vam VALUES (2, 101, 'علی رضایی', '1389-01-01', 500000, 'وام دوم', 50000, 10, 55000, '1389-02-01', 0, '', '', '', '', 'admin', '1389/01/01', '12:00:00', 1001, 'صندوق مرکزی');"
+
     Private Const done_msg As String = "کاربر گرامی : تبدیل اطلاعات با موفقیت به اتمام رسید"
 
     Public Sub New()
@@ -97,7 +101,7 @@ Public Class import_tests
 
     <Fact>
     Public Sub version_5_file_becomes_members_loans_instalments_guarantors_and_signatures_on_the_members_screen()
-        Dim f_path As String = old_file(old_fund)
+        Dim f_path As String = old_file(old_fund & second_loan)
         IO.Directory.CreateDirectory(IO.Path.Combine(old_folder, "data", "pics", "signature"))
         Using b As New Bitmap(4, 4)
             b.Save(IO.Path.Combine(old_folder, "data", "pics", "signature", "101.jpg"), Imaging.ImageFormat.Jpeg)
@@ -124,6 +128,7 @@ Public Class import_tests
         Assert.Equal({"102", "واریز", "200000", "0", "واریز ماهانه-09:00:00"}, giv.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
         Assert.Equal("-09:30:00", giv.Rows(1)("desc"))
         Assert.Equal(1200000.0, giv.Rows(2)("pardakht_sum"))
+        Assert.Equal({"1", "2"}, rows("SELECT serial FROM givtake WHERE account_num = 101 ORDER BY num").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray())
         Dim zamen As DataRow = rows("SELECT n_zamen, f_zamen, id_sanad, address FROM vam_zamen").Rows(0)
         Assert.Equal({"حسن", "کریمی", "1", "تاریخ تسویه:1389-04-01 - صاحب حساب چک: حسن کریمی"}, zamen.ItemArray.Select(Function(v) v.ToString()).ToArray())
         Dim box As DataRow = rows("SELECT first_cash, system_time FROM sandoq").Rows(0)
@@ -143,7 +148,7 @@ Public Class import_tests
 
     <Fact>
     Public Sub version_4_file_becomes_members_of_a_group_with_a_loan_its_instalment_guarantor_and_cash_box()
-        Dim f_path As String = old_file(old_fund)
+        Dim f_path As String = old_file(old_fund & second_loan)
         from_menu(Of db_importer_4)("مبدل اطلاعات نسخه 4 به نسخه 2012",
             Sub(f)
                 f.oo.FileName = f_path
@@ -154,7 +159,8 @@ Public Class import_tests
         Assert.Equal({"101", "علی رضایی", "1200000", "1001"}, vam.ItemArray.Select(Function(v) v.ToString()).ToArray())
         Dim qest As DataRow = rows("SELECT vam_number, daryaft_date, sandoq_num FROM aqsat").Rows(0)
         Assert.Equal({"1", "1388/05/03", "1001"}, qest.ItemArray.Select(Function(v) v.ToString()).ToArray())
-        Assert.Equal(3, rows("SELECT num FROM givtake").Rows.Count)
+        Assert.Equal(4, rows("SELECT num FROM givtake").Rows.Count)
+        Assert.Equal({"1", "2"}, rows("SELECT serial FROM givtake WHERE account_num = 101 ORDER BY num").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray())
         Assert.Equal({"واریز ماهانه", ""}, rows("SELECT [desc] FROM givtake WHERE num <= 2 ORDER BY num").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToArray())
         Assert.Equal("حسن", rows("SELECT n_zamen FROM vam_zamen").Rows(0)("n_zamen"))
         ' The group and the cash box the converted rows name are there: the group list reaches both members, the

@@ -414,6 +414,10 @@ Public Class loans_tests
             Assert.Equal("پرداخت شد", row("SELECT paid_status FROM vam_request")(0))
             Assert.Equal(1, d.Cyvoro.vamtotalrep.Rows.Count)
             Assert.Equal("پرداخت شد", d.request_st_tb.Text)
+            ' A * typed into a name search is searched as written: no request has it, and no error.
+            d.ComboBox1.SelectedIndex = d.ComboBox2.FindStringExact("name")
+            d.TextBox1.Text = "ع*ی"
+            Assert.Equal(0, d.Vam_requestBindingSource.Count)
             d.Close()
         Finally
             restore(before)

@@ -82,6 +82,10 @@ Public Class teller_tests
                                          Assert.Empty(cash(desk, 1, 120000))
                                          Assert.Equal(380000.0, balance(desk))
                                          Assert.Equal(New String() {"واریز نقدی", "برداشت نقدی"}, desk.Cyvoro.gh_customer.Select("", "radif").Select(Function(r) CStr(r("variz_type"))))
+                                         ' A * typed into a name search is searched as written: no member has it, and no error.
+                                         desk.ComboBox1.SelectedIndex = desk.ComboBox2.FindStringExact("f_name")
+                                         desk.TextBox1.Text = "ع*ی"
+                                         Assert.Equal(0, desk.Customer_listBindingSource.Count)
                                      End Sub)
             Assert.Empty(said)
         Finally
@@ -188,6 +192,9 @@ Public Class teller_tests
             Assert.Equal(New String() {"1399/03/01", "1399/04/01", "1399/05/10"}, printed.Cast(Of DataRowView)().Select(Function(r) CStr(r("datee"))))
             Assert.All(printed.Cast(Of DataRowView)(), Sub(r) Assert.Equal(7001, CInt(r("num"))))
             Assert.Equal(New Double() {400000, 450000, 350000}, printed.Cast(Of DataRowView)().Select(Function(r) CDbl(r("mandeh"))))
+            rep.ComboBox1.SelectedIndex = rep.ComboBox2.FindStringExact("f_name")
+            rep.TextBox1.Text = "عل["
+            Assert.Equal(0, rep.Customer_listBindingSource.Count)
         Finally
             m.Close()
             restore()
